@@ -1,0 +1,4 @@
+Partial Class FiltrPovolenek
+    Inherits System.Windows.Forms.Form
+
+End Class

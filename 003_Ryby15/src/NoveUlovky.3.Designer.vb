@@ -1,0 +1,4 @@
+Partial Class NoveUlovky
+    Inherits System.Windows.Forms.Form
+
+End Class

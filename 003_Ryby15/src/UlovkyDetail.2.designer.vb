@@ -1,0 +1,52 @@
+Partial Class UlovkyDetail
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents KartyClenuDataSet As Ryby15.KartyClenuDataSet
+    Friend WithEvents Ulovky2014BindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents Ulovky2014TableAdapter As Ryby15.KartyClenuDataSetTableAdapters.Ulovky2014TableAdapter
+    Friend WithEvents TableAdapterManager As Ryby15.KartyClenuDataSetTableAdapters.TableAdapterManager
+    Friend WithEvents Ulovky2014BindingNavigator As System.Windows.Forms.BindingNavigator
+    Friend WithEvents BindingNavigatorCountItem As System.Windows.Forms.ToolStripLabel
+    Friend WithEvents BindingNavigatorDeleteItem As System.Windows.Forms.ToolStripButton
+    Friend WithEvents BindingNavigatorMoveFirstItem As System.Windows.Forms.ToolStripButton
+    Friend WithEvents BindingNavigatorMovePreviousItem As System.Windows.Forms.ToolStripButton
+    Friend WithEvents BindingNavigatorSeparator As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents BindingNavigatorPositionItem As System.Windows.Forms.ToolStripTextBox
+    Friend WithEvents BindingNavigatorSeparator1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents BindingNavigatorMoveNextItem As System.Windows.Forms.ToolStripButton
+    Friend WithEvents BindingNavigatorMoveLastItem As System.Windows.Forms.ToolStripButton
+    Friend WithEvents BindingNavigatorSeparator2 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents Ulovky2014BindingNavigatorSaveItem As System.Windows.Forms.ToolStripButton
+    Friend WithEvents Ulovky2014DataGridView As System.Windows.Forms.DataGridView
+    Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
+    Friend WithEvents DochazkyTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents PodrevirTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents RevirTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents KuponTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents CandatKSTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents StikaKSTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents PodoustevKSTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents OstroretkaKSTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents ParmaKSTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents OkounKSTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents TloustKsTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents CejnKSTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents LinKSTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents KaprKSTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents OstatniKSTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents JesenKSTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents MnikKSTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents KarasKSTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents TolstolobikKSTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents AmurKSTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents HlavatkaKSTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents ManenaKSTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents BolenKSTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents SivenKSTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents LipanKSTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents PDuhovyKSTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents PObecnyKSTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents UhorKSTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents SumecKSTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents CelkemKSLabel1 As System.Windows.Forms.Label
+End Class

@@ -1,0 +1,4 @@
+Partial Class ZaznamyUlovku
+    Inherits System.Windows.Forms.Form
+
+End Class
