@@ -1,0 +1,1 @@
+-- Data15.mdb: schéma databáze Ryby15 (SQLite, viz stubs/Jet). Sestavení z něj vytvoří prázdnou Data15.mdb vedle Ryby15.exe.

@@ -1,0 +1,113 @@
+Module Module1
+
+    ' Databáze, rok a program
+    Public AdresaDatabaze As String
+    Public AdresaLicence As String
+    Public Letopocet As Integer
+    Public MaxLetopocet As Integer
+    Public VerzeProgramu As Integer
+    Public VyhledaniParametru As Boolean
+    Public AktivaceParametr1 As Boolean
+    Public TestCiselniku As String
+    Public MenuAkce As String
+    Public CislovatPovolenky As Integer
+    Public VolbaPrenosuDat As String
+    Public DataA(12) As Integer
+    Public DataB(12) As Integer
+
+    ' Licence
+    Public LicenceCislo As Integer
+    Public LicenceCisloMO As Integer
+    Public LicencePocetClenuMO As Integer
+    Public LicenceRokPlatnosti As Integer
+    Public LicenceDatum As Date
+    Public LicenceUzivatel As String
+
+    ' Tiskové sestavy
+    Public CisloSestavy As Integer
+    Public PopisSestavy As String
+    Public NadpisSestavy As String
+    Public PopisFiltruBrigad As String
+    Public AdresaDoruceni As String
+    Public AdresaZpatecni As String
+
+    ' Dotazy připravené filtry
+    Public SQLKartyClenu As String
+    Public SQLTiskClenu As String
+    Public SQLTiskAdresy As String
+    Public SQLFiltrPrukazu As String
+    Public SQLTiskBrigad As String
+    Public SQLTiskHodnoceni As String
+    Public SQLPovolenky As String
+    Public SQLPovolenkyClena As String
+    Public SQLNactiHosta As String
+    Public SQLUlovky As String
+    Public SQLTiskSumare As String
+    Public SQLMimoradneUlovky As String
+    Public SQLTiskPlatby As String
+    Public SQLKontrolyRS As String
+    Public SQLCiselnikRS As String
+    Public SQLTiskClenoveRS As String
+    Public SQLPrestupky As String
+    Public SQLPrestupekTisk As String
+    Public SQLMajetek As String
+    Public SQLTiskMajetku As String
+    Public SQLPosta As String
+    Public SQLTiskKnihaPosty As String
+    Public SQLZarybneni As String
+    Public SQLZarybnovaciPlan As String
+
+    ' Filtr karet členů
+    Public ParametrySQLCleni(26) As Integer
+    Public ParametrSkupina As String
+
+    ' Přenos údajů člena mezi formuláři
+    Public PrenosClena As String
+    Public HledanyClenID As Long
+    Public HledanaLegitimace As Long
+    Public HledanaPlatba As String
+    Public HledanaPovolenka As String
+    Public PoziceKarty As Integer
+    Public AkceIdentifikace As Char
+    Public PrenosDatumNarozeni As Date
+    Public PrenosListekCislo As String
+    Public PrenosListekVydal As String
+    Public PrenosListekPlatnost As String
+    Public PrenosPovolenkaDrzitel As String
+    Public PrenosPovolenkaLegitimace As String
+    Public PrenosPovolenkaAdresa As String
+    Public PrenosPovolenkaDatumNarozeni As Object
+    Public PrenosPovolenkaListekCislo As String
+    Public PrenosPovolenkaListekVydal As String
+    Public PrenosPovolenkaListekPlatnost As String
+
+    ' Brigádní povinnost podle skupin
+    Public BrigadniPovinnost As Double
+    Public BrigadyZadne As Double
+    Public BrigadyInvalida As Double
+    Public BrigadyZTP As Double
+    Public BrigadyDuchodce As Double
+    Public BrigadySponzor As Double
+    Public BrigadyFunkcionar As Double
+    Public BrigadyDite As Double
+    Public BrigadyZena As Double
+    Public BrigadyDorost As Double
+    Public BrigadyOsvobozen As Double
+
+    ' Povolenky a úlovky
+    Public PametPovolenkuVydal As String
+    Public RadekMRS As Integer
+    Public ZRoku As Integer
+    Public CisloKuponuPovolenky As String
+    Public IDClenaUlovky As Long
+    Public KlavesaUlovky As Char
+    Public CisloChyby As Integer
+    Public Akce As Integer
+    Public Kuponek As String
+    Public PrenosRevir As Long
+
+    ' Export do ÚS
+    Public CisloMO As String
+    Public RokExportuUSO As String
+
+End Module
