@@ -1,0 +1,49 @@
+Public Class InstalaceTests
+
+    ' The installer copies from the working directory: the files the build gathered beside Instalace.exe.
+    Private Shared Function Instalator(disk As String, slozka As String, dialogy As Dialogy) As Instalace.Form1
+        Environment.CurrentDirectory = Path.GetFullPath(Path.Combine(SlozkaTestu, "../../../002_Instalace/src/bin/Debug"))
+        Dim okno As New Instalace.Form1()
+        okno.Show()
+        Zpracuj()
+        okno.ComboBox1.Text = disk
+        okno.TextBox1.Text = slozka
+        okno.Button1.PerformClick()
+        Return okno
+    End Function
+
+    <Fact>
+    Public Sub InstalujeDoNoveSlozky()
+        NaUI(Sub()
+                 Dim disk As String = Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString("N")) & "/"
+                 Directory.CreateDirectory(disk)
+                 Using dialogy As New Dialogy()
+                     Dim okno = Instalator(disk, "Ryby15", dialogy)
+                     For Each soubor As String In {"Ryby15.exe", "Ryby15.exe.config", "Data15.mdb"}
+                         Assert.True(File.Exists(disk & "Ryby15/" & soubor), soubor)
+                         Assert.Contains(soubor & " - nainstalováno...!", okno.TextBox2.Text)
+                     Next
+                     Assert.Contains("Spire.Barcode.dll - CHYBA!", okno.TextBox2.Text)
+                     Assert.Equal({"Některé z komponent se nepodařilo naistalovat!"}, dialogy.Zpravy)
+                 End Using
+             End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub OdmitnePrazdnyDiskAExistujiciSlozku()
+        NaUI(Sub()
+                 Dim disk As String = Path.GetTempPath()
+                 Using dialogy As New Dialogy()
+                     Instalator("", "Ryby15", dialogy)
+                     Dim slozka As String = Guid.NewGuid().ToString("N")
+                     Directory.CreateDirectory(disk & slozka)
+                     Instalator(disk, slozka, dialogy)
+                     Assert.Equal(2, dialogy.Zpravy.Count)
+                     Assert.StartsWith("Je třeba zvolit disk", dialogy.Zpravy(0))
+                     Assert.StartsWith("Zvolená složka na zvoleném disku již existuje!", dialogy.Zpravy(1))
+                     Assert.Empty(Directory.GetFileSystemEntries(disk & slozka))
+                 End Using
+             End Sub)
+    End Sub
+
+End Class

@@ -1,0 +1,159 @@
+Imports System.Collections.Concurrent
+Imports System.Globalization
+Imports System.Reflection
+Imports System.Threading
+Imports Mono.Data.Sqlite
+
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+' What the tests share: one UI thread, a temporary Data15.mdb, SQL on it, and answers to the program's dialogs.
+Public Module Pomoc
+
+    Private ReadOnly Fronta As New BlockingCollection(Of Action)
+    Private UI As Thread
+
+    ' Runs a test body on the one thread all forms live on, under the Czech culture the program is written for.
+    Public Sub NaUI(telo As Action)
+        SyncLock Fronta
+            If UI Is Nothing Then
+                UI = New Thread(Sub()
+                                    Thread.CurrentThread.CurrentCulture = New CultureInfo("cs-CZ")
+                                    Thread.CurrentThread.CurrentUICulture = Thread.CurrentThread.CurrentCulture
+                                    For Each ukol As Action In Fronta.GetConsumingEnumerable()
+                                        ukol()
+                                    Next
+                                End Sub)
+                UI.SetApartmentState(ApartmentState.STA)
+                UI.IsBackground = True
+                UI.Start()
+            End If
+        End SyncLock
+        Dim chyba As Exception = Nothing
+        Using hotovo As New ManualResetEventSlim()
+            Fronta.Add(Sub()
+                           Try
+                               telo()
+                           Catch ex As Exception
+                               chyba = ex
+                           Finally
+                               For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+                                   f.Dispose()
+                               Next
+                               hotovo.Set()
+                           End Try
+                       End Sub)
+            hotovo.Wait()
+        End Using
+        If chyba IsNot Nothing Then Throw New TargetInvocationException(chyba.Message, chyba)
+    End Sub
+
+    ' Lets the forms handle what is waiting for them (Load, Shown, timers).
+    Public Sub Zpracuj()
+        For i As Integer = 1 To 5
+            Application.DoEvents()
+        Next
+    End Sub
+
+    ' The folder of the tests' build, where the programs and Data15.mdb are copied.
+    Public ReadOnly SlozkaTestu As String = Path.GetDirectoryName(GetType(Dialogy).Assembly.Location)
+
+    ' A temporary copy of the empty Data15.mdb the build makes, as the start of the program leaves it in demo mode.
+    Public Function NovaData15() As String
+        Dim soubor As String = Path.Combine(Path.GetTempPath(), "Data15-" & Guid.NewGuid().ToString("N") & ".mdb")
+        File.Copy(Path.Combine(SlozkaTestu, "Data15.mdb"), soubor)
+        Ryby15.Module1.AdresaDatabaze = soubor
+        Ryby15.Module1.LicenceUzivatel = "Demoverze"
+        Ryby15.Module1.LicenceCislo = 0
+        Ryby15.Module1.LicenceCisloMO = 0
+        Ryby15.Module1.LicencePocetClenuMO = 10
+        Ryby15.Module1.LicenceRokPlatnosti = 2014
+        Ryby15.Module1.MaxLetopocet = 2014
+        Ryby15.Module1.Letopocet = 2014
+        Return soubor
+    End Function
+
+    Private Function Prikaz(spojeni As SqliteConnection, sql As String, hodnoty() As Object) As SqliteCommand
+        Dim cmd As SqliteCommand = spojeni.CreateCommand()
+        cmd.CommandText = sql
+        For i As Integer = 0 To hodnoty.Length - 1
+            Dim h As Object = hodnoty(i)
+            If TypeOf h Is Date Then h = CDate(h).ToString("yyyy-MM-dd HH:mm:ss", CultureInfo.InvariantCulture)
+            cmd.Parameters.Add(New SqliteParameter("@" & (i + 1), h))
+        Next
+        Return cmd
+    End Function
+
+    ' Runs SQL (SQLite's own, @1, @2 ... for the values) on a database file.
+    Public Sub Sql(databaze As String, sql As String, ParamArray hodnoty() As Object)
+        Using spojeni As New SqliteConnection("Data Source=" & databaze)
+            spojeni.Open()
+            Prikaz(spojeni, sql, hodnoty).ExecuteNonQuery()
+        End Using
+    End Sub
+
+    Public Function Tabulka(databaze As String, dotaz As String, ParamArray hodnoty() As Object) As DataTable
+        Using spojeni As New SqliteConnection("Data Source=" & databaze)
+            spojeni.Open()
+            Dim vysledek As New DataTable()
+            vysledek.Load(Prikaz(spojeni, dotaz, hodnoty).ExecuteReader())
+            Return vysledek
+        End Using
+    End Function
+
+End Module
+
+' Answers the dialogs the program opens while a test drives it: message boxes (by button text: "Yes", "No",
+' "OK", "Cancel"; without an answer queued, OK or Yes), InputBox (the text queued), file dialogs (the path
+' queued) and, through JinyFormular, the program's own modal forms. Every message shown is kept in Zpravy.
+Public Class Dialogy
+    Implements IDisposable
+
+    Public ReadOnly Zpravy As New List(Of String)
+    Public JinyFormular As Action(Of Form)
+    Private ReadOnly Odpovedi As New Queue(Of String)
+    Private WithEvents Casovac As New System.Windows.Forms.Timer With {.Interval = 50}
+
+    Public Sub New(ParamArray odpovedi() As String)
+        For Each o As String In odpovedi
+            Me.Odpovedi.Enqueue(o)
+        Next
+        Casovac.Start()
+    End Sub
+
+    Private Function Dalsi(vychozi As String) As String
+        Return If(Odpovedi.Count > 0, Odpovedi.Dequeue(), vychozi)
+    End Function
+
+    Private Shared Sub Klikni(f As Form, ParamArray texty() As String)
+        For Each t As String In texty
+            Dim tlacitko As Button = f.Controls.OfType(Of Button).FirstOrDefault(Function(b) b.Text = t)
+            If tlacitko IsNot Nothing Then tlacitko.PerformClick() : Exit Sub
+        Next
+    End Sub
+
+    Private Sub Casovac_Tick(sender As Object, e As EventArgs) Handles Casovac.Tick
+        For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+            If Not f.Modal OrElse Not f.Visible Then Continue For
+            Casovac.Stop()
+            Dim typ As String = f.GetType().Name
+            If typ = "MessageBoxForm" Then
+                Zpravy.Add(CStr(f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f)))
+                Klikni(f, Dalsi("OK"), "OK", "Yes")
+            ElseIf typ = "DialogForm" Then
+                f.Controls.OfType(Of ComboBox).First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = Dalsi("")
+                Klikni(f, "Open", "Save")
+            ElseIf f.GetType().Assembly Is GetType(Form).Assembly Then
+                f.Controls.OfType(Of TextBox).First().Text = Dalsi("")
+                Klikni(f, "OK")
+            ElseIf JinyFormular IsNot Nothing Then
+                JinyFormular(f)
+            End If
+            Casovac.Start()
+            Exit For
+        Next
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Casovac.Dispose()
+    End Sub
+End Class
