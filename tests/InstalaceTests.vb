@@ -30,17 +30,26 @@ Public Class InstalaceTests
     End Sub
 
     <Fact>
-    Public Sub OdmitnePrazdnyDiskAExistujiciSlozku()
+    Public Sub OdmitnePrazdnyDisk()
         NaUI(Sub()
-                 Dim disk As String = Path.GetTempPath()
                  Using dialogy As New Dialogy()
                      Instalator("", "Ryby15", dialogy)
-                     Dim slozka As String = Guid.NewGuid().ToString("N")
-                     Directory.CreateDirectory(disk & slozka)
+                     Assert.Equal({"Je třeba zvolit disk, na který bude aplikace instalována!"}, dialogy.Zpravy)
+                     Assert.False(Directory.Exists("Ryby15"))
+                 End Using
+             End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub OdmitneExistujiciSlozku()
+        NaUI(Sub()
+                 Dim disk As String = Path.GetTempPath()
+                 Dim slozka As String = Guid.NewGuid().ToString("N")
+                 Directory.CreateDirectory(disk & slozka)
+                 Using dialogy As New Dialogy()
                      Instalator(disk, slozka, dialogy)
-                     Assert.Equal(2, dialogy.Zpravy.Count)
-                     Assert.StartsWith("Je třeba zvolit disk", dialogy.Zpravy(0))
-                     Assert.StartsWith("Zvolená složka na zvoleném disku již existuje!", dialogy.Zpravy(1))
+                     Assert.Single(dialogy.Zpravy)
+                     Assert.StartsWith("Zvolená složka na zvoleném disku již existuje!", dialogy.Zpravy(0))
                      Assert.Empty(Directory.GetFileSystemEntries(disk & slozka))
                  End Using
              End Sub)
