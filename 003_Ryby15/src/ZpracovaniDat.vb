@@ -1,0 +1,3 @@
+Public Class ZpracovaniDat
+
+End Class
