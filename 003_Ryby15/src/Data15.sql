@@ -48,19 +48,19 @@ CREATE TABLE Cleni (
   CP TEXT,
   Mesto TEXT,
   PSC INT,
-  PlatceBrigad YESNO,
-  Zena YESNO,
-  Znacka YESNO,
+  PlatceBrigad YESNO DEFAULT 0,
+  Zena YESNO DEFAULT 0,
+  Znacka YESNO DEFAULT 0,
   ListekVydal TEXT,
   ListekCislo TEXT,
   ListekPlatnost TEXT,
-  Znamka2014 YESNO,
-  Znamka2015 YESNO,
-  Znamka2016 YESNO,
-  Znamka2017 YESNO,
-  Znamka2018 YESNO,
-  Znamka2019 YESNO,
-  Znamka2020 YESNO,
+  Znamka2014 YESNO DEFAULT 0,
+  Znamka2015 YESNO DEFAULT 0,
+  Znamka2016 YESNO DEFAULT 0,
+  Znamka2017 YESNO DEFAULT 0,
+  Znamka2018 YESNO DEFAULT 0,
+  Znamka2019 YESNO DEFAULT 0,
+  Znamka2020 YESNO DEFAULT 0,
   Upozorneni TEXT
 );
 CREATE TABLE Brigady2014 (
@@ -140,7 +140,7 @@ CREATE TABLE Platby2014 (
   CastkaVydej REAL,
   Datum DATETIME,
   PlatilPrevzal TEXT,
-  Hotovost YESNO,
+  Hotovost YESNO DEFAULT 0,
   Doklad TEXT,
   TextPopis TEXT
 );
@@ -151,7 +151,7 @@ CREATE TABLE Platby2015 (
   CastkaVydej REAL,
   Datum DATETIME,
   PlatilPrevzal TEXT,
-  Hotovost YESNO,
+  Hotovost YESNO DEFAULT 0,
   Doklad TEXT,
   TextPopis TEXT
 );
@@ -162,7 +162,7 @@ CREATE TABLE Platby2016 (
   CastkaVydej REAL,
   Datum DATETIME,
   PlatilPrevzal TEXT,
-  Hotovost YESNO,
+  Hotovost YESNO DEFAULT 0,
   Doklad TEXT,
   TextPopis TEXT
 );
@@ -173,7 +173,7 @@ CREATE TABLE Platby2017 (
   CastkaVydej REAL,
   Datum DATETIME,
   PlatilPrevzal TEXT,
-  Hotovost YESNO,
+  Hotovost YESNO DEFAULT 0,
   Doklad TEXT,
   TextPopis TEXT
 );
@@ -184,7 +184,7 @@ CREATE TABLE Platby2018 (
   CastkaVydej REAL,
   Datum DATETIME,
   PlatilPrevzal TEXT,
-  Hotovost YESNO,
+  Hotovost YESNO DEFAULT 0,
   Doklad TEXT,
   TextPopis TEXT
 );
@@ -195,7 +195,7 @@ CREATE TABLE Platby2019 (
   CastkaVydej REAL,
   Datum DATETIME,
   PlatilPrevzal TEXT,
-  Hotovost YESNO,
+  Hotovost YESNO DEFAULT 0,
   Doklad TEXT,
   TextPopis TEXT
 );
@@ -206,7 +206,7 @@ CREATE TABLE Platby2020 (
   CastkaVydej REAL,
   Datum DATETIME,
   PlatilPrevzal TEXT,
-  Hotovost YESNO,
+  Hotovost YESNO DEFAULT 0,
   Doklad TEXT,
   TextPopis TEXT
 );

@@ -108,12 +108,11 @@ Namespace KartyClenuDataSetTableAdapters
             Me._adapter.TableMappings.Add(tableMapping)
             Me._adapter.DeleteCommand = New Global.System.Data.OleDb.OleDbCommand()
             Me._adapter.DeleteCommand.Connection = Me.Connection
-            Me._adapter.DeleteCommand.CommandText = "DELETE FROM `Brigady2020` WHERE ((`ID` = ?) AND ((? = 1 AND `IDClena` IS NULL) OR"& _ 
-                " (`IDClena` = ?)) AND ((? = 1 AND `Hodiny` IS NULL) OR (`Hodiny` = ?)) AND ((? ="& _ 
-                " 1 AND `Datum` IS NULL) OR (`Datum` = ?)) AND ((? = 1 AND `FormaPlneni` IS NULL)"& _ 
-                " OR (`FormaPlneni` = ?)) AND ((? = 1 AND `Misto` IS NULL) OR (`Misto` = ?)) AND "& _ 
-                "((? = 1 AND `Prace` IS NULL) OR (`Prace` = ?)) AND ((? = 1 AND `Kontroloval` IS "& _ 
-                "NULL) OR (`Kontroloval` = ?)))"
+            Me._adapter.DeleteCommand.CommandText = "DELETE FROM Brigady2020 WHERE ((ID = ?) AND ((? = 1 AND IDClena IS NULL) OR (IDCl"& _ 
+                "ena = ?)) AND ((? = 1 AND Hodiny IS NULL) OR (Hodiny = ?)) AND ((? = 1 AND Datum"& _ 
+                " IS NULL) OR (Datum = ?)) AND ((? = 1 AND FormaPlneni IS NULL) OR (FormaPlneni ="& _ 
+                " ?)) AND ((? = 1 AND Misto IS NULL) OR (Misto = ?)) AND ((? = 1 AND Prace IS NUL"& _ 
+                "L) OR (Prace = ?)) AND ((? = 1 AND Kontroloval IS NULL) OR (Kontroloval = ?)))"
             Me._adapter.DeleteCommand.CommandType = Global.System.Data.CommandType.Text
             Me._adapter.DeleteCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("Original_ID", Global.System.Data.OleDb.OleDbType.[Integer], 0, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "ID", Global.System.Data.DataRowVersion.Original, false, Nothing))
             Me._adapter.DeleteCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("IsNull_IDClena", Global.System.Data.OleDb.OleDbType.[Integer], 0, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "IDClena", Global.System.Data.DataRowVersion.Original, true, Nothing))
@@ -132,8 +131,8 @@ Namespace KartyClenuDataSetTableAdapters
             Me._adapter.DeleteCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("Original_Kontroloval", Global.System.Data.OleDb.OleDbType.WChar, 0, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "Kontroloval", Global.System.Data.DataRowVersion.Original, false, Nothing))
             Me._adapter.InsertCommand = New Global.System.Data.OleDb.OleDbCommand()
             Me._adapter.InsertCommand.Connection = Me.Connection
-            Me._adapter.InsertCommand.CommandText = "INSERT INTO `Brigady2020` (`IDClena`, `Hodiny`, `Datum`, `FormaPlneni`, `Misto`, "& _ 
-                "`Prace`, `Kontroloval`) VALUES (?, ?, ?, ?, ?, ?, ?)"
+            Me._adapter.InsertCommand.CommandText = "INSERT INTO Brigady2020 (IDClena, Hodiny, Datum, FormaPlneni, Misto, Prace, Kontr"& _ 
+                "oloval) VALUES (?, ?, ?, ?, ?, ?, ?)"
             Me._adapter.InsertCommand.CommandType = Global.System.Data.CommandType.Text
             Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("IDClena", Global.System.Data.OleDb.OleDbType.[Integer], 0, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "IDClena", Global.System.Data.DataRowVersion.Current, false, Nothing))
             Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("Hodiny", Global.System.Data.OleDb.OleDbType.[Single], 0, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "Hodiny", Global.System.Data.DataRowVersion.Current, false, Nothing))
@@ -144,13 +143,13 @@ Namespace KartyClenuDataSetTableAdapters
             Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("Kontroloval", Global.System.Data.OleDb.OleDbType.WChar, 0, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "Kontroloval", Global.System.Data.DataRowVersion.Current, false, Nothing))
             Me._adapter.UpdateCommand = New Global.System.Data.OleDb.OleDbCommand()
             Me._adapter.UpdateCommand.Connection = Me.Connection
-            Me._adapter.UpdateCommand.CommandText = "UPDATE `Brigady2020` SET `IDClena` = ?, `Hodiny` = ?, `Datum` = ?, `FormaPlneni` "& _ 
-                "= ?, `Misto` = ?, `Prace` = ?, `Kontroloval` = ? WHERE ((`ID` = ?) AND ((? = 1 A"& _ 
-                "ND `IDClena` IS NULL) OR (`IDClena` = ?)) AND ((? = 1 AND `Hodiny` IS NULL) OR ("& _ 
-                "`Hodiny` = ?)) AND ((? = 1 AND `Datum` IS NULL) OR (`Datum` = ?)) AND ((? = 1 AN"& _ 
-                "D `FormaPlneni` IS NULL) OR (`FormaPlneni` = ?)) AND ((? = 1 AND `Misto` IS NULL"& _ 
-                ") OR (`Misto` = ?)) AND ((? = 1 AND `Prace` IS NULL) OR (`Prace` = ?)) AND ((? ="& _ 
-                " 1 AND `Kontroloval` IS NULL) OR (`Kontroloval` = ?)))"
+            Me._adapter.UpdateCommand.CommandText = "UPDATE Brigady2020 SET IDClena = ?, Hodiny = ?, Datum = ?, FormaPlneni = ?, Misto"& _ 
+                " = ?, Prace = ?, Kontroloval = ? WHERE ((ID = ?) AND ((? = 1 AND IDClena IS NULL"& _ 
+                ") OR (IDClena = ?)) AND ((? = 1 AND Hodiny IS NULL) OR (Hodiny = ?)) AND ((? = 1"& _ 
+                " AND Datum IS NULL) OR (Datum = ?)) AND ((? = 1 AND FormaPlneni IS NULL) OR (For"& _ 
+                "maPlneni = ?)) AND ((? = 1 AND Misto IS NULL) OR (Misto = ?)) AND ((? = 1 AND Pr"& _ 
+                "ace IS NULL) OR (Prace = ?)) AND ((? = 1 AND Kontroloval IS NULL) OR (Kontrolova"& _ 
+                "l = ?)))"
             Me._adapter.UpdateCommand.CommandType = Global.System.Data.CommandType.Text
             Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("IDClena", Global.System.Data.OleDb.OleDbType.[Integer], 0, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "IDClena", Global.System.Data.DataRowVersion.Current, false, Nothing))
             Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("Hodiny", Global.System.Data.OleDb.OleDbType.[Single], 0, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "Hodiny", Global.System.Data.DataRowVersion.Current, false, Nothing))

@@ -157,53 +157,50 @@ Namespace KartyClenuDataSetTableAdapters
             Me._adapter.TableMappings.Add(tableMapping)
             Me._adapter.DeleteCommand = New Global.System.Data.OleDb.OleDbCommand()
             Me._adapter.DeleteCommand.Connection = Me.Connection
-            Me._adapter.DeleteCommand.CommandText = "DELETE FROM `Cleni` WHERE ((`ID` = ?) AND ((? = 1 AND `Legitimace` IS NULL) OR (`"& _ 
-                "Legitimace` = ?)) AND ((? = 1 AND `TitulPred` IS NULL) OR (`TitulPred` = ?)) AND"& _ 
-                " ((? = 1 AND `TitulZa` IS NULL) OR (`TitulZa` = ?)) AND ((? = 1 AND `Jmeno` IS N"& _ 
-                "ULL) OR (`Jmeno` = ?)) AND ((? = 1 AND `Prijmeni` IS NULL) OR (`Prijmeni` = ?)) "& _ 
-                "AND ((? = 1 AND `DatumNarozeni` IS NULL) OR (`DatumNarozeni` = ?)) AND ((? = 1 A"& _ 
-                "ND `Skupina2014` IS NULL) OR (`Skupina2014` = ?)) AND ((? = 1 AND `Skupina2015` "& _ 
-                "IS NULL) OR (`Skupina2015` = ?)) AND ((? = 1 AND `Skupina2016` IS NULL) OR (`Sku"& _ 
-                "pina2016` = ?)) AND ((? = 1 AND `Skupina2017` IS NULL) OR (`Skupina2017` = ?)) A"& _ 
-                "ND ((? = 1 AND `Skupina2018` IS NULL) OR (`Skupina2018` = ?)) AND ((? = 1 AND `S"& _ 
-                "kupina2019` IS NULL) OR (`Skupina2019` = ?)) AND ((? = 1 AND `Skupina2020` IS NU"& _ 
-                "LL) OR (`Skupina2020` = ?)) AND ((? = 1 AND `VekovaSkupina2014` IS NULL) OR (`Ve"& _ 
-                "kovaSkupina2014` = ?)) AND ((? = 1 AND `VekovaSkupina2015` IS NULL) OR (`VekovaS"& _ 
-                "kupina2015` = ?)) AND ((? = 1 AND `VekovaSkupina2016` IS NULL) OR (`VekovaSkupin"& _ 
-                "a2016` = ?)) AND ((? = 1 AND `VekovaSkupina2017` IS NULL) OR (`VekovaSkupina2017"& _ 
-                "` = ?)) AND ((? = 1 AND `VekovaSkupina2018` IS NULL) OR (`VekovaSkupina2018` = ?"& _ 
-                ")) AND ((? = 1 AND `VekovaSkupina2019` IS NULL) OR (`VekovaSkupina2019` = ?)) AN"& _ 
-                "D ((? = 1 AND `VekovaSkupina2020` IS NULL) OR (`VekovaSkupina2020` = ?)) AND ((?"& _ 
-                " = 1 AND `StavClenstvi2014` IS NULL) OR (`StavClenstvi2014` = ?)) AND ((? = 1 AN"& _ 
-                "D `StavClenstvi2015` IS NULL) OR (`StavClenstvi2015` = ?)) AND ((? = 1 AND `Stav"& _ 
-                "Clenstvi2016` IS NULL) OR (`StavClenstvi2016` = ?)) AND ((? = 1 AND `StavClenstv"& _ 
-                "i2017` IS NULL) OR (`StavClenstvi2017` = ?)) AND ((? = 1 AND `StavClenstvi2018` "& _ 
-                "IS NULL) OR (`StavClenstvi2018` = ?)) AND ((? = 1 AND `StavClenstvi2019` IS NULL"& _ 
-                ") OR (`StavClenstvi2019` = ?)) AND ((? = 1 AND `StavClenstvi2020` IS NULL) OR (`"& _ 
-                "StavClenstvi2020` = ?)) AND ((? = 1 AND `ClenOdRoku` IS NULL) OR (`ClenOdRoku` ="& _ 
-                " ?)) AND ((? = 1 AND `BrigadniVyuziti` IS NULL) OR (`BrigadniVyuziti` = ?)) AND "& _ 
-                "((? = 1 AND `BrigadniOmezeni2014` IS NULL) OR (`BrigadniOmezeni2014` = ?)) AND ("& _ 
-                "(? = 1 AND `BrigadniOmezeni2015` IS NULL) OR (`BrigadniOmezeni2015` = ?)) AND (("& _ 
-                "? = 1 AND `BrigadniOmezeni2016` IS NULL) OR (`BrigadniOmezeni2016` = ?)) AND ((?"& _ 
-                " = 1 AND `BrigadniOmezeni2017` IS NULL) OR (`BrigadniOmezeni2017` = ?)) AND ((? "& _ 
-                "= 1 AND `BrigadniOmezeni2018` IS NULL) OR (`BrigadniOmezeni2018` = ?)) AND ((? ="& _ 
-                " 1 AND `BrigadniOmezeni2019` IS NULL) OR (`BrigadniOmezeni2019` = ?)) AND ((? = "& _ 
-                "1 AND `BrigadniOmezeni2020` IS NULL) OR (`BrigadniOmezeni2020` = ?)) AND ((? = 1"& _ 
-                " AND `Email` IS NULL) OR (`Email` = ?)) AND ((? = 1 AND `Telefon` IS NULL) OR (`"& _ 
-                "Telefon` = ?)) AND ((? = 1 AND `Ulice` IS NULL) OR (`Ulice` = ?)) AND ((? = 1 AN"& _ 
-                "D `CP` IS NULL) OR (`CP` = ?)) AND ((? = 1 AND `Mesto` IS NULL) OR (`Mesto` = ?)"& _ 
-                ") AND ((? = 1 AND `PSC` IS NULL) OR (`PSC` = ?)) AND ((? = 1 AND `PlatceBrigad` "& _ 
-                "IS NULL) OR (`PlatceBrigad` = ?)) AND ((? = 1 AND `Zena` IS NULL) OR (`Zena` = ?"& _ 
-                ")) AND ((? = 1 AND `Znacka` IS NULL) OR (`Znacka` = ?)) AND ((? = 1 AND `ListekV"& _ 
-                "ydal` IS NULL) OR (`ListekVydal` = ?)) AND ((? = 1 AND `ListekCislo` IS NULL) OR"& _ 
-                " (`ListekCislo` = ?)) AND ((? = 1 AND `ListekPlatnost` IS NULL) OR (`ListekPlatn"& _ 
-                "ost` = ?)) AND ((? = 1 AND `Znamka2014` IS NULL) OR (`Znamka2014` = ?)) AND ((? "& _ 
-                "= 1 AND `Znamka2015` IS NULL) OR (`Znamka2015` = ?)) AND ((? = 1 AND `Znamka2016"& _ 
-                "` IS NULL) OR (`Znamka2016` = ?)) AND ((? = 1 AND `Znamka2017` IS NULL) OR (`Zna"& _ 
-                "mka2017` = ?)) AND ((? = 1 AND `Znamka2018` IS NULL) OR (`Znamka2018` = ?)) AND "& _ 
-                "((? = 1 AND `Znamka2019` IS NULL) OR (`Znamka2019` = ?)) AND ((? = 1 AND `Znamka"& _ 
-                "2020` IS NULL) OR (`Znamka2020` = ?)) AND ((? = 1 AND `Upozorneni` IS NULL) OR ("& _ 
-                "`Upozorneni` = ?)))"
+            Me._adapter.DeleteCommand.CommandText = "DELETE FROM Cleni WHERE ((ID = ?) AND ((? = 1 AND Legitimace IS NULL) OR (Legitim"& _ 
+                "ace = ?)) AND ((? = 1 AND TitulPred IS NULL) OR (TitulPred = ?)) AND ((? = 1 AND"& _ 
+                " TitulZa IS NULL) OR (TitulZa = ?)) AND ((? = 1 AND Jmeno IS NULL) OR (Jmeno = ?"& _ 
+                ")) AND ((? = 1 AND Prijmeni IS NULL) OR (Prijmeni = ?)) AND ((? = 1 AND DatumNar"& _ 
+                "ozeni IS NULL) OR (DatumNarozeni = ?)) AND ((? = 1 AND Skupina2014 IS NULL) OR ("& _ 
+                "Skupina2014 = ?)) AND ((? = 1 AND Skupina2015 IS NULL) OR (Skupina2015 = ?)) AND"& _ 
+                " ((? = 1 AND Skupina2016 IS NULL) OR (Skupina2016 = ?)) AND ((? = 1 AND Skupina2"& _ 
+                "017 IS NULL) OR (Skupina2017 = ?)) AND ((? = 1 AND Skupina2018 IS NULL) OR (Skup"& _ 
+                "ina2018 = ?)) AND ((? = 1 AND Skupina2019 IS NULL) OR (Skupina2019 = ?)) AND ((?"& _ 
+                " = 1 AND Skupina2020 IS NULL) OR (Skupina2020 = ?)) AND ((? = 1 AND VekovaSkupin"& _ 
+                "a2014 IS NULL) OR (VekovaSkupina2014 = ?)) AND ((? = 1 AND VekovaSkupina2015 IS "& _ 
+                "NULL) OR (VekovaSkupina2015 = ?)) AND ((? = 1 AND VekovaSkupina2016 IS NULL) OR "& _ 
+                "(VekovaSkupina2016 = ?)) AND ((? = 1 AND VekovaSkupina2017 IS NULL) OR (VekovaSk"& _ 
+                "upina2017 = ?)) AND ((? = 1 AND VekovaSkupina2018 IS NULL) OR (VekovaSkupina2018"& _ 
+                " = ?)) AND ((? = 1 AND VekovaSkupina2019 IS NULL) OR (VekovaSkupina2019 = ?)) AN"& _ 
+                "D ((? = 1 AND VekovaSkupina2020 IS NULL) OR (VekovaSkupina2020 = ?)) AND ((? = 1"& _ 
+                " AND StavClenstvi2014 IS NULL) OR (StavClenstvi2014 = ?)) AND ((? = 1 AND StavCl"& _ 
+                "enstvi2015 IS NULL) OR (StavClenstvi2015 = ?)) AND ((? = 1 AND StavClenstvi2016 "& _ 
+                "IS NULL) OR (StavClenstvi2016 = ?)) AND ((? = 1 AND StavClenstvi2017 IS NULL) OR"& _ 
+                " (StavClenstvi2017 = ?)) AND ((? = 1 AND StavClenstvi2018 IS NULL) OR (StavClens"& _ 
+                "tvi2018 = ?)) AND ((? = 1 AND StavClenstvi2019 IS NULL) OR (StavClenstvi2019 = ?"& _ 
+                ")) AND ((? = 1 AND StavClenstvi2020 IS NULL) OR (StavClenstvi2020 = ?)) AND ((? "& _ 
+                "= 1 AND ClenOdRoku IS NULL) OR (ClenOdRoku = ?)) AND ((? = 1 AND BrigadniVyuziti"& _ 
+                " IS NULL) OR (BrigadniVyuziti = ?)) AND ((? = 1 AND BrigadniOmezeni2014 IS NULL)"& _ 
+                " OR (BrigadniOmezeni2014 = ?)) AND ((? = 1 AND BrigadniOmezeni2015 IS NULL) OR ("& _ 
+                "BrigadniOmezeni2015 = ?)) AND ((? = 1 AND BrigadniOmezeni2016 IS NULL) OR (Briga"& _ 
+                "dniOmezeni2016 = ?)) AND ((? = 1 AND BrigadniOmezeni2017 IS NULL) OR (BrigadniOm"& _ 
+                "ezeni2017 = ?)) AND ((? = 1 AND BrigadniOmezeni2018 IS NULL) OR (BrigadniOmezeni"& _ 
+                "2018 = ?)) AND ((? = 1 AND BrigadniOmezeni2019 IS NULL) OR (BrigadniOmezeni2019 "& _ 
+                "= ?)) AND ((? = 1 AND BrigadniOmezeni2020 IS NULL) OR (BrigadniOmezeni2020 = ?))"& _ 
+                " AND ((? = 1 AND Email IS NULL) OR (Email = ?)) AND ((? = 1 AND Telefon IS NULL)"& _ 
+                " OR (Telefon = ?)) AND ((? = 1 AND Ulice IS NULL) OR (Ulice = ?)) AND ((? = 1 AN"& _ 
+                "D CP IS NULL) OR (CP = ?)) AND ((? = 1 AND Mesto IS NULL) OR (Mesto = ?)) AND (("& _ 
+                "? = 1 AND PSC IS NULL) OR (PSC = ?)) AND ((? = 1 AND PlatceBrigad IS NULL) OR (P"& _ 
+                "latceBrigad = ?)) AND ((? = 1 AND Zena IS NULL) OR (Zena = ?)) AND ((? = 1 AND Z"& _ 
+                "nacka IS NULL) OR (Znacka = ?)) AND ((? = 1 AND ListekVydal IS NULL) OR (ListekV"& _ 
+                "ydal = ?)) AND ((? = 1 AND ListekCislo IS NULL) OR (ListekCislo = ?)) AND ((? = "& _ 
+                "1 AND ListekPlatnost IS NULL) OR (ListekPlatnost = ?)) AND ((? = 1 AND Znamka201"& _ 
+                "4 IS NULL) OR (Znamka2014 = ?)) AND ((? = 1 AND Znamka2015 IS NULL) OR (Znamka20"& _ 
+                "15 = ?)) AND ((? = 1 AND Znamka2016 IS NULL) OR (Znamka2016 = ?)) AND ((? = 1 AN"& _ 
+                "D Znamka2017 IS NULL) OR (Znamka2017 = ?)) AND ((? = 1 AND Znamka2018 IS NULL) O"& _ 
+                "R (Znamka2018 = ?)) AND ((? = 1 AND Znamka2019 IS NULL) OR (Znamka2019 = ?)) AND"& _ 
+                " ((? = 1 AND Znamka2020 IS NULL) OR (Znamka2020 = ?)) AND ((? = 1 AND Upozorneni"& _ 
+                " IS NULL) OR (Upozorneni = ?)))"
             Me._adapter.DeleteCommand.CommandType = Global.System.Data.CommandType.Text
             Me._adapter.DeleteCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("Original_ID", Global.System.Data.OleDb.OleDbType.[Integer], 0, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "ID", Global.System.Data.DataRowVersion.Original, false, Nothing))
             Me._adapter.DeleteCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("IsNull_Legitimace", Global.System.Data.OleDb.OleDbType.[Integer], 0, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "Legitimace", Global.System.Data.DataRowVersion.Original, true, Nothing))
@@ -320,20 +317,19 @@ Namespace KartyClenuDataSetTableAdapters
             Me._adapter.DeleteCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("Original_Upozorneni", Global.System.Data.OleDb.OleDbType.WChar, 0, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "Upozorneni", Global.System.Data.DataRowVersion.Original, false, Nothing))
             Me._adapter.InsertCommand = New Global.System.Data.OleDb.OleDbCommand()
             Me._adapter.InsertCommand.Connection = Me.Connection
-            Me._adapter.InsertCommand.CommandText = "INSERT INTO `Cleni` (`Legitimace`, `TitulPred`, `TitulZa`, `Jmeno`, `Prijmeni`, `"& _ 
-                "DatumNarozeni`, `Skupina2014`, `Skupina2015`, `Skupina2016`, `Skupina2017`, `Sku"& _ 
-                "pina2018`, `Skupina2019`, `Skupina2020`, `VekovaSkupina2014`, `VekovaSkupina2015"& _ 
-                "`, `VekovaSkupina2016`, `VekovaSkupina2017`, `VekovaSkupina2018`, `VekovaSkupina"& _ 
-                "2019`, `VekovaSkupina2020`, `StavClenstvi2014`, `StavClenstvi2015`, `StavClenstv"& _ 
-                "i2016`, `StavClenstvi2017`, `StavClenstvi2018`, `StavClenstvi2019`, `StavClenstv"& _ 
-                "i2020`, `ClenOdRoku`, `BrigadniVyuziti`, `BrigadniOmezeni2014`, `BrigadniOmezeni"& _ 
-                "2015`, `BrigadniOmezeni2016`, `BrigadniOmezeni2017`, `BrigadniOmezeni2018`, `Bri"& _ 
-                "gadniOmezeni2019`, `BrigadniOmezeni2020`, `Email`, `Telefon`, `Ulice`, `CP`, `Me"& _ 
-                "sto`, `PSC`, `PlatceBrigad`, `Zena`, `Znacka`, `ListekVydal`, `ListekCislo`, `Li"& _ 
-                "stekPlatnost`, `Znamka2014`, `Znamka2015`, `Znamka2016`, `Znamka2017`, `Znamka20"& _ 
-                "18`, `Znamka2019`, `Znamka2020`, `Upozorneni`) VALUES (?, ?, ?, ?, ?, ?, ?, ?, ?"& _ 
-                ", ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, "& _ 
-                "?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?)"
+            Me._adapter.InsertCommand.CommandText = "INSERT INTO Cleni (Legitimace, TitulPred, TitulZa, Jmeno, Prijmeni, DatumNarozeni"& _ 
+                ", Skupina2014, Skupina2015, Skupina2016, Skupina2017, Skupina2018, Skupina2019, "& _ 
+                "Skupina2020, VekovaSkupina2014, VekovaSkupina2015, VekovaSkupina2016, VekovaSkup"& _ 
+                "ina2017, VekovaSkupina2018, VekovaSkupina2019, VekovaSkupina2020, StavClenstvi20"& _ 
+                "14, StavClenstvi2015, StavClenstvi2016, StavClenstvi2017, StavClenstvi2018, Stav"& _ 
+                "Clenstvi2019, StavClenstvi2020, ClenOdRoku, BrigadniVyuziti, BrigadniOmezeni2014"& _ 
+                ", BrigadniOmezeni2015, BrigadniOmezeni2016, BrigadniOmezeni2017, BrigadniOmezeni"& _ 
+                "2018, BrigadniOmezeni2019, BrigadniOmezeni2020, Email, Telefon, Ulice, CP, Mesto"& _ 
+                ", PSC, PlatceBrigad, Zena, Znacka, ListekVydal, ListekCislo, ListekPlatnost, Zna"& _ 
+                "mka2014, Znamka2015, Znamka2016, Znamka2017, Znamka2018, Znamka2019, Znamka2020,"& _ 
+                " Upozorneni) VALUES (?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?,"& _ 
+                " ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?"& _ 
+                ", ?, ?, ?, ?, ?, ?, ?, ?, ?)"
             Me._adapter.InsertCommand.CommandType = Global.System.Data.CommandType.Text
             Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("Legitimace", Global.System.Data.OleDb.OleDbType.[Integer], 0, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "Legitimace", Global.System.Data.DataRowVersion.Current, false, Nothing))
             Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("TitulPred", Global.System.Data.OleDb.OleDbType.WChar, 0, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "TitulPred", Global.System.Data.DataRowVersion.Current, false, Nothing))
@@ -393,67 +389,63 @@ Namespace KartyClenuDataSetTableAdapters
             Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("Upozorneni", Global.System.Data.OleDb.OleDbType.WChar, 0, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "Upozorneni", Global.System.Data.DataRowVersion.Current, false, Nothing))
             Me._adapter.UpdateCommand = New Global.System.Data.OleDb.OleDbCommand()
             Me._adapter.UpdateCommand.Connection = Me.Connection
-            Me._adapter.UpdateCommand.CommandText = "UPDATE `Cleni` SET `Legitimace` = ?, `TitulPred` = ?, `TitulZa` = ?, `Jmeno` = ?,"& _ 
-                " `Prijmeni` = ?, `DatumNarozeni` = ?, `Skupina2014` = ?, `Skupina2015` = ?, `Sku"& _ 
-                "pina2016` = ?, `Skupina2017` = ?, `Skupina2018` = ?, `Skupina2019` = ?, `Skupina"& _ 
-                "2020` = ?, `VekovaSkupina2014` = ?, `VekovaSkupina2015` = ?, `VekovaSkupina2016`"& _ 
-                " = ?, `VekovaSkupina2017` = ?, `VekovaSkupina2018` = ?, `VekovaSkupina2019` = ?,"& _ 
-                " `VekovaSkupina2020` = ?, `StavClenstvi2014` = ?, `StavClenstvi2015` = ?, `StavC"& _ 
-                "lenstvi2016` = ?, `StavClenstvi2017` = ?, `StavClenstvi2018` = ?, `StavClenstvi2"& _ 
-                "019` = ?, `StavClenstvi2020` = ?, `ClenOdRoku` = ?, `BrigadniVyuziti` = ?, `Brig"& _ 
-                "adniOmezeni2014` = ?, `BrigadniOmezeni2015` = ?, `BrigadniOmezeni2016` = ?, `Bri"& _ 
-                "gadniOmezeni2017` = ?, `BrigadniOmezeni2018` = ?, `BrigadniOmezeni2019` = ?, `Br"& _ 
-                "igadniOmezeni2020` = ?, `Email` = ?, `Telefon` = ?, `Ulice` = ?, `CP` = ?, `Mest"& _ 
-                "o` = ?, `PSC` = ?, `PlatceBrigad` = ?, `Zena` = ?, `Znacka` = ?, `ListekVydal` ="& _ 
-                " ?, `ListekCislo` = ?, `ListekPlatnost` = ?, `Znamka2014` = ?, `Znamka2015` = ?,"& _ 
-                " `Znamka2016` = ?, `Znamka2017` = ?, `Znamka2018` = ?, `Znamka2019` = ?, `Znamka"& _ 
-                "2020` = ?, `Upozorneni` = ? WHERE ((`ID` = ?) AND ((? = 1 AND `Legitimace` IS NU"& _ 
-                "LL) OR (`Legitimace` = ?)) AND ((? = 1 AND `TitulPred` IS NULL) OR (`TitulPred` "& _ 
-                "= ?)) AND ((? = 1 AND `TitulZa` IS NULL) OR (`TitulZa` = ?)) AND ((? = 1 AND `Jm"& _ 
-                "eno` IS NULL) OR (`Jmeno` = ?)) AND ((? = 1 AND `Prijmeni` IS NULL) OR (`Prijmen"& _ 
-                "i` = ?)) AND ((? = 1 AND `DatumNarozeni` IS NULL) OR (`DatumNarozeni` = ?)) AND "& _ 
-                "((? = 1 AND `Skupina2014` IS NULL) OR (`Skupina2014` = ?)) AND ((? = 1 AND `Skup"& _ 
-                "ina2015` IS NULL) OR (`Skupina2015` = ?)) AND ((? = 1 AND `Skupina2016` IS NULL)"& _ 
-                " OR (`Skupina2016` = ?)) AND ((? = 1 AND `Skupina2017` IS NULL) OR (`Skupina2017"& _ 
-                "` = ?)) AND ((? = 1 AND `Skupina2018` IS NULL) OR (`Skupina2018` = ?)) AND ((? ="& _ 
-                " 1 AND `Skupina2019` IS NULL) OR (`Skupina2019` = ?)) AND ((? = 1 AND `Skupina20"& _ 
-                "20` IS NULL) OR (`Skupina2020` = ?)) AND ((? = 1 AND `VekovaSkupina2014` IS NULL"& _ 
-                ") OR (`VekovaSkupina2014` = ?)) AND ((? = 1 AND `VekovaSkupina2015` IS NULL) OR "& _ 
-                "(`VekovaSkupina2015` = ?)) AND ((? = 1 AND `VekovaSkupina2016` IS NULL) OR (`Vek"& _ 
-                "ovaSkupina2016` = ?)) AND ((? = 1 AND `VekovaSkupina2017` IS NULL) OR (`VekovaSk"& _ 
-                "upina2017` = ?)) AND ((? = 1 AND `VekovaSkupina2018` IS NULL) OR (`VekovaSkupina"& _ 
-                "2018` = ?)) AND ((? = 1 AND `VekovaSkupina2019` IS NULL) OR (`VekovaSkupina2019`"& _ 
-                " = ?)) AND ((? = 1 AND `VekovaSkupina2020` IS NULL) OR (`VekovaSkupina2020` = ?)"& _ 
-                ") AND ((? = 1 AND `StavClenstvi2014` IS NULL) OR (`StavClenstvi2014` = ?)) AND ("& _ 
-                "(? = 1 AND `StavClenstvi2015` IS NULL) OR (`StavClenstvi2015` = ?)) AND ((? = 1 "& _ 
-                "AND `StavClenstvi2016` IS NULL) OR (`StavClenstvi2016` = ?)) AND ((? = 1 AND `St"& _ 
-                "avClenstvi2017` IS NULL) OR (`StavClenstvi2017` = ?)) AND ((? = 1 AND `StavClens"& _ 
-                "tvi2018` IS NULL) OR (`StavClenstvi2018` = ?)) AND ((? = 1 AND `StavClenstvi2019"& _ 
-                "` IS NULL) OR (`StavClenstvi2019` = ?)) AND ((? = 1 AND `StavClenstvi2020` IS NU"& _ 
-                "LL) OR (`StavClenstvi2020` = ?)) AND ((? = 1 AND `ClenOdRoku` IS NULL) OR (`Clen"& _ 
-                "OdRoku` = ?)) AND ((? = 1 AND `BrigadniVyuziti` IS NULL) OR (`BrigadniVyuziti` ="& _ 
-                " ?)) AND ((? = 1 AND `BrigadniOmezeni2014` IS NULL) OR (`BrigadniOmezeni2014` = "& _ 
-                "?)) AND ((? = 1 AND `BrigadniOmezeni2015` IS NULL) OR (`BrigadniOmezeni2015` = ?"& _ 
-                ")) AND ((? = 1 AND `BrigadniOmezeni2016` IS NULL) OR (`BrigadniOmezeni2016` = ?)"& _ 
-                ") AND ((? = 1 AND `BrigadniOmezeni2017` IS NULL) OR (`BrigadniOmezeni2017` = ?))"& _ 
-                " AND ((? = 1 AND `BrigadniOmezeni2018` IS NULL) OR (`BrigadniOmezeni2018` = ?)) "& _ 
-                "AND ((? = 1 AND `BrigadniOmezeni2019` IS NULL) OR (`BrigadniOmezeni2019` = ?)) A"& _ 
-                "ND ((? = 1 AND `BrigadniOmezeni2020` IS NULL) OR (`BrigadniOmezeni2020` = ?)) AN"& _ 
-                "D ((? = 1 AND `Email` IS NULL) OR (`Email` = ?)) AND ((? = 1 AND `Telefon` IS NU"& _ 
-                "LL) OR (`Telefon` = ?)) AND ((? = 1 AND `Ulice` IS NULL) OR (`Ulice` = ?)) AND ("& _ 
-                "(? = 1 AND `CP` IS NULL) OR (`CP` = ?)) AND ((? = 1 AND `Mesto` IS NULL) OR (`Me"& _ 
-                "sto` = ?)) AND ((? = 1 AND `PSC` IS NULL) OR (`PSC` = ?)) AND ((? = 1 AND `Platc"& _ 
-                "eBrigad` IS NULL) OR (`PlatceBrigad` = ?)) AND ((? = 1 AND `Zena` IS NULL) OR (`"& _ 
-                "Zena` = ?)) AND ((? = 1 AND `Znacka` IS NULL) OR (`Znacka` = ?)) AND ((? = 1 AND"& _ 
-                " `ListekVydal` IS NULL) OR (`ListekVydal` = ?)) AND ((? = 1 AND `ListekCislo` IS"& _ 
-                " NULL) OR (`ListekCislo` = ?)) AND ((? = 1 AND `ListekPlatnost` IS NULL) OR (`Li"& _ 
-                "stekPlatnost` = ?)) AND ((? = 1 AND `Znamka2014` IS NULL) OR (`Znamka2014` = ?))"& _ 
-                " AND ((? = 1 AND `Znamka2015` IS NULL) OR (`Znamka2015` = ?)) AND ((? = 1 AND `Z"& _ 
-                "namka2016` IS NULL) OR (`Znamka2016` = ?)) AND ((? = 1 AND `Znamka2017` IS NULL)"& _ 
-                " OR (`Znamka2017` = ?)) AND ((? = 1 AND `Znamka2018` IS NULL) OR (`Znamka2018` ="& _ 
-                " ?)) AND ((? = 1 AND `Znamka2019` IS NULL) OR (`Znamka2019` = ?)) AND ((? = 1 AN"& _ 
-                "D `Znamka2020` IS NULL) OR (`Znamka2020` = ?)) AND ((? = 1 AND `Upozorneni` IS N"& _ 
-                "ULL) OR (`Upozorneni` = ?)))"
+            Me._adapter.UpdateCommand.CommandText = "UPDATE Cleni SET Legitimace = ?, TitulPred = ?, TitulZa = ?, Jmeno = ?, Prijmeni "& _ 
+                "= ?, DatumNarozeni = ?, Skupina2014 = ?, Skupina2015 = ?, Skupina2016 = ?, Skupi"& _ 
+                "na2017 = ?, Skupina2018 = ?, Skupina2019 = ?, Skupina2020 = ?, VekovaSkupina2014"& _ 
+                " = ?, VekovaSkupina2015 = ?, VekovaSkupina2016 = ?, VekovaSkupina2017 = ?, Vekov"& _ 
+                "aSkupina2018 = ?, VekovaSkupina2019 = ?, VekovaSkupina2020 = ?, StavClenstvi2014"& _ 
+                " = ?, StavClenstvi2015 = ?, StavClenstvi2016 = ?, StavClenstvi2017 = ?, StavClen"& _ 
+                "stvi2018 = ?, StavClenstvi2019 = ?, StavClenstvi2020 = ?, ClenOdRoku = ?, Brigad"& _ 
+                "niVyuziti = ?, BrigadniOmezeni2014 = ?, BrigadniOmezeni2015 = ?, BrigadniOmezeni"& _ 
+                "2016 = ?, BrigadniOmezeni2017 = ?, BrigadniOmezeni2018 = ?, BrigadniOmezeni2019 "& _ 
+                "= ?, BrigadniOmezeni2020 = ?, Email = ?, Telefon = ?, Ulice = ?, CP = ?, Mesto ="& _ 
+                " ?, PSC = ?, PlatceBrigad = ?, Zena = ?, Znacka = ?, ListekVydal = ?, ListekCisl"& _ 
+                "o = ?, ListekPlatnost = ?, Znamka2014 = ?, Znamka2015 = ?, Znamka2016 = ?, Znamk"& _ 
+                "a2017 = ?, Znamka2018 = ?, Znamka2019 = ?, Znamka2020 = ?, Upozorneni = ? WHERE "& _ 
+                "((ID = ?) AND ((? = 1 AND Legitimace IS NULL) OR (Legitimace = ?)) AND ((? = 1 A"& _ 
+                "ND TitulPred IS NULL) OR (TitulPred = ?)) AND ((? = 1 AND TitulZa IS NULL) OR (T"& _ 
+                "itulZa = ?)) AND ((? = 1 AND Jmeno IS NULL) OR (Jmeno = ?)) AND ((? = 1 AND Prij"& _ 
+                "meni IS NULL) OR (Prijmeni = ?)) AND ((? = 1 AND DatumNarozeni IS NULL) OR (Datu"& _ 
+                "mNarozeni = ?)) AND ((? = 1 AND Skupina2014 IS NULL) OR (Skupina2014 = ?)) AND ("& _ 
+                "(? = 1 AND Skupina2015 IS NULL) OR (Skupina2015 = ?)) AND ((? = 1 AND Skupina201"& _ 
+                "6 IS NULL) OR (Skupina2016 = ?)) AND ((? = 1 AND Skupina2017 IS NULL) OR (Skupin"& _ 
+                "a2017 = ?)) AND ((? = 1 AND Skupina2018 IS NULL) OR (Skupina2018 = ?)) AND ((? ="& _ 
+                " 1 AND Skupina2019 IS NULL) OR (Skupina2019 = ?)) AND ((? = 1 AND Skupina2020 IS"& _ 
+                " NULL) OR (Skupina2020 = ?)) AND ((? = 1 AND VekovaSkupina2014 IS NULL) OR (Veko"& _ 
+                "vaSkupina2014 = ?)) AND ((? = 1 AND VekovaSkupina2015 IS NULL) OR (VekovaSkupina"& _ 
+                "2015 = ?)) AND ((? = 1 AND VekovaSkupina2016 IS NULL) OR (VekovaSkupina2016 = ?)"& _ 
+                ") AND ((? = 1 AND VekovaSkupina2017 IS NULL) OR (VekovaSkupina2017 = ?)) AND ((?"& _ 
+                " = 1 AND VekovaSkupina2018 IS NULL) OR (VekovaSkupina2018 = ?)) AND ((? = 1 AND "& _ 
+                "VekovaSkupina2019 IS NULL) OR (VekovaSkupina2019 = ?)) AND ((? = 1 AND VekovaSku"& _ 
+                "pina2020 IS NULL) OR (VekovaSkupina2020 = ?)) AND ((? = 1 AND StavClenstvi2014 I"& _ 
+                "S NULL) OR (StavClenstvi2014 = ?)) AND ((? = 1 AND StavClenstvi2015 IS NULL) OR "& _ 
+                "(StavClenstvi2015 = ?)) AND ((? = 1 AND StavClenstvi2016 IS NULL) OR (StavClenst"& _ 
+                "vi2016 = ?)) AND ((? = 1 AND StavClenstvi2017 IS NULL) OR (StavClenstvi2017 = ?)"& _ 
+                ") AND ((? = 1 AND StavClenstvi2018 IS NULL) OR (StavClenstvi2018 = ?)) AND ((? ="& _ 
+                " 1 AND StavClenstvi2019 IS NULL) OR (StavClenstvi2019 = ?)) AND ((? = 1 AND Stav"& _ 
+                "Clenstvi2020 IS NULL) OR (StavClenstvi2020 = ?)) AND ((? = 1 AND ClenOdRoku IS N"& _ 
+                "ULL) OR (ClenOdRoku = ?)) AND ((? = 1 AND BrigadniVyuziti IS NULL) OR (BrigadniV"& _ 
+                "yuziti = ?)) AND ((? = 1 AND BrigadniOmezeni2014 IS NULL) OR (BrigadniOmezeni201"& _ 
+                "4 = ?)) AND ((? = 1 AND BrigadniOmezeni2015 IS NULL) OR (BrigadniOmezeni2015 = ?"& _ 
+                ")) AND ((? = 1 AND BrigadniOmezeni2016 IS NULL) OR (BrigadniOmezeni2016 = ?)) AN"& _ 
+                "D ((? = 1 AND BrigadniOmezeni2017 IS NULL) OR (BrigadniOmezeni2017 = ?)) AND ((?"& _ 
+                " = 1 AND BrigadniOmezeni2018 IS NULL) OR (BrigadniOmezeni2018 = ?)) AND ((? = 1 "& _ 
+                "AND BrigadniOmezeni2019 IS NULL) OR (BrigadniOmezeni2019 = ?)) AND ((? = 1 AND B"& _ 
+                "rigadniOmezeni2020 IS NULL) OR (BrigadniOmezeni2020 = ?)) AND ((? = 1 AND Email "& _ 
+                "IS NULL) OR (Email = ?)) AND ((? = 1 AND Telefon IS NULL) OR (Telefon = ?)) AND "& _ 
+                "((? = 1 AND Ulice IS NULL) OR (Ulice = ?)) AND ((? = 1 AND CP IS NULL) OR (CP = "& _ 
+                "?)) AND ((? = 1 AND Mesto IS NULL) OR (Mesto = ?)) AND ((? = 1 AND PSC IS NULL) "& _ 
+                "OR (PSC = ?)) AND ((? = 1 AND PlatceBrigad IS NULL) OR (PlatceBrigad = ?)) AND ("& _ 
+                "(? = 1 AND Zena IS NULL) OR (Zena = ?)) AND ((? = 1 AND Znacka IS NULL) OR (Znac"& _ 
+                "ka = ?)) AND ((? = 1 AND ListekVydal IS NULL) OR (ListekVydal = ?)) AND ((? = 1 "& _ 
+                "AND ListekCislo IS NULL) OR (ListekCislo = ?)) AND ((? = 1 AND ListekPlatnost IS"& _ 
+                " NULL) OR (ListekPlatnost = ?)) AND ((? = 1 AND Znamka2014 IS NULL) OR (Znamka20"& _ 
+                "14 = ?)) AND ((? = 1 AND Znamka2015 IS NULL) OR (Znamka2015 = ?)) AND ((? = 1 AN"& _ 
+                "D Znamka2016 IS NULL) OR (Znamka2016 = ?)) AND ((? = 1 AND Znamka2017 IS NULL) O"& _ 
+                "R (Znamka2017 = ?)) AND ((? = 1 AND Znamka2018 IS NULL) OR (Znamka2018 = ?)) AND"& _ 
+                " ((? = 1 AND Znamka2019 IS NULL) OR (Znamka2019 = ?)) AND ((? = 1 AND Znamka2020"& _ 
+                " IS NULL) OR (Znamka2020 = ?)) AND ((? = 1 AND Upozorneni IS NULL) OR (Upozornen"& _ 
+                "i = ?)))"
             Me._adapter.UpdateCommand.CommandType = Global.System.Data.CommandType.Text
             Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("Legitimace", Global.System.Data.OleDb.OleDbType.[Integer], 0, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "Legitimace", Global.System.Data.DataRowVersion.Current, false, Nothing))
             Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("TitulPred", Global.System.Data.OleDb.OleDbType.WChar, 0, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "TitulPred", Global.System.Data.DataRowVersion.Current, false, Nothing))

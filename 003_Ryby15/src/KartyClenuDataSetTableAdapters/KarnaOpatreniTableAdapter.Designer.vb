@@ -108,12 +108,11 @@ Namespace KartyClenuDataSetTableAdapters
             Me._adapter.TableMappings.Add(tableMapping)
             Me._adapter.DeleteCommand = New Global.System.Data.OleDb.OleDbCommand()
             Me._adapter.DeleteCommand.Connection = Me.Connection
-            Me._adapter.DeleteCommand.CommandText = "DELETE FROM `KarnaOpatreni` WHERE ((`ID` = ?) AND ((? = 1 AND `IDClena` IS NULL) "& _ 
-                "OR (`IDClena` = ?)) AND ((? = 1 AND `Datum` IS NULL) OR (`Datum` = ?)) AND ((? ="& _ 
-                " 1 AND `Opatreni` IS NULL) OR (`Opatreni` = ?)) AND ((? = 1 AND `Odklad` IS NULL"& _ 
-                ") OR (`Odklad` = ?)) AND ((? = 1 AND `PlatiDo` IS NULL) OR (`PlatiDo` = ?)) AND "& _ 
-                "((? = 1 AND `Organ` IS NULL) OR (`Organ` = ?)) AND ((? = 1 AND `Duvod` IS NULL) "& _ 
-                "OR (`Duvod` = ?)))"
+            Me._adapter.DeleteCommand.CommandText = "DELETE FROM KarnaOpatreni WHERE ((ID = ?) AND ((? = 1 AND IDClena IS NULL) OR (ID"& _ 
+                "Clena = ?)) AND ((? = 1 AND Datum IS NULL) OR (Datum = ?)) AND ((? = 1 AND Opatr"& _ 
+                "eni IS NULL) OR (Opatreni = ?)) AND ((? = 1 AND Odklad IS NULL) OR (Odklad = ?))"& _ 
+                " AND ((? = 1 AND PlatiDo IS NULL) OR (PlatiDo = ?)) AND ((? = 1 AND Organ IS NUL"& _ 
+                "L) OR (Organ = ?)) AND ((? = 1 AND Duvod IS NULL) OR (Duvod = ?)))"
             Me._adapter.DeleteCommand.CommandType = Global.System.Data.CommandType.Text
             Me._adapter.DeleteCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("Original_ID", Global.System.Data.OleDb.OleDbType.[Integer], 0, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "ID", Global.System.Data.DataRowVersion.Original, false, Nothing))
             Me._adapter.DeleteCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("IsNull_IDClena", Global.System.Data.OleDb.OleDbType.[Integer], 0, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "IDClena", Global.System.Data.DataRowVersion.Original, true, Nothing))
@@ -132,8 +131,8 @@ Namespace KartyClenuDataSetTableAdapters
             Me._adapter.DeleteCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("Original_Duvod", Global.System.Data.OleDb.OleDbType.WChar, 0, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "Duvod", Global.System.Data.DataRowVersion.Original, false, Nothing))
             Me._adapter.InsertCommand = New Global.System.Data.OleDb.OleDbCommand()
             Me._adapter.InsertCommand.Connection = Me.Connection
-            Me._adapter.InsertCommand.CommandText = "INSERT INTO `KarnaOpatreni` (`IDClena`, `Datum`, `Opatreni`, `Odklad`, `PlatiDo`,"& _ 
-                " `Organ`, `Duvod`) VALUES (?, ?, ?, ?, ?, ?, ?)"
+            Me._adapter.InsertCommand.CommandText = "INSERT INTO KarnaOpatreni (IDClena, Datum, Opatreni, Odklad, PlatiDo, Organ, Duvo"& _ 
+                "d) VALUES (?, ?, ?, ?, ?, ?, ?)"
             Me._adapter.InsertCommand.CommandType = Global.System.Data.CommandType.Text
             Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("IDClena", Global.System.Data.OleDb.OleDbType.[Integer], 0, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "IDClena", Global.System.Data.DataRowVersion.Current, false, Nothing))
             Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("Datum", Global.System.Data.OleDb.OleDbType.[Date], 0, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "Datum", Global.System.Data.DataRowVersion.Current, false, Nothing))
@@ -144,13 +143,12 @@ Namespace KartyClenuDataSetTableAdapters
             Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("Duvod", Global.System.Data.OleDb.OleDbType.WChar, 0, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "Duvod", Global.System.Data.DataRowVersion.Current, false, Nothing))
             Me._adapter.UpdateCommand = New Global.System.Data.OleDb.OleDbCommand()
             Me._adapter.UpdateCommand.Connection = Me.Connection
-            Me._adapter.UpdateCommand.CommandText = "UPDATE `KarnaOpatreni` SET `IDClena` = ?, `Datum` = ?, `Opatreni` = ?, `Odklad` ="& _ 
-                " ?, `PlatiDo` = ?, `Organ` = ?, `Duvod` = ? WHERE ((`ID` = ?) AND ((? = 1 AND `I"& _ 
-                "DClena` IS NULL) OR (`IDClena` = ?)) AND ((? = 1 AND `Datum` IS NULL) OR (`Datum"& _ 
-                "` = ?)) AND ((? = 1 AND `Opatreni` IS NULL) OR (`Opatreni` = ?)) AND ((? = 1 AND"& _ 
-                " `Odklad` IS NULL) OR (`Odklad` = ?)) AND ((? = 1 AND `PlatiDo` IS NULL) OR (`Pl"& _ 
-                "atiDo` = ?)) AND ((? = 1 AND `Organ` IS NULL) OR (`Organ` = ?)) AND ((? = 1 AND "& _ 
-                "`Duvod` IS NULL) OR (`Duvod` = ?)))"
+            Me._adapter.UpdateCommand.CommandText = "UPDATE KarnaOpatreni SET IDClena = ?, Datum = ?, Opatreni = ?, Odklad = ?, PlatiD"& _ 
+                "o = ?, Organ = ?, Duvod = ? WHERE ((ID = ?) AND ((? = 1 AND IDClena IS NULL) OR "& _ 
+                "(IDClena = ?)) AND ((? = 1 AND Datum IS NULL) OR (Datum = ?)) AND ((? = 1 AND Op"& _ 
+                "atreni IS NULL) OR (Opatreni = ?)) AND ((? = 1 AND Odklad IS NULL) OR (Odklad = "& _ 
+                "?)) AND ((? = 1 AND PlatiDo IS NULL) OR (PlatiDo = ?)) AND ((? = 1 AND Organ IS "& _ 
+                "NULL) OR (Organ = ?)) AND ((? = 1 AND Duvod IS NULL) OR (Duvod = ?)))"
             Me._adapter.UpdateCommand.CommandType = Global.System.Data.CommandType.Text
             Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("IDClena", Global.System.Data.OleDb.OleDbType.[Integer], 0, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "IDClena", Global.System.Data.DataRowVersion.Current, false, Nothing))
             Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("Datum", Global.System.Data.OleDb.OleDbType.[Date], 0, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "Datum", Global.System.Data.DataRowVersion.Current, false, Nothing))

@@ -109,13 +109,12 @@ Namespace KartyClenuDataSetTableAdapters
             Me._adapter.TableMappings.Add(tableMapping)
             Me._adapter.DeleteCommand = New Global.System.Data.OleDb.OleDbCommand()
             Me._adapter.DeleteCommand.Connection = Me.Connection
-            Me._adapter.DeleteCommand.CommandText = "DELETE FROM `Platby2014` WHERE ((`ID` = ?) AND ((? = 1 AND `IDClena` IS NULL) OR "& _ 
-                "(`IDClena` = ?)) AND ((? = 1 AND `CastkaPrijem` IS NULL) OR (`CastkaPrijem` = ?)"& _ 
-                ") AND ((? = 1 AND `CastkaVydej` IS NULL) OR (`CastkaVydej` = ?)) AND ((? = 1 AND"& _ 
-                " `Datum` IS NULL) OR (`Datum` = ?)) AND ((? = 1 AND `PlatilPrevzal` IS NULL) OR "& _ 
-                "(`PlatilPrevzal` = ?)) AND ((? = 1 AND `Hotovost` IS NULL) OR (`Hotovost` = ?)) "& _ 
-                "AND ((? = 1 AND `Doklad` IS NULL) OR (`Doklad` = ?)) AND ((? = 1 AND `TextPopis`"& _ 
-                " IS NULL) OR (`TextPopis` = ?)))"
+            Me._adapter.DeleteCommand.CommandText = "DELETE FROM Platby2014 WHERE ((ID = ?) AND ((? = 1 AND IDClena IS NULL) OR (IDCle"& _ 
+                "na = ?)) AND ((? = 1 AND CastkaPrijem IS NULL) OR (CastkaPrijem = ?)) AND ((? = "& _ 
+                "1 AND CastkaVydej IS NULL) OR (CastkaVydej = ?)) AND ((? = 1 AND Datum IS NULL) "& _ 
+                "OR (Datum = ?)) AND ((? = 1 AND PlatilPrevzal IS NULL) OR (PlatilPrevzal = ?)) A"& _ 
+                "ND ((? = 1 AND Hotovost IS NULL) OR (Hotovost = ?)) AND ((? = 1 AND Doklad IS NU"& _ 
+                "LL) OR (Doklad = ?)) AND ((? = 1 AND TextPopis IS NULL) OR (TextPopis = ?)))"
             Me._adapter.DeleteCommand.CommandType = Global.System.Data.CommandType.Text
             Me._adapter.DeleteCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("Original_ID", Global.System.Data.OleDb.OleDbType.[Integer], 0, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "ID", Global.System.Data.DataRowVersion.Original, false, Nothing))
             Me._adapter.DeleteCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("IsNull_IDClena", Global.System.Data.OleDb.OleDbType.[Integer], 0, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "IDClena", Global.System.Data.DataRowVersion.Original, true, Nothing))
@@ -136,8 +135,8 @@ Namespace KartyClenuDataSetTableAdapters
             Me._adapter.DeleteCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("Original_TextPopis", Global.System.Data.OleDb.OleDbType.WChar, 0, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "TextPopis", Global.System.Data.DataRowVersion.Original, false, Nothing))
             Me._adapter.InsertCommand = New Global.System.Data.OleDb.OleDbCommand()
             Me._adapter.InsertCommand.Connection = Me.Connection
-            Me._adapter.InsertCommand.CommandText = "INSERT INTO `Platby2014` (`IDClena`, `CastkaPrijem`, `CastkaVydej`, `Datum`, `Pla"& _ 
-                "tilPrevzal`, `Hotovost`, `Doklad`, `TextPopis`) VALUES (?, ?, ?, ?, ?, ?, ?, ?)"
+            Me._adapter.InsertCommand.CommandText = "INSERT INTO Platby2014 (IDClena, CastkaPrijem, CastkaVydej, Datum, PlatilPrevzal,"& _ 
+                " Hotovost, Doklad, TextPopis) VALUES (?, ?, ?, ?, ?, ?, ?, ?)"
             Me._adapter.InsertCommand.CommandType = Global.System.Data.CommandType.Text
             Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("IDClena", Global.System.Data.OleDb.OleDbType.[Integer], 0, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "IDClena", Global.System.Data.DataRowVersion.Current, false, Nothing))
             Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("CastkaPrijem", Global.System.Data.OleDb.OleDbType.[Single], 0, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "CastkaPrijem", Global.System.Data.DataRowVersion.Current, false, Nothing))
@@ -149,15 +148,14 @@ Namespace KartyClenuDataSetTableAdapters
             Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("TextPopis", Global.System.Data.OleDb.OleDbType.WChar, 0, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "TextPopis", Global.System.Data.DataRowVersion.Current, false, Nothing))
             Me._adapter.UpdateCommand = New Global.System.Data.OleDb.OleDbCommand()
             Me._adapter.UpdateCommand.Connection = Me.Connection
-            Me._adapter.UpdateCommand.CommandText = "UPDATE `Platby2014` SET `IDClena` = ?, `CastkaPrijem` = ?, `CastkaVydej` = ?, `Da"& _ 
-                "tum` = ?, `PlatilPrevzal` = ?, `Hotovost` = ?, `Doklad` = ?, `TextPopis` = ? WHE"& _ 
-                "RE ((`ID` = ?) AND ((? = 1 AND `IDClena` IS NULL) OR (`IDClena` = ?)) AND ((? = "& _ 
-                "1 AND `CastkaPrijem` IS NULL) OR (`CastkaPrijem` = ?)) AND ((? = 1 AND `CastkaVy"& _ 
-                "dej` IS NULL) OR (`CastkaVydej` = ?)) AND ((? = 1 AND `Datum` IS NULL) OR (`Datu"& _ 
-                "m` = ?)) AND ((? = 1 AND `PlatilPrevzal` IS NULL) OR (`PlatilPrevzal` = ?)) AND "& _ 
-                "((? = 1 AND `Hotovost` IS NULL) OR (`Hotovost` = ?)) AND ((? = 1 AND `Doklad` IS"& _ 
-                " NULL) OR (`Doklad` = ?)) AND ((? = 1 AND `TextPopis` IS NULL) OR (`TextPopis` ="& _ 
-                " ?)))"
+            Me._adapter.UpdateCommand.CommandText = "UPDATE Platby2014 SET IDClena = ?, CastkaPrijem = ?, CastkaVydej = ?, Datum = ?, "& _ 
+                "PlatilPrevzal = ?, Hotovost = ?, Doklad = ?, TextPopis = ? WHERE ((ID = ?) AND ("& _ 
+                "(? = 1 AND IDClena IS NULL) OR (IDClena = ?)) AND ((? = 1 AND CastkaPrijem IS NU"& _ 
+                "LL) OR (CastkaPrijem = ?)) AND ((? = 1 AND CastkaVydej IS NULL) OR (CastkaVydej "& _ 
+                "= ?)) AND ((? = 1 AND Datum IS NULL) OR (Datum = ?)) AND ((? = 1 AND PlatilPrevz"& _ 
+                "al IS NULL) OR (PlatilPrevzal = ?)) AND ((? = 1 AND Hotovost IS NULL) OR (Hotovo"& _ 
+                "st = ?)) AND ((? = 1 AND Doklad IS NULL) OR (Doklad = ?)) AND ((? = 1 AND TextPo"& _ 
+                "pis IS NULL) OR (TextPopis = ?)))"
             Me._adapter.UpdateCommand.CommandType = Global.System.Data.CommandType.Text
             Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("IDClena", Global.System.Data.OleDb.OleDbType.[Integer], 0, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "IDClena", Global.System.Data.DataRowVersion.Current, false, Nothing))
             Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("CastkaPrijem", Global.System.Data.OleDb.OleDbType.[Single], 0, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "CastkaPrijem", Global.System.Data.DataRowVersion.Current, false, Nothing))

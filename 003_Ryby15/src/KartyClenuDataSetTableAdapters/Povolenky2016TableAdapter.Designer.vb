@@ -117,19 +117,18 @@ Namespace KartyClenuDataSetTableAdapters
             Me._adapter.TableMappings.Add(tableMapping)
             Me._adapter.DeleteCommand = New Global.System.Data.OleDb.OleDbCommand()
             Me._adapter.DeleteCommand.Connection = Me.Connection
-            Me._adapter.DeleteCommand.CommandText = "DELETE FROM `Povolenky2016` WHERE ((`ID` = ?) AND ((? = 1 AND `IDClena` IS NULL) "& _ 
-                "OR (`IDClena` = ?)) AND ((? = 1 AND `Drzitel` IS NULL) OR (`Drzitel` = ?)) AND ("& _ 
-                "(? = 1 AND `Kupon` IS NULL) OR (`Kupon` = ?)) AND ((? = 1 AND `Legitimace` IS NU"& _ 
-                "LL) OR (`Legitimace` = ?)) AND ((? = 1 AND `Adresa` IS NULL) OR (`Adresa` = ?)) "& _ 
-                "AND ((? = 1 AND `DatumNarozeni` IS NULL) OR (`DatumNarozeni` = ?)) AND ((? = 1 A"& _ 
-                "ND `Vraceno` IS NULL) OR (`Vraceno` = ?)) AND ((? = 1 AND `ListekCislo` IS NULL)"& _ 
-                " OR (`ListekCislo` = ?)) AND ((? = 1 AND `ListekVydal` IS NULL) OR (`ListekVydal"& _ 
-                "` = ?)) AND ((? = 1 AND `ListekPlatnost` IS NULL) OR (`ListekPlatnost` = ?)) AND"& _ 
-                " ((? = 1 AND `PovolenkuVydal` IS NULL) OR (`PovolenkuVydal` = ?)) AND ((? = 1 AN"& _ 
-                "D `ZMO` IS NULL) OR (`ZMO` = ?)) AND ((? = 1 AND `PlatnostOd` IS NULL) OR (`Plat"& _ 
-                "nostOd` = ?)) AND ((? = 1 AND `PlatnostDo` IS NULL) OR (`PlatnostDo` = ?)) AND ("& _ 
-                "(? = 1 AND `DatumVydani` IS NULL) OR (`DatumVydani` = ?)) AND ((? = 1 AND `Host`"& _ 
-                " IS NULL) OR (`Host` = ?)))"
+            Me._adapter.DeleteCommand.CommandText = "DELETE FROM Povolenky2016 WHERE ((ID = ?) AND ((? = 1 AND IDClena IS NULL) OR (ID"& _ 
+                "Clena = ?)) AND ((? = 1 AND Drzitel IS NULL) OR (Drzitel = ?)) AND ((? = 1 AND K"& _ 
+                "upon IS NULL) OR (Kupon = ?)) AND ((? = 1 AND Legitimace IS NULL) OR (Legitimace"& _ 
+                " = ?)) AND ((? = 1 AND Adresa IS NULL) OR (Adresa = ?)) AND ((? = 1 AND DatumNar"& _ 
+                "ozeni IS NULL) OR (DatumNarozeni = ?)) AND ((? = 1 AND Vraceno IS NULL) OR (Vrac"& _ 
+                "eno = ?)) AND ((? = 1 AND ListekCislo IS NULL) OR (ListekCislo = ?)) AND ((? = 1"& _ 
+                " AND ListekVydal IS NULL) OR (ListekVydal = ?)) AND ((? = 1 AND ListekPlatnost I"& _ 
+                "S NULL) OR (ListekPlatnost = ?)) AND ((? = 1 AND PovolenkuVydal IS NULL) OR (Pov"& _ 
+                "olenkuVydal = ?)) AND ((? = 1 AND ZMO IS NULL) OR (ZMO = ?)) AND ((? = 1 AND Pla"& _ 
+                "tnostOd IS NULL) OR (PlatnostOd = ?)) AND ((? = 1 AND PlatnostDo IS NULL) OR (Pl"& _ 
+                "atnostDo = ?)) AND ((? = 1 AND DatumVydani IS NULL) OR (DatumVydani = ?)) AND (("& _ 
+                "? = 1 AND Host IS NULL) OR (Host = ?)))"
             Me._adapter.DeleteCommand.CommandType = Global.System.Data.CommandType.Text
             Me._adapter.DeleteCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("Original_ID", Global.System.Data.OleDb.OleDbType.[Integer], 0, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "ID", Global.System.Data.DataRowVersion.Original, false, Nothing))
             Me._adapter.DeleteCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("IsNull_IDClena", Global.System.Data.OleDb.OleDbType.[Integer], 0, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "IDClena", Global.System.Data.DataRowVersion.Original, true, Nothing))
@@ -166,10 +165,10 @@ Namespace KartyClenuDataSetTableAdapters
             Me._adapter.DeleteCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("Original_Host", Global.System.Data.OleDb.OleDbType.[Boolean], 0, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "Host", Global.System.Data.DataRowVersion.Original, false, Nothing))
             Me._adapter.InsertCommand = New Global.System.Data.OleDb.OleDbCommand()
             Me._adapter.InsertCommand.Connection = Me.Connection
-            Me._adapter.InsertCommand.CommandText = "INSERT INTO `Povolenky2016` (`IDClena`, `Drzitel`, `Kupon`, `Legitimace`, `Adresa"& _ 
-                "`, `DatumNarozeni`, `Vraceno`, `ListekCislo`, `ListekVydal`, `ListekPlatnost`, `"& _ 
-                "PovolenkuVydal`, `ZMO`, `PlatnostOd`, `PlatnostDo`, `DatumVydani`, `Host`) VALUE"& _ 
-                "S (?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?)"
+            Me._adapter.InsertCommand.CommandText = "INSERT INTO Povolenky2016 (IDClena, Drzitel, Kupon, Legitimace, Adresa, DatumNaro"& _ 
+                "zeni, Vraceno, ListekCislo, ListekVydal, ListekPlatnost, PovolenkuVydal, ZMO, Pl"& _ 
+                "atnostOd, PlatnostDo, DatumVydani, Host) VALUES (?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?"& _ 
+                ", ?, ?, ?, ?, ?)"
             Me._adapter.InsertCommand.CommandType = Global.System.Data.CommandType.Text
             Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("IDClena", Global.System.Data.OleDb.OleDbType.[Integer], 0, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "IDClena", Global.System.Data.DataRowVersion.Current, false, Nothing))
             Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("Drzitel", Global.System.Data.OleDb.OleDbType.WChar, 0, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "Drzitel", Global.System.Data.DataRowVersion.Current, false, Nothing))
@@ -189,22 +188,21 @@ Namespace KartyClenuDataSetTableAdapters
             Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("Host", Global.System.Data.OleDb.OleDbType.[Boolean], 0, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "Host", Global.System.Data.DataRowVersion.Current, false, Nothing))
             Me._adapter.UpdateCommand = New Global.System.Data.OleDb.OleDbCommand()
             Me._adapter.UpdateCommand.Connection = Me.Connection
-            Me._adapter.UpdateCommand.CommandText = "UPDATE `Povolenky2016` SET `IDClena` = ?, `Drzitel` = ?, `Kupon` = ?, `Legitimace"& _ 
-                "` = ?, `Adresa` = ?, `DatumNarozeni` = ?, `Vraceno` = ?, `ListekCislo` = ?, `Lis"& _ 
-                "tekVydal` = ?, `ListekPlatnost` = ?, `PovolenkuVydal` = ?, `ZMO` = ?, `PlatnostO"& _ 
-                "d` = ?, `PlatnostDo` = ?, `DatumVydani` = ?, `Host` = ? WHERE ((`ID` = ?) AND (("& _ 
-                "? = 1 AND `IDClena` IS NULL) OR (`IDClena` = ?)) AND ((? = 1 AND `Drzitel` IS NU"& _ 
-                "LL) OR (`Drzitel` = ?)) AND ((? = 1 AND `Kupon` IS NULL) OR (`Kupon` = ?)) AND ("& _ 
-                "(? = 1 AND `Legitimace` IS NULL) OR (`Legitimace` = ?)) AND ((? = 1 AND `Adresa`"& _ 
-                " IS NULL) OR (`Adresa` = ?)) AND ((? = 1 AND `DatumNarozeni` IS NULL) OR (`Datum"& _ 
-                "Narozeni` = ?)) AND ((? = 1 AND `Vraceno` IS NULL) OR (`Vraceno` = ?)) AND ((? ="& _ 
-                " 1 AND `ListekCislo` IS NULL) OR (`ListekCislo` = ?)) AND ((? = 1 AND `ListekVyd"& _ 
-                "al` IS NULL) OR (`ListekVydal` = ?)) AND ((? = 1 AND `ListekPlatnost` IS NULL) O"& _ 
-                "R (`ListekPlatnost` = ?)) AND ((? = 1 AND `PovolenkuVydal` IS NULL) OR (`Povolen"& _ 
-                "kuVydal` = ?)) AND ((? = 1 AND `ZMO` IS NULL) OR (`ZMO` = ?)) AND ((? = 1 AND `P"& _ 
-                "latnostOd` IS NULL) OR (`PlatnostOd` = ?)) AND ((? = 1 AND `PlatnostDo` IS NULL)"& _ 
-                " OR (`PlatnostDo` = ?)) AND ((? = 1 AND `DatumVydani` IS NULL) OR (`DatumVydani`"& _ 
-                " = ?)) AND ((? = 1 AND `Host` IS NULL) OR (`Host` = ?)))"
+            Me._adapter.UpdateCommand.CommandText = "UPDATE Povolenky2016 SET IDClena = ?, Drzitel = ?, Kupon = ?, Legitimace = ?, Adr"& _ 
+                "esa = ?, DatumNarozeni = ?, Vraceno = ?, ListekCislo = ?, ListekVydal = ?, Liste"& _ 
+                "kPlatnost = ?, PovolenkuVydal = ?, ZMO = ?, PlatnostOd = ?, PlatnostDo = ?, Datu"& _ 
+                "mVydani = ?, Host = ? WHERE ((ID = ?) AND ((? = 1 AND IDClena IS NULL) OR (IDCle"& _ 
+                "na = ?)) AND ((? = 1 AND Drzitel IS NULL) OR (Drzitel = ?)) AND ((? = 1 AND Kupo"& _ 
+                "n IS NULL) OR (Kupon = ?)) AND ((? = 1 AND Legitimace IS NULL) OR (Legitimace = "& _ 
+                "?)) AND ((? = 1 AND Adresa IS NULL) OR (Adresa = ?)) AND ((? = 1 AND DatumNaroze"& _ 
+                "ni IS NULL) OR (DatumNarozeni = ?)) AND ((? = 1 AND Vraceno IS NULL) OR (Vraceno"& _ 
+                " = ?)) AND ((? = 1 AND ListekCislo IS NULL) OR (ListekCislo = ?)) AND ((? = 1 AN"& _ 
+                "D ListekVydal IS NULL) OR (ListekVydal = ?)) AND ((? = 1 AND ListekPlatnost IS N"& _ 
+                "ULL) OR (ListekPlatnost = ?)) AND ((? = 1 AND PovolenkuVydal IS NULL) OR (Povole"& _ 
+                "nkuVydal = ?)) AND ((? = 1 AND ZMO IS NULL) OR (ZMO = ?)) AND ((? = 1 AND Platno"& _ 
+                "stOd IS NULL) OR (PlatnostOd = ?)) AND ((? = 1 AND PlatnostDo IS NULL) OR (Platn"& _ 
+                "ostDo = ?)) AND ((? = 1 AND DatumVydani IS NULL) OR (DatumVydani = ?)) AND ((? ="& _ 
+                " 1 AND Host IS NULL) OR (Host = ?)))"
             Me._adapter.UpdateCommand.CommandType = Global.System.Data.CommandType.Text
             Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("IDClena", Global.System.Data.OleDb.OleDbType.[Integer], 0, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "IDClena", Global.System.Data.DataRowVersion.Current, false, Nothing))
             Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("Drzitel", Global.System.Data.OleDb.OleDbType.WChar, 0, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "Drzitel", Global.System.Data.DataRowVersion.Current, false, Nothing))

@@ -158,47 +158,44 @@ Namespace KartyClenuDataSetTableAdapters
             Me._adapter.TableMappings.Add(tableMapping)
             Me._adapter.DeleteCommand = New Global.System.Data.OleDb.OleDbCommand()
             Me._adapter.DeleteCommand.Connection = Me.Connection
-            Me._adapter.DeleteCommand.CommandText = "DELETE FROM `Ulovky2019` WHERE ((`ID` = ?) AND ((? = 1 AND `IDClena` IS NULL) OR "& _ 
-                "(`IDClena` = ?)) AND ((? = 1 AND `Kupon` IS NULL) OR (`Kupon` = ?)) AND ((? = 1 "& _ 
-                "AND `Revir` IS NULL) OR (`Revir` = ?)) AND ((? = 1 AND `Podrevir` IS NULL) OR (`"& _ 
-                "Podrevir` = ?)) AND ((? = 1 AND `Dochazky` IS NULL) OR (`Dochazky` = ?)) AND ((?"& _ 
-                " = 1 AND `KaprKS` IS NULL) OR (`KaprKS` = ?)) AND ((? = 1 AND `LinKS` IS NULL) O"& _ 
-                "R (`LinKS` = ?)) AND ((? = 1 AND `CejnKS` IS NULL) OR (`CejnKS` = ?)) AND ((? = "& _ 
-                "1 AND `TloustKs` IS NULL) OR (`TloustKs` = ?)) AND ((? = 1 AND `OkounKS` IS NULL"& _ 
-                ") OR (`OkounKS` = ?)) AND ((? = 1 AND `ParmaKS` IS NULL) OR (`ParmaKS` = ?)) AND"& _ 
-                " ((? = 1 AND `OstroretkaKS` IS NULL) OR (`OstroretkaKS` = ?)) AND ((? = 1 AND `P"& _ 
-                "odoustevKS` IS NULL) OR (`PodoustevKS` = ?)) AND ((? = 1 AND `StikaKS` IS NULL) "& _ 
-                "OR (`StikaKS` = ?)) AND ((? = 1 AND `CandatKS` IS NULL) OR (`CandatKS` = ?)) AND"& _ 
-                " ((? = 1 AND `SumecKS` IS NULL) OR (`SumecKS` = ?)) AND ((? = 1 AND `UhorKS` IS "& _ 
-                "NULL) OR (`UhorKS` = ?)) AND ((? = 1 AND `PObecnyKS` IS NULL) OR (`PObecnyKS` = "& _ 
-                "?)) AND ((? = 1 AND `PDuhovyKS` IS NULL) OR (`PDuhovyKS` = ?)) AND ((? = 1 AND `"& _ 
-                "LipanKS` IS NULL) OR (`LipanKS` = ?)) AND ((? = 1 AND `SivenKS` IS NULL) OR (`Si"& _ 
-                "venKS` = ?)) AND ((? = 1 AND `BolenKS` IS NULL) OR (`BolenKS` = ?)) AND ((? = 1 "& _ 
-                "AND `ManenaKS` IS NULL) OR (`ManenaKS` = ?)) AND ((? = 1 AND `HlavatkaKS` IS NUL"& _ 
-                "L) OR (`HlavatkaKS` = ?)) AND ((? = 1 AND `AmurKS` IS NULL) OR (`AmurKS` = ?)) A"& _ 
-                "ND ((? = 1 AND `TolstolobikKS` IS NULL) OR (`TolstolobikKS` = ?)) AND ((? = 1 AN"& _ 
-                "D `KarasKS` IS NULL) OR (`KarasKS` = ?)) AND ((? = 1 AND `MnikKS` IS NULL) OR (`"& _ 
-                "MnikKS` = ?)) AND ((? = 1 AND `JesenKS` IS NULL) OR (`JesenKS` = ?)) AND ((? = 1"& _ 
-                " AND `OstatniKS` IS NULL) OR (`OstatniKS` = ?)) AND ((? = 1 AND `CelkemKS` IS NU"& _ 
-                "LL) OR (`CelkemKS` = ?)) AND ((? = 1 AND `KaprKG` IS NULL) OR (`KaprKG` = ?)) AN"& _ 
-                "D ((? = 1 AND `LinKG` IS NULL) OR (`LinKG` = ?)) AND ((? = 1 AND `CejnKG` IS NUL"& _ 
-                "L) OR (`CejnKG` = ?)) AND ((? = 1 AND `TloustKG` IS NULL) OR (`TloustKG` = ?)) A"& _ 
-                "ND ((? = 1 AND `OkounKG` IS NULL) OR (`OkounKG` = ?)) AND ((? = 1 AND `ParmaKG` "& _ 
-                "IS NULL) OR (`ParmaKG` = ?)) AND ((? = 1 AND `OstroretkaKG` IS NULL) OR (`Ostror"& _ 
-                "etkaKG` = ?)) AND ((? = 1 AND `PodoustevKG` IS NULL) OR (`PodoustevKG` = ?)) AND"& _ 
-                " ((? = 1 AND `StikaKG` IS NULL) OR (`StikaKG` = ?)) AND ((? = 1 AND `CandatKG` I"& _ 
-                "S NULL) OR (`CandatKG` = ?)) AND ((? = 1 AND `SumecKG` IS NULL) OR (`SumecKG` = "& _ 
-                "?)) AND ((? = 1 AND `UhorKG` IS NULL) OR (`UhorKG` = ?)) AND ((? = 1 AND `PObecn"& _ 
-                "yKG` IS NULL) OR (`PObecnyKG` = ?)) AND ((? = 1 AND `PDuhovyKG` IS NULL) OR (`PD"& _ 
-                "uhovyKG` = ?)) AND ((? = 1 AND `LipanKG` IS NULL) OR (`LipanKG` = ?)) AND ((? = "& _ 
-                "1 AND `SivenKG` IS NULL) OR (`SivenKG` = ?)) AND ((? = 1 AND `BolenKG` IS NULL) "& _ 
-                "OR (`BolenKG` = ?)) AND ((? = 1 AND `ManenaKG` IS NULL) OR (`ManenaKG` = ?)) AND"& _ 
-                " ((? = 1 AND `HlavatkaKG` IS NULL) OR (`HlavatkaKG` = ?)) AND ((? = 1 AND `AmurK"& _ 
-                "G` IS NULL) OR (`AmurKG` = ?)) AND ((? = 1 AND `TolstolobikKG` IS NULL) OR (`Tol"& _ 
-                "stolobikKG` = ?)) AND ((? = 1 AND `KarasKG` IS NULL) OR (`KarasKG` = ?)) AND ((?"& _ 
-                " = 1 AND `MnikKG` IS NULL) OR (`MnikKG` = ?)) AND ((? = 1 AND `JesenKG` IS NULL)"& _ 
-                " OR (`JesenKG` = ?)) AND ((? = 1 AND `OstatniKG` IS NULL) OR (`OstatniKG` = ?)) "& _ 
-                "AND ((? = 1 AND `CelkemKG` IS NULL) OR (`CelkemKG` = ?)))"
+            Me._adapter.DeleteCommand.CommandText = "DELETE FROM Ulovky2019 WHERE ((ID = ?) AND ((? = 1 AND IDClena IS NULL) OR (IDCle"& _ 
+                "na = ?)) AND ((? = 1 AND Kupon IS NULL) OR (Kupon = ?)) AND ((? = 1 AND Revir IS"& _ 
+                " NULL) OR (Revir = ?)) AND ((? = 1 AND Podrevir IS NULL) OR (Podrevir = ?)) AND "& _ 
+                "((? = 1 AND Dochazky IS NULL) OR (Dochazky = ?)) AND ((? = 1 AND KaprKS IS NULL)"& _ 
+                " OR (KaprKS = ?)) AND ((? = 1 AND LinKS IS NULL) OR (LinKS = ?)) AND ((? = 1 AND"& _ 
+                " CejnKS IS NULL) OR (CejnKS = ?)) AND ((? = 1 AND TloustKs IS NULL) OR (TloustKs"& _ 
+                " = ?)) AND ((? = 1 AND OkounKS IS NULL) OR (OkounKS = ?)) AND ((? = 1 AND ParmaK"& _ 
+                "S IS NULL) OR (ParmaKS = ?)) AND ((? = 1 AND OstroretkaKS IS NULL) OR (Ostroretk"& _ 
+                "aKS = ?)) AND ((? = 1 AND PodoustevKS IS NULL) OR (PodoustevKS = ?)) AND ((? = 1"& _ 
+                " AND StikaKS IS NULL) OR (StikaKS = ?)) AND ((? = 1 AND CandatKS IS NULL) OR (Ca"& _ 
+                "ndatKS = ?)) AND ((? = 1 AND SumecKS IS NULL) OR (SumecKS = ?)) AND ((? = 1 AND "& _ 
+                "UhorKS IS NULL) OR (UhorKS = ?)) AND ((? = 1 AND PObecnyKS IS NULL) OR (PObecnyK"& _ 
+                "S = ?)) AND ((? = 1 AND PDuhovyKS IS NULL) OR (PDuhovyKS = ?)) AND ((? = 1 AND L"& _ 
+                "ipanKS IS NULL) OR (LipanKS = ?)) AND ((? = 1 AND SivenKS IS NULL) OR (SivenKS ="& _ 
+                " ?)) AND ((? = 1 AND BolenKS IS NULL) OR (BolenKS = ?)) AND ((? = 1 AND ManenaKS"& _ 
+                " IS NULL) OR (ManenaKS = ?)) AND ((? = 1 AND HlavatkaKS IS NULL) OR (HlavatkaKS "& _ 
+                "= ?)) AND ((? = 1 AND AmurKS IS NULL) OR (AmurKS = ?)) AND ((? = 1 AND Tolstolob"& _ 
+                "ikKS IS NULL) OR (TolstolobikKS = ?)) AND ((? = 1 AND KarasKS IS NULL) OR (Karas"& _ 
+                "KS = ?)) AND ((? = 1 AND MnikKS IS NULL) OR (MnikKS = ?)) AND ((? = 1 AND JesenK"& _ 
+                "S IS NULL) OR (JesenKS = ?)) AND ((? = 1 AND OstatniKS IS NULL) OR (OstatniKS = "& _ 
+                "?)) AND ((? = 1 AND CelkemKS IS NULL) OR (CelkemKS = ?)) AND ((? = 1 AND KaprKG "& _ 
+                "IS NULL) OR (KaprKG = ?)) AND ((? = 1 AND LinKG IS NULL) OR (LinKG = ?)) AND ((?"& _ 
+                " = 1 AND CejnKG IS NULL) OR (CejnKG = ?)) AND ((? = 1 AND TloustKG IS NULL) OR ("& _ 
+                "TloustKG = ?)) AND ((? = 1 AND OkounKG IS NULL) OR (OkounKG = ?)) AND ((? = 1 AN"& _ 
+                "D ParmaKG IS NULL) OR (ParmaKG = ?)) AND ((? = 1 AND OstroretkaKG IS NULL) OR (O"& _ 
+                "stroretkaKG = ?)) AND ((? = 1 AND PodoustevKG IS NULL) OR (PodoustevKG = ?)) AND"& _ 
+                " ((? = 1 AND StikaKG IS NULL) OR (StikaKG = ?)) AND ((? = 1 AND CandatKG IS NULL"& _ 
+                ") OR (CandatKG = ?)) AND ((? = 1 AND SumecKG IS NULL) OR (SumecKG = ?)) AND ((? "& _ 
+                "= 1 AND UhorKG IS NULL) OR (UhorKG = ?)) AND ((? = 1 AND PObecnyKG IS NULL) OR ("& _ 
+                "PObecnyKG = ?)) AND ((? = 1 AND PDuhovyKG IS NULL) OR (PDuhovyKG = ?)) AND ((? ="& _ 
+                " 1 AND LipanKG IS NULL) OR (LipanKG = ?)) AND ((? = 1 AND SivenKG IS NULL) OR (S"& _ 
+                "ivenKG = ?)) AND ((? = 1 AND BolenKG IS NULL) OR (BolenKG = ?)) AND ((? = 1 AND "& _ 
+                "ManenaKG IS NULL) OR (ManenaKG = ?)) AND ((? = 1 AND HlavatkaKG IS NULL) OR (Hla"& _ 
+                "vatkaKG = ?)) AND ((? = 1 AND AmurKG IS NULL) OR (AmurKG = ?)) AND ((? = 1 AND T"& _ 
+                "olstolobikKG IS NULL) OR (TolstolobikKG = ?)) AND ((? = 1 AND KarasKG IS NULL) O"& _ 
+                "R (KarasKG = ?)) AND ((? = 1 AND MnikKG IS NULL) OR (MnikKG = ?)) AND ((? = 1 AN"& _ 
+                "D JesenKG IS NULL) OR (JesenKG = ?)) AND ((? = 1 AND OstatniKG IS NULL) OR (Osta"& _ 
+                "tniKG = ?)) AND ((? = 1 AND CelkemKG IS NULL) OR (CelkemKG = ?)))"
             Me._adapter.DeleteCommand.CommandType = Global.System.Data.CommandType.Text
             Me._adapter.DeleteCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("Original_ID", Global.System.Data.OleDb.OleDbType.[Integer], 0, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "ID", Global.System.Data.DataRowVersion.Original, false, Nothing))
             Me._adapter.DeleteCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("IsNull_IDClena", Global.System.Data.OleDb.OleDbType.[Integer], 0, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "IDClena", Global.System.Data.DataRowVersion.Original, true, Nothing))
@@ -317,17 +314,16 @@ Namespace KartyClenuDataSetTableAdapters
             Me._adapter.DeleteCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("Original_CelkemKG", Global.System.Data.OleDb.OleDbType.[Single], 0, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "CelkemKG", Global.System.Data.DataRowVersion.Original, false, Nothing))
             Me._adapter.InsertCommand = New Global.System.Data.OleDb.OleDbCommand()
             Me._adapter.InsertCommand.Connection = Me.Connection
-            Me._adapter.InsertCommand.CommandText = "INSERT INTO `Ulovky2019` (`IDClena`, `Kupon`, `Revir`, `Podrevir`, `Dochazky`, `K"& _ 
-                "aprKS`, `LinKS`, `CejnKS`, `TloustKs`, `OkounKS`, `ParmaKS`, `OstroretkaKS`, `Po"& _ 
-                "doustevKS`, `StikaKS`, `CandatKS`, `SumecKS`, `UhorKS`, `PObecnyKS`, `PDuhovyKS`"& _ 
-                ", `LipanKS`, `SivenKS`, `BolenKS`, `ManenaKS`, `HlavatkaKS`, `AmurKS`, `Tolstolo"& _ 
-                "bikKS`, `KarasKS`, `MnikKS`, `JesenKS`, `OstatniKS`, `CelkemKS`, `KaprKG`, `LinK"& _ 
-                "G`, `CejnKG`, `TloustKG`, `OkounKG`, `ParmaKG`, `OstroretkaKG`, `PodoustevKG`, `"& _ 
-                "StikaKG`, `CandatKG`, `SumecKG`, `UhorKG`, `PObecnyKG`, `PDuhovyKG`, `LipanKG`, "& _ 
-                "`SivenKG`, `BolenKG`, `ManenaKG`, `HlavatkaKG`, `AmurKG`, `TolstolobikKG`, `Kara"& _ 
-                "sKG`, `MnikKG`, `JesenKG`, `OstatniKG`, `CelkemKG`) VALUES (?, ?, ?, ?, ?, ?, ?,"& _ 
+            Me._adapter.InsertCommand.CommandText = "INSERT INTO Ulovky2019 (IDClena, Kupon, Revir, Podrevir, Dochazky, KaprKS, LinKS,"& _ 
+                " CejnKS, TloustKs, OkounKS, ParmaKS, OstroretkaKS, PodoustevKS, StikaKS, CandatK"& _ 
+                "S, SumecKS, UhorKS, PObecnyKS, PDuhovyKS, LipanKS, SivenKS, BolenKS, ManenaKS, H"& _ 
+                "lavatkaKS, AmurKS, TolstolobikKS, KarasKS, MnikKS, JesenKS, OstatniKS, CelkemKS,"& _ 
+                " KaprKG, LinKG, CejnKG, TloustKG, OkounKG, ParmaKG, OstroretkaKG, PodoustevKG, S"& _ 
+                "tikaKG, CandatKG, SumecKG, UhorKG, PObecnyKG, PDuhovyKG, LipanKG, SivenKG, Bolen"& _ 
+                "KG, ManenaKG, HlavatkaKG, AmurKG, TolstolobikKG, KarasKG, MnikKG, JesenKG, Ostat"& _ 
+                "niKG, CelkemKG) VALUES (?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?,"& _ 
                 " ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?"& _ 
-                ", ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?)"
+                ", ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?)"
             Me._adapter.InsertCommand.CommandType = Global.System.Data.CommandType.Text
             Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("IDClena", Global.System.Data.OleDb.OleDbType.[Integer], 0, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "IDClena", Global.System.Data.DataRowVersion.Current, false, Nothing))
             Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("Kupon", Global.System.Data.OleDb.OleDbType.WChar, 0, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "Kupon", Global.System.Data.DataRowVersion.Current, false, Nothing))
@@ -388,58 +384,54 @@ Namespace KartyClenuDataSetTableAdapters
             Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("CelkemKG", Global.System.Data.OleDb.OleDbType.[Single], 0, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "CelkemKG", Global.System.Data.DataRowVersion.Current, false, Nothing))
             Me._adapter.UpdateCommand = New Global.System.Data.OleDb.OleDbCommand()
             Me._adapter.UpdateCommand.Connection = Me.Connection
-            Me._adapter.UpdateCommand.CommandText = "UPDATE `Ulovky2019` SET `IDClena` = ?, `Kupon` = ?, `Revir` = ?, `Podrevir` = ?, "& _ 
-                "`Dochazky` = ?, `KaprKS` = ?, `LinKS` = ?, `CejnKS` = ?, `TloustKs` = ?, `OkounK"& _ 
-                "S` = ?, `ParmaKS` = ?, `OstroretkaKS` = ?, `PodoustevKS` = ?, `StikaKS` = ?, `Ca"& _ 
-                "ndatKS` = ?, `SumecKS` = ?, `UhorKS` = ?, `PObecnyKS` = ?, `PDuhovyKS` = ?, `Lip"& _ 
-                "anKS` = ?, `SivenKS` = ?, `BolenKS` = ?, `ManenaKS` = ?, `HlavatkaKS` = ?, `Amur"& _ 
-                "KS` = ?, `TolstolobikKS` = ?, `KarasKS` = ?, `MnikKS` = ?, `JesenKS` = ?, `Ostat"& _ 
-                "niKS` = ?, `CelkemKS` = ?, `KaprKG` = ?, `LinKG` = ?, `CejnKG` = ?, `TloustKG` ="& _ 
-                " ?, `OkounKG` = ?, `ParmaKG` = ?, `OstroretkaKG` = ?, `PodoustevKG` = ?, `StikaK"& _ 
-                "G` = ?, `CandatKG` = ?, `SumecKG` = ?, `UhorKG` = ?, `PObecnyKG` = ?, `PDuhovyKG"& _ 
-                "` = ?, `LipanKG` = ?, `SivenKG` = ?, `BolenKG` = ?, `ManenaKG` = ?, `HlavatkaKG`"& _ 
-                " = ?, `AmurKG` = ?, `TolstolobikKG` = ?, `KarasKG` = ?, `MnikKG` = ?, `JesenKG` "& _ 
-                "= ?, `OstatniKG` = ?, `CelkemKG` = ? WHERE ((`ID` = ?) AND ((? = 1 AND `IDClena`"& _ 
-                " IS NULL) OR (`IDClena` = ?)) AND ((? = 1 AND `Kupon` IS NULL) OR (`Kupon` = ?))"& _ 
-                " AND ((? = 1 AND `Revir` IS NULL) OR (`Revir` = ?)) AND ((? = 1 AND `Podrevir` I"& _ 
-                "S NULL) OR (`Podrevir` = ?)) AND ((? = 1 AND `Dochazky` IS NULL) OR (`Dochazky` "& _ 
-                "= ?)) AND ((? = 1 AND `KaprKS` IS NULL) OR (`KaprKS` = ?)) AND ((? = 1 AND `LinK"& _ 
-                "S` IS NULL) OR (`LinKS` = ?)) AND ((? = 1 AND `CejnKS` IS NULL) OR (`CejnKS` = ?"& _ 
-                ")) AND ((? = 1 AND `TloustKs` IS NULL) OR (`TloustKs` = ?)) AND ((? = 1 AND `Oko"& _ 
-                "unKS` IS NULL) OR (`OkounKS` = ?)) AND ((? = 1 AND `ParmaKS` IS NULL) OR (`Parma"& _ 
-                "KS` = ?)) AND ((? = 1 AND `OstroretkaKS` IS NULL) OR (`OstroretkaKS` = ?)) AND ("& _ 
-                "(? = 1 AND `PodoustevKS` IS NULL) OR (`PodoustevKS` = ?)) AND ((? = 1 AND `Stika"& _ 
-                "KS` IS NULL) OR (`StikaKS` = ?)) AND ((? = 1 AND `CandatKS` IS NULL) OR (`Candat"& _ 
-                "KS` = ?)) AND ((? = 1 AND `SumecKS` IS NULL) OR (`SumecKS` = ?)) AND ((? = 1 AND"& _ 
-                " `UhorKS` IS NULL) OR (`UhorKS` = ?)) AND ((? = 1 AND `PObecnyKS` IS NULL) OR (`"& _ 
-                "PObecnyKS` = ?)) AND ((? = 1 AND `PDuhovyKS` IS NULL) OR (`PDuhovyKS` = ?)) AND "& _ 
-                "((? = 1 AND `LipanKS` IS NULL) OR (`LipanKS` = ?)) AND ((? = 1 AND `SivenKS` IS "& _ 
-                "NULL) OR (`SivenKS` = ?)) AND ((? = 1 AND `BolenKS` IS NULL) OR (`BolenKS` = ?))"& _ 
-                " AND ((? = 1 AND `ManenaKS` IS NULL) OR (`ManenaKS` = ?)) AND ((? = 1 AND `Hlava"& _ 
-                "tkaKS` IS NULL) OR (`HlavatkaKS` = ?)) AND ((? = 1 AND `AmurKS` IS NULL) OR (`Am"& _ 
-                "urKS` = ?)) AND ((? = 1 AND `TolstolobikKS` IS NULL) OR (`TolstolobikKS` = ?)) A"& _ 
-                "ND ((? = 1 AND `KarasKS` IS NULL) OR (`KarasKS` = ?)) AND ((? = 1 AND `MnikKS` I"& _ 
-                "S NULL) OR (`MnikKS` = ?)) AND ((? = 1 AND `JesenKS` IS NULL) OR (`JesenKS` = ?)"& _ 
-                ") AND ((? = 1 AND `OstatniKS` IS NULL) OR (`OstatniKS` = ?)) AND ((? = 1 AND `Ce"& _ 
-                "lkemKS` IS NULL) OR (`CelkemKS` = ?)) AND ((? = 1 AND `KaprKG` IS NULL) OR (`Kap"& _ 
-                "rKG` = ?)) AND ((? = 1 AND `LinKG` IS NULL) OR (`LinKG` = ?)) AND ((? = 1 AND `C"& _ 
-                "ejnKG` IS NULL) OR (`CejnKG` = ?)) AND ((? = 1 AND `TloustKG` IS NULL) OR (`Tlou"& _ 
-                "stKG` = ?)) AND ((? = 1 AND `OkounKG` IS NULL) OR (`OkounKG` = ?)) AND ((? = 1 A"& _ 
-                "ND `ParmaKG` IS NULL) OR (`ParmaKG` = ?)) AND ((? = 1 AND `OstroretkaKG` IS NULL"& _ 
-                ") OR (`OstroretkaKG` = ?)) AND ((? = 1 AND `PodoustevKG` IS NULL) OR (`Podoustev"& _ 
-                "KG` = ?)) AND ((? = 1 AND `StikaKG` IS NULL) OR (`StikaKG` = ?)) AND ((? = 1 AND"& _ 
-                " `CandatKG` IS NULL) OR (`CandatKG` = ?)) AND ((? = 1 AND `SumecKG` IS NULL) OR "& _ 
-                "(`SumecKG` = ?)) AND ((? = 1 AND `UhorKG` IS NULL) OR (`UhorKG` = ?)) AND ((? = "& _ 
-                "1 AND `PObecnyKG` IS NULL) OR (`PObecnyKG` = ?)) AND ((? = 1 AND `PDuhovyKG` IS "& _ 
-                "NULL) OR (`PDuhovyKG` = ?)) AND ((? = 1 AND `LipanKG` IS NULL) OR (`LipanKG` = ?"& _ 
-                ")) AND ((? = 1 AND `SivenKG` IS NULL) OR (`SivenKG` = ?)) AND ((? = 1 AND `Bolen"& _ 
-                "KG` IS NULL) OR (`BolenKG` = ?)) AND ((? = 1 AND `ManenaKG` IS NULL) OR (`Manena"& _ 
-                "KG` = ?)) AND ((? = 1 AND `HlavatkaKG` IS NULL) OR (`HlavatkaKG` = ?)) AND ((? ="& _ 
-                " 1 AND `AmurKG` IS NULL) OR (`AmurKG` = ?)) AND ((? = 1 AND `TolstolobikKG` IS N"& _ 
-                "ULL) OR (`TolstolobikKG` = ?)) AND ((? = 1 AND `KarasKG` IS NULL) OR (`KarasKG` "& _ 
-                "= ?)) AND ((? = 1 AND `MnikKG` IS NULL) OR (`MnikKG` = ?)) AND ((? = 1 AND `Jese"& _ 
-                "nKG` IS NULL) OR (`JesenKG` = ?)) AND ((? = 1 AND `OstatniKG` IS NULL) OR (`Osta"& _ 
-                "tniKG` = ?)) AND ((? = 1 AND `CelkemKG` IS NULL) OR (`CelkemKG` = ?)))"
+            Me._adapter.UpdateCommand.CommandText = "UPDATE Ulovky2019 SET IDClena = ?, Kupon = ?, Revir = ?, Podrevir = ?, Dochazky ="& _ 
+                " ?, KaprKS = ?, LinKS = ?, CejnKS = ?, TloustKs = ?, OkounKS = ?, ParmaKS = ?, O"& _ 
+                "stroretkaKS = ?, PodoustevKS = ?, StikaKS = ?, CandatKS = ?, SumecKS = ?, UhorKS"& _ 
+                " = ?, PObecnyKS = ?, PDuhovyKS = ?, LipanKS = ?, SivenKS = ?, BolenKS = ?, Manen"& _ 
+                "aKS = ?, HlavatkaKS = ?, AmurKS = ?, TolstolobikKS = ?, KarasKS = ?, MnikKS = ?,"& _ 
+                " JesenKS = ?, OstatniKS = ?, CelkemKS = ?, KaprKG = ?, LinKG = ?, CejnKG = ?, Tl"& _ 
+                "oustKG = ?, OkounKG = ?, ParmaKG = ?, OstroretkaKG = ?, PodoustevKG = ?, StikaKG"& _ 
+                " = ?, CandatKG = ?, SumecKG = ?, UhorKG = ?, PObecnyKG = ?, PDuhovyKG = ?, Lipan"& _ 
+                "KG = ?, SivenKG = ?, BolenKG = ?, ManenaKG = ?, HlavatkaKG = ?, AmurKG = ?, Tols"& _ 
+                "tolobikKG = ?, KarasKG = ?, MnikKG = ?, JesenKG = ?, OstatniKG = ?, CelkemKG = ?"& _ 
+                " WHERE ((ID = ?) AND ((? = 1 AND IDClena IS NULL) OR (IDClena = ?)) AND ((? = 1 "& _ 
+                "AND Kupon IS NULL) OR (Kupon = ?)) AND ((? = 1 AND Revir IS NULL) OR (Revir = ?)"& _ 
+                ") AND ((? = 1 AND Podrevir IS NULL) OR (Podrevir = ?)) AND ((? = 1 AND Dochazky "& _ 
+                "IS NULL) OR (Dochazky = ?)) AND ((? = 1 AND KaprKS IS NULL) OR (KaprKS = ?)) AND"& _ 
+                " ((? = 1 AND LinKS IS NULL) OR (LinKS = ?)) AND ((? = 1 AND CejnKS IS NULL) OR ("& _ 
+                "CejnKS = ?)) AND ((? = 1 AND TloustKs IS NULL) OR (TloustKs = ?)) AND ((? = 1 AN"& _ 
+                "D OkounKS IS NULL) OR (OkounKS = ?)) AND ((? = 1 AND ParmaKS IS NULL) OR (ParmaK"& _ 
+                "S = ?)) AND ((? = 1 AND OstroretkaKS IS NULL) OR (OstroretkaKS = ?)) AND ((? = 1"& _ 
+                " AND PodoustevKS IS NULL) OR (PodoustevKS = ?)) AND ((? = 1 AND StikaKS IS NULL)"& _ 
+                " OR (StikaKS = ?)) AND ((? = 1 AND CandatKS IS NULL) OR (CandatKS = ?)) AND ((? "& _ 
+                "= 1 AND SumecKS IS NULL) OR (SumecKS = ?)) AND ((? = 1 AND UhorKS IS NULL) OR (U"& _ 
+                "horKS = ?)) AND ((? = 1 AND PObecnyKS IS NULL) OR (PObecnyKS = ?)) AND ((? = 1 A"& _ 
+                "ND PDuhovyKS IS NULL) OR (PDuhovyKS = ?)) AND ((? = 1 AND LipanKS IS NULL) OR (L"& _ 
+                "ipanKS = ?)) AND ((? = 1 AND SivenKS IS NULL) OR (SivenKS = ?)) AND ((? = 1 AND "& _ 
+                "BolenKS IS NULL) OR (BolenKS = ?)) AND ((? = 1 AND ManenaKS IS NULL) OR (ManenaK"& _ 
+                "S = ?)) AND ((? = 1 AND HlavatkaKS IS NULL) OR (HlavatkaKS = ?)) AND ((? = 1 AND"& _ 
+                " AmurKS IS NULL) OR (AmurKS = ?)) AND ((? = 1 AND TolstolobikKS IS NULL) OR (Tol"& _ 
+                "stolobikKS = ?)) AND ((? = 1 AND KarasKS IS NULL) OR (KarasKS = ?)) AND ((? = 1 "& _ 
+                "AND MnikKS IS NULL) OR (MnikKS = ?)) AND ((? = 1 AND JesenKS IS NULL) OR (JesenK"& _ 
+                "S = ?)) AND ((? = 1 AND OstatniKS IS NULL) OR (OstatniKS = ?)) AND ((? = 1 AND C"& _ 
+                "elkemKS IS NULL) OR (CelkemKS = ?)) AND ((? = 1 AND KaprKG IS NULL) OR (KaprKG ="& _ 
+                " ?)) AND ((? = 1 AND LinKG IS NULL) OR (LinKG = ?)) AND ((? = 1 AND CejnKG IS NU"& _ 
+                "LL) OR (CejnKG = ?)) AND ((? = 1 AND TloustKG IS NULL) OR (TloustKG = ?)) AND (("& _ 
+                "? = 1 AND OkounKG IS NULL) OR (OkounKG = ?)) AND ((? = 1 AND ParmaKG IS NULL) OR"& _ 
+                " (ParmaKG = ?)) AND ((? = 1 AND OstroretkaKG IS NULL) OR (OstroretkaKG = ?)) AND"& _ 
+                " ((? = 1 AND PodoustevKG IS NULL) OR (PodoustevKG = ?)) AND ((? = 1 AND StikaKG "& _ 
+                "IS NULL) OR (StikaKG = ?)) AND ((? = 1 AND CandatKG IS NULL) OR (CandatKG = ?)) "& _ 
+                "AND ((? = 1 AND SumecKG IS NULL) OR (SumecKG = ?)) AND ((? = 1 AND UhorKG IS NUL"& _ 
+                "L) OR (UhorKG = ?)) AND ((? = 1 AND PObecnyKG IS NULL) OR (PObecnyKG = ?)) AND ("& _ 
+                "(? = 1 AND PDuhovyKG IS NULL) OR (PDuhovyKG = ?)) AND ((? = 1 AND LipanKG IS NUL"& _ 
+                "L) OR (LipanKG = ?)) AND ((? = 1 AND SivenKG IS NULL) OR (SivenKG = ?)) AND ((? "& _ 
+                "= 1 AND BolenKG IS NULL) OR (BolenKG = ?)) AND ((? = 1 AND ManenaKG IS NULL) OR "& _ 
+                "(ManenaKG = ?)) AND ((? = 1 AND HlavatkaKG IS NULL) OR (HlavatkaKG = ?)) AND ((?"& _ 
+                " = 1 AND AmurKG IS NULL) OR (AmurKG = ?)) AND ((? = 1 AND TolstolobikKG IS NULL)"& _ 
+                " OR (TolstolobikKG = ?)) AND ((? = 1 AND KarasKG IS NULL) OR (KarasKG = ?)) AND "& _ 
+                "((? = 1 AND MnikKG IS NULL) OR (MnikKG = ?)) AND ((? = 1 AND JesenKG IS NULL) OR"& _ 
+                " (JesenKG = ?)) AND ((? = 1 AND OstatniKG IS NULL) OR (OstatniKG = ?)) AND ((? ="& _ 
+                " 1 AND CelkemKG IS NULL) OR (CelkemKG = ?)))"
             Me._adapter.UpdateCommand.CommandType = Global.System.Data.CommandType.Text
             Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("IDClena", Global.System.Data.OleDb.OleDbType.[Integer], 0, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "IDClena", Global.System.Data.DataRowVersion.Current, false, Nothing))
             Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("Kupon", Global.System.Data.OleDb.OleDbType.WChar, 0, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "Kupon", Global.System.Data.DataRowVersion.Current, false, Nothing))

@@ -105,10 +105,10 @@ Namespace KartyClenuDataSetTableAdapters
             Me._adapter.TableMappings.Add(tableMapping)
             Me._adapter.DeleteCommand = New Global.System.Data.OleDb.OleDbCommand()
             Me._adapter.DeleteCommand.Connection = Me.Connection
-            Me._adapter.DeleteCommand.CommandText = "DELETE FROM `Vyznamenani` WHERE ((`ID` = ?) AND ((? = 1 AND `IDClena` IS NULL) OR"& _ 
-                " (`IDClena` = ?)) AND ((? = 1 AND `Datum` IS NULL) OR (`Datum` = ?)) AND ((? = 1"& _ 
-                " AND `Vyznamenani` IS NULL) OR (`Vyznamenani` = ?)) AND ((? = 1 AND `Duvod` IS N"& _ 
-                "ULL) OR (`Duvod` = ?)))"
+            Me._adapter.DeleteCommand.CommandText = "DELETE FROM Vyznamenani WHERE ((ID = ?) AND ((? = 1 AND IDClena IS NULL) OR (IDCl"& _ 
+                "ena = ?)) AND ((? = 1 AND Datum IS NULL) OR (Datum = ?)) AND ((? = 1 AND Vyzname"& _ 
+                "nani IS NULL) OR (Vyznamenani = ?)) AND ((? = 1 AND Duvod IS NULL) OR (Duvod = ?"& _ 
+                ")))"
             Me._adapter.DeleteCommand.CommandType = Global.System.Data.CommandType.Text
             Me._adapter.DeleteCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("Original_ID", Global.System.Data.OleDb.OleDbType.[Integer], 0, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "ID", Global.System.Data.DataRowVersion.Original, false, Nothing))
             Me._adapter.DeleteCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("IsNull_IDClena", Global.System.Data.OleDb.OleDbType.[Integer], 0, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "IDClena", Global.System.Data.DataRowVersion.Original, true, Nothing))
@@ -121,8 +121,7 @@ Namespace KartyClenuDataSetTableAdapters
             Me._adapter.DeleteCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("Original_Duvod", Global.System.Data.OleDb.OleDbType.WChar, 0, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "Duvod", Global.System.Data.DataRowVersion.Original, false, Nothing))
             Me._adapter.InsertCommand = New Global.System.Data.OleDb.OleDbCommand()
             Me._adapter.InsertCommand.Connection = Me.Connection
-            Me._adapter.InsertCommand.CommandText = "INSERT INTO `Vyznamenani` (`IDClena`, `Datum`, `Vyznamenani`, `Duvod`) VALUES (?,"& _ 
-                " ?, ?, ?)"
+            Me._adapter.InsertCommand.CommandText = "INSERT INTO Vyznamenani (IDClena, Datum, Vyznamenani, Duvod) VALUES (?, ?, ?, ?)"
             Me._adapter.InsertCommand.CommandType = Global.System.Data.CommandType.Text
             Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("IDClena", Global.System.Data.OleDb.OleDbType.[Integer], 0, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "IDClena", Global.System.Data.DataRowVersion.Current, false, Nothing))
             Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("Datum", Global.System.Data.OleDb.OleDbType.[Date], 0, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "Datum", Global.System.Data.DataRowVersion.Current, false, Nothing))
@@ -130,11 +129,10 @@ Namespace KartyClenuDataSetTableAdapters
             Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("Duvod", Global.System.Data.OleDb.OleDbType.WChar, 0, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "Duvod", Global.System.Data.DataRowVersion.Current, false, Nothing))
             Me._adapter.UpdateCommand = New Global.System.Data.OleDb.OleDbCommand()
             Me._adapter.UpdateCommand.Connection = Me.Connection
-            Me._adapter.UpdateCommand.CommandText = "UPDATE `Vyznamenani` SET `IDClena` = ?, `Datum` = ?, `Vyznamenani` = ?, `Duvod` ="& _ 
-                " ? WHERE ((`ID` = ?) AND ((? = 1 AND `IDClena` IS NULL) OR (`IDClena` = ?)) AND "& _ 
-                "((? = 1 AND `Datum` IS NULL) OR (`Datum` = ?)) AND ((? = 1 AND `Vyznamenani` IS "& _ 
-                "NULL) OR (`Vyznamenani` = ?)) AND ((? = 1 AND `Duvod` IS NULL) OR (`Duvod` = ?))"& _ 
-                ")"
+            Me._adapter.UpdateCommand.CommandText = "UPDATE Vyznamenani SET IDClena = ?, Datum = ?, Vyznamenani = ?, Duvod = ? WHERE ("& _ 
+                "(ID = ?) AND ((? = 1 AND IDClena IS NULL) OR (IDClena = ?)) AND ((? = 1 AND Datu"& _ 
+                "m IS NULL) OR (Datum = ?)) AND ((? = 1 AND Vyznamenani IS NULL) OR (Vyznamenani "& _ 
+                "= ?)) AND ((? = 1 AND Duvod IS NULL) OR (Duvod = ?)))"
             Me._adapter.UpdateCommand.CommandType = Global.System.Data.CommandType.Text
             Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("IDClena", Global.System.Data.OleDb.OleDbType.[Integer], 0, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "IDClena", Global.System.Data.DataRowVersion.Current, false, Nothing))
             Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("Datum", Global.System.Data.OleDb.OleDbType.[Date], 0, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "Datum", Global.System.Data.DataRowVersion.Current, false, Nothing))
