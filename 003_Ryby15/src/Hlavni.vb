@@ -146,6 +146,18 @@ Partial Public Class Hlavni
     End Sub
 
     ''' <summary>
+    ''' Compacts the database at AdresaDatabaze: Jet's JRO.JetEngine writes a compacted copy, which then
+    ''' replaces the original file.
+    ''' </summary>
+    Private Sub Komprimuj()
+        Dim Kopie As String = AdresaDatabaze & ".komprimace"
+        Dim Jro As Object = CreateObject("JRO.JetEngine")
+        Jro.CompactDatabase("PROVIDER=Microsoft.Jet.OLEDB.4.0;Data Source = " & AdresaDatabaze, "PROVIDER=Microsoft.Jet.OLEDB.4.0;Data Source = " & Kopie)
+        Kill(AdresaDatabaze)
+        Rename(Kopie, AdresaDatabaze)
+    End Sub
+
+    ''' <summary>
     ''' End stops the program at once, so FormClosing and FormClosed handlers of open forms do not
     ''' run.
     ''' </summary>
