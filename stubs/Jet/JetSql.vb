@@ -19,7 +19,7 @@ Namespace Global.System.Data.OleDb
             "SET", "VALUES", "JOIN", "LEFT", "RIGHT", "INNER", "OUTER", "DISTINCT", "INTO", "INSERT", "UPDATE",
             "DELETE", "ASC", "DESC", "UNION", "ALL"}
         Private ReadOnly VzorTokenu As New Regex(
-            "\s+|'(?:[^']|'')*'|""(?:[^""]|"""")*""|#[^#]*#|@\w+|\d+(?:\.\d+)?|(?:[\p{L}_][\p{L}\p{N}_]*|\[[^\]]*\])(?:\.(?:[\p{L}_][\p{L}\p{N}_]*|\[[^\]]*\]|\*))*|<>|<=|>=|.",
+            "\s+|'(?:[^']|'')*'|""(?:[^""]|"""")*""|#[^#]*#|@\w+|\d+(?:\.\d+)?|(?:[\p{L}_][\p{L}\p{N}_]*|\[[^\]]*\]|`[^`]*`)(?:\.(?:[\p{L}_][\p{L}\p{N}_]*|\[[^\]]*\]|`[^`]*`|\*))*|<>|<=|>=|.",
             RegexOptions.Compiled)
 
         Private Registrovano As Boolean
