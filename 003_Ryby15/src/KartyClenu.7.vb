@@ -229,4 +229,96 @@ Partial Public Class KartyClenu
         Me.Close()
         FiltrClenaSit.Show()
     End Sub
+
+    Private Sub BindingNavigatorAddNewItem_Click(sender As Object, e As EventArgs) Handles BindingNavigatorAddNewItem.Click
+        ' kontrola počtu karet členů podle licence (demoverze nejvýše 10 karet), počítají se i přidané neuložené karty
+        Me.Validate()
+        CleniBindingSource.EndEdit()
+        Dim Spojeni As New OleDbConnection("PROVIDER=Microsoft.Jet.OLEDB.4.0;" & "Data Source = " & AdresaDatabaze)
+        Dim Adapter As New OleDbDataAdapter("SELECT ID FROM Cleni", Spojeni)
+        Dim Tabulka As New DataTable
+        Adapter.Fill(Tabulka)
+        If Tabulka.Rows.Count + KartyClenuDataSet.Cleni.Select("", "", DataViewRowState.Added).Length >= LicencePocetClenuMO Then
+            MsgBox("Lituji, ale licence aplikace dovoluje založit nejvýše " & LicencePocetClenuMO & " karet členů!" & vbCr & "Nemohu proto založit další kartu člena!")
+            Exit Sub
+        End If
+        CleniBindingSource.AddNew()
+        TitulPredTextBox.Focus()
+    End Sub
+
+    Private Sub BindingNavigatorDeleteItem_Click(sender As Object, e As EventArgs) Handles BindingNavigatorDeleteItem.Click
+        If MsgBox("Chystáte se odstranit kartu člena! Opravdu odstranit?", MsgBoxStyle.YesNo) = MsgBoxResult.No Then Exit Sub
+        If MsgBox("Pozor! Je připraveno odstranění karty člena! Mám odstranění zrušit?" & Chr(13) & "Pokud kliknete na << Ne >>, pak bude karta definitivně odstraněna!", MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then Exit Sub
+        ' Kartu odstraní z databáze až uložení dat.
+        CleniBindingSource.RemoveCurrent()
+    End Sub
+
+    Private Sub Button7_Click(sender As Object, e As EventArgs) Handles Button7.Click
+        Try
+            HledanyClenID = KartyClenuDataSet.Cleni.Rows(CleniBindingSource.Position).Item("Legitimace")
+            PrenosClena = KartyClenuDataSet.Cleni.Rows(CleniBindingSource.Position).Item("Legitimace") & ", " & KartyClenuDataSet.Cleni.Rows(CleniBindingSource.Position).Item("TitulPred") & " " & KartyClenuDataSet.Cleni.Rows(CleniBindingSource.Position).Item("Jmeno") & " " & KartyClenuDataSet.Cleni.Rows(CleniBindingSource.Position).Item("Prijmeni") & ", " & KartyClenuDataSet.Cleni.Rows(CleniBindingSource.Position).Item("TitulZa")
+        Catch ex As Exception
+            MsgBox("Nelze zobrazit detail člena, protože nemá dokončené založení (uložení) karty člena!")
+            Exit Sub
+        End Try
+
+        PoznamkyDetail.ShowDialog()
+    End Sub
+
+    ' Rozbalovací nabídky hledání mají položky ve stejném pořadí jako řádky členů (viz KartyClenu_Load).
+    Private Sub ComboBoxHledejPrijmeni_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ComboBoxHledejPrijmeni.SelectedIndexChanged
+        If ComboBoxHledejPrijmeni.SelectedIndex > -1 Then CleniBindingSource.Position = ComboBoxHledejPrijmeni.SelectedIndex
+    End Sub
+
+    Private Sub ComboBoxHledejCisloLegitimace_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ComboBoxHledejCisloLegitimace.SelectedIndexChanged
+        If ComboBoxHledejCisloLegitimace.SelectedIndex > -1 Then CleniBindingSource.Position = ComboBoxHledejCisloLegitimace.SelectedIndex
+    End Sub
+
+    Private Sub FiltrSmartToolStripMenuItem1_Click(sender As Object, e As EventArgs) Handles FiltrSmartToolStripMenuItem1.Click
+        Me.Close()
+        FiltrClenuSmart.Show()
+    End Sub
+
+    ' Karty členů podle SQL dotazu, který uživatel upraví z právě platného SQLKartyClenu.
+    Private Sub FiltrSQLToolStripMenuItem1_Click(sender As Object, e As EventArgs) Handles FiltrSQLToolStripMenuItem1.Click
+        Dim Dotaz As String = InputBox("SQL dotaz pro výběr karet členů:", "Filtr SQL", SQLKartyClenu)
+        If Trim(Dotaz) = "" Then Exit Sub
+        SQLKartyClenu = Dotaz
+        Me.Close()
+        ZpracovaniDat.Show()
+        Application.DoEvents()
+        KartyClenu.Show()
+    End Sub
+
+    ' Enter a šipka vpravo přejdou na další pole karty, šipka vlevo na předchozí (jako UpozorneniTextBox_KeyDown).
+    Private Sub PoleKarty_KeyDown(sender As Object, e As KeyEventArgs) Handles TitulPredTextBox.KeyDown, JmenoTextBox.KeyDown, PrijmeniTextBox.KeyDown, TitulZaTextBox.KeyDown, DatumNarozeniTextBox.KeyDown, UliceTextBox.KeyDown, _
+        CPTextBox.KeyDown, MestoTextBox.KeyDown, PSCTextBox.KeyDown, TelefonTextBox.KeyDown, EmailTextBox.KeyDown, ClenOdRokuTextBox.KeyDown, _
+        ListekCisloTextBox.KeyDown, ListekVydalComboBox.KeyDown, ListekPlatnostTextBox.KeyDown, BrigadniVyuzitiTextBox.KeyDown, Skupina2014ComboBox.KeyDown, _
+        VekovaSkupina2014ComboBox.KeyDown, StavClenstvi2014ComboBox.KeyDown, BrigadniOmezeni2014ComboBox.KeyDown, Skupina2015ComboBox.KeyDown, _
+        VekovaSkupina2015ComboBox.KeyDown, StavClenstvi2015ComboBox.KeyDown, BrigadniOmezeni2015ComboBox.KeyDown, Skupina2016ComboBox.KeyDown, _
+        VekovaSkupina2016ComboBox.KeyDown, StavClenstvi2016ComboBox.KeyDown, BrigadniOmezeni2016ComboBox.KeyDown, Skupina2017ComboBox.KeyDown, _
+        VekovaSkupina2017ComboBox.KeyDown, StavClenstvi2017ComboBox.KeyDown, BrigadniOmezeni2017ComboBox.KeyDown, Skupina2018ComboBox.KeyDown, _
+        VekovaSkupina2018ComboBox.KeyDown, StavClenstvi2018ComboBox.KeyDown, BrigadniOmezeni2018ComboBox.KeyDown, Skupina2019ComboBox.KeyDown, _
+        VekovaSkupina2019ComboBox.KeyDown, StavClenstvi2019ComboBox.KeyDown, BrigadniOmezeni2019ComboBox.KeyDown, Skupina2020ComboBox.KeyDown, _
+        VekovaSkupina2020ComboBox.KeyDown, StavClenstvi2020ComboBox.KeyDown, BrigadniOmezeni2020ComboBox.KeyDown
+        Dim Poradi() As Control = {TitulPredTextBox, JmenoTextBox, PrijmeniTextBox, TitulZaTextBox, DatumNarozeniTextBox, UliceTextBox, CPTextBox, MestoTextBox, PSCTextBox, _
+            TelefonTextBox, EmailTextBox, ClenOdRokuTextBox, ListekCisloTextBox, ListekVydalComboBox, ListekPlatnostTextBox, BrigadniVyuzitiTextBox, _
+            UpozorneniTextBox, Skupina2014ComboBox, VekovaSkupina2014ComboBox, StavClenstvi2014ComboBox, BrigadniOmezeni2014ComboBox, _
+            Skupina2015ComboBox, VekovaSkupina2015ComboBox, StavClenstvi2015ComboBox, BrigadniOmezeni2015ComboBox, Skupina2016ComboBox, _
+            VekovaSkupina2016ComboBox, StavClenstvi2016ComboBox, BrigadniOmezeni2016ComboBox, Skupina2017ComboBox, VekovaSkupina2017ComboBox, _
+            StavClenstvi2017ComboBox, BrigadniOmezeni2017ComboBox, Skupina2018ComboBox, VekovaSkupina2018ComboBox, StavClenstvi2018ComboBox, _
+            BrigadniOmezeni2018ComboBox, Skupina2019ComboBox, VekovaSkupina2019ComboBox, StavClenstvi2019ComboBox, BrigadniOmezeni2019ComboBox, _
+            Skupina2020ComboBox, VekovaSkupina2020ComboBox, StavClenstvi2020ComboBox, BrigadniOmezeni2020ComboBox}
+        Dim i As Integer = Array.IndexOf(Poradi, sender)
+        If (e.KeyCode = Keys.Enter Or e.KeyCode = Keys.Right) And i < Poradi.Length - 1 Then
+            i = i + 1
+        ElseIf e.KeyCode = Keys.Left And i > 0 Then
+            i = i - 1
+        Else
+            Exit Sub
+        End If
+        Dim Pole As Object = Poradi(i)
+        Pole.Focus()
+        Pole.SelectAll()
+    End Sub
 End Class

@@ -110,4 +110,47 @@ Module Module1
     Public CisloMO As String
     Public RokExportuUSO As String
 
+    ' Členi a platby (karty členů, záznamy plateb)
+    Public SQLPlatby As String
+
+    ' Součty na otevřené kartě členů pro člena HledanaLegitimace po letech: brigádní hodiny, nevrácené
+    ' sumáře úlovků (povolenky s Vraceno = False) a úlovky v ks / kg. Dokud karta není otevřená, nepíše nic.
+    Public Sub DoplneniDat()
+        Dim Karta As Form = Application.OpenForms("KartyClenu")
+        If Karta Is Nothing Then Exit Sub
+        Dim Spojeni As New OleDb.OleDbConnection("PROVIDER=Microsoft.Jet.OLEDB.4.0;" & "Data Source = " & AdresaDatabaze)
+        For Rok As Integer = 2014 To 2020
+            Dim Brigady As Control = Karta.Controls.Find("lblBrigady" & Rok, True)(0)
+            Dim Sumare As Control = Karta.Controls.Find("lblNevraceneSumare" & Rok, True)(0)
+            Dim Ulovky As Control = Karta.Controls.Find("lblUlovky" & Rok, True)(0)
+            Try
+                Brigady.Text = Format(Soucet(Spojeni, "SELECT SUM(Hodiny) FROM Brigady" & Rok & " WHERE IDClena = ?"), "0.00")
+                Sumare.Text = Soucet(Spojeni, "SELECT COUNT(*) FROM Povolenky" & Rok & " WHERE IDClena = ? AND Vraceno = False")
+                Ulovky.Text = Soucet(Spojeni, "SELECT SUM(CelkemKS) FROM Ulovky" & Rok & " WHERE IDClena = ?") & " / " & Format(Soucet(Spojeni, "SELECT SUM(CelkemKG) FROM Ulovky" & Rok & " WHERE IDClena = ?"), "0.0")
+            Catch ex As Exception
+                Brigady.Text = "" : Sumare.Text = "" : Ulovky.Text = ""
+            End Try
+        Next
+    End Sub
+
+    Private Function Soucet(Spojeni As OleDb.OleDbConnection, Dotaz As String) As Double
+        Dim Adapter As New OleDb.OleDbDataAdapter(Dotaz, Spojeni)
+        Adapter.SelectCommand.Parameters.Add("IDClena", OleDb.OleDbType.Integer).Value = HledanaLegitimace
+        Dim Tabulka As New DataTable
+        Adapter.Fill(Tabulka)
+        If IsDBNull(Tabulka.Rows(0)(0)) Then Return 0
+        Return Tabulka.Rows(0)(0)
+    End Function
+
+    ' Při vypnutém sčítání (Parametr1 v Nastaveni) zůstanou součty na kartě člena prázdné
+    Public Sub SmazaniDat()
+        Dim Karta As Form = Application.OpenForms("KartyClenu")
+        If Karta Is Nothing Then Exit Sub
+        For Rok As Integer = 2014 To 2020
+            For Each Nazev As String In {"lblBrigady", "lblNevraceneSumare", "lblUlovky"}
+                Karta.Controls.Find(Nazev & Rok, True)(0).Text = ""
+            Next
+        Next
+    End Sub
+
 End Module
