@@ -242,7 +242,11 @@ Partial Public Class KartyClenu
             MsgBox("Lituji, ale licence aplikace dovoluje založit nejvýše " & LicencePocetClenuMO & " karet členů!" & vbCr & "Nemohu proto založit další kartu člena!")
             Exit Sub
         End If
-        CleniBindingSource.AddNew()
+        ' Nová karta se hned zapíše do tabulky a nastaví jako aktuální (BindingSource pod Mono na ni po
+        ' AddNew sám nepřejde a výpočty karty čtou aktuální řádek z tabulky).
+        Dim NovaKarta As DataRowView = CleniBindingSource.AddNew()
+        NovaKarta.EndEdit()
+        CleniBindingSource.Position = CleniBindingSource.Count - 1
         TitulPredTextBox.Focus()
     End Sub
 
@@ -287,7 +291,8 @@ Partial Public Class KartyClenu
         Me.Close()
         ZpracovaniDat.Show()
         Application.DoEvents()
-        KartyClenu.Show()
+        ' Zavřená karta je zrušená, My.Forms proto otevře novou s novým výběrem.
+        My.Forms.KartyClenu.Show()
     End Sub
 
     ' Enter a šipka vpravo přejdou na další pole karty, šipka vlevo na předchozí (jako UpozorneniTextBox_KeyDown).

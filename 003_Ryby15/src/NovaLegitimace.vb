@@ -48,7 +48,7 @@ Public Class NovaLegitimace
 
         If KartyClenu.CleniBindingSource.Current IsNot Nothing Then
             CType(KartyClenu.CleniBindingSource.Current, DataRowView)("Legitimace") = Cislo
-            KartyClenu.CleniBindingSource.ResetCurrentItem()
+            KartyClenu.CleniBindingSource.ResetBindings(False)
         End If
         Me.Close()
     End Sub
