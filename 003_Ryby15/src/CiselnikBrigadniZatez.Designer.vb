@@ -1252,4 +1252,57 @@ Partial Class CiselnikBrigadniZatez
         Me.PerformLayout()
 
     End Sub
+
+    Friend WithEvents BrigadniZatezDataSet As BrigadniZatezDataSet
+    Friend WithEvents NastaveniBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents NastaveniTableAdapter As BrigadniZatezDataSetTableAdapters.NastaveniTableAdapter
+    Friend WithEvents TableAdapterManager As BrigadniZatezDataSetTableAdapters.TableAdapterManager
+    Friend WithEvents NastaveniBindingNavigator As System.Windows.Forms.BindingNavigator
+    Friend WithEvents BindingNavigatorCountItem As System.Windows.Forms.ToolStripLabel
+    Friend WithEvents BindingNavigatorMoveFirstItem As System.Windows.Forms.ToolStripButton
+    Friend WithEvents BindingNavigatorMovePreviousItem As System.Windows.Forms.ToolStripButton
+    Friend WithEvents BindingNavigatorSeparator As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents BindingNavigatorPositionItem As System.Windows.Forms.ToolStripTextBox
+    Friend WithEvents BindingNavigatorSeparator1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents BindingNavigatorMoveNextItem As System.Windows.Forms.ToolStripButton
+    Friend WithEvents BindingNavigatorMoveLastItem As System.Windows.Forms.ToolStripButton
+    Friend WithEvents BindingNavigatorSeparator2 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents NastaveniBindingNavigatorSaveItem As System.Windows.Forms.ToolStripButton
+    Friend WithEvents Zena2020TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents Dite2020TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents Funkcionar2020TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents Sponzor2020TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents Duchodce2020TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents ZTP2020TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents Invalida2020TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents Zadne2020TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents Zena2019TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents Dite2019TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents Funkcionar2019TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents Sponzor2019TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents Duchodce2019TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents ZTP2019TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents Invalida2019TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents Zadne2019TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents Zena2018TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents Dite2018TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents Funkcionar2018TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents Sponzor2018TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents Duchodce2018TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents ZTP2018TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents Invalida2018TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents Zadne2018TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents Zena2017TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents Funkcionar2017TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents Dite2017TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents Sponzor2017TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents Duchodce2017TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents ZTP2017TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents Invalida2017TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents Zadne2017TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents Zena2016TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents Dite2016TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents Funkcionar2016TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents Sponzor2016TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents Duchodce2016TextBox As System.Windows.Forms.TextBox
 End Class
