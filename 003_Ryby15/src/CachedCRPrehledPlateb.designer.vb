@@ -33,7 +33,7 @@ Imports System.ComponentModel
     End Property 'CacheTimeOut 
     Public Overridable Function CreateReport() As ReportDocument Implements ICachedReport.CreateReport
         Dim rpt As ReportDocument
-        rpt = New CRPrehledPlateb()
+        rpt = New CRUzaverkaPlateb()
         rpt.Site = Site
         Return rpt
 

@@ -9,7 +9,7 @@ Public Class CachedCRSumarPodreviru
     ''' </summary>
     Public Overridable Function CreateReport() As CrystalDecisions.CrystalReports.Engine.ReportDocument Implements CrystalDecisions.ReportSource.ICachedReport.CreateReport
 
-        Dim report As New CRSumarPodreviru()
+        Dim report As New CRSumarReviru()
 
         report.Site = Me.Site
 
