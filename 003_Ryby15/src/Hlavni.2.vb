@@ -87,7 +87,7 @@ Partial Public Class Hlavni
         Catch ex As Exception
             ' Any failure in the dialog or the copy is shown with the full exception text, and the
             ' application keeps running.
-            MsgBox("Nepodařilo se načíst nebo uložit licenční údaje!" & ControlChars.Return & ex.ToString)
+            MsgBox("Nepodařilo se načíst nebo uložit licenční údaje!" & ControlChars.Cr & ex.ToString)
         End Try
     End Sub
 
