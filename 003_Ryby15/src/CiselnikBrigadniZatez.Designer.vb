@@ -1133,7 +1133,7 @@ Partial Class CiselnikBrigadniZatez
         '
         'Parametr1CheckBox
         '
-        Me.Parametr1CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.NastaveniBindingSource, "Parametr1", True))
+        Me.Parametr1CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.NastaveniBindingSource, "Parametr1", True))
         Me.Parametr1CheckBox.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
         Me.Parametr1CheckBox.Location = New System.Drawing.Point(17, 22)
         Me.Parametr1CheckBox.Name = "Parametr1CheckBox"

@@ -31,6 +31,7 @@ Partial Class CiselnikPovolenkuVydal
         Me.TableAdapterManager = New Ryby15.PovolenkuVydalDataSetTableAdapters.TableAdapterManager()
         Me.CiselnikPovolenkuVydalBindingNavigator = New System.Windows.Forms.BindingNavigator(Me.components)
         Me.BindingNavigatorAddNewItem = New System.Windows.Forms.ToolStripButton()
+        Me.BindingNavigatorDeleteItem = New System.Windows.Forms.ToolStripButton()
         Me.BindingNavigatorCountItem = New System.Windows.Forms.ToolStripLabel()
         Me.BindingNavigatorMoveFirstItem = New System.Windows.Forms.ToolStripButton()
         Me.BindingNavigatorMovePreviousItem = New System.Windows.Forms.ToolStripButton()
@@ -87,7 +88,7 @@ Partial Class CiselnikPovolenkuVydal
         Me.CiselnikPovolenkuVydalBindingNavigator.CountItem = Me.BindingNavigatorCountItem
         Me.CiselnikPovolenkuVydalBindingNavigator.CountItemFormat = "z {0}"
         Me.CiselnikPovolenkuVydalBindingNavigator.DeleteItem = Nothing
-        Me.CiselnikPovolenkuVydalBindingNavigator.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.BindingNavigatorMoveFirstItem, Me.BindingNavigatorMovePreviousItem, Me.BindingNavigatorSeparator, Me.BindingNavigatorPositionItem, Me.BindingNavigatorCountItem, Me.BindingNavigatorSeparator1, Me.BindingNavigatorMoveNextItem, Me.BindingNavigatorMoveLastItem, Me.BindingNavigatorSeparator2, Me.BindingNavigatorAddNewItem, Me.CiselnikPovolenkuVydalBindingNavigatorSaveItem})
+        Me.CiselnikPovolenkuVydalBindingNavigator.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.BindingNavigatorMoveFirstItem, Me.BindingNavigatorMovePreviousItem, Me.BindingNavigatorSeparator, Me.BindingNavigatorPositionItem, Me.BindingNavigatorCountItem, Me.BindingNavigatorSeparator1, Me.BindingNavigatorMoveNextItem, Me.BindingNavigatorMoveLastItem, Me.BindingNavigatorSeparator2, Me.BindingNavigatorAddNewItem, Me.BindingNavigatorDeleteItem, Me.CiselnikPovolenkuVydalBindingNavigatorSaveItem})
         Me.CiselnikPovolenkuVydalBindingNavigator.Location = New System.Drawing.Point(0, 0)
         Me.CiselnikPovolenkuVydalBindingNavigator.MoveFirstItem = Me.BindingNavigatorMoveFirstItem
         Me.CiselnikPovolenkuVydalBindingNavigator.MoveLastItem = Me.BindingNavigatorMoveLastItem
@@ -175,6 +176,15 @@ Partial Class CiselnikPovolenkuVydal
         Me.BindingNavigatorSeparator2.Name = "BindingNavigatorSeparator2"
         Me.BindingNavigatorSeparator2.Size = New System.Drawing.Size(6, 25)
         '
+        'BindingNavigatorDeleteItem
+        '
+        Me.BindingNavigatorDeleteItem.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
+        Me.BindingNavigatorDeleteItem.Image = CType(resources.GetObject("BindingNavigatorDeleteItem.Image"), System.Drawing.Image)
+        Me.BindingNavigatorDeleteItem.Name = "BindingNavigatorDeleteItem"
+        Me.BindingNavigatorDeleteItem.RightToLeftAutoMirrorImage = True
+        Me.BindingNavigatorDeleteItem.Size = New System.Drawing.Size(23, 22)
+        Me.BindingNavigatorDeleteItem.Text = "Odstranit"
+        '
         'CiselnikPovolenkuVydalBindingNavigatorSaveItem
         '
         Me.CiselnikPovolenkuVydalBindingNavigatorSaveItem.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
@@ -244,6 +254,7 @@ Partial Class CiselnikPovolenkuVydal
     Friend WithEvents TableAdapterManager As Ryby15.PovolenkuVydalDataSetTableAdapters.TableAdapterManager
     Friend WithEvents CiselnikPovolenkuVydalBindingNavigator As System.Windows.Forms.BindingNavigator
     Friend WithEvents BindingNavigatorAddNewItem As System.Windows.Forms.ToolStripButton
+    Friend WithEvents BindingNavigatorDeleteItem As System.Windows.Forms.ToolStripButton
     Friend WithEvents BindingNavigatorCountItem As System.Windows.Forms.ToolStripLabel
     Friend WithEvents BindingNavigatorMoveFirstItem As System.Windows.Forms.ToolStripButton
     Friend WithEvents BindingNavigatorMovePreviousItem As System.Windows.Forms.ToolStripButton

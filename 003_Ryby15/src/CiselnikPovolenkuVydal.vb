@@ -151,7 +151,7 @@ Public Class CiselnikPovolenkuVydal
         UpdateDatabase()
     End Sub
 
-    Private Sub BindingNavigatorDeleteItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub BindingNavigatorDeleteItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BindingNavigatorDeleteItem.Click
         Dim Otazka As String = "Chystáte se odstranit záznam číselníku! Jednou pro vždy. Opravdu odstranit?"
         Dim Response = MsgBox(Otazka, MsgBoxStyle.YesNo)
         If Response = MsgBoxResult.No Then Exit Sub

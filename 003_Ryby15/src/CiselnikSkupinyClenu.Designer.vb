@@ -31,6 +31,7 @@ Partial Class CiselnikSkupinyClenu
         Me.TableAdapterManager = New Ryby15.SkupinyClenuDataSetTableAdapters.TableAdapterManager()
         Me.CiselnikSkupinyClenuBindingNavigator = New System.Windows.Forms.BindingNavigator(Me.components)
         Me.BindingNavigatorAddNewItem = New System.Windows.Forms.ToolStripButton()
+        Me.BindingNavigatorDeleteItem = New System.Windows.Forms.ToolStripButton()
         Me.BindingNavigatorCountItem = New System.Windows.Forms.ToolStripLabel()
         Me.BindingNavigatorMoveFirstItem = New System.Windows.Forms.ToolStripButton()
         Me.BindingNavigatorMovePreviousItem = New System.Windows.Forms.ToolStripButton()
@@ -86,7 +87,7 @@ Partial Class CiselnikSkupinyClenu
         Me.CiselnikSkupinyClenuBindingNavigator.BindingSource = Me.CiselnikSkupinyClenuBindingSource
         Me.CiselnikSkupinyClenuBindingNavigator.CountItem = Me.BindingNavigatorCountItem
         Me.CiselnikSkupinyClenuBindingNavigator.DeleteItem = Nothing
-        Me.CiselnikSkupinyClenuBindingNavigator.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.BindingNavigatorMoveFirstItem, Me.BindingNavigatorMovePreviousItem, Me.BindingNavigatorSeparator, Me.BindingNavigatorPositionItem, Me.BindingNavigatorCountItem, Me.BindingNavigatorSeparator1, Me.BindingNavigatorMoveNextItem, Me.BindingNavigatorMoveLastItem, Me.BindingNavigatorSeparator2, Me.BindingNavigatorAddNewItem, Me.CiselnikSkupinyClenuBindingNavigatorSaveItem})
+        Me.CiselnikSkupinyClenuBindingNavigator.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.BindingNavigatorMoveFirstItem, Me.BindingNavigatorMovePreviousItem, Me.BindingNavigatorSeparator, Me.BindingNavigatorPositionItem, Me.BindingNavigatorCountItem, Me.BindingNavigatorSeparator1, Me.BindingNavigatorMoveNextItem, Me.BindingNavigatorMoveLastItem, Me.BindingNavigatorSeparator2, Me.BindingNavigatorAddNewItem, Me.BindingNavigatorDeleteItem, Me.CiselnikSkupinyClenuBindingNavigatorSaveItem})
         Me.CiselnikSkupinyClenuBindingNavigator.Location = New System.Drawing.Point(0, 0)
         Me.CiselnikSkupinyClenuBindingNavigator.MoveFirstItem = Me.BindingNavigatorMoveFirstItem
         Me.CiselnikSkupinyClenuBindingNavigator.MoveLastItem = Me.BindingNavigatorMoveLastItem
@@ -174,6 +175,15 @@ Partial Class CiselnikSkupinyClenu
         Me.BindingNavigatorSeparator2.Name = "BindingNavigatorSeparator2"
         Me.BindingNavigatorSeparator2.Size = New System.Drawing.Size(6, 25)
         '
+        'BindingNavigatorDeleteItem
+        '
+        Me.BindingNavigatorDeleteItem.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
+        Me.BindingNavigatorDeleteItem.Image = CType(resources.GetObject("BindingNavigatorDeleteItem.Image"), System.Drawing.Image)
+        Me.BindingNavigatorDeleteItem.Name = "BindingNavigatorDeleteItem"
+        Me.BindingNavigatorDeleteItem.RightToLeftAutoMirrorImage = True
+        Me.BindingNavigatorDeleteItem.Size = New System.Drawing.Size(23, 22)
+        Me.BindingNavigatorDeleteItem.Text = "Delete"
+        '
         'CiselnikSkupinyClenuBindingNavigatorSaveItem
         '
         Me.CiselnikSkupinyClenuBindingNavigatorSaveItem.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
@@ -242,6 +252,7 @@ Partial Class CiselnikSkupinyClenu
     Friend WithEvents TableAdapterManager As Ryby15.SkupinyClenuDataSetTableAdapters.TableAdapterManager
     Friend WithEvents CiselnikSkupinyClenuBindingNavigator As System.Windows.Forms.BindingNavigator
     Friend WithEvents BindingNavigatorAddNewItem As System.Windows.Forms.ToolStripButton
+    Friend WithEvents BindingNavigatorDeleteItem As System.Windows.Forms.ToolStripButton
     Friend WithEvents BindingNavigatorCountItem As System.Windows.Forms.ToolStripLabel
     Friend WithEvents BindingNavigatorMoveFirstItem As System.Windows.Forms.ToolStripButton
     Friend WithEvents BindingNavigatorMovePreviousItem As System.Windows.Forms.ToolStripButton

@@ -91,7 +91,7 @@ Public Class CiselnikSkupinyClenu
         End Try
     End Sub
 
-    Private Sub BindingNavigatorDeleteItem_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub BindingNavigatorDeleteItem_Click(sender As System.Object, e As System.EventArgs) Handles BindingNavigatorDeleteItem.Click
         If MsgBox("Chystáte se odstranit záznam číselníku! Jednou pro vždy. Opravdu odstranit?", MsgBoxStyle.YesNo) = MsgBoxResult.No Then Exit Sub
         Dim CiselnikConnection As New OleDbConnection
         CiselnikConnection.ConnectionString = "PROVIDER=Microsoft.Jet.OLEDB.4.0;" & "Data Source = " + AdresaDatabaze

@@ -41,6 +41,7 @@ Partial Class CiselnikUrady
         Me.BindingNavigatorMoveLastItem = New System.Windows.Forms.ToolStripButton()
         Me.BindingNavigatorSeparator2 = New System.Windows.Forms.ToolStripSeparator()
         Me.BindingNavigatorAddNewItem = New System.Windows.Forms.ToolStripButton()
+        Me.BindingNavigatorDeleteItem = New System.Windows.Forms.ToolStripButton()
         Me.CiselnikUradyBindingNavigatorSaveItem = New System.Windows.Forms.ToolStripButton()
         Me.CiselnikUradyBindingNavigator = New System.Windows.Forms.BindingNavigator(Me.components)
         Me.DataGridViewTextBoxColumn2 = New System.Windows.Forms.DataGridViewTextBoxColumn()
@@ -178,6 +179,15 @@ Partial Class CiselnikUrady
         Me.BindingNavigatorAddNewItem.Size = New System.Drawing.Size(23, 22)
         Me.BindingNavigatorAddNewItem.Text = "Nový"
         '
+        'BindingNavigatorDeleteItem
+        '
+        Me.BindingNavigatorDeleteItem.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
+        Me.BindingNavigatorDeleteItem.Image = CType(resources.GetObject("BindingNavigatorDeleteItem.Image"), System.Drawing.Image)
+        Me.BindingNavigatorDeleteItem.Name = "BindingNavigatorDeleteItem"
+        Me.BindingNavigatorDeleteItem.RightToLeftAutoMirrorImage = True
+        Me.BindingNavigatorDeleteItem.Size = New System.Drawing.Size(23, 22)
+        Me.BindingNavigatorDeleteItem.Text = "Odstranit"
+        '
         'CiselnikUradyBindingNavigatorSaveItem
         '
         Me.CiselnikUradyBindingNavigatorSaveItem.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
@@ -193,7 +203,7 @@ Partial Class CiselnikUrady
         Me.CiselnikUradyBindingNavigator.CountItem = Me.BindingNavigatorCountItem
         Me.CiselnikUradyBindingNavigator.CountItemFormat = "z {0}"
         Me.CiselnikUradyBindingNavigator.DeleteItem = Nothing
-        Me.CiselnikUradyBindingNavigator.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.BindingNavigatorMoveFirstItem, Me.BindingNavigatorMovePreviousItem, Me.BindingNavigatorSeparator, Me.BindingNavigatorPositionItem, Me.BindingNavigatorCountItem, Me.BindingNavigatorSeparator1, Me.BindingNavigatorMoveNextItem, Me.BindingNavigatorMoveLastItem, Me.BindingNavigatorSeparator2, Me.BindingNavigatorAddNewItem, Me.CiselnikUradyBindingNavigatorSaveItem})
+        Me.CiselnikUradyBindingNavigator.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.BindingNavigatorMoveFirstItem, Me.BindingNavigatorMovePreviousItem, Me.BindingNavigatorSeparator, Me.BindingNavigatorPositionItem, Me.BindingNavigatorCountItem, Me.BindingNavigatorSeparator1, Me.BindingNavigatorMoveNextItem, Me.BindingNavigatorMoveLastItem, Me.BindingNavigatorSeparator2, Me.BindingNavigatorAddNewItem, Me.BindingNavigatorDeleteItem, Me.CiselnikUradyBindingNavigatorSaveItem})
         Me.CiselnikUradyBindingNavigator.Location = New System.Drawing.Point(0, 0)
         Me.CiselnikUradyBindingNavigator.MoveFirstItem = Me.BindingNavigatorMoveFirstItem
         Me.CiselnikUradyBindingNavigator.MoveLastItem = Me.BindingNavigatorMoveLastItem
@@ -254,6 +264,7 @@ Partial Class CiselnikUrady
     Friend WithEvents BindingNavigatorMoveLastItem As System.Windows.Forms.ToolStripButton
     Friend WithEvents BindingNavigatorSeparator2 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents BindingNavigatorAddNewItem As System.Windows.Forms.ToolStripButton
+    Friend WithEvents BindingNavigatorDeleteItem As System.Windows.Forms.ToolStripButton
     Friend WithEvents CiselnikUradyBindingNavigatorSaveItem As System.Windows.Forms.ToolStripButton
     Friend WithEvents CiselnikUradyBindingNavigator As System.Windows.Forms.BindingNavigator
     Friend WithEvents DataGridViewTextBoxColumn2 As System.Windows.Forms.DataGridViewTextBoxColumn

@@ -138,11 +138,11 @@ Public Class CiselnikUrady
         ZavriTo()
     End Sub
 
-    Private Sub BindingNavigatorDeleteItem_Click(sender As Object, e As EventArgs)
+    Private Sub BindingNavigatorDeleteItem_Click(sender As Object, e As EventArgs) Handles BindingNavigatorDeleteItem.Click
         Dim MyVar As MsgBoxResult
         MyVar = MsgBox("Je připraveno odstranění tohoto záznamu z číselníku. Opravdu odstranit?", MsgBoxStyle.YesNo)
         If MyVar = MsgBoxResult.No Then Exit Sub
-
+        CiselnikUradyBindingSource.RemoveCurrent()
     End Sub
 
 End Class
