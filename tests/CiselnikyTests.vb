@@ -1,0 +1,208 @@
+Imports System.Reflection
+
+' The lookup tables (Číselníky), the brigade load with the activation switch, the payments price list and its copy
+' to the next year, and the clean-up of unused lookup entries.
+' Three steps stand in for what Mono's Windows Forms leave out (see Novy, Napis and the closing in Ciselnik):
+' BindingSource.AddNew leaves Position on the row it was on, ContainerControl.Validate does nothing (the forms'
+' Validate() does not write the box being typed in into its row), and closing a form validates every bound
+' control, which marks its row changed even where nothing was changed.
+Public Class CiselnikyTests
+
+    Private Shared Function Prvek(Of T As Control)(okno As Form, jmeno As String) As T
+        Return CType(okno.Controls.Find(jmeno, True).Single(), T)
+    End Function
+
+    Private Shared Sub Klikni(okno As Form, jmeno As String)
+        okno.Controls.OfType(Of BindingNavigator).Single().Items(jmeno).PerformClick()
+    End Sub
+
+    Private Shared Function Otevri(Of T As {Form, New})() As T
+        Dim okno As New T()
+        okno.Show()
+        Zpracuj()
+        Return okno
+    End Function
+
+    ' A new row from the navigator, and on to it (Mono's AddNew stays on the row it was on).
+    Private Shared Sub Novy(okno As Form)
+        Klikni(okno, "BindingNavigatorAddNewItem")
+        Klikni(okno, "BindingNavigatorMoveLastItem")
+    End Sub
+
+    ' A value typed into a bound box and written into its row, as leaving the box or the form's Validate() does.
+    Private Shared Sub Napis(okno As Form, jmeno As String, text As String)
+        Dim pole As Control = Prvek(Of Control)(okno, jmeno)
+        pole.Text = text
+        pole.DataBindings(0).WriteValue()
+    End Sub
+
+    ' Delete pressed on a row picked in the grid.
+    Private Shared Sub Smaz(mrizka As DataGridView, radek As Integer)
+        mrizka.CurrentCell = mrizka.Rows(radek).Cells(0)
+        mrizka.Rows(radek).Selected = True
+        GetType(DataGridView).GetMethod("ProcessDataGridViewKey", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(mrizka, {New KeyEventArgs(Keys.Delete)})
+    End Sub
+
+    Private Shared Function Hodnoty(data As String, dotaz As String) As String()
+        Return Tabulka(data, dotaz).Rows.Cast(Of DataRow).Select(Function(r As DataRow) String.Join(" ", r.ItemArray)).ToArray()
+    End Function
+
+    Private Const Ulozit As String = "Byly provedeny změny v datatech. Mám změny uložit?"
+
+    ' One lookup form: two entries added and saved on closing; then the first changed and the second deleted (with
+    ' the form's delete button where it has one, else with Delete in the grid) and saved; then reopened.
+    Private Shared Sub Ciselnik(Of T As {Form, New})(nazevTabulky As String, sloupec As String, pole As String, navigator As String, tlacitkoOdstranit As Boolean)
+        Dim data As String = NovaData15()
+        Dim mrizka As String = navigator.Replace("BindingNavigator", "DataGridView")
+        Using dialogy As New Dialogy()
+            Dim okno As T = Otevri(Of T)()
+            For Each hodnota As String In {"Alfa", "Beta"}
+                Novy(okno)
+                Napis(okno, pole, hodnota)
+            Next
+            okno.Close()
+            Assert.Equal({Ulozit, "Data uložena..."}, dialogy.Zpravy)
+            Assert.Equal({"Alfa", "Beta"}, Hodnoty(data, "SELECT " & sloupec & " FROM " & nazevTabulky & " ORDER BY ID"))
+
+            dialogy.Zpravy.Clear()
+            okno = Otevri(Of T)()
+            Assert.Equal(2, Prvek(Of DataGridView)(okno, mrizka).Rows.Count)
+            Napis(okno, pole, "Alfa 2")
+            If tlacitkoOdstranit Then
+                Klikni(okno, "BindingNavigatorMoveNextItem")
+                Klikni(okno, "BindingNavigatorDeleteItem")
+            Else
+                Smaz(Prvek(Of DataGridView)(okno, mrizka), 1)
+            End If
+            Klikni(okno, navigator & "SaveItem")
+            Assert.Equal("Data uložena...", dialogy.Zpravy.Last())
+            Assert.Equal({"Alfa 2"}, Hodnoty(data, "SELECT " & sloupec & " FROM " & nazevTabulky))
+            okno.Close()
+
+            okno = Otevri(Of T)()
+            Assert.Equal({"Alfa 2"}, Prvek(Of DataGridView)(okno, mrizka).Rows.Cast(Of DataGridViewRow).Select(Function(r As DataGridViewRow) CStr(r.Cells(0).Value)).ToArray())
+            okno.Close()
+            Assert.DoesNotContain(dialogy.Zpravy, Function(z) z.StartsWith("Chyba") OrElse z.StartsWith("Nemohu"))
+        End Using
+        Assert.Equal({"Alfa 2"}, Hodnoty(data, "SELECT " & sloupec & " FROM " & nazevTabulky))
+    End Sub
+
+    <Fact>
+    Public Sub CiselnikyPridatZmenitOdstranit()
+        NaUI(Sub()
+                 Ciselnik(Of Ryby15.CiselnikUrady)("CiselnikUrady", "Urad", "UradTextBox", "CiselnikUradyBindingNavigator", True)
+                 Ciselnik(Of Ryby15.CiselnikPovolenkuVydal)("CiselnikPovolenkuVydal", "PovolenkuVydal", "PovolenkuVydalTextBox", "CiselnikPovolenkuVydalBindingNavigator", True)
+                 Ciselnik(Of Ryby15.CiselnikSkupinyClenu)("CiselnikSkupinyClenu", "SkupinaClenu", "SkupinaClenuTextBox", "CiselnikSkupinyClenuBindingNavigator", True)
+                 Ciselnik(Of Ryby15.CiselnikMistoPrace)("CiselnikMistoPrace", "MistoPrace", "MistoPraceTextBox", "CiselnikMistoPraceBindingNavigator", False)
+                 Ciselnik(Of Ryby15.CiselnikBrigadyKontroloval)("CiselnikKontroloval", "Kontroloval", "KontrolovalTextBox", "CiselnikKontrolovalBindingNavigator", False)
+                 Ciselnik(Of Ryby15.CiselnikPopisPrace)("CiselnikPrace", "Prace", "PraceTextBox", "CiselnikPraceBindingNavigator", False)
+             End Sub)
+    End Sub
+
+    ' A group that a member has in any year stays; the form says why.
+    <Fact>
+    Public Sub SkupinaClenaSeNeodstrani()
+        NaUI(Sub()
+                 Dim data As String = NovaData15()
+                 Sql(data, "INSERT INTO CiselnikSkupinyClenu (SkupinaClenu) VALUES ('Senior')")
+                 Sql(data, "INSERT INTO Cleni (Legitimace, Jmeno, Prijmeni, Skupina2016) VALUES (1, 'Jan', 'Novák', 'Senior')")
+                 Using dialogy As New Dialogy()
+                     Dim okno = Otevri(Of Ryby15.CiselnikSkupinyClenu)()
+                     Klikni(okno, "BindingNavigatorDeleteItem")
+                     Assert.Equal("Tato skupina je použita nejméně u jednoho člena. Nelze ji proto odstranit!", dialogy.Zpravy.Last())
+                     Assert.Equal(1, okno.CiselnikSkupinyClenuDataGridView.Rows.Count)
+                 End Using
+             End Sub)
+    End Sub
+
+    ' A year's brigade hours and the switch that turns off the sums on the member cards: saved in Nastaveni, shown
+    ' again when the form is reopened; the cards are told to read the switch again.
+    <Fact>
+    Public Sub BrigadniZatezANastaveni()
+        NaUI(Sub()
+                 Dim data As String = NovaData15()
+                 Ryby15.Module1.VyhledaniParametru = True
+                 Using dialogy As New Dialogy()
+                     Dim okno = Otevri(Of Ryby15.CiselnikBrigadniZatez)()
+                     Napis(okno, "Zadne2015TextBox", "20")
+                     Napis(okno, "Duchodce2015TextBox", "10")
+                     Napis(okno, "Dorost2015TextBox", "5")
+                     okno.Parametr1CheckBox.Checked = True
+                     okno.Parametr1CheckBox.DataBindings(0).WriteValue()
+                     okno.NastaveniBindingNavigatorSaveItem.PerformClick()
+                     Assert.Equal("Data uložena...", dialogy.Zpravy.Last())
+                     Assert.False(Ryby15.Module1.VyhledaniParametru)
+                     Assert.Equal({"20 10 5 0 True"}, Hodnoty(data, "SELECT Zadne2015, Duchodce2015, Dorost2015, Zadne2014, Parametr1 FROM Nastaveni"))
+                     okno.Close()
+
+                     okno = Otevri(Of Ryby15.CiselnikBrigadniZatez)()
+                     Assert.Equal("20", okno.Zadne2015TextBox.Text)
+                     Assert.Equal("10", okno.Duchodce2015TextBox.Text)
+                     Assert.Equal("5", okno.Dorost2015TextBox.Text)
+                     Assert.True(okno.Parametr1CheckBox.Checked)
+                     okno.Close()
+                     Assert.DoesNotContain(dialogy.Zpravy, Function(z) z.StartsWith("Chyba") OrElse z.StartsWith("Nemohu"))
+                 End Using
+             End Sub)
+    End Sub
+
+    ' The 2014 price list filled in its form, copied to 2015 from the form's menu, and shown for 2015.
+    <Fact>
+    Public Sub CenikPlatebAKopieDoDalsihoRoku()
+        NaUI(Sub()
+                 Dim data As String = NovaData15()
+                 Using dialogy As New Dialogy()
+                     Dim okno = Otevri(Of Ryby15.CiselnikPlateb)()
+                     For Each polozka As String() In {New String() {"Členský příspěvek", "800", "Příjem"}, New String() {"Vrácení zálohy", "150,5", "Výdej"}}
+                         Novy(okno)
+                         Assert.Equal("2014", okno.PlatnostRokLabel1.Text)
+                         Napis(okno, "TextTextBox", polozka(0))
+                         Napis(okno, "CastkaTextBox", polozka(1))
+                         Napis(okno, "PohybComboBox", polozka(2))
+                     Next
+                     okno.Close()
+                     Assert.Equal({Ulozit, "Data uložena..."}, dialogy.Zpravy)
+                     Dim cenik2014 As String() = Hodnoty(data, "SELECT TextPopis, Castka, Pohyb, PlatnostRok FROM CiselnikPlatby ORDER BY ID")
+                     Assert.Equal({"Členský příspěvek 800 Příjem 2014", "Vrácení zálohy 150,5 Výdej 2014"}, cenik2014)
+
+                     okno = Otevri(Of Ryby15.CiselnikPlateb)()
+                     okno.PrevodNaNovyRokToolStripMenuItem.PerformClick()
+                     Zpracuj()
+                     Dim kopie = Application.OpenForms.OfType(Of Ryby15.KopieRokuCiselnikuPlateb)().Single()
+                     Assert.Equal("Je připaveno kopírování 2 záznamů číselníku plateb" & Chr(13) & "platného pro rok 2014 do číselníku pro rok 2015!", kopie.Label1.Text)
+                     kopie.Button1.PerformClick()
+                     Assert.Equal("Číselník vytvořen!" & Chr(13) & "Jeho obsah uvidéte až pro přepnutí do následujícího Aktivního roku!", dialogy.Zpravy.Last())
+                     okno.Close()
+
+                     Ryby15.Module1.Letopocet = 2015
+                     okno = Otevri(Of Ryby15.CiselnikPlateb)()
+                     Assert.Equal(2, okno.CiselnikPlatbyDataGridView.Rows.Count)
+                     okno.Close()
+                 End Using
+                 Assert.Equal({"Členský příspěvek 800 Příjem 2015", "Vrácení zálohy 150,5 Výdej 2015"},
+                              Hodnoty(data, "SELECT TextPopis, Castka, Pohyb, PlatnostRok FROM CiselnikPlatby WHERE PlatnostRok = 2015 ORDER BY ID"))
+             End Sub)
+    End Sub
+
+    ' The copy is offered only when this year has a price list and the next year has none.
+    <Fact>
+    Public Sub KopieCenikuOdmitne()
+        NaUI(Sub()
+                 Dim data As String = NovaData15()
+                 For Each pripad As String() In {
+                         New String() {"", "Pro rok 2014 nejsou definované žádné záznamy číselníku plateb!"},
+                         New String() {"('Členský příspěvek', 800, 'Příjem', 2014), ('Členský příspěvek', 900, 'Příjem', 2015)",
+                                       "Pro rok 2015 již byly definovány záznamy - nelze provést načtení z minulého roku!"}}
+                     If pripad(0) <> "" Then Sql(data, "INSERT INTO CiselnikPlatby (TextPopis, Castka, Pohyb, PlatnostRok) VALUES " & pripad(0))
+                     Using dialogy As New Dialogy()
+                         Dim okno = Otevri(Of Ryby15.KopieRokuCiselnikuPlateb)()
+                         Assert.Equal({pripad(1)}, dialogy.Zpravy)
+                         Assert.False(okno.Button1.Visible)
+                         Assert.Equal("Převod dat zrušen!", okno.Label1.Text)
+                         okno.Close()
+                     End Using
+                 Next
+             End Sub)
+    End Sub
+
+End Class
