@@ -184,6 +184,41 @@ Public Class CiselnikyTests
              End Sub)
     End Sub
 
+    ' Vyčistit číselníky: each chosen list loses the entries that no record uses and the user agrees to remove;
+    ' entries in use stay. (Úřady, Členové RS and Majetek search tables of other parts and are not chosen here.)
+    <Fact>
+    Public Sub CisteniCiselniku()
+        NaUI(Sub()
+                 Dim data As String = NovaData15()
+                 Sql(data, "INSERT INTO CiselnikKontroloval (Kontroloval) VALUES ('Novák'), ('Dvořák'), ('Svoboda')")
+                 Sql(data, "INSERT INTO CiselnikMistoPrace (MistoPrace) VALUES ('Rybník'), ('Řeka')")
+                 Sql(data, "INSERT INTO CiselnikPrace (Prace) VALUES ('Sečení'), ('Úklid')")
+                 Sql(data, "INSERT INTO CiselnikSkupinyClenu (SkupinaClenu) VALUES ('Senior'), ('Junior')")
+                 Sql(data, "INSERT INTO CiselnikPlatby (TextPopis, Castka, Pohyb, PlatnostRok) VALUES ('Příspěvek', 800, 'Příjem', 2014), ('Poplatek', 50, 'Příjem', 2014)")
+                 Sql(data, "INSERT INTO Brigady2016 (IDClena, Misto, Prace, Kontroloval) VALUES (1, 'Rybník', 'Sečení', 'Novák')")
+                 Sql(data, "INSERT INTO Brigady2020 (IDClena, Kontroloval) VALUES (1, 'Svoboda')")
+                 Sql(data, "INSERT INTO Cleni (Legitimace, Prijmeni, Skupina2018) VALUES (1, 'Novák', 'Senior')")
+                 Sql(data, "INSERT INTO Platby2015 (IDClena, TextPopis) VALUES (1, 'Příspěvek')")
+                 ' Yes to start, No for Dvořák, and Yes (the default) for the other unused entries.
+                 Using dialogy As New Dialogy("Yes", "No")
+                     Dim okno = Otevri(Of Ryby15.CisteniCiselniku)()
+                     For Each volba As CheckBox In {okno.CheckBox2, okno.CheckBox3, okno.CheckBox4, okno.CheckBox6, okno.CheckBox7}
+                         volba.Checked = True
+                     Next
+                     okno.Button1.PerformClick()
+                     Assert.Equal(7, dialogy.Zpravy.Count)
+                     Assert.StartsWith("Údaj Dvořák z číselníku Brigády - kontroloval nebyl zatím použit!", dialogy.Zpravy(1))
+                     Assert.Equal("Čištění vybraných číselníků dokončeno!", dialogy.Zpravy.Last())
+                     Assert.False(okno.Visible)
+                 End Using
+                 Assert.Equal({"Novák", "Dvořák", "Svoboda"}, Hodnoty(data, "SELECT Kontroloval FROM CiselnikKontroloval ORDER BY ID"))
+                 Assert.Equal({"Rybník"}, Hodnoty(data, "SELECT MistoPrace FROM CiselnikMistoPrace"))
+                 Assert.Equal({"Sečení"}, Hodnoty(data, "SELECT Prace FROM CiselnikPrace"))
+                 Assert.Equal({"Senior"}, Hodnoty(data, "SELECT SkupinaClenu FROM CiselnikSkupinyClenu"))
+                 Assert.Equal({"Příspěvek"}, Hodnoty(data, "SELECT TextPopis FROM CiselnikPlatby"))
+             End Sub)
+    End Sub
+
     ' The copy is offered only when this year has a price list and the next year has none.
     <Fact>
     Public Sub KopieCenikuOdmitne()
