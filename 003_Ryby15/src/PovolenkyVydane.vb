@@ -325,7 +325,8 @@ Public Class PovolenkyVydane
         End If
     End Sub 'Posouvání textboxu
 
-    Private Sub LegitimaceTextBox_KeyDown(ByVal sender As Object, ByVal e As KeyEventArgs)
+    Private Sub LegitimaceTextBox_KeyDown(ByVal sender As Object, ByVal e As KeyEventArgs) _
+        Handles LegitimaceTextBox.KeyDown
 
         If (e.KeyCode = Keys.Enter) Or (e.KeyCode = Keys.Right) Then
             ZMOTextBox.Focus()
@@ -476,6 +477,7 @@ Public Class PovolenkyVydane
     Private Sub FiltrDetailníToolStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs) _
         Handles FiltrDetailníToolStripMenuItem.Click
         Me.Close()
-        My.Forms.FiltrPovolenekDetailní.Show()
+        My.Forms.FiltrPovolenek.Show()
+        My.Forms.FiltrPovolenek.RadioButton2.Checked = True
     End Sub 'Filtr detailní
 End Class
