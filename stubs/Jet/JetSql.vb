@@ -38,7 +38,11 @@ Namespace Global.System.Data.OleDb
             If value Is Nothing Then Return DBNull.Value
             If TypeOf value Is Date Then Return CDate(value).ToString("yyyy-MM-dd HH:mm:ss", CultureInfo.InvariantCulture)
             If TypeOf value Is Boolean Then Return If(CBool(value), 1L, 0L)
-            If TypeOf value Is Decimal OrElse TypeOf value Is Single Then Return CDbl(value)
+            ' A Single goes in as its shortest decimal (3.3F as 3.3, not 3.2999999523...), as a Jet Single column
+            ' keeps it, so that it equals the same number written from text and the WHERE of a table adapter's
+            ' optimistic UPDATE or DELETE finds the row.
+            If TypeOf value Is Single Then Return Double.Parse(CSng(value).ToString("R", CultureInfo.InvariantCulture), CultureInfo.InvariantCulture)
+            If TypeOf value Is Decimal Then Return CDbl(value)
             If TypeOf value Is Char Then Return CStr(value)
             Return value
         End Function
