@@ -1,0 +1,143 @@
+Imports Ryby15
+
+' Úlovky: catch records, catch summaries, extraordinary catches, the import of catches from ÚS Ostrava.
+Public Class UlovkyTests
+
+    Private Shared Function Otevreno(Of T As Form)() As T
+        Zpracuj()
+        Return Application.OpenForms.OfType(Of T)().Single()
+    End Function
+
+    Private Shared Function Radky(data As String, dotaz As String) As String
+        Return String.Join(";", Tabulka(data, dotaz).Rows.Cast(Of DataRow).Select(Function(r) String.Join("|", r.ItemArray)))
+    End Function
+
+    ' Three catch reports of 2014 on two districts.
+    Private Shared Function DataUlovku() As String
+        Dim data As String = NovaData15()
+        Sql(data, "INSERT INTO CiselnikReviru (Cislo, Nazev) VALUES (471001, 'Odra'), (471002, 'Olše')")
+        Sql(data, "INSERT INTO Ulovky2014 (IDClena, Kupon, Revir, Podrevir, Dochazky, KaprKS, KaprKG, CelkemKS, CelkemKG) VALUES " &
+                  "(11, '600001400001', 471001, 0, 5, 2, 4.5, 2, 4.5), (12, '600001400002', 471002, 0, 1, 1, 2, 1, 2), (13, '600001400003', 471001, 0, 3, 3, 6, 3, 6)")
+        Return data
+    End Function
+
+    ' Úlovky > Záznamy úlovků: the filter on one district opens its catch reports.
+    <Fact>
+    Public Sub ZaznamyUlovkuJednohoReviru()
+        NaUI(Sub()
+                 DataUlovku()
+                 Using dialogy As New Dialogy()
+                     Dim filtr As New FiltrUlovku()
+                     filtr.Show()
+                     Zpracuj()
+                     Assert.Equal({"471001 - Odra", "471002 - Olše"}, filtr.ComboBoxReviry.Items.Cast(Of String))
+                     filtr.RadioButtonB2.Checked = True
+                     filtr.ComboBoxReviry.SelectedIndex = 0
+                     filtr.Button1.PerformClick()
+                     Dim okno As ZaznamyUlovku = Otevreno(Of ZaznamyUlovku)()
+                     Assert.Equal({11, 13}, okno.Ulovky2014BindingSource.Cast(Of DataRowView).Select(Function(r) CInt(r("IDClena"))))
+                     Assert.Empty(dialogy.Zpravy)
+                 End Using
+             End Sub)
+    End Sub
+
+    ' Úlovky > Sumáře úlovků > za povolenky vydané ve vlastní MO, one district: report 501 gets its two reports,
+    ' whose catches add up.
+    <Fact>
+    Public Sub SumarRevíruSectiDvaVykazy()
+        NaUI(Sub()
+                 DataUlovku()
+                 Using dialogy As New Dialogy()
+                     Dim filtr As New FiltrTiskSumare()
+                     filtr.Show()
+                     filtr.CheckBox2.Checked = True
+                     filtr.TextBox2.Text = "471001"
+                     filtr.Button1.PerformClick()
+                     Dim sestava As TiskoveSestavy = Otevreno(Of TiskoveSestavy)()
+                     Assert.Equal(501, Ryby15.Module1.CisloSestavy)
+                     Dim tabulka As DataTable = CType(sestava.CrystalReportViewer1.Controls.OfType(Of DataGridView)().Single().DataSource, DataTable)
+                     Assert.Equal({"Odra", "Odra"}, tabulka.Rows.Cast(Of DataRow).Select(Function(r) CStr(r("NazevReviru"))))
+                     Assert.Equal(5.0, CDbl(tabulka.Compute("SUM(KaprKS)", "")))
+                     Assert.Equal(10.5, CDbl(tabulka.Compute("SUM(KaprKG)", "")))
+                     Assert.Empty(dialogy.Zpravy)
+                 End Using
+             End Sub)
+    End Sub
+
+    ' Úlovky > Mimořádné úlovky: a catch entered and saved; Sestava mimořádných úlovků for 2014 (503) lists it and
+    ' leaves out the one of 2013.
+    <Fact>
+    Public Sub MimoradnyUlovekUlozenAVSestaveRoku()
+        NaUI(Sub()
+                 Dim data As String = NovaData15()
+                 Sql(data, "INSERT INTO MimoradneUlovky (Ryba, Hmotnost, Delka, Lovec, Revir, Datum) VALUES ('amur', 9, 90, 'Jan Starý', 471001, '2013-08-01 00:00:00')")
+                 Using dialogy As New Dialogy()
+                     Ryby15.Module1.CisloSestavy = 0
+                     Dim filtr As New FiltrMimoradnychUlovku()
+                     filtr.Show()
+                     filtr.Button1.PerformClick()
+                     Dim okno As MimoradneUlovky = Otevreno(Of MimoradneUlovky)()
+                     okno.BindingNavigatorAddNewItem.PerformClick()
+                     okno.BindingNavigatorMoveLastItem.PerformClick()
+                     Dim pole() As Control = {okno.RybaComboBox, okno.HmotnostTextBox, okno.DelkaTextBox, okno.LovecTextBox, okno.RevirTextBox, okno.DatumTextBox}
+                     Dim hodnoty() As String = {"kapr obecný", "12,5", "95", "Eva Nová", "471002", "14.06.2014"}
+                     For i As Integer = 0 To pole.Length - 1
+                         ' As leaving the box writes it (Mono's Validate does not).
+                         pole(i).Text = hodnoty(i)
+                         pole(i).DataBindings(0).WriteValue()
+                     Next
+                     okno.Close()
+                     Assert.Equal({"Byly provedeny změny v datatech. Mám změny uložit?", "Data uložena..."}, dialogy.Zpravy)
+                     Assert.Equal("kapr obecný|12,5|95|Eva Nová|471002|14.06.2014 0:00:00", Radky(data, "SELECT Ryba, Hmotnost, Delka, Lovec, Revir, Datum FROM MimoradneUlovky WHERE ID = 2"))
+
+                     Ryby15.Module1.CisloSestavy = 503
+                     filtr = New FiltrMimoradnychUlovku()
+                     filtr.Show()
+                     filtr.ComboBoxRok.Text = "2014"
+                     filtr.Button1.PerformClick()
+                     Dim sestava As TiskoveSestavy = Otevreno(Of TiskoveSestavy)()
+                     Assert.Equal({"Eva Nová"}, sestava.CrystalReportViewer1.Controls.OfType(Of DataGridView)().Single().Rows.Cast(Of DataGridViewRow).Select(Function(r) CStr(r.Cells("Lovec").Value)))
+                     Assert.Contains("za období 2014", sestava.CrystalReportViewer1.Controls.OfType(Of Label)().Single().Text)
+                     Assert.Equal(2, dialogy.Zpravy.Count)
+                 End Using
+             End Sub)
+    End Sub
+
+    ' ÚS Ostrava > Import dat > Úlovky from a file of the ExportUSO format for 2014, for one district: the catches of
+    ' other MOs add up in one row of the fictitious member 999999999; the own MO's (401) and other districts' stay out.
+    ' A second import of the district is refused.
+    <Fact>
+    Public Sub ImportUlovkuJinychMO()
+        NaUI(Sub()
+                 Dim data As String = NovaData15()
+                 Ryby15.Module1.LicenceCisloMO = 401
+                 Dim soubor As String = Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString("N"), "Ulovky2014.mdb")
+                 Directory.CreateDirectory(Path.GetDirectoryName(soubor))
+                 Sql(soubor, "CREATE TABLE Ulovky (MO_Porizeni INT, Revir INT, Dochazky SMALLINT, KodRyby SMALLINT, Ryba_KS INT, Ryba_KG REAL)")
+                 Sql(soubor, "INSERT INTO Ulovky (MO_Porizeni, Revir, Dochazky, KodRyby, Ryba_KS, Ryba_KG) VALUES " &
+                             "(402, 471001, 4, 1, 2, 3.5), (403, 471001, 2, 1, 1, 1.25), (403, 471001, 1, 9, 1, 2.4), (401, 471001, 6, 1, 5, 9), (402, 471002, 3, 1, 7, 8)")
+                 Using dialogy As New Dialogy(soubor, "No")
+                     Dim okno As New ImportUSOUlovky()
+                     okno.Show()
+                     Zpracuj()
+                     Assert.Equal("Načíst data úlovků z/do roku 2014", okno.Button2.Text)
+                     okno.TextBox1.Text = "471001"
+                     okno.Button2.PerformClick()
+                     Assert.Equal({"Před touto operací doporučujeme provést zálohu dat. Chcete ji provést?", "Hotovo"}, dialogy.Zpravy)
+                 End Using
+                 Assert.Equal("999999999|000001400000|471001|0|7|3|4,75|1|2,4|4|7,15",
+                              Radky(data, "SELECT IDClena, Kupon, Revir, Podrevir, Dochazky, KaprKS, KaprKG, StikaKS, StikaKG, CelkemKS, CelkemKG FROM Ulovky2014"))
+
+                 Using dialogy As New Dialogy(soubor, "No")
+                     Dim okno As New ImportUSOUlovky()
+                     okno.Show()
+                     Zpracuj()
+                     okno.TextBox1.Text = "471001"
+                     okno.Button2.PerformClick()
+                     Assert.StartsWith("Pro zadaný revír byla zjištěna přítomnost dat", dialogy.Zpravy(1))
+                 End Using
+                 Assert.Equal(1L, Tabulka(data, "SELECT COUNT(*) FROM Ulovky2014").Rows(0)(0))
+             End Sub)
+    End Sub
+
+End Class
