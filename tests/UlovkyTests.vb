@@ -140,4 +140,37 @@ Public Class UlovkyTests
              End Sub)
     End Sub
 
+    ' A district outside 400000-499999 (and a coupon prefix shorter than five digits) is refused by the summary
+    ' filter, which then opens no report, and by the import, which then writes nothing.
+    <Fact>
+    Public Sub SpatneCisloReviru()
+        NaUI(Sub()
+                 Dim data As String = NovaData15()
+                 Dim soubor As String = Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString("N"), "Ulovky2014.mdb")
+                 Directory.CreateDirectory(Path.GetDirectoryName(soubor))
+                 Sql(soubor, "CREATE TABLE Ulovky (MO_Porizeni INT, Revir INT, Dochazky SMALLINT, KodRyby SMALLINT, Ryba_KS INT, Ryba_KG REAL)")
+                 Using dialogy As New Dialogy(soubor, "No")
+                     Dim import As New ImportUSOUlovky()
+                     import.Show()
+                     Zpracuj()
+                     import.TextBox1.Text = "371001"
+                     import.Button2.PerformClick()
+
+                     Dim filtr As New FiltrTiskSumare()
+                     filtr.Show()
+                     filtr.CheckBox2.Checked = True
+                     filtr.TextBox2.Text = "50000"
+                     filtr.Button1.PerformClick()
+                     filtr.TabControl1.SelectedIndex = 1
+                     filtr.TextBox1.Text = "6000"
+                     filtr.Button1.PerformClick()
+                     Zpracuj()
+                     Assert.Equal({"Před touto operací doporučujeme provést zálohu dat. Chcete ji provést?", "Chyba v čísle revíru!",
+                                   "Chyba v čísle revíru!", "Je třeba zadat první pětičíslí kuónů!"}, dialogy.Zpravy)
+                     Assert.Empty(Application.OpenForms.OfType(Of TiskoveSestavy)())
+                 End Using
+                 Assert.Equal(0L, Tabulka(data, "SELECT COUNT(*) FROM Ulovky2014").Rows(0)(0))
+             End Sub)
+    End Sub
+
 End Class
