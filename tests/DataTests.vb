@@ -121,7 +121,7 @@ Public Class DataTests
                  Dim prehled As DataRow = Tabulka(export, "SELECT * FROM prehled").Rows.Cast(Of DataRow).Single()
                  Assert.Equal({"2014", "11100", "401US", "42", "Jan Nový"}, {prehled("Rok"), prehled("kod_povol"), prehled("pov_svaz"), prehled("cis_znamky"), prehled("prijmeni")}.Select(Function(h) CStr(h)))
                  ' Attendance under index 0, then each species with both pieces and kilograms (the pike without kg is left out).
-                 Assert.Equal({"0 0 0 12", "1 3 7.5 0"}, Tabulka(export, "SELECT index_ryby || ' ' || ks || ' ' || kg || ' ' || doch FROM sumar WHERE id_prehled = @1 ORDER BY index_ryby", prehled("id_prehled")).Rows.Cast(Of DataRow).Select(Function(r) CStr(r(0))))
+                 Assert.Equal({"0 0 0.0 12", "1 3 7.5 0"}, Tabulka(export, "SELECT index_ryby || ' ' || ks || ' ' || kg || ' ' || doch FROM sumar WHERE id_prehled = @1 ORDER BY index_ryby", prehled("id_prehled")).Rows.Cast(Of DataRow).Select(Function(r) CStr(r(0))))
                  Assert.Equal("8", Application.OpenForms.OfType(Of Ryby15.InfoExport)().Single().LabelUlovkyKG.Text)
              End Sub)
     End Sub
@@ -146,7 +146,7 @@ Public Class DataTests
                      okno.Button1.PerformClick()
                      Assert.Equal({"Hotovo!"}, dialogy.Zpravy)
                  End Using
-                 Assert.Equal({"7123 471001 0 0 0 12", "7123 471001 1 3 7.5 0"}, Tabulka(export, "SELECT MO_Porizeni || ' ' || Revir || ' ' || KodRyby || ' ' || Ryba_KS || ' ' || Ryba_KG || ' ' || Dochazky FROM Ulovky ORDER BY KodRyby").Rows.Cast(Of DataRow).Select(Function(r) CStr(r(0))))
+                 Assert.Equal({"7123 471001 0 0 0.0 12", "7123 471001 1 3 7.5 0"}, Tabulka(export, "SELECT MO_Porizeni || ' ' || Revir || ' ' || KodRyby || ' ' || Ryba_KS || ' ' || Ryba_KG || ' ' || Dochazky FROM Ulovky ORDER BY KodRyby").Rows.Cast(Of DataRow).Select(Function(r) CStr(r(0))))
                  Assert.Equal("7123 5 471001 2014-06-07 00:00:00", Tabulka(export, "SELECT AutorMO || ' ' || CisloRS || ' ' || RevirKontroly || ' ' || DatumKontroly FROM KontrolyRS").Rows.Cast(Of DataRow).Single()(0))
                  Assert.Equal("Starý", Tabulka(export, "SELECT Prijmeni FROM Cleni WHERE MO = 7123").Rows.Cast(Of DataRow).Single()(0))
                  Dim info = Application.OpenForms.OfType(Of Ryby15.InfoExport)().Single()
