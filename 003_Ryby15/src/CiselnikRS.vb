@@ -87,6 +87,10 @@ Public Class CiselnikRS
         End If
     End Sub
 
+    Private Sub CiselnikRS_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+        Call ZavriTo()
+    End Sub
+
     Private Sub CiselnikRSBindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CiselnikRSBindingNavigatorSaveItem.Click
         Call UpdateDatabase()
     End Sub

@@ -106,7 +106,7 @@ Public Class FiltrKontrolRS
 
     Private Sub ComboBoxClenMO_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBoxClenMO.SelectedIndexChanged
         CheckBox3.Checked = True
-        TextBox3.Text = Mid(ComboBoxClenMO.Text, 1, 9)
+        TextBox3.Text = Mid(ComboBoxClenMO.Text, 1, 10)
     End Sub
 
 End Class

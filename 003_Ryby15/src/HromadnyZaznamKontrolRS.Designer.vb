@@ -967,4 +967,68 @@ Partial Class HromadnyZaznamKontrolRS
 
     End Sub
 
+
+
+    Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
+    Friend WithEvents LabelIDClena As System.Windows.Forms.Label
+    Friend WithEvents LabelKupon As System.Windows.Forms.Label
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents GroupBox2 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents TextBoxDatum1 As System.Windows.Forms.TextBox
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents LabelDatum1 As System.Windows.Forms.Label
+    Friend WithEvents TextBoxRevir1 As System.Windows.Forms.TextBox
+    Friend WithEvents LabelClenRS1 As System.Windows.Forms.Label
+    Friend WithEvents LabelRevir1 As System.Windows.Forms.Label
+    Friend WithEvents TextBoxClenRS1 As System.Windows.Forms.TextBox
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents Label34 As System.Windows.Forms.Label
+    Friend WithEvents TextBoxDatum10 As System.Windows.Forms.TextBox
+    Friend WithEvents LabelDatum10 As System.Windows.Forms.Label
+    Friend WithEvents TextBoxRevir10 As System.Windows.Forms.TextBox
+    Friend WithEvents LabelClenRS10 As System.Windows.Forms.Label
+    Friend WithEvents LabelRevir10 As System.Windows.Forms.Label
+    Friend WithEvents TextBoxClenRS10 As System.Windows.Forms.TextBox
+    Friend WithEvents Label38 As System.Windows.Forms.Label
+    Friend WithEvents TextBoxDatum9 As System.Windows.Forms.TextBox
+    Friend WithEvents LabelDatum9 As System.Windows.Forms.Label
+    Friend WithEvents TextBoxRevir9 As System.Windows.Forms.TextBox
+    Friend WithEvents LabelClenRS9 As System.Windows.Forms.Label
+    Friend WithEvents LabelRevir9 As System.Windows.Forms.Label
+    Friend WithEvents TextBoxClenRS9 As System.Windows.Forms.TextBox
+    Friend WithEvents Label18 As System.Windows.Forms.Label
+    Friend WithEvents TextBoxDatum8 As System.Windows.Forms.TextBox
+    Friend WithEvents LabelDatum8 As System.Windows.Forms.Label
+    Friend WithEvents TextBoxRevir8 As System.Windows.Forms.TextBox
+    Friend WithEvents LabelClenRS8 As System.Windows.Forms.Label
+    Friend WithEvents LabelRevir8 As System.Windows.Forms.Label
+    Friend WithEvents TextBoxClenRS8 As System.Windows.Forms.TextBox
+    Friend WithEvents Label22 As System.Windows.Forms.Label
+    Friend WithEvents TextBoxDatum7 As System.Windows.Forms.TextBox
+    Friend WithEvents LabelDatum7 As System.Windows.Forms.Label
+    Friend WithEvents TextBoxRevir7 As System.Windows.Forms.TextBox
+    Friend WithEvents LabelClenRS7 As System.Windows.Forms.Label
+    Friend WithEvents LabelRevir7 As System.Windows.Forms.Label
+    Friend WithEvents TextBoxClenRS7 As System.Windows.Forms.TextBox
+    Friend WithEvents Label26 As System.Windows.Forms.Label
+    Friend WithEvents TextBoxDatum6 As System.Windows.Forms.TextBox
+    Friend WithEvents LabelDatum6 As System.Windows.Forms.Label
+    Friend WithEvents TextBoxRevir6 As System.Windows.Forms.TextBox
+    Friend WithEvents LabelClenRS6 As System.Windows.Forms.Label
+    Friend WithEvents LabelRevir6 As System.Windows.Forms.Label
+    Friend WithEvents TextBoxClenRS6 As System.Windows.Forms.TextBox
+    Friend WithEvents Label30 As System.Windows.Forms.Label
+    Friend WithEvents TextBoxDatum5 As System.Windows.Forms.TextBox
+    Friend WithEvents LabelDatum5 As System.Windows.Forms.Label
+    Friend WithEvents TextBoxRevir5 As System.Windows.Forms.TextBox
+    Friend WithEvents LabelClenRS5 As System.Windows.Forms.Label
+    Friend WithEvents LabelRevir5 As System.Windows.Forms.Label
+    Friend WithEvents TextBoxClenRS5 As System.Windows.Forms.TextBox
+    Friend WithEvents Label14 As System.Windows.Forms.Label
+    Friend WithEvents TextBoxDatum4 As System.Windows.Forms.TextBox
+    Friend WithEvents LabelDatum4 As System.Windows.Forms.Label
+    Friend WithEvents TextBoxRevir4 As System.Windows.Forms.TextBox
+    Friend WithEvents LabelClenRS4 As System.Windows.Forms.Label
 End Class
