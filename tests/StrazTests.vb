@@ -1,0 +1,163 @@
+Imports Ryby15
+
+' Rybářská stráž: guard members, inspections, statistics, the import from ÚS Ostrava.
+Public Class StrazTests
+
+    ' Číselníky > Členové RS: the filter opens the members it selects in CiselnikRS.
+    Private Shared Function CiselnikClenuRS() As CiselnikRS
+        Dim filtr As New FiltrCiselnikRS()
+        filtr.Show()
+        filtr.Button1.PerformClick()
+        Zpracuj()
+        Return Ryby15.My.MyProject.Forms.CiselnikRS
+    End Function
+
+    ' Types into a bound box as a person does: the box takes the focus, and leaving it writes the value to the row.
+    Private Shared Sub Napis(pole As Control, text As String)
+        pole.Focus()
+        pole.Text = text
+        pole.Parent.SelectNextControl(pole, True, True, True, True)
+    End Sub
+
+    <Fact>
+    Public Sub PridaClenaRS()
+        NaUI(Sub()
+                 Dim data As String = NovaData15()
+                 Using dialogy As New Dialogy()
+                     Dim okno As CiselnikRS = CiselnikClenuRS()
+                     okno.BindingNavigatorAddNewItem.PerformClick()
+                     Napis(okno.CisloRSTextBox, "42")
+                     Napis(okno.JmenoRSTextBox, "Jan Strážný")
+                     Napis(okno.PlatiOdTextBox, "2014")
+                     Napis(okno.PlatiDoTextBox, "2018")
+                     okno.CiselnikRSBindingNavigatorSaveItem.PerformClick()
+                     Assert.Equal({"Data uložena..."}, dialogy.Zpravy)
+                 End Using
+                 Dim radky As DataTable = Tabulka(data, "SELECT CisloRS, JmenoRS, Pusobnost, PlatiOd, PlatiDo FROM CiselnikRS")
+                 Assert.Equal("42|Jan Strážný|místní|2014|2018", String.Join("|", radky.Rows.Cast(Of DataRow).Single().ItemArray))
+             End Sub)
+    End Sub
+
+    ' A member changed by someone else meanwhile: Yes saves one's own change over it, No takes the database's.
+    <Fact>
+    Public Sub ClenRSZmenenyJinde()
+        NaUI(Sub()
+                 Dim data As String = NovaData15()
+                 Sql(data, "INSERT INTO CiselnikRS (CisloRS, JmenoRS, Pusobnost, PlatiOd, PlatiDo) VALUES (15, 'Petr Hlídač', 'místní', 2014, 2020)")
+                 Using dialogy As New Dialogy("Yes", "OK", "No", "OK")
+                     Dim okno As CiselnikRS = CiselnikClenuRS()
+                     Sql(data, "UPDATE CiselnikRS SET Poznamka = 'jinde'")
+                     Napis(okno.JmenoRSTextBox, "Petr Hlídač st.")
+                     okno.CiselnikRSBindingNavigatorSaveItem.PerformClick()
+                     Assert.Equal("Petr Hlídač st.|", String.Join("|", Tabulka(data, "SELECT JmenoRS, Poznamka FROM CiselnikRS").Rows(0).ItemArray))
+
+                     Sql(data, "UPDATE CiselnikRS SET JmenoRS = 'Pavel Hlídač'")
+                     Napis(okno.PoznamkaTextBox, "revír Odra")
+                     okno.CiselnikRSBindingNavigatorSaveItem.PerformClick()
+                     Assert.Equal("Pavel Hlídač|", String.Join("|", Tabulka(data, "SELECT JmenoRS, Poznamka FROM CiselnikRS").Rows(0).ItemArray))
+                     Assert.Equal("Pavel Hlídač", okno.JmenoRSTextBox.Text)
+                     Assert.StartsWith("Aktuální stav databáze: ", dialogy.Zpravy(0))
+                     Assert.Equal({"Data uložena...", "Uložení dta bylo zrušeno!"}, {dialogy.Zpravy(1), dialogy.Zpravy(3)})
+                 End Using
+             End Sub)
+    End Sub
+
+    ' Two districts (CiselnikReviru, the catch area's table), two guards and two members.
+    Private Shared Function DataStraze() As String
+        Dim data As String = NovaData15()
+        Sql(data, "CREATE TABLE IF NOT EXISTS CiselnikReviru (Cislo INT, Nazev TEXT)")
+        Sql(data, "INSERT INTO CiselnikReviru (Cislo, Nazev) VALUES (461001, 'Odra 1'), (461002, 'Opava 2')")
+        Sql(data, "INSERT INTO CiselnikRS (CisloRS, JmenoRS, Pusobnost, PlatiOd, PlatiDo) VALUES (15, 'Petr Hlídač', 'místní', 2014, 2020), (16, 'Karel Dozor', 'krajská', 2010, 2013)")
+        Sql(data, "INSERT INTO Cleni (Legitimace, Jmeno, Prijmeni, DatumNarozeni) VALUES (4521, 'Jan', 'Novák', @1), (4600, 'Eva', 'Malá', @2)", #1/1/1980#, #6/2/1990#)
+        Return data
+    End Function
+
+    ' Rybářská stráž > Záznamy kontrol: the filter with the given choices made, then the records it selects.
+    Private Shared Function ZaznamyKontrol(volba As Action(Of FiltrKontrolRS)) As ZaznamyKontrolRS
+        Dim filtr As FiltrKontrolRS = Ryby15.My.MyProject.Forms.FiltrKontrolRS
+        filtr.Show()
+        Zpracuj()
+        volba(filtr)
+        filtr.Button1.PerformClick()
+        Zpracuj()
+        Return Ryby15.My.MyProject.Forms.ZaznamyKontrolRS
+    End Function
+
+    Private Shared Sub Vyber(seznam As ComboBox, obsahuje As String)
+        seznam.SelectedIndex = seznam.Items.Cast(Of String).ToList().FindIndex(Function(t) t.Contains(obsahuje))
+    End Sub
+
+    <Fact>
+    Public Sub ZaznamKontrolyNajdeFiltr()
+        NaUI(Sub()
+                 Dim data As String = DataStraze()
+                 Using dialogy As New Dialogy("OK", "No")
+                     Dim okno As ZaznamyKontrolRS = ZaznamyKontrol(Sub(f)
+                                                                   End Sub)
+                     okno.BindingNavigatorAddNewItem.PerformClick()
+                     Napis(okno.CisloRSTextBox, "15")
+                     Napis(okno.DatumTextBox, "12.05.2014")
+                     Napis(okno.RevirTextBox, "461001")
+                     Assert.Equal({"Petr Hlídač", "Odra 1", ""}, {okno.LabelClenRS.Text, okno.LabelRevirNazev.Text, okno.LabelDatum.Text})
+                     okno.NajdiToolStripMenuItem.PerformClick()
+                     Dim najdi As NajdiCisloIDRS = Ryby15.My.MyProject.Forms.NajdiCisloIDRS
+                     Vyber(najdi.ComboBoxClenMO, "Novák")
+                     najdi.Button3.PerformClick()
+                     Assert.StartsWith("Jan Novák, 01.01.1980", okno.LabelIDClena.Text)
+                     okno.KontrolyRS2014BindingNavigatorSaveItem.PerformClick()
+                     Assert.Equal({"Data uložena..."}, dialogy.Zpravy)
+                     ' Under Mono, closing validates every box again and the saved row counts as changed: "No" keeps it.
+                     okno.Close()
+                 End Using
+                 Assert.Equal("15|12.05.2014 0:00:00|461001", String.Join("|", Tabulka(data, "SELECT CisloRS, Datum, Revir FROM KontrolyRS2014").Rows(0).ItemArray))
+                 Sql(data, "INSERT INTO KontrolyRS2014 (CisloRS, Datum, Revir, IDClena) VALUES (16, '2014-06-03 00:00:00', 461002, 4521)")
+
+                 Using dialogy As New Dialogy()
+                     For Each pripad In {New With {.Volba = CType(Sub(f As FiltrKontrolRS) Vyber(f.ComboBoxRevir, "Odra"), Action(Of FiltrKontrolRS)), .RS = 15},
+                                         New With {.Volba = CType(Sub(f As FiltrKontrolRS) Vyber(f.ComboBoxClenRS, "Dozor"), Action(Of FiltrKontrolRS)), .RS = 16},
+                                         New With {.Volba = CType(Sub(f As FiltrKontrolRS) Vyber(f.ComboBoxClenMO, "Novák"), Action(Of FiltrKontrolRS)), .RS = 16}}
+                         Dim nalezeno As ZaznamyKontrolRS = ZaznamyKontrol(pripad.Volba)
+                         Assert.Equal({pripad.RS}, nalezeno.KontrolyRSDataSet.Tables("KontrolyRS2014").Rows.Cast(Of DataRow).Select(Function(r) CInt(r("CisloRS"))))
+                         nalezeno.Close()
+                     Next
+                 End Using
+             End Sub)
+    End Sub
+
+    ' ÚS Ostrava > Import dat > Kontroly RS on a file of the ExportUSO format for 2014.
+    ' The file dialog in Load is answered by the Dialogy in use.
+    Private Shared Sub ImportKontrol()
+        Dim okno As New ImportUSOKontrolyRS()
+        okno.Show()
+        Zpracuj()
+        Assert.Equal("Načíst data kontrol RS z/do roku 2014", okno.Button1.Text)
+        okno.Button1.PerformClick()
+    End Sub
+
+    <Fact>
+    Public Sub ImportujeKontrolyJinychMO()
+        NaUI(Sub()
+                 Dim data As String = DataStraze()
+                 Ryby15.Module1.LicenceCisloMO = 401
+                 Dim soubor As String = Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString("N"), "KontrolyRS2014.mdb")
+                 Directory.CreateDirectory(Path.GetDirectoryName(soubor))
+                 File.Copy(Path.Combine(SlozkaTestu, "../../../003_Ryby15/src/bin/Debug/ExportUSO.mdb"), soubor)
+                 Sql(soubor, "INSERT INTO KontrolyRS (AutorMO, CisloRS, DatumKontroly, RevirKontroly) VALUES " &
+                             "(401, 15, '2014-04-01 00:00:00', 461001), (402, 15, '2014-05-01 00:00:00', 461001), " &
+                             "(403, 16, '2014-06-01 00:00:00', 461002), (402, 99, '2014-07-01 00:00:00', 461001)")
+                 Using dialogy As New Dialogy(soubor, "No", "OK")
+                     ImportKontrol()
+                     Assert.Equal({"Před touto operací doporučujeme provést zálohu dat. Chcete ji provést?", "Hotovo"}, dialogy.Zpravy)
+                 End Using
+                 Dim kontroly As String = "15|01.05.2014 0:00:00|461001|999999999;16|01.06.2014 0:00:00|461002|999999999"
+                 Assert.Equal(kontroly, String.Join(";", Tabulka(data, "SELECT CisloRS, Datum, Revir, IDClena FROM KontrolyRS2014 ORDER BY Datum").Rows.Cast(Of DataRow).Select(Function(r) String.Join("|", r.ItemArray))))
+
+                 Using dialogy As New Dialogy(soubor, "No")
+                     ImportKontrol()
+                     Assert.StartsWith("Import kontrol RS z ÚS Ostrava byl již proveden", dialogy.Zpravy(1))
+                 End Using
+                 Assert.Equal(2L, Tabulka(data, "SELECT COUNT(*) FROM KontrolyRS2014").Rows(0)(0))
+             End Sub)
+    End Sub
+
+End Class
