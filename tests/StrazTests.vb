@@ -62,10 +62,9 @@ Public Class StrazTests
              End Sub)
     End Sub
 
-    ' Two districts (CiselnikReviru, the catch area's table), two guards and two members.
+    ' Two districts, two guards and two members.
     Private Shared Function DataStraze() As String
         Dim data As String = NovaData15()
-        Sql(data, "CREATE TABLE IF NOT EXISTS CiselnikReviru (Cislo INT, Nazev TEXT)")
         Sql(data, "INSERT INTO CiselnikReviru (Cislo, Nazev) VALUES (461001, 'Odra 1'), (461002, 'Opava 2')")
         Sql(data, "INSERT INTO CiselnikRS (CisloRS, JmenoRS, Pusobnost, PlatiOd, PlatiDo) VALUES (15, 'Petr Hlídač', 'místní', 2014, 2020), (16, 'Karel Dozor', 'krajská', 2010, 2013)")
         Sql(data, "INSERT INTO Cleni (Legitimace, Jmeno, Prijmeni, DatumNarozeni) VALUES (4521, 'Jan', 'Novák', @1), (4600, 'Eva', 'Malá', @2)", #1/1/1980#, #6/2/1990#)
@@ -120,6 +119,57 @@ Public Class StrazTests
                          Assert.Equal({pripad.RS}, nalezeno.KontrolyRSDataSet.Tables("KontrolyRS2014").Rows.Cast(Of DataRow).Select(Function(r) CInt(r("CisloRS"))))
                          nalezeno.Close()
                      Next
+                 End Using
+             End Sub)
+    End Sub
+
+    ' The rows the report viewer of TiskoveSestavy shows, each as its cells joined by "|".
+    Private Shared Function RadkySestavy() As String()
+        Zpracuj()
+        Dim radky As DataGridView = Ryby15.My.MyProject.Forms.TiskoveSestavy.CrystalReportViewer1.Controls.OfType(Of DataGridView)().Single()
+        Return radky.Rows.Cast(Of DataGridViewRow).Select(Function(r) String.Join("|", r.Cells.Cast(Of DataGridViewCell).Select(Function(c) c.Value))).ToArray()
+    End Function
+
+    ' Rybářská stráž > Sestava členů RS (701): local and regional guards, only those with a badge valid this year.
+    <Fact>
+    Public Sub SestavaClenuRS()
+        NaUI(Sub()
+                 DataStraze()
+                 Using dialogy As New Dialogy()
+                     Dim filtr As FiltrTiskClenoveRS = Ryby15.My.MyProject.Forms.FiltrTiskClenoveRS
+                     filtr.Show()
+                     filtr.CheckBox1.Checked = True
+                     filtr.RadioButtonB2.Checked = True
+                     filtr.Button1.PerformClick()
+                     Assert.Equal({"1|15|Petr Hlídač|místní|2014|2020|"}, RadkySestavy())
+                     Assert.Equal(701, Ryby15.Module1.CisloSestavy)
+                     Assert.Equal("Působnost: bez omezení, v roce 2014 s platným odznakem RS", Ryby15.Module1.PopisSestavy)
+                     Assert.Empty(dialogy.Zpravy)
+                 End Using
+             End Sub)
+    End Sub
+
+    ' Rybářská stráž > Statistika kontrol RS (702): the year's inspections counted for every guard, none for a guard without them.
+    <Fact>
+    Public Sub StatistikaKontrolRS()
+        NaUI(Sub()
+                 Dim data As String = DataStraze()
+                 Sql(data, "INSERT INTO CiselnikRS (CisloRS, JmenoRS, Pusobnost, PlatiOd, PlatiDo) VALUES (17, 'Adam Bdělý', 'místní', 2014, 2020)")
+                 Sql(data, "INSERT INTO KontrolyRS2014 (CisloRS, Datum, Revir, IDClena) VALUES (15, '2014-05-01 00:00:00', 461001, 4521), (15, '2014-05-02 00:00:00', 461002, 4600), (16, '2014-05-03 00:00:00', 461001, 4521)")
+                 Sql(data, "INSERT INTO KontrolyRS2015 (CisloRS, Datum, Revir, IDClena) VALUES (17, '2015-05-01 00:00:00', 461001, 4521)")
+                 Using dialogy As New Dialogy()
+                     Dim filtr As FiltrTiskStatistikaRS = Ryby15.My.MyProject.Forms.FiltrTiskStatistikaRS
+                     filtr.Show()
+                     filtr.Button1.PerformClick()
+                     Assert.Equal({"17|Adam Bdělý|místní|0", "16|Karel Dozor|krajská|1", "15|Petr Hlídač|místní|2"}, RadkySestavy())
+                     Ryby15.My.MyProject.Forms.TiskoveSestavy.Close()
+
+                     filtr.RadioButtonA2.Checked = True
+                     filtr.RadioButtonB2.Checked = True
+                     filtr.Button1.PerformClick()
+                     Assert.Equal({"15|Petr Hlídač|místní|2", "17|Adam Bdělý|místní|0"}, RadkySestavy())
+                     Assert.Equal("Statistika kontrol RS v roce 2014, působnost: místní", Ryby15.Module1.PopisSestavy)
+                     Assert.Empty(dialogy.Zpravy)
                  End Using
              End Sub)
     End Sub

@@ -110,7 +110,4 @@ Module Module1
     Public CisloMO As String
     Public RokExportuUSO As String
 
-    ' Rybářská stráž: dotaz statistiky kontrol RS pro sestavu 702 (FiltrTiskStatistikaRS)
-    Public SQLTiskStatistikaRS As String
-
 End Module
