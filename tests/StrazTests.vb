@@ -62,6 +62,25 @@ Public Class StrazTests
              End Sub)
     End Sub
 
+    ' Deleting a member takes Yes to the warning and No to "cancel the deletion?"; every other answer keeps it.
+    <Fact>
+    Public Sub SmazeClenaRSPoDvojimPotvrzeni()
+        NaUI(Sub()
+                 Dim data As String = NovaData15()
+                 Sql(data, "INSERT INTO CiselnikRS (CisloRS, JmenoRS, Pusobnost, PlatiOd, PlatiDo) VALUES (15, 'Petr Hlídač', 'místní', 2014, 2020)")
+                 Using dialogy As New Dialogy("No", "Yes", "Yes", "Yes", "No", "OK")
+                     Dim okno As CiselnikRS = CiselnikClenuRS()
+                     For i As Integer = 1 To 3
+                         okno.BindingNavigatorDeleteItem.PerformClick()
+                         Assert.Equal(If(i < 3, 1, 0), okno.CiselnikRSBindingSource.Count)
+                     Next
+                     okno.CiselnikRSBindingNavigatorSaveItem.PerformClick()
+                     Assert.Equal(6, dialogy.Zpravy.Count)
+                 End Using
+                 Assert.Equal(0L, Tabulka(data, "SELECT COUNT(*) FROM CiselnikRS").Rows(0)(0))
+             End Sub)
+    End Sub
+
     ' Two districts, two guards and two members.
     Private Shared Function DataStraze() As String
         Dim data As String = NovaData15()
