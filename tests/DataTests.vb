@@ -17,6 +17,13 @@ Public Class DataTests
         Return slozka
     End Function
 
+    ' A catch record of 2014 as the program writes it: 12 visits, nothing caught (0 for each species), on district 471001/1.
+    Private Shared Sub ZaznamUlovku(data As String, kupon As String)
+        Dim druhy() As String = {"Kapr", "Lin", "Cejn", "Tloust", "Okoun", "Parma", "Ostroretka", "Podoustev", "Stika", "Candat", "Sumec", "Uhor", "PObecny", "PDuhovy", "Lipan", "Siven", "Bolen", "Manena", "Hlavatka", "Amur", "Tolstolobik", "Karas", "Mnik", "Jesen", "Ostatni", "Celkem"}
+        Sql(data, "INSERT INTO Ulovky2014 (Kupon, Revir, Podrevir, Dochazky, " & String.Join(", ", druhy.Select(Function(d) d & "KS, " & d & "KG")) &
+            ") VALUES (@1, 471001, 1, 12" & String.Concat(druhy.Select(Function(d) ", 0, 0")) & ")", kupon)
+    End Sub
+
     ' Data > Nahrát/Doplnit vybraná data: the menu's flag, the groups checked in VolbaDat, then NahraniDat run
     ' on the external file with both questions answered so that it goes on.
     Private Shared Function Prenos(volba As String, externi As String, zaskrtni As Func(Of Ryby15.VolbaDat, CheckBox())) As Ryby15.NahraniDat
@@ -109,7 +116,8 @@ Public Class DataTests
                  Dim slozka As String = SlozkaSeSablonou("VzorSumareCRS.mdb")
                  Dim data As String = Ryby15.Module1.AdresaDatabaze
                  Sql(data, "INSERT INTO Povolenky2014 (Kupon, Drzitel) VALUES ('111000100042', 'Jan Nový')")
-                 Sql(data, "INSERT INTO Ulovky2014 (Kupon, Revir, Podrevir, Dochazky, KaprKS, KaprKG, StikaKS, StikaKG, OstatniKS, OstatniKG) VALUES ('111000100042', 471001, 1, 12, 3, 7.5, 1, 0, 0, 0)")
+                 ZaznamUlovku(data, "111000100042")
+                 Sql(data, "UPDATE Ulovky2014 SET KaprKS = 3, KaprKG = 7.5, StikaKS = 1")
                  Dim export As String = Path.Combine(slozka, "0000-2014.mdb")
                  Using dialogy As New Dialogy(export)
                      Dim okno As New Ryby15.ExportCRSPraha()
@@ -134,7 +142,8 @@ Public Class DataTests
                  Sql(data, "INSERT INTO Cleni (Legitimace, Jmeno, Prijmeni, StavClenstvi2014) VALUES (11, 'Petr', 'Starý', 'Člen'), (12, 'Eva', 'Nová', '---')")
                  Sql(data, "INSERT INTO CiselnikRS (CisloRS, JmenoRS, PlatiOd, PlatiDo) VALUES (5, 'Josef Hlídač', 2010, 2020)")
                  Sql(data, "INSERT INTO KontrolyRS2014 (CisloRS, Datum, Revir, IDClena) VALUES (5, @1, 471001, 1)", #6/7/2014#)
-                 Sql(data, "INSERT INTO Ulovky2014 (Kupon, Revir, Podrevir, Dochazky, KaprKS, KaprKG) VALUES ('111000100042', 471001, 1, 12, 3, 7.5)")
+                 ZaznamUlovku(data, "111000100042")
+                 Sql(data, "UPDATE Ulovky2014 SET KaprKS = 3, KaprKG = 7.5")
                  ' What VolbaExportUSO leaves for a MO of ÚS Ostrava.
                  Ryby15.Module1.CisloMO = "7123"
                  Ryby15.Module1.RokExportuUSO = "2014"
