@@ -71,16 +71,19 @@ Public Class DataTests
                  Dim externi As String = DruhaData15()
                  Sql(externi, "INSERT INTO Cleni (Legitimace, Jmeno, Prijmeni) VALUES (11, 'Petr', 'Jiný'), (12, 'Eva', 'Nová'), (12, 'Eva', 'Nová')")
                  Sql(externi, "INSERT INTO Vyznamenani (IDClena, Datum, Vyznamenani) VALUES (1, @1, 'Medaile'), (1, @2, 'Medaile')", #5/1/2014#, #6/1/2014#)
+                 Sql(externi, "INSERT INTO CiselnikKontroloval (Kontroloval) VALUES ('Novák'), ('Dvořák')")
                  Dim data As String = NovaData15()
                  Sql(data, "INSERT INTO Cleni (Legitimace, Jmeno, Prijmeni) VALUES (11, 'Petr', 'Starý')")
                  Sql(data, "INSERT INTO Vyznamenani (IDClena, Datum, Vyznamenani) VALUES (1, @1, 'Medaile')", #5/1/2014#)
+                 Sql(data, "INSERT INTO CiselnikKontroloval (Kontroloval) VALUES ('Novák')")
 
-                 Dim nahrani = Prenos("D", externi, Function(v) {v.CheckBoxA1, v.CheckBoxA11})
+                 Dim nahrani = Prenos("D", externi, Function(v) {v.CheckBoxA1, v.CheckBoxA11, v.CheckBoxB1})
 
                  ' Legitimace is the key of a member: 11 stays as it was, 12 comes once.
                  Assert.Equal({"11 Starý", "12 Nová"}, Tabulka(data, "SELECT Legitimace || ' ' || Prijmeni FROM Cleni ORDER BY Legitimace").Rows.Cast(Of DataRow).Select(Function(r) CStr(r(0))))
                  ' An award is the member's award of that name on that day.
                  Assert.Equal(2L, Tabulka(data, "SELECT COUNT(*) FROM Vyznamenani").Rows(0)(0))
+                 Assert.Equal({"Novák", "Dvořák"}, Tabulka(data, "SELECT Kontroloval FROM CiselnikKontroloval ORDER BY ID").Rows.Cast(Of DataRow).Select(Function(r) CStr(r(0))))
                  Assert.Contains("Karty členů - doplněno 1 záznamů", nahrani.TextBox1.Text)
                  Assert.Contains("Vyznamenání - doplněno 1 záznamů", nahrani.TextBox1.Text)
              End Sub)
