@@ -44,7 +44,7 @@ Public Class UlovkyTests
     ' Úlovky > Sumáře úlovků > za povolenky vydané ve vlastní MO, one district: report 501 gets its two reports,
     ' whose catches add up.
     <Fact>
-    Public Sub SumarRevíruSectiDvaVykazy()
+    Public Sub SumarReviruSectiDvaVykazy()
         NaUI(Sub()
                  DataUlovku()
                  Using dialogy As New Dialogy()
@@ -103,6 +103,14 @@ Public Class UlovkyTests
              End Sub)
     End Sub
 
+    ' An ÚS data file of 2014: a copy of the ExportUSO.mdb template named with its year, as the import reads it.
+    Private Shared Function SouborUS() As String
+        Dim soubor As String = Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString("N"), "Ulovky2014.mdb")
+        Directory.CreateDirectory(Path.GetDirectoryName(soubor))
+        File.Copy(Path.Combine(SlozkaTestu, "ExportUSO.mdb"), soubor)
+        Return soubor
+    End Function
+
     ' ÚS Ostrava > Import dat > Úlovky from a file of the ExportUSO format for 2014, for one district: the catches of
     ' other MOs add up in one row of the fictitious member 999999999; the own MO's (401) and other districts' stay out.
     ' A second import of the district is refused.
@@ -111,9 +119,7 @@ Public Class UlovkyTests
         NaUI(Sub()
                  Dim data As String = NovaData15()
                  Ryby15.Module1.LicenceCisloMO = 401
-                 Dim soubor As String = Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString("N"), "Ulovky2014.mdb")
-                 Directory.CreateDirectory(Path.GetDirectoryName(soubor))
-                 Sql(soubor, "CREATE TABLE Ulovky (MO_Porizeni INT, Revir INT, Dochazky SMALLINT, KodRyby SMALLINT, Ryba_KS INT, Ryba_KG REAL)")
+                 Dim soubor As String = SouborUS()
                  Sql(soubor, "INSERT INTO Ulovky (MO_Porizeni, Revir, Dochazky, KodRyby, Ryba_KS, Ryba_KG) VALUES " &
                              "(402, 471001, 4, 1, 2, 3.5), (403, 471001, 2, 1, 1, 1.25), (403, 471001, 1, 9, 1, 2.4), (401, 471001, 6, 1, 5, 9), (402, 471002, 3, 1, 7, 8)")
                  Using dialogy As New Dialogy(soubor, "No")
@@ -140,15 +146,124 @@ Public Class UlovkyTests
              End Sub)
     End Sub
 
+    ' An issued permit of 2014 with its coupon.
+    Private Shared Function DataPovolenky() As String
+        Dim data As String = NovaData15()
+        Sql(data, "INSERT INTO CiselnikReviru (Cislo, Nazev) VALUES (471001, 'Odra')")
+        Sql(data, "INSERT INTO Povolenky2014 (IDClena, Drzitel, Kupon, Legitimace, Adresa, DatumNarozeni, Vraceno) VALUES (11, 'Jan Novák', '600001400001', 11, 'Opava', '1970-03-02 00:00:00', 0)")
+        Return data
+    End Function
+
+    ' Povolenky > Vrácení výkazu úlovků: the coupon typed into KuponPovolenky (MenuAkce "K"); returns the form it
+    ' leads to, NoveUlovky, or Nothing.
+    Private Shared Function Kupon(cislo As String) As NoveUlovky
+        Ryby15.Module1.MenuAkce = "K"
+        Dim okno As New KuponPovolenky()
+        okno.Show()
+        okno.TextBox1.Text = cislo
+        okno.Button1.PerformClick()
+        Zpracuj()
+        Return Application.OpenForms.OfType(Of NoveUlovky)().SingleOrDefault()
+    End Function
+
+    Private Shared Sub Vyplnit(okno As NoveUlovky, ParamArray pole() As String)
+        Dim boxy() As TextBox = {okno.RevirTextBox, okno.PodrevirTextBox, okno.DochazkyTextBox, okno.KaprKsTextBox, okno.KaprKgTextBox, okno.StikaKsTextBox, okno.StikaKgTextBox}
+        For i As Integer = 0 To pole.Length - 1
+            boxy(i).Text = pole(i)
+        Next
+    End Sub
+
+    ' The catch report of an issued coupon with carp and pike, saved with "Uložit a další výkaz bez RS": a row of
+    ' Ulovky2014 with the totals, the permit marked returned, and the coupon form again for the next report.
+    <Fact>
+    Public Sub VraceniVykazuUlovku()
+        NaUI(Sub()
+                 Dim data As String = DataPovolenky()
+                 Using dialogy As New Dialogy()
+                     Dim okno As NoveUlovky = Kupon("600001400001")
+                     Assert.Equal("Jan Novák, 11, 02.03.1970, Opava, výkaz nevrácen", okno.LabelDrzitel.Text)
+                     Vyplnit(okno, "471001", "0", "5", "2", "3,5", "1", "2,4")
+                     Assert.Equal("Odra", okno.LabelRevir.Text)
+                     Assert.Equal("3 ", okno.CelkemKsLabel.Text)
+                     okno.UložitADalšíVýkazBezRS.PerformClick()
+                     Assert.Empty(dialogy.Zpravy)
+                     Assert.True(okno.IsDisposed)
+                     Assert.Single(Application.OpenForms.OfType(Of KuponPovolenky)())
+                 End Using
+                 Assert.Equal("11|600001400001|471001|0|5|2|3,5|1|2,4|0|0|3|5,9",
+                              Radky(data, "SELECT IDClena, Kupon, Revir, Podrevir, Dochazky, KaprKS, KaprKG, StikaKS, StikaKG, LinKS, LinKG, CelkemKS, CelkemKG FROM Ulovky2014"))
+                 Assert.True(CBool(Tabulka(data, "SELECT Vraceno FROM Povolenky2014").Rows(0)(0)))
+             End Sub)
+    End Sub
+
+    ' A coupon of 2014 that no permit has gets the code's message and no catch form.
+    <Fact>
+    Public Sub NeznamyKupon()
+        NaUI(Sub()
+                 DataPovolenky()
+                 Using dialogy As New Dialogy()
+                     Assert.Null(Kupon("600001400999"))
+                     Assert.StartsWith("Číslo kuponu nebylo nalezeno ve vydaných povolenkách pro rok 2014!", dialogy.Zpravy.Single())
+                 End Using
+             End Sub)
+    End Sub
+
+    ' The coupon's checks: twelve digits, the year of processing in characters 6 and 7.
+    <Fact>
+    Public Sub KuponSpatnehoTvaruNeboRoku()
+        NaUI(Sub()
+                 DataPovolenky()
+                 Using dialogy As New Dialogy()
+                     Assert.Null(Kupon("6000014001"))
+                     Assert.Null(Kupon("60000140000A"))
+                     Assert.Null(Kupon("600001500001"))
+                     Assert.Equal({"Chyba v zadání čísla kuponu povolenky!", "Chyba v zadání čísla kuponu povolenky!",
+                                   "Rok platnosti zadaného čísla kuponu povolenky neodpovídá nastavenému roku zpracování!"}, dialogy.Zpravy)
+                 End Using
+             End Sub)
+    End Sub
+
+    ' The catch form's rules: saving stays hidden while the district is out of range; a count without a weight is
+    ' refused and nothing is saved; a permit already returned is pointed out; the demo saves at most ten reports.
+    <Fact>
+    Public Sub PravidlaVykazuUlovku()
+        NaUI(Sub()
+                 Dim data As String = DataPovolenky()
+                 Using dialogy As New Dialogy()
+                     Dim okno As NoveUlovky = Kupon("600001400001")
+                     Vyplnit(okno, "371001", "0", "5")
+                     Assert.False(okno.UložitADalšíVýkazBezRS.Available)
+                     Vyplnit(okno, "471001", "0", "5", "2", "0")
+                     Assert.True(okno.UložitADalšíVýkazBezRS.Available)
+                     okno.UložitToolStripMenuItem.PerformClick()
+                     Assert.Equal({"Chybné údaje u ryby kapr!"}, dialogy.Zpravy)
+                     Assert.False(okno.IsDisposed)
+                     Assert.Equal(0L, Tabulka(data, "SELECT COUNT(*) FROM Ulovky2014").Rows(0)(0))
+                     okno.Close()
+
+                     Sql(data, "UPDATE Povolenky2014 SET Vraceno = 1")
+                     For i As Integer = 1 To 10
+                         Sql(data, "INSERT INTO Ulovky2014 (IDClena, Kupon) VALUES (@1, '600001400000')", i)
+                     Next
+                     dialogy.Zpravy.Clear()
+                     okno = Kupon("600001400001")
+                     Vyplnit(okno, "471001", "0", "5")
+                     okno.UložitADalšíVýkazBezRS.PerformClick()
+                     Assert.Equal(2, dialogy.Zpravy.Count)
+                     Assert.StartsWith("POZOR, tato povolenka (výkaz úlovků a docházek) je již označena jako vrácená!", dialogy.Zpravy(0))
+                     Assert.StartsWith("Lituji, ale aplikace běží v režimu demoverze", dialogy.Zpravy(1))
+                 End Using
+                 Assert.Equal(10L, Tabulka(data, "SELECT COUNT(*) FROM Ulovky2014").Rows(0)(0))
+             End Sub)
+    End Sub
+
     ' A district outside 400000-499999 (and a coupon prefix shorter than five digits) is refused by the summary
     ' filter, which then opens no report, and by the import, which then writes nothing.
     <Fact>
     Public Sub SpatneCisloReviru()
         NaUI(Sub()
                  Dim data As String = NovaData15()
-                 Dim soubor As String = Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString("N"), "Ulovky2014.mdb")
-                 Directory.CreateDirectory(Path.GetDirectoryName(soubor))
-                 Sql(soubor, "CREATE TABLE Ulovky (MO_Porizeni INT, Revir INT, Dochazky SMALLINT, KodRyby SMALLINT, Ryba_KS INT, Ryba_KG REAL)")
+                 Dim soubor As String = SouborUS()
                  Using dialogy As New Dialogy(soubor, "No")
                      Dim import As New ImportUSOUlovky()
                      import.Show()

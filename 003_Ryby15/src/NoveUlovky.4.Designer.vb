@@ -1,4 +1,0 @@
-Partial Class NoveUlovky
-    Inherits System.Windows.Forms.Form
-
-End Class
