@@ -409,25 +409,6 @@ Namespace Global.System.Data.OleDb
         Protected Overrides Sub OnRowUpdating(value As RowUpdatingEventArgs)
             RaiseEvent RowUpdating(Me, value)
         End Sub
-
-        ' A row just inserted takes its AutoNumber from the database, as a program asking Access for @@IDENTITY
-        ' gets it. Under Mono a bound field writes its shown value back when it loses the focus, which marks a
-        ' saved row Modified again; its next save then finds the row by the real number, not the temporary -1.
-        Protected Overrides Sub OnRowUpdated(value As RowUpdatedEventArgs)
-            MyBase.OnRowUpdated(value)
-            If value.StatementType <> StatementType.Insert OrElse value.Status <> UpdateStatus.Continue OrElse value.Row Is Nothing Then Exit Sub
-            For Each sloupec As DataColumn In value.Row.Table.Columns
-                If sloupec.AutoIncrement Then
-                    Using prikaz As SqliteCommand = CType(value.Command, OleDbCommand).Connection.Sqlite.CreateCommand()
-                        prikaz.CommandText = "SELECT last_insert_rowid()"
-                        Dim jenCteni As Boolean = sloupec.ReadOnly
-                        sloupec.ReadOnly = False
-                        value.Row(sloupec) = prikaz.ExecuteScalar()
-                        sloupec.ReadOnly = jenCteni
-                    End Using
-                End If
-            Next
-        End Sub
     End Class
 
     Public Class OleDbCommandBuilder
