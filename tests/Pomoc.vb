@@ -132,7 +132,6 @@ Public Class Dialogy
     End Sub
 
     Private Sub Casovac_Tick(sender As Object, e As EventArgs) Handles Casovac.Tick
-        ' The latest form first: a message box over one of the program's modal forms is answered before that form.
         For Each f As Form In Application.OpenForms.Cast(Of Form).Reverse().ToList()
             If Not f.Modal OrElse Not f.Visible Then Continue For
             Casovac.Stop()
