@@ -2,7 +2,8 @@
 ' Jet functions they call, registered with SQLite (see OleDbConnection.vb).
 ' #m/d/yyyy# dates become the stored text form yyyy-MM-dd HH:mm:ss; True/False become 1/0; "text" literals
 ' become 'text'; ? parameters are numbered; + (adds numbers, joins texts) and & (joins, Null as empty) become
-' JETPLUS and JETCAT; DELETE * FROM loses its *; INSERT INTO t SELECT names the columns it fills.
+' JETPLUS and JETCAT; DELETE * FROM loses its *; INSERT INTO t SELECT names the columns it fills; `names` (as the
+' table adapters quote them) stay whole.
 Imports System.Globalization
 Imports System.Text
 Imports System.Text.RegularExpressions
@@ -19,7 +20,7 @@ Namespace Global.System.Data.OleDb
             "SET", "VALUES", "JOIN", "LEFT", "RIGHT", "INNER", "OUTER", "DISTINCT", "INTO", "INSERT", "UPDATE",
             "DELETE", "ASC", "DESC", "UNION", "ALL"}
         Private ReadOnly VzorTokenu As New Regex(
-            "\s+|'(?:[^']|'')*'|""(?:[^""]|"""")*""|#[^#]*#|@\w+|\d+(?:\.\d+)?|(?:[\p{L}_][\p{L}\p{N}_]*|\[[^\]]*\])(?:\.(?:[\p{L}_][\p{L}\p{N}_]*|\[[^\]]*\]|\*))*|<>|<=|>=|.",
+            "\s+|'(?:[^']|'')*'|""(?:[^""]|"""")*""|`[^`]*`|#[^#]*#|@\w+|\d+(?:\.\d+)?|(?:[\p{L}_][\p{L}\p{N}_]*|\[[^\]]*\])(?:\.(?:[\p{L}_][\p{L}\p{N}_]*|\[[^\]]*\]|\*))*|<>|<=|>=|.",
             RegexOptions.Compiled)
 
         Private Registrovano As Boolean
