@@ -233,3 +233,13 @@ CREATE TABLE KarnaOpatreni (
   Organ TEXT,
   Duvod TEXT
 );
+
+-- Zarybnění, majetek a pošta: zarybňovací plán, záznamy zarybnění, majetek s jeho číselníky, kniha pošty, zpáteční adresa obálek
+CREATE TABLE ZarybnovaciPlan (ID INTEGER PRIMARY KEY AUTOINCREMENT, Rok SMALLINT, Revir INT, Podrevir SMALLINT, Ryba TEXT, Vek SMALLINT, RybaKS INT);
+CREATE TABLE Zarybneni (ID INTEGER PRIMARY KEY AUTOINCREMENT, Rok SMALLINT, Revir INT, Podrevir SMALLINT, Datum DATETIME, Ryba TEXT, Vek SMALLINT, RybaKS INT, RybaKG DOUBLE, RybaCena CURRENCY);
+CREATE TABLE Majetek (ID INTEGER PRIMARY KEY AUTOINCREMENT, Nazev TEXT, InventarniCislo TEXT, Skupina TEXT, DatumPorizeni DATETIME, Kusu INT, MernáJednotka TEXT, CenaZaJednotku CURRENCY, Misto TEXT, Osoba TEXT);
+CREATE TABLE CiselnikMajetekOsoby (ID INTEGER PRIMARY KEY AUTOINCREMENT, Osoba TEXT);
+CREATE TABLE CiselnikMajetekMista (ID INTEGER PRIMARY KEY AUTOINCREMENT, Misto TEXT);
+CREATE TABLE CiselnikMajetekSkupiny (ID INTEGER PRIMARY KEY AUTOINCREMENT, Skupina TEXT);
+CREATE TABLE Posta (ID INTEGER PRIMARY KEY AUTOINCREMENT, CJNase TEXT, CJVase TEXT, Adresa1 TEXT, Adresa2 TEXT, Adresa3 TEXT, Adresa4 TEXT, PSC TEXT, TerminVyrizeni DATETIME, ArchivCislo TEXT, RokSkartace SMALLINT, Dorucena YESNO, Odeslana YESNO, ZpusobDoruceni TEXT, Doruceno DATETIME, Vyrizeno YESNO, Postovne REAL, Osoba TEXT, Obsah TEXT);
+CREATE TABLE ZpetnaAdresa (ID INTEGER PRIMARY KEY AUTOINCREMENT, Adresa TEXT);
