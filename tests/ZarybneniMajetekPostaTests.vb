@@ -1,12 +1,20 @@
-Imports System.Reflection
-
 Public Class ZarybneniMajetekPostaTests
 
-    ' Typing into a field as a user does: the value reaches the bound row when the focus leaves the field.
-    Private Shared Sub Napis(pole As Control, text As String)
-        pole.Focus()
-        pole.Text = text
-        pole.FindForm().SelectNextControl(pole, True, True, True, True)
+    ' Typing into fields one after another as a user does (a value reaches the bound row when the focus leaves its
+    ' field), then back into the first field.
+    Private Shared Sub Vypln(ParamArray pole() As Object)
+        For i As Integer = 0 To pole.Length - 1 Step 2
+            CType(pole(i), Control).Focus()
+            CType(pole(i), Control).Text = CStr(pole(i + 1))
+        Next
+        CType(pole(0), Control).Focus()
+    End Sub
+
+    ' The navigator's Add new. Under Mono the BindingSource stays on the record shown before, so the user goes on to
+    ' the new, last record.
+    Private Shared Sub Novy(navigator As BindingNavigator)
+        navigator.AddNewItem.PerformClick()
+        navigator.MoveLastItem.PerformClick()
     End Sub
 
     ' Each property lookup: a row typed in and saved reaches its table.
@@ -17,18 +25,18 @@ Public Class ZarybneniMajetekPostaTests
                  Using dialogy As New Dialogy()
                      Dim osoby As New Ryby15.CiselnikMajetkuOsoby()
                      osoby.Show() : Zpracuj()
-                     osoby.BindingNavigatorAddNewItem.PerformClick()
-                     Napis(osoby.OsobaTextBox, "Jan Novák")
+                     Novy(osoby.CiselnikMajetekOsobyBindingNavigator)
+                     Vypln(osoby.OsobaTextBox, "Jan Novák", osoby.CiselnikMajetekOsobyDataGridView, "")
                      osoby.CiselnikMajetekOsobyBindingNavigatorSaveItem.PerformClick()
                      Dim mista As New Ryby15.CiselnikMajetkuMista()
                      mista.Show() : Zpracuj()
-                     mista.BindingNavigatorAddNewItem.PerformClick()
-                     Napis(mista.MistoTextBox, "Klubovna")
+                     Novy(mista.CiselnikMajetekMistaBindingNavigator)
+                     Vypln(mista.MistoTextBox, "Klubovna", mista.CiselnikMajetekMistaDataGridView, "")
                      mista.CiselnikMajetekMistaBindingNavigatorSaveItem.PerformClick()
                      Dim skupiny As New Ryby15.CiselnikMajetekSkupiny()
                      skupiny.Show() : Zpracuj()
-                     skupiny.BindingNavigatorAddNewItem.PerformClick()
-                     Napis(skupiny.SkupinaTextBox, "Stroje")
+                     Novy(skupiny.CiselnikMajetekSkupinyBindingNavigator)
+                     Vypln(skupiny.SkupinaTextBox, "Stroje", skupiny.CiselnikMajetekSkupinyDataGridView, "")
                      skupiny.CiselnikMajetekSkupinyBindingNavigatorSaveItem.PerformClick()
                      Assert.Equal({"Data uložena...", "Data uložena...", "Data uložena..."}, dialogy.Zpravy)
                  End Using
@@ -47,23 +55,19 @@ Public Class ZarybneniMajetekPostaTests
                  Sql(data, "INSERT INTO CiselnikMajetekMista (Misto) VALUES ('Klubovna')")
                  Sql(data, "INSERT INTO CiselnikMajetekSkupiny (Skupina) VALUES ('Stroje')")
                  Sql(data, "INSERT INTO Majetek (Nazev, InventarniCislo, Skupina, Misto, Osoba) VALUES ('Loďka', 'M-002', 'Stroje', 'Klubovna', 'Petr Malý')")
-                 Using dialogy As New Dialogy()
+                 ' Closing the records window under Mono validates every field again, which marks the saved record changed;
+                 ' its question whether to save is answered No.
+                 Using dialogy As New Dialogy("OK", "No")
                      Dim filtr As New Ryby15.FiltrMajetku()
                      filtr.Show() : Zpracuj()
                      filtr.Button1.PerformClick()
                      Dim zaznamy As Ryby15.ZaznamyMajetku = Ryby15.My.MyProject.Forms.ZaznamyMajetku
                      Zpracuj()
                      Assert.Equal(1, zaznamy.MajetekBindingSource.Count)
-                     zaznamy.BindingNavigatorAddNewItem.PerformClick()
-                     Napis(zaznamy.NazevTextBox, "Sekačka")
-                     Napis(zaznamy.InventarniCisloTextBox, "M-001")
-                     Napis(zaznamy.MistoComboBox, "Klubovna")
-                     Napis(zaznamy.SkupinaComboBox, "Stroje")
-                     Napis(zaznamy.OsobaComboBox, "Jan Novák")
-                     Napis(zaznamy.DatumPorizeniTextBox, "1.5.2014")
-                     Napis(zaznamy.KusuTextBox, "2")
-                     Napis(zaznamy.MernáJednotkaComboBox, "ks")
-                     Napis(zaznamy.CenaZaJednotkuTextBox, "4500,50")
+                     Novy(zaznamy.MajetekBindingNavigator)
+                     Vypln(zaznamy.NazevTextBox, "Sekačka", zaznamy.InventarniCisloTextBox, "M-001", zaznamy.MistoComboBox, "Klubovna",
+                           zaznamy.SkupinaComboBox, "Stroje", zaznamy.OsobaComboBox, "Jan Novák", zaznamy.DatumPorizeniTextBox, "1.5.2014",
+                           zaznamy.KusuTextBox, "2", zaznamy.MernáJednotkaComboBox, "ks", zaznamy.CenaZaJednotkuTextBox, "4500,50")
                      zaznamy.MajetekBindingNavigatorSaveItem.PerformClick()
                      Assert.Equal({"Data uložena..."}, dialogy.Zpravy)
                      zaznamy.Close()
@@ -78,8 +82,159 @@ Public Class ZarybneniMajetekPostaTests
                      Assert.Equal("Sekačka", zaznamy.NazevTextBox.Text)
                      Assert.Equal("M-001", zaznamy.ComboBoxNajdiCislo.Items(0))
                  End Using
+                 Assert.Equal(2L, Tabulka(data, "SELECT COUNT(*) FROM Majetek").Rows(0)(0))
                  Dim radek As DataRow = Tabulka(data, "SELECT Nazev, InventarniCislo, Skupina, DatumPorizeni, Kusu, MernáJednotka, CenaZaJednotku, Misto, Osoba FROM Majetek WHERE Osoba = 'Jan Novák'").Rows(0)
                  Assert.Equal({"Sekačka", "M-001", "Stroje", New Date(2014, 5, 1), 2, "ks", 4500.5D, "Klubovna", "Jan Novák"}, radek.ItemArray)
+             End Sub)
+    End Sub
+
+    ' The fish list the stocking forms offer (the Úlovky lookup; ZarybnovaciPlan needs at least one fish).
+    Private Shared Sub Ryby(data As String)
+        Sql(data, "CREATE TABLE IF NOT EXISTS CiselnikRybUlovky (ID INTEGER PRIMARY KEY AUTOINCREMENT, KodRyby INT, Ryba TEXT)")
+        Sql(data, "INSERT INTO CiselnikRybUlovky (KodRyby, Ryba) VALUES (0, 'Bez úlovku'), (1, 'Kapr obecný'), (2, 'Štika obecná')")
+    End Sub
+
+    ' The report TiskoveSestavy shows: its class, heading texts and rows.
+    Private Shared Function Sestava() As CrystalDecisions.CrystalReports.Engine.ReportDocument
+        Dim okno As Ryby15.TiskoveSestavy = Ryby15.My.MyProject.Forms.TiskoveSestavy
+        Zpracuj()
+        Dim vysledek = CType(okno.CrystalReportViewer1.ReportSource, CrystalDecisions.CrystalReports.Engine.ReportDocument)
+        okno.Close()
+        Return vysledek
+    End Function
+
+    ' Zarybnění > Zarybňovací plán: two stockings planned for a revír through the filter and saved, in this year.
+    <Fact>
+    Public Sub ZarybnovaciPlanDvaZaznamy()
+        NaUI(Sub()
+                 Dim data As String = NovaData15()
+                 Ryby(data)
+                 Using dialogy As New Dialogy()
+                     Ryby15.Module1.CisloSestavy = 901
+                     Dim filtr As New Ryby15.FiltrZarybnovaciPlan()
+                     filtr.Show() : Zpracuj()
+                     filtr.Button1.PerformClick()
+                     Dim plan As Ryby15.ZarybnovaciPlan = Ryby15.My.MyProject.Forms.ZarybnovaciPlan
+                     Zpracuj()
+                     Assert.Equal("Zarybňovací plán na rok 2014", plan.Text)
+                     For Each zaznam As String() In {New String() {"Kapr obecný", "2", "500"}, New String() {"Štika obecná", "1", "200"}}
+                         Novy(plan.ZarybnovaciPlanBindingNavigator)
+                         Vypln(plan.RevirTextBox, "411020", plan.PodrevirTextBox, "1", plan.RybaComboBox, zaznam(0), plan.VekComboBox, zaznam(1), plan.RybaKSTextBox, zaznam(2))
+                         plan.ZarybnovaciPlanBindingNavigatorSaveItem.PerformClick()
+                     Next
+                     Assert.Equal({"Data uložena...", "Data uložena..."}, dialogy.Zpravy)
+                 End Using
+                 Dim radky As DataTable = Tabulka(data, "SELECT Rok, Revir, Podrevir, Ryba, Vek, RybaKS FROM ZarybnovaciPlan ORDER BY RybaKS DESC")
+                 Assert.Equal(2, radky.Rows.Count)
+                 Assert.Equal({2014S, 411020, 1S, "Kapr obecný", 2S, 500}, radky.Rows(0).ItemArray)
+                 Assert.Equal({2014S, 411020, 1S, "Štika obecná", 1S, 200}, radky.Rows(1).ItemArray)
+             End Sub)
+    End Sub
+
+    ' Zarybnění > Nasazení ryb: the filter with 911 opens the stocking records, where one stocking done is recorded.
+    <Fact>
+    Public Sub ZarybneniZaznam()
+        NaUI(Sub()
+                 Dim data As String = NovaData15()
+                 Ryby(data)
+                 Using dialogy As New Dialogy()
+                     Ryby15.Module1.CisloSestavy = 911
+                     Dim filtr As New Ryby15.FiltrZarybnovaciPlan()
+                     filtr.Show() : Zpracuj()
+                     filtr.Button1.PerformClick()
+                     Dim zaznamy As Ryby15.ZaznamyZarybneni = Ryby15.My.MyProject.Forms.ZaznamyZarybneni
+                     Zpracuj()
+                     Assert.Equal("Záznamy zarybnění na rok 2014", zaznamy.Text)
+                     Novy(zaznamy.ZarybneniBindingNavigator)
+                     Vypln(zaznamy.RevirTextBox, "411020", zaznamy.PodrevirTextBox, "1", zaznamy.DatumTextBox, "15.4.2014", zaznamy.RybaComboBox, "Kapr obecný",
+                           zaznamy.VekComboBox, "2", zaznamy.RybaKSTextBox, "450", zaznamy.RybaKGTextBox, "180,5", zaznamy.RybaCenaTextBox, "12000")
+                     zaznamy.ZarybneniBindingNavigatorSaveItem.PerformClick()
+                     Assert.Equal({"Data uložena..."}, dialogy.Zpravy)
+                 End Using
+                 Assert.Equal({2014S, 411020, 1S, New Date(2014, 4, 15), "Kapr obecný", 2S, 450, 180.5, 12000D},
+                              Tabulka(data, "SELECT Rok, Revir, Podrevir, Datum, Ryba, Vek, RybaKS, RybaKG, RybaCena FROM Zarybneni").Rows(0).ItemArray)
+             End Sub)
+    End Sub
+
+    ' The stocking report (911, CRZarybneni) lists what was stocked; the management overview (921) sets each planned
+    ' line beside what was stocked, for the chosen revír only.
+    <Fact>
+    Public Sub ZarybneniSestavy()
+        NaUI(Sub()
+                 Dim data As String = NovaData15()
+                 Sql(data, "INSERT INTO ZarybnovaciPlan (Rok, Revir, Podrevir, Ryba, Vek, RybaKS) VALUES (2014, 411020, 1, 'Kapr obecný', 2, 500), (2014, 411020, 1, 'Štika obecná', 1, 200), (2014, 411021, 0, 'Lín obecný', 1, 80), (2013, 411020, 1, 'Kapr obecný', 2, 999)")
+                 Sql(data, "INSERT INTO Zarybneni (Rok, Revir, Podrevir, Datum, Ryba, Vek, RybaKS, RybaKG, RybaCena) VALUES (2014, 411020, 1, @1, 'Kapr obecný', 2, 450, 180.5, 12000), (2013, 411020, 1, @2, 'Kapr obecný', 2, 300, 100, 8000)", New Date(2014, 4, 15), New Date(2013, 4, 15))
+                 Using dialogy As New Dialogy()
+                     Dim tisk As New Ryby15.FiltrTiskZarybnění()
+                     tisk.Show() : Zpracuj()
+                     tisk.Button1.PerformClick()
+                     Dim nasazeni = Sestava()
+                     Assert.IsType(Of Ryby15.CRZarybneni)(nasazeni)
+                     Assert.Equal(911, Ryby15.Module1.CisloSestavy)
+                     Assert.Equal("Zarybnění v roce 2014", Ryby15.Module1.PopisSestavy)
+                     Dim radky As DataTable = nasazeni.DataSource
+                     Assert.Equal(1, radky.Rows.Count)
+                     Assert.Equal({"Kapr obecný", 450L}, {radky.Rows(0)("Ryba"), CLng(radky.Rows(0)("RybaKS"))})
+
+                     Ryby15.Module1.CisloSestavy = 921
+                     Dim prehled As New Ryby15.FiltrTiskZarybnovaciPlan()
+                     prehled.Show() : Zpracuj()
+                     Assert.Equal({"vše", "411020", "411021"}, prehled.ComboBoxRevir.Items.Cast(Of String)())
+                     prehled.ComboBoxRevir.Text = "411020"
+                     prehled.Button1.PerformClick()
+                     radky = Sestava().DataSource
+                     Assert.Equal("Přehled hospodaření - zarybňovací plán a zarybnění v roce 2014, revír 411020", Ryby15.Module1.PopisSestavy)
+                     Assert.Equal(2, radky.Rows.Count)
+                     Assert.Equal({"Kapr obecný", 500L, 450L}, {radky.Rows(0)("Ryba"), CLng(radky.Rows(0)("PlanovanoKS")), CLng(radky.Rows(0)("VysazenoKS"))})
+                     Assert.Equal({"Štika obecná", 200L, 0L}, {radky.Rows(1)("Ryba"), CLng(radky.Rows(1)("PlanovanoKS")), CLng(radky.Rows(1)("VysazenoKS"))})
+                     Assert.Empty(dialogy.Zpravy)
+                 End Using
+             End Sub)
+    End Sub
+
+    ' Tiskové sestavy majetku, full report (802): every item, in its report class, sorted by inventory number.
+    <Fact>
+    Public Sub MajetekUplnaSestava()
+        NaUI(Sub()
+                 Dim data As String = NovaData15()
+                 Sql(data, "INSERT INTO CiselnikMajetekOsoby (Osoba) VALUES ('Jan Novák')")
+                 Sql(data, "INSERT INTO CiselnikMajetekMista (Misto) VALUES ('Klubovna')")
+                 Sql(data, "INSERT INTO CiselnikMajetekSkupiny (Skupina) VALUES ('Stroje')")
+                 Sql(data, "INSERT INTO Majetek (Nazev, InventarniCislo, Skupina, Misto, Osoba, Kusu, CenaZaJednotku) VALUES ('Sekačka', 'M-002', 'Stroje', 'Klubovna', 'Jan Novák', 1, 4500), ('Loďka', 'M-001', 'Lodě', 'Sklad', 'Petr Malý', 2, 9000)")
+                 Using dialogy As New Dialogy()
+                     Dim filtr As New Ryby15.FiltrTiskMajetku()
+                     filtr.Show() : Zpracuj()
+                     filtr.RadioButtonA2.Checked = True
+                     filtr.Button1.PerformClick()
+                     Dim report = Sestava()
+                     Assert.IsType(Of Ryby15.CRUplnaSestavaMajetku)(report)
+                     Assert.Equal({"M-001", "M-002"}, report.DataSource.Rows.Cast(Of DataRow).Select(Function(r) CStr(r("InventarniCislo"))))
+                     Assert.Empty(dialogy.Zpravy)
+                 End Using
+             End Sub)
+    End Sub
+
+    ' Tisková sestava pošty: the post book for a date range, both ends included, received and sent post named.
+    <Fact>
+    Public Sub KnihaPostyZaObdobi()
+        NaUI(Sub()
+                 Dim data As String = NovaData15()
+                 For Each zaznam As Object() In {New Object() {"A", New Date(2014, 1, 1), 1}, New Object() {"B", New Date(2014, 6, 30), 0},
+                                                 New Object() {"C", New Date(2014, 7, 1), 1}, New Object() {"D", New Date(2013, 12, 31), 1}}
+                     Sql(data, "INSERT INTO Posta (Adresa1, Doruceno, Dorucena, Odeslana) VALUES (@1, @2, @3, 1 - @3)", zaznam)
+                 Next
+                 Using dialogy As New Dialogy()
+                     Dim filtr As New Ryby15.FiltrTiskKnihaPosty()
+                     filtr.Show() : Zpracuj()
+                     filtr.TextBox1.Text = "1.1.2014"
+                     filtr.TextBox2.Text = "30.6.2014"
+                     filtr.RadioButton3.Checked = True
+                     filtr.Button1.PerformClick()
+                     Dim radky As DataTable = Sestava().DataSource
+                     Assert.Equal("Kniha pošty za období od 1.1.2014 do 30.6.2014", Ryby15.Module1.NadpisSestavy)
+                     Assert.Equal({"A Doručená", "B Odeslaná"}, radky.Rows.Cast(Of DataRow).Select(Function(r) r("Adresa1") & " " & r("Druh")))
+                     Assert.Empty(dialogy.Zpravy)
+                 End Using
              End Sub)
     End Sub
 

@@ -466,7 +466,7 @@ Partial Class KnihaPosty
         '
         'VyrizenoCheckBox
         '
-        Me.VyrizenoCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.PostaBindingSource, "Vyrizeno", True))
+        Me.VyrizenoCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.PostaBindingSource, "Vyrizeno", True))
         Me.VyrizenoCheckBox.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
         Me.VyrizenoCheckBox.Location = New System.Drawing.Point(287, 137)
         Me.VyrizenoCheckBox.Name = "VyrizenoCheckBox"
