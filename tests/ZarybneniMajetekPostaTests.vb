@@ -1,17 +1,18 @@
+' Zarybnění (stocking plan, stocking records, their reports), Majetek (lookups, records, filter, report) and Pošta (post
+' book, its report, the return address on envelopes). As in CiselnikyTests, Vypln, Novy and the answer to the closing
+' question stand in for what Mono's Windows Forms leave out: AddNew stays on the row it was on, Validate() writes no box
+' into its row, and closing a form validates every bound box, which marks its row changed.
 Public Class ZarybneniMajetekPostaTests
 
-    ' Typing into fields one after another as a user does (a value reaches the bound row when the focus leaves its
-    ' field), then back into the first field.
+    ' Values typed into bound boxes and written into their row, as leaving a box or the form's Validate() does.
     Private Shared Sub Vypln(ParamArray pole() As Object)
         For i As Integer = 0 To pole.Length - 1 Step 2
-            CType(pole(i), Control).Focus()
             CType(pole(i), Control).Text = CStr(pole(i + 1))
+            CType(pole(i), Control).DataBindings(0).WriteValue()
         Next
-        CType(pole(0), Control).Focus()
     End Sub
 
-    ' The navigator's Add new. Under Mono the BindingSource stays on the record shown before, so the user goes on to
-    ' the new, last record.
+    ' A new record from the navigator, and on to it (Mono's AddNew stays on the record it was on).
     Private Shared Sub Novy(navigator As BindingNavigator)
         navigator.AddNewItem.PerformClick()
         navigator.MoveLastItem.PerformClick()
@@ -26,17 +27,17 @@ Public Class ZarybneniMajetekPostaTests
                      Dim osoby As New Ryby15.CiselnikMajetkuOsoby()
                      osoby.Show() : Zpracuj()
                      Novy(osoby.CiselnikMajetekOsobyBindingNavigator)
-                     Vypln(osoby.OsobaTextBox, "Jan Novák", osoby.CiselnikMajetekOsobyDataGridView, "")
+                     Vypln(osoby.OsobaTextBox, "Jan Novák")
                      osoby.CiselnikMajetekOsobyBindingNavigatorSaveItem.PerformClick()
                      Dim mista As New Ryby15.CiselnikMajetkuMista()
                      mista.Show() : Zpracuj()
                      Novy(mista.CiselnikMajetekMistaBindingNavigator)
-                     Vypln(mista.MistoTextBox, "Klubovna", mista.CiselnikMajetekMistaDataGridView, "")
+                     Vypln(mista.MistoTextBox, "Klubovna")
                      mista.CiselnikMajetekMistaBindingNavigatorSaveItem.PerformClick()
                      Dim skupiny As New Ryby15.CiselnikMajetekSkupiny()
                      skupiny.Show() : Zpracuj()
                      Novy(skupiny.CiselnikMajetekSkupinyBindingNavigator)
-                     Vypln(skupiny.SkupinaTextBox, "Stroje", skupiny.CiselnikMajetekSkupinyDataGridView, "")
+                     Vypln(skupiny.SkupinaTextBox, "Stroje")
                      skupiny.CiselnikMajetekSkupinyBindingNavigatorSaveItem.PerformClick()
                      Assert.Equal({"Data uložena...", "Data uložena...", "Data uložena..."}, dialogy.Zpravy)
                  End Using
@@ -55,8 +56,7 @@ Public Class ZarybneniMajetekPostaTests
                  Sql(data, "INSERT INTO CiselnikMajetekMista (Misto) VALUES ('Klubovna')")
                  Sql(data, "INSERT INTO CiselnikMajetekSkupiny (Skupina) VALUES ('Stroje')")
                  Sql(data, "INSERT INTO Majetek (Nazev, InventarniCislo, Skupina, Misto, Osoba) VALUES ('Loďka', 'M-002', 'Stroje', 'Klubovna', 'Petr Malý')")
-                 ' Closing the records window under Mono validates every field again, which marks the saved record changed;
-                 ' its question whether to save is answered No.
+                 ' The question on closing (see the top) is answered No.
                  Using dialogy As New Dialogy("OK", "No")
                      Dim filtr As New Ryby15.FiltrMajetku()
                      filtr.Show() : Zpracuj()
