@@ -524,7 +524,7 @@ Partial Public Class ZarybneniDataSet
             Me.columnID.AutoIncrementStep = -1
             Me.columnID.AllowDBNull = false
             Me.columnID.Unique = true
-            Me.columnRyba.MaxLength = 30
+            Me.columnRyba.MaxLength = 50
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _

@@ -482,7 +482,7 @@ Partial Public Class ZarybnovaciPlanDataSet
             Me.columnID.AutoIncrementStep = -1
             Me.columnID.AllowDBNull = false
             Me.columnID.Unique = true
-            Me.columnRyba.MaxLength = 30
+            Me.columnRyba.MaxLength = 50
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
