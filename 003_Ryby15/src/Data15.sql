@@ -827,6 +827,17 @@ CREATE TABLE Nastaveni (Zadne2014 SMALLINT, Invalida2014 SMALLINT, ZTP2014 SMALL
 -- Nastaveni má jediný řádek: formulář Brigádní zátěž ho upravuje (řádek nepřidává) a karty členů čtou jeho první řádek.
 INSERT INTO Nastaveni (Zadne2014, Invalida2014, ZTP2014, Duchodce2014, Sponzor2014, Funkcionar2014, Dite2014, Zena2014, Zadne2015, Invalida2015, ZTP2015, Duchodce2015, Sponzor2015, Funkcionar2015, Dite2015, Zena2015, Zadne2016, Invalida2016, ZTP2016, Duchodce2016, Sponzor2016, Funkcionar2016, Dite2016, Zena2016, Zadne2017, Invalida2017, ZTP2017, Duchodce2017, Sponzor2017, Funkcionar2017, Dite2017, Zena2017, Zadne2018, Invalida2018, ZTP2018, Duchodce2018, Sponzor2018, Funkcionar2018, Dite2018, Zena2018, Zadne2019, Invalida2019, ZTP2019, Duchodce2019, Sponzor2019, Funkcionar2019, Dite2019, Zena2019, Zadne2020, Invalida2020, ZTP2020, Duchodce2020, Sponzor2020, Funkcionar2020, Dite2020, Zena2020, Parametr1, Parametr2, Parametr3, Parametr4, Parametr5, Dorost2014, Dorost2015, Dorost2016, Dorost2017, Dorost2018, Dorost2019, Dorost2020, Osvobozen2014, Osvobozen2015, Osvobozen2016, Osvobozen2017, Osvobozen2018, Osvobozen2019, Osvobozen2020) VALUES (0, 0, 0, 0, 0, 0, 0, 0, 0, 0, 0, 0, 0, 0, 0, 0, 0, 0, 0, 0, 0, 0, 0, 0, 0, 0, 0, 0, 0, 0, 0, 0, 0, 0, 0, 0, 0, 0, 0, 0, 0, 0, 0, 0, 0, 0, 0, 0, 0, 0, 0, 0, 0, 0, 0, 0, 0, 0, 0, 0, 0, 0, 0, 0, 0, 0, 0, 0, 0, 0, 0, 0, 0, 0, 0);
 
+-- Rybářská stráž: číselník členů RS, kontroly RS (po rocích 2014-2020), přestupky
+CREATE TABLE CiselnikRS (ID INTEGER PRIMARY KEY AUTOINCREMENT, CisloRS INT, JmenoRS TEXT, Pusobnost TEXT, PlatiOd SMALLINT, PlatiDo SMALLINT, Poznamka TEXT);
+CREATE TABLE KontrolyRS2014 (ID INTEGER PRIMARY KEY AUTOINCREMENT, CisloRS INT, Datum DATETIME, Revir INT, IDClena INT);
+CREATE TABLE KontrolyRS2015 (ID INTEGER PRIMARY KEY AUTOINCREMENT, CisloRS INT, Datum DATETIME, Revir INT, IDClena INT);
+CREATE TABLE KontrolyRS2016 (ID INTEGER PRIMARY KEY AUTOINCREMENT, CisloRS INT, Datum DATETIME, Revir INT, IDClena INT);
+CREATE TABLE KontrolyRS2017 (ID INTEGER PRIMARY KEY AUTOINCREMENT, CisloRS INT, Datum DATETIME, Revir INT, IDClena INT);
+CREATE TABLE KontrolyRS2018 (ID INTEGER PRIMARY KEY AUTOINCREMENT, CisloRS INT, Datum DATETIME, Revir INT, IDClena INT);
+CREATE TABLE KontrolyRS2019 (ID INTEGER PRIMARY KEY AUTOINCREMENT, CisloRS INT, Datum DATETIME, Revir INT, IDClena INT);
+CREATE TABLE KontrolyRS2020 (ID INTEGER PRIMARY KEY AUTOINCREMENT, CisloRS INT, Datum DATETIME, Revir INT, IDClena INT);
+CREATE TABLE Prestupky (ID INTEGER PRIMARY KEY AUTOINCREMENT, IDClena INT, Osoba TEXT, Datum DATETIME, Hodina TEXT, Místo TEXT, Popis TEXT, SetreniNaMiste TEXT, DatumProjednani TEXT, ReseneiPoProjednani TEXT);
+
 -- Zarybnění, majetek a pošta: zarybňovací plán, záznamy zarybnění, majetek s jeho číselníky, kniha pošty, zpáteční adresa obálek
 CREATE TABLE ZarybnovaciPlan (ID INTEGER PRIMARY KEY AUTOINCREMENT, Rok SMALLINT, Revir INT, Podrevir SMALLINT, Ryba TEXT, Vek SMALLINT, RybaKS INT);
 CREATE TABLE Zarybneni (ID INTEGER PRIMARY KEY AUTOINCREMENT, Rok SMALLINT, Revir INT, Podrevir SMALLINT, Datum DATETIME, Ryba TEXT, Vek SMALLINT, RybaKS INT, RybaKG DOUBLE, RybaCena CURRENCY);
