@@ -88,12 +88,6 @@ Public Class ZarybneniMajetekPostaTests
              End Sub)
     End Sub
 
-    ' The fish list the stocking forms offer (the Úlovky lookup; ZarybnovaciPlan needs at least one fish).
-    Private Shared Sub Ryby(data As String)
-        Sql(data, "CREATE TABLE IF NOT EXISTS CiselnikRybUlovky (ID INTEGER PRIMARY KEY AUTOINCREMENT, KodRyby INT, Ryba TEXT)")
-        Sql(data, "INSERT INTO CiselnikRybUlovky (KodRyby, Ryba) VALUES (0, 'Bez úlovku'), (1, 'Kapr obecný'), (2, 'Štika obecná')")
-    End Sub
-
     ' The report TiskoveSestavy shows: its class, heading texts and rows.
     Private Shared Function Sestava() As CrystalDecisions.CrystalReports.Engine.ReportDocument
         Dim okno As Ryby15.TiskoveSestavy = Ryby15.My.MyProject.Forms.TiskoveSestavy
@@ -108,7 +102,6 @@ Public Class ZarybneniMajetekPostaTests
     Public Sub ZarybnovaciPlanDvaZaznamy()
         NaUI(Sub()
                  Dim data As String = NovaData15()
-                 Ryby(data)
                  Using dialogy As New Dialogy()
                      Ryby15.Module1.CisloSestavy = 901
                      Dim filtr As New Ryby15.FiltrZarybnovaciPlan()
@@ -117,7 +110,7 @@ Public Class ZarybneniMajetekPostaTests
                      Dim plan As Ryby15.ZarybnovaciPlan = Ryby15.My.MyProject.Forms.ZarybnovaciPlan
                      Zpracuj()
                      Assert.Equal("Zarybňovací plán na rok 2014", plan.Text)
-                     For Each zaznam As String() In {New String() {"Kapr obecný", "2", "500"}, New String() {"Štika obecná", "1", "200"}}
+                     For Each zaznam As String() In {New String() {"Kapr", "2", "500"}, New String() {"Štika", "1", "200"}}
                          Novy(plan.ZarybnovaciPlanBindingNavigator)
                          Vypln(plan.RevirTextBox, "411020", plan.PodrevirTextBox, "1", plan.RybaComboBox, zaznam(0), plan.VekComboBox, zaznam(1), plan.RybaKSTextBox, zaznam(2))
                          plan.ZarybnovaciPlanBindingNavigatorSaveItem.PerformClick()
@@ -126,8 +119,8 @@ Public Class ZarybneniMajetekPostaTests
                  End Using
                  Dim radky As DataTable = Tabulka(data, "SELECT Rok, Revir, Podrevir, Ryba, Vek, RybaKS FROM ZarybnovaciPlan ORDER BY RybaKS DESC")
                  Assert.Equal(2, radky.Rows.Count)
-                 Assert.Equal({2014S, 411020, 1S, "Kapr obecný", 2S, 500}, radky.Rows(0).ItemArray)
-                 Assert.Equal({2014S, 411020, 1S, "Štika obecná", 1S, 200}, radky.Rows(1).ItemArray)
+                 Assert.Equal({2014S, 411020, 1S, "Kapr", 2S, 500}, radky.Rows(0).ItemArray)
+                 Assert.Equal({2014S, 411020, 1S, "Štika", 1S, 200}, radky.Rows(1).ItemArray)
              End Sub)
     End Sub
 
@@ -136,7 +129,6 @@ Public Class ZarybneniMajetekPostaTests
     Public Sub ZarybneniZaznam()
         NaUI(Sub()
                  Dim data As String = NovaData15()
-                 Ryby(data)
                  Using dialogy As New Dialogy()
                      Ryby15.Module1.CisloSestavy = 911
                      Dim filtr As New Ryby15.FiltrZarybnovaciPlan()
@@ -146,12 +138,12 @@ Public Class ZarybneniMajetekPostaTests
                      Zpracuj()
                      Assert.Equal("Záznamy zarybnění na rok 2014", zaznamy.Text)
                      Novy(zaznamy.ZarybneniBindingNavigator)
-                     Vypln(zaznamy.RevirTextBox, "411020", zaznamy.PodrevirTextBox, "1", zaznamy.DatumTextBox, "15.4.2014", zaznamy.RybaComboBox, "Kapr obecný",
+                     Vypln(zaznamy.RevirTextBox, "411020", zaznamy.PodrevirTextBox, "1", zaznamy.DatumTextBox, "15.4.2014", zaznamy.RybaComboBox, "Kapr",
                            zaznamy.VekComboBox, "2", zaznamy.RybaKSTextBox, "450", zaznamy.RybaKGTextBox, "180,5", zaznamy.RybaCenaTextBox, "12000")
                      zaznamy.ZarybneniBindingNavigatorSaveItem.PerformClick()
                      Assert.Equal({"Data uložena..."}, dialogy.Zpravy)
                  End Using
-                 Assert.Equal({2014S, 411020, 1S, New Date(2014, 4, 15), "Kapr obecný", 2S, 450, 180.5, 12000D},
+                 Assert.Equal({2014S, 411020, 1S, New Date(2014, 4, 15), "Kapr", 2S, 450, 180.5, 12000D},
                               Tabulka(data, "SELECT Rok, Revir, Podrevir, Datum, Ryba, Vek, RybaKS, RybaKG, RybaCena FROM Zarybneni").Rows(0).ItemArray)
              End Sub)
     End Sub
@@ -162,8 +154,8 @@ Public Class ZarybneniMajetekPostaTests
     Public Sub ZarybneniSestavy()
         NaUI(Sub()
                  Dim data As String = NovaData15()
-                 Sql(data, "INSERT INTO ZarybnovaciPlan (Rok, Revir, Podrevir, Ryba, Vek, RybaKS) VALUES (2014, 411020, 1, 'Kapr obecný', 2, 500), (2014, 411020, 1, 'Štika obecná', 1, 200), (2014, 411021, 0, 'Lín obecný', 1, 80), (2013, 411020, 1, 'Kapr obecný', 2, 999)")
-                 Sql(data, "INSERT INTO Zarybneni (Rok, Revir, Podrevir, Datum, Ryba, Vek, RybaKS, RybaKG, RybaCena) VALUES (2014, 411020, 1, @1, 'Kapr obecný', 2, 450, 180.5, 12000), (2013, 411020, 1, @2, 'Kapr obecný', 2, 300, 100, 8000)", New Date(2014, 4, 15), New Date(2013, 4, 15))
+                 Sql(data, "INSERT INTO ZarybnovaciPlan (Rok, Revir, Podrevir, Ryba, Vek, RybaKS) VALUES (2014, 411020, 1, 'Kapr', 2, 500), (2014, 411020, 1, 'Štika', 1, 200), (2014, 411021, 0, 'Lín', 1, 80), (2013, 411020, 1, 'Kapr', 2, 999)")
+                 Sql(data, "INSERT INTO Zarybneni (Rok, Revir, Podrevir, Datum, Ryba, Vek, RybaKS, RybaKG, RybaCena) VALUES (2014, 411020, 1, @1, 'Kapr', 2, 450, 180.5, 12000), (2013, 411020, 1, @2, 'Kapr', 2, 300, 100, 8000)", New Date(2014, 4, 15), New Date(2013, 4, 15))
                  Using dialogy As New Dialogy()
                      Dim tisk As New Ryby15.FiltrTiskZarybnění()
                      tisk.Show() : Zpracuj()
@@ -174,7 +166,7 @@ Public Class ZarybneniMajetekPostaTests
                      Assert.Equal("Zarybnění v roce 2014", Ryby15.Module1.PopisSestavy)
                      Dim radky As DataTable = nasazeni.DataSource
                      Assert.Equal(1, radky.Rows.Count)
-                     Assert.Equal({"Kapr obecný", 450L}, {radky.Rows(0)("Ryba"), CLng(radky.Rows(0)("RybaKS"))})
+                     Assert.Equal({"Kapr", 450L}, {radky.Rows(0)("Ryba"), CLng(radky.Rows(0)("RybaKS"))})
 
                      Ryby15.Module1.CisloSestavy = 921
                      Dim prehled As New Ryby15.FiltrTiskZarybnovaciPlan()
@@ -185,8 +177,8 @@ Public Class ZarybneniMajetekPostaTests
                      radky = Sestava().DataSource
                      Assert.Equal("Přehled hospodaření - zarybňovací plán a zarybnění v roce 2014, revír 411020", Ryby15.Module1.PopisSestavy)
                      Assert.Equal(2, radky.Rows.Count)
-                     Assert.Equal({"Kapr obecný", 500L, 450L}, {radky.Rows(0)("Ryba"), CLng(radky.Rows(0)("PlanovanoKS")), CLng(radky.Rows(0)("VysazenoKS"))})
-                     Assert.Equal({"Štika obecná", 200L, 0L}, {radky.Rows(1)("Ryba"), CLng(radky.Rows(1)("PlanovanoKS")), CLng(radky.Rows(1)("VysazenoKS"))})
+                     Assert.Equal({"Kapr", 500L, 450L}, {radky.Rows(0)("Ryba"), CLng(radky.Rows(0)("PlanovanoKS")), CLng(radky.Rows(0)("VysazenoKS"))})
+                     Assert.Equal({"Štika", 200L, 0L}, {radky.Rows(1)("Ryba"), CLng(radky.Rows(1)("PlanovanoKS")), CLng(radky.Rows(1)("VysazenoKS"))})
                      Assert.Empty(dialogy.Zpravy)
                  End Using
              End Sub)

@@ -847,3 +847,6 @@ CREATE TABLE CiselnikMajetekMista (ID INTEGER PRIMARY KEY AUTOINCREMENT, Misto T
 CREATE TABLE CiselnikMajetekSkupiny (ID INTEGER PRIMARY KEY AUTOINCREMENT, Skupina TEXT);
 CREATE TABLE Posta (ID INTEGER PRIMARY KEY AUTOINCREMENT, CJNase TEXT, CJVase TEXT, Adresa1 TEXT, Adresa2 TEXT, Adresa3 TEXT, Adresa4 TEXT, PSC TEXT, TerminVyrizeni DATETIME, ArchivCislo TEXT, RokSkartace SMALLINT, Dorucena YESNO, Odeslana YESNO, ZpusobDoruceni TEXT, Doruceno DATETIME, Vyrizeno YESNO, Postovne REAL, Osoba TEXT, Obsah TEXT);
 CREATE TABLE ZpetnaAdresa (ID INTEGER PRIMARY KEY AUTOINCREMENT, Adresa TEXT);
+-- Druhy ryb, které nabízejí formuláře zarybnění (kódy v pořadí druhů výkazu úlovků)
+CREATE TABLE CiselnikRybUlovky (KodRyby SMALLINT, Ryba TEXT);
+INSERT INTO CiselnikRybUlovky (KodRyby, Ryba) VALUES (1, 'Kapr'), (2, 'Lín'), (3, 'Cejn'), (4, 'Tloušť'), (5, 'Okoun'), (6, 'Parma'), (7, 'Ostroretka'), (8, 'Podoustev'), (9, 'Štika'), (10, 'Candát'), (11, 'Sumec'), (12, 'Úhoř'), (13, 'Pstruh obecný'), (14, 'Pstruh duhový'), (15, 'Lipan'), (16, 'Siven'), (17, 'Bolen'), (18, 'Maréna'), (19, 'Hlavatka'), (20, 'Amur'), (21, 'Tolstolobik'), (22, 'Karas'), (23, 'Mník'), (24, 'Jesen'), (25, 'Ostatní');
