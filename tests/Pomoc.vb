@@ -132,7 +132,7 @@ Public Class Dialogy
     End Sub
 
     Private Sub Casovac_Tick(sender As Object, e As EventArgs) Handles Casovac.Tick
-        For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+        For Each f As Form In Application.OpenForms.Cast(Of Form).Reverse().ToList()
             If Not f.Modal OrElse Not f.Visible Then Continue For
             Casovac.Stop()
             Dim typ As String = f.GetType().Name
