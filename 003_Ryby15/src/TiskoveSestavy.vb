@@ -38,7 +38,7 @@ Public Class TiskoveSestavy
         End Select
 
         Select Case CisloSestavy
-            Case 101 To 107 'seznamy členů (FiltrTiskClenu)
+            Case 101 To 108 'seznamy členů (FiltrTiskClenu, VolbaNesplnenychPovinnosti)
                 SQLSestavy = SQLTiskClenu : Nadpis = PopisSestavy
             Case 130, 131, 150, 151, 152, 303 'štítky, průkazy a karta člena (FiltrPrukazu, KartyClenu)
                 SQLSestavy = SQLFiltrPrukazu : Nadpis = PopisFiltruBrigad

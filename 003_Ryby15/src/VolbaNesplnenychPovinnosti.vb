@@ -36,7 +36,7 @@ Public Class VolbaNesplnenychPovinnosti
                 "FROM Cleni, Nastaveni WHERE Cleni.StavClenstvi" & Letopocet & " = 'Člen') AS Povinnosti " +
                 "WHERE Povinnost > Odpracovano OR (Povinnost > 0 AND Odpracovano IS NULL) ORDER BY Prijmeni, Jmeno"
 
-            NadpisSestavy = "Nesplněná brigádní povinnost za rok " & Letopocet
+            PopisSestavy = "Nesplněná brigádní povinnost za rok " & Letopocet
 
         End If
 
@@ -45,12 +45,11 @@ Public Class VolbaNesplnenychPovinnosti
             SQLTiskClenu = "SELECT Legitimace, " + Clen + ", DatumNarozeni, Ulice + ' ' + CP + ', ' + Mesto AS Adresa, Telefon, Email " +
                 "FROM Cleni WHERE StavClenstvi" & Letopocet & " = 'Člen' AND Znamka" & Letopocet & " = False ORDER BY Prijmeni, Jmeno"
 
-            NadpisSestavy = "Nezaplacená členská známka za rok " & Letopocet
+            PopisSestavy = "Nezaplacená členská známka za rok " & Letopocet
 
         End If
 
-        ' The report reads SQLTiskClenu and NadpisSestavy, like the other member lists.
-        PopisSestavy = ""
+        ' The report reads SQLTiskClenu and PopisSestavy, like the other member lists.
         CisloSestavy = 108
 
         Me.Close()
