@@ -5,55 +5,55 @@
 CREATE TABLE Cleni (
   ID INTEGER PRIMARY KEY AUTOINCREMENT,
   Legitimace INT,
-  TitulPred TEXT,
-  TitulZa TEXT,
-  Jmeno TEXT,
-  Prijmeni TEXT,
+  TitulPred TEXT COLLATE NOCASE,
+  TitulZa TEXT COLLATE NOCASE,
+  Jmeno TEXT COLLATE NOCASE,
+  Prijmeni TEXT COLLATE NOCASE,
   DatumNarozeni DATETIME,
-  Skupina2012 TEXT,
-  Skupina2013 TEXT,
-  Skupina2014 TEXT DEFAULT '---',
-  Skupina2015 TEXT DEFAULT '---',
-  Skupina2016 TEXT DEFAULT '---',
-  Skupina2017 TEXT DEFAULT '---',
-  Skupina2018 TEXT DEFAULT '---',
-  Skupina2019 TEXT DEFAULT '---',
-  Skupina2020 TEXT DEFAULT '---',
-  VekovaSkupina2014 TEXT DEFAULT 'Dospělí',
-  VekovaSkupina2015 TEXT DEFAULT 'Dospělí',
-  VekovaSkupina2016 TEXT DEFAULT 'Dospělí',
-  VekovaSkupina2017 TEXT DEFAULT 'Dospělí',
-  VekovaSkupina2018 TEXT DEFAULT 'Dospělí',
-  VekovaSkupina2019 TEXT DEFAULT 'Dospělí',
-  VekovaSkupina2020 TEXT DEFAULT 'Dospělí',
-  StavClenstvi2014 TEXT DEFAULT '---',
-  StavClenstvi2015 TEXT DEFAULT '---',
-  StavClenstvi2016 TEXT DEFAULT '---',
-  StavClenstvi2017 TEXT DEFAULT '---',
-  StavClenstvi2018 TEXT DEFAULT '---',
-  StavClenstvi2019 TEXT DEFAULT '---',
-  StavClenstvi2020 TEXT DEFAULT '---',
+  Skupina2012 TEXT COLLATE NOCASE,
+  Skupina2013 TEXT COLLATE NOCASE,
+  Skupina2014 TEXT COLLATE NOCASE DEFAULT '---',
+  Skupina2015 TEXT COLLATE NOCASE DEFAULT '---',
+  Skupina2016 TEXT COLLATE NOCASE DEFAULT '---',
+  Skupina2017 TEXT COLLATE NOCASE DEFAULT '---',
+  Skupina2018 TEXT COLLATE NOCASE DEFAULT '---',
+  Skupina2019 TEXT COLLATE NOCASE DEFAULT '---',
+  Skupina2020 TEXT COLLATE NOCASE DEFAULT '---',
+  VekovaSkupina2014 TEXT COLLATE NOCASE DEFAULT 'Dospělí',
+  VekovaSkupina2015 TEXT COLLATE NOCASE DEFAULT 'Dospělí',
+  VekovaSkupina2016 TEXT COLLATE NOCASE DEFAULT 'Dospělí',
+  VekovaSkupina2017 TEXT COLLATE NOCASE DEFAULT 'Dospělí',
+  VekovaSkupina2018 TEXT COLLATE NOCASE DEFAULT 'Dospělí',
+  VekovaSkupina2019 TEXT COLLATE NOCASE DEFAULT 'Dospělí',
+  VekovaSkupina2020 TEXT COLLATE NOCASE DEFAULT 'Dospělí',
+  StavClenstvi2014 TEXT COLLATE NOCASE DEFAULT '---',
+  StavClenstvi2015 TEXT COLLATE NOCASE DEFAULT '---',
+  StavClenstvi2016 TEXT COLLATE NOCASE DEFAULT '---',
+  StavClenstvi2017 TEXT COLLATE NOCASE DEFAULT '---',
+  StavClenstvi2018 TEXT COLLATE NOCASE DEFAULT '---',
+  StavClenstvi2019 TEXT COLLATE NOCASE DEFAULT '---',
+  StavClenstvi2020 TEXT COLLATE NOCASE DEFAULT '---',
   ClenOdRoku SMALLINT,
-  BrigadniVyuziti TEXT,
-  BrigadniOmezeni2014 TEXT DEFAULT 'Žádné',
-  BrigadniOmezeni2015 TEXT DEFAULT 'Žádné',
-  BrigadniOmezeni2016 TEXT DEFAULT 'Žádné',
-  BrigadniOmezeni2017 TEXT DEFAULT 'Žádné',
-  BrigadniOmezeni2018 TEXT DEFAULT 'Žádné',
-  BrigadniOmezeni2019 TEXT DEFAULT 'Žádné',
-  BrigadniOmezeni2020 TEXT DEFAULT 'Žádné',
-  Email TEXT,
-  Telefon TEXT,
-  Ulice TEXT,
-  CP TEXT,
-  Mesto TEXT,
+  BrigadniVyuziti TEXT COLLATE NOCASE,
+  BrigadniOmezeni2014 TEXT COLLATE NOCASE DEFAULT 'Žádné',
+  BrigadniOmezeni2015 TEXT COLLATE NOCASE DEFAULT 'Žádné',
+  BrigadniOmezeni2016 TEXT COLLATE NOCASE DEFAULT 'Žádné',
+  BrigadniOmezeni2017 TEXT COLLATE NOCASE DEFAULT 'Žádné',
+  BrigadniOmezeni2018 TEXT COLLATE NOCASE DEFAULT 'Žádné',
+  BrigadniOmezeni2019 TEXT COLLATE NOCASE DEFAULT 'Žádné',
+  BrigadniOmezeni2020 TEXT COLLATE NOCASE DEFAULT 'Žádné',
+  Email TEXT COLLATE NOCASE,
+  Telefon TEXT COLLATE NOCASE,
+  Ulice TEXT COLLATE NOCASE,
+  CP TEXT COLLATE NOCASE,
+  Mesto TEXT COLLATE NOCASE,
   PSC INT,
   PlatceBrigad YESNO DEFAULT 0,
   Zena YESNO DEFAULT 0,
   Znacka YESNO DEFAULT 0,
-  ListekVydal TEXT,
-  ListekCislo TEXT,
-  ListekPlatnost TEXT,
+  ListekVydal TEXT COLLATE NOCASE,
+  ListekCislo TEXT COLLATE NOCASE,
+  ListekPlatnost TEXT COLLATE NOCASE,
   Znamka2014 YESNO DEFAULT 0,
   Znamka2015 YESNO DEFAULT 0,
   Znamka2016 YESNO DEFAULT 0,
@@ -61,77 +61,77 @@ CREATE TABLE Cleni (
   Znamka2018 YESNO DEFAULT 0,
   Znamka2019 YESNO DEFAULT 0,
   Znamka2020 YESNO DEFAULT 0,
-  Upozorneni TEXT
+  Upozorneni TEXT COLLATE NOCASE
 );
 CREATE TABLE Brigady2014 (
   ID INTEGER PRIMARY KEY AUTOINCREMENT,
   IDClena INT,
   Hodiny REAL,
   Datum DATETIME,
-  FormaPlneni TEXT,
-  Misto TEXT,
-  Prace TEXT,
-  Kontroloval TEXT
+  FormaPlneni TEXT COLLATE NOCASE,
+  Misto TEXT COLLATE NOCASE,
+  Prace TEXT COLLATE NOCASE,
+  Kontroloval TEXT COLLATE NOCASE
 );
 CREATE TABLE Brigady2015 (
   ID INTEGER PRIMARY KEY AUTOINCREMENT,
   IDClena INT,
   Hodiny REAL,
   Datum DATETIME,
-  FormaPlneni TEXT,
-  Misto TEXT,
-  Prace TEXT,
-  Kontroloval TEXT
+  FormaPlneni TEXT COLLATE NOCASE,
+  Misto TEXT COLLATE NOCASE,
+  Prace TEXT COLLATE NOCASE,
+  Kontroloval TEXT COLLATE NOCASE
 );
 CREATE TABLE Brigady2016 (
   ID INTEGER PRIMARY KEY AUTOINCREMENT,
   IDClena INT,
   Hodiny REAL,
   Datum DATETIME,
-  FormaPlneni TEXT,
-  Misto TEXT,
-  Prace TEXT,
-  Kontroloval TEXT
+  FormaPlneni TEXT COLLATE NOCASE,
+  Misto TEXT COLLATE NOCASE,
+  Prace TEXT COLLATE NOCASE,
+  Kontroloval TEXT COLLATE NOCASE
 );
 CREATE TABLE Brigady2017 (
   ID INTEGER PRIMARY KEY AUTOINCREMENT,
   IDClena INT,
   Hodiny REAL,
   Datum DATETIME,
-  FormaPlneni TEXT,
-  Misto TEXT,
-  Prace TEXT,
-  Kontroloval TEXT
+  FormaPlneni TEXT COLLATE NOCASE,
+  Misto TEXT COLLATE NOCASE,
+  Prace TEXT COLLATE NOCASE,
+  Kontroloval TEXT COLLATE NOCASE
 );
 CREATE TABLE Brigady2018 (
   ID INTEGER PRIMARY KEY AUTOINCREMENT,
   IDClena INT,
   Hodiny REAL,
   Datum DATETIME,
-  FormaPlneni TEXT,
-  Misto TEXT,
-  Prace TEXT,
-  Kontroloval TEXT
+  FormaPlneni TEXT COLLATE NOCASE,
+  Misto TEXT COLLATE NOCASE,
+  Prace TEXT COLLATE NOCASE,
+  Kontroloval TEXT COLLATE NOCASE
 );
 CREATE TABLE Brigady2019 (
   ID INTEGER PRIMARY KEY AUTOINCREMENT,
   IDClena INT,
   Hodiny REAL,
   Datum DATETIME,
-  FormaPlneni TEXT,
-  Misto TEXT,
-  Prace TEXT,
-  Kontroloval TEXT
+  FormaPlneni TEXT COLLATE NOCASE,
+  Misto TEXT COLLATE NOCASE,
+  Prace TEXT COLLATE NOCASE,
+  Kontroloval TEXT COLLATE NOCASE
 );
 CREATE TABLE Brigady2020 (
   ID INTEGER PRIMARY KEY AUTOINCREMENT,
   IDClena INT,
   Hodiny REAL,
   Datum DATETIME,
-  FormaPlneni TEXT,
-  Misto TEXT,
-  Prace TEXT,
-  Kontroloval TEXT
+  FormaPlneni TEXT COLLATE NOCASE,
+  Misto TEXT COLLATE NOCASE,
+  Prace TEXT COLLATE NOCASE,
+  Kontroloval TEXT COLLATE NOCASE
 );
 CREATE TABLE Platby2014 (
   ID INTEGER PRIMARY KEY AUTOINCREMENT,
@@ -139,10 +139,10 @@ CREATE TABLE Platby2014 (
   CastkaPrijem REAL,
   CastkaVydej REAL,
   Datum DATETIME,
-  PlatilPrevzal TEXT,
+  PlatilPrevzal TEXT COLLATE NOCASE,
   Hotovost YESNO DEFAULT 0,
-  Doklad TEXT,
-  TextPopis TEXT
+  Doklad TEXT COLLATE NOCASE,
+  TextPopis TEXT COLLATE NOCASE
 );
 CREATE TABLE Platby2015 (
   ID INTEGER PRIMARY KEY AUTOINCREMENT,
@@ -150,10 +150,10 @@ CREATE TABLE Platby2015 (
   CastkaPrijem REAL,
   CastkaVydej REAL,
   Datum DATETIME,
-  PlatilPrevzal TEXT,
+  PlatilPrevzal TEXT COLLATE NOCASE,
   Hotovost YESNO DEFAULT 0,
-  Doklad TEXT,
-  TextPopis TEXT
+  Doklad TEXT COLLATE NOCASE,
+  TextPopis TEXT COLLATE NOCASE
 );
 CREATE TABLE Platby2016 (
   ID INTEGER PRIMARY KEY AUTOINCREMENT,
@@ -161,10 +161,10 @@ CREATE TABLE Platby2016 (
   CastkaPrijem REAL,
   CastkaVydej REAL,
   Datum DATETIME,
-  PlatilPrevzal TEXT,
+  PlatilPrevzal TEXT COLLATE NOCASE,
   Hotovost YESNO DEFAULT 0,
-  Doklad TEXT,
-  TextPopis TEXT
+  Doklad TEXT COLLATE NOCASE,
+  TextPopis TEXT COLLATE NOCASE
 );
 CREATE TABLE Platby2017 (
   ID INTEGER PRIMARY KEY AUTOINCREMENT,
@@ -172,10 +172,10 @@ CREATE TABLE Platby2017 (
   CastkaPrijem REAL,
   CastkaVydej REAL,
   Datum DATETIME,
-  PlatilPrevzal TEXT,
+  PlatilPrevzal TEXT COLLATE NOCASE,
   Hotovost YESNO DEFAULT 0,
-  Doklad TEXT,
-  TextPopis TEXT
+  Doklad TEXT COLLATE NOCASE,
+  TextPopis TEXT COLLATE NOCASE
 );
 CREATE TABLE Platby2018 (
   ID INTEGER PRIMARY KEY AUTOINCREMENT,
@@ -183,10 +183,10 @@ CREATE TABLE Platby2018 (
   CastkaPrijem REAL,
   CastkaVydej REAL,
   Datum DATETIME,
-  PlatilPrevzal TEXT,
+  PlatilPrevzal TEXT COLLATE NOCASE,
   Hotovost YESNO DEFAULT 0,
-  Doklad TEXT,
-  TextPopis TEXT
+  Doklad TEXT COLLATE NOCASE,
+  TextPopis TEXT COLLATE NOCASE
 );
 CREATE TABLE Platby2019 (
   ID INTEGER PRIMARY KEY AUTOINCREMENT,
@@ -194,10 +194,10 @@ CREATE TABLE Platby2019 (
   CastkaPrijem REAL,
   CastkaVydej REAL,
   Datum DATETIME,
-  PlatilPrevzal TEXT,
+  PlatilPrevzal TEXT COLLATE NOCASE,
   Hotovost YESNO DEFAULT 0,
-  Doklad TEXT,
-  TextPopis TEXT
+  Doklad TEXT COLLATE NOCASE,
+  TextPopis TEXT COLLATE NOCASE
 );
 CREATE TABLE Platby2020 (
   ID INTEGER PRIMARY KEY AUTOINCREMENT,
@@ -205,50 +205,50 @@ CREATE TABLE Platby2020 (
   CastkaPrijem REAL,
   CastkaVydej REAL,
   Datum DATETIME,
-  PlatilPrevzal TEXT,
+  PlatilPrevzal TEXT COLLATE NOCASE,
   Hotovost YESNO DEFAULT 0,
-  Doklad TEXT,
-  TextPopis TEXT
+  Doklad TEXT COLLATE NOCASE,
+  TextPopis TEXT COLLATE NOCASE
 );
 CREATE TABLE Poznamky (
   ID INTEGER PRIMARY KEY AUTOINCREMENT,
   IDClena INT,
   Datum DATETIME,
-  Poznamka TEXT
+  Poznamka TEXT COLLATE NOCASE
 );
 CREATE TABLE Vyznamenani (
   ID INTEGER PRIMARY KEY AUTOINCREMENT,
   IDClena INT,
   Datum DATETIME,
-  Vyznamenani TEXT,
-  Duvod TEXT
+  Vyznamenani TEXT COLLATE NOCASE,
+  Duvod TEXT COLLATE NOCASE
 );
 CREATE TABLE KarnaOpatreni (
   ID INTEGER PRIMARY KEY AUTOINCREMENT,
   IDClena INT,
   Datum DATETIME,
-  Opatreni TEXT,
-  Odklad TEXT,
+  Opatreni TEXT COLLATE NOCASE,
+  Odklad TEXT COLLATE NOCASE,
   PlatiDo DATETIME,
-  Organ TEXT,
-  Duvod TEXT
+  Organ TEXT COLLATE NOCASE,
+  Duvod TEXT COLLATE NOCASE
 );
 
 -- Povolenky a úlovky (PovolenkyDataSet, UlovkyDataSet, MimoradneUlovkyDataSet a dotazy formulářů)
 CREATE TABLE Povolenky2014 (
     ID INTEGER PRIMARY KEY AUTOINCREMENT,
     IDClena INT,
-    Drzitel TEXT,
-    Kupon TEXT,
+    Drzitel TEXT COLLATE NOCASE,
+    Kupon TEXT COLLATE NOCASE,
     Legitimace INT,
-    Adresa TEXT,
+    Adresa TEXT COLLATE NOCASE,
     DatumNarozeni DATETIME,
     Vraceno YESNO,
-    ListekCislo TEXT,
-    ListekVydal TEXT,
-    ListekPlatnost TEXT,
-    PovolenkuVydal TEXT,
-    ZMO TEXT,
+    ListekCislo TEXT COLLATE NOCASE,
+    ListekVydal TEXT COLLATE NOCASE,
+    ListekPlatnost TEXT COLLATE NOCASE,
+    PovolenkuVydal TEXT COLLATE NOCASE,
+    ZMO TEXT COLLATE NOCASE,
     PlatnostOd DATETIME,
     PlatnostDo DATETIME,
     DatumVydani DATETIME,
@@ -257,17 +257,17 @@ CREATE TABLE Povolenky2014 (
 CREATE TABLE Povolenky2015 (
     ID INTEGER PRIMARY KEY AUTOINCREMENT,
     IDClena INT,
-    Drzitel TEXT,
-    Kupon TEXT,
+    Drzitel TEXT COLLATE NOCASE,
+    Kupon TEXT COLLATE NOCASE,
     Legitimace INT,
-    Adresa TEXT,
+    Adresa TEXT COLLATE NOCASE,
     DatumNarozeni DATETIME,
     Vraceno YESNO,
-    ListekCislo TEXT,
-    ListekVydal TEXT,
-    ListekPlatnost TEXT,
-    PovolenkuVydal TEXT,
-    ZMO TEXT,
+    ListekCislo TEXT COLLATE NOCASE,
+    ListekVydal TEXT COLLATE NOCASE,
+    ListekPlatnost TEXT COLLATE NOCASE,
+    PovolenkuVydal TEXT COLLATE NOCASE,
+    ZMO TEXT COLLATE NOCASE,
     PlatnostOd DATETIME,
     PlatnostDo DATETIME,
     DatumVydani DATETIME,
@@ -276,17 +276,17 @@ CREATE TABLE Povolenky2015 (
 CREATE TABLE Povolenky2016 (
     ID INTEGER PRIMARY KEY AUTOINCREMENT,
     IDClena INT,
-    Drzitel TEXT,
-    Kupon TEXT,
+    Drzitel TEXT COLLATE NOCASE,
+    Kupon TEXT COLLATE NOCASE,
     Legitimace INT,
-    Adresa TEXT,
+    Adresa TEXT COLLATE NOCASE,
     DatumNarozeni DATETIME,
     Vraceno YESNO,
-    ListekCislo TEXT,
-    ListekVydal TEXT,
-    ListekPlatnost TEXT,
-    PovolenkuVydal TEXT,
-    ZMO TEXT,
+    ListekCislo TEXT COLLATE NOCASE,
+    ListekVydal TEXT COLLATE NOCASE,
+    ListekPlatnost TEXT COLLATE NOCASE,
+    PovolenkuVydal TEXT COLLATE NOCASE,
+    ZMO TEXT COLLATE NOCASE,
     PlatnostOd DATETIME,
     PlatnostDo DATETIME,
     DatumVydani DATETIME,
@@ -295,17 +295,17 @@ CREATE TABLE Povolenky2016 (
 CREATE TABLE Povolenky2017 (
     ID INTEGER PRIMARY KEY AUTOINCREMENT,
     IDClena INT,
-    Drzitel TEXT,
-    Kupon TEXT,
+    Drzitel TEXT COLLATE NOCASE,
+    Kupon TEXT COLLATE NOCASE,
     Legitimace INT,
-    Adresa TEXT,
+    Adresa TEXT COLLATE NOCASE,
     DatumNarozeni DATETIME,
     Vraceno YESNO,
-    ListekCislo TEXT,
-    ListekVydal TEXT,
-    ListekPlatnost TEXT,
-    PovolenkuVydal TEXT,
-    ZMO TEXT,
+    ListekCislo TEXT COLLATE NOCASE,
+    ListekVydal TEXT COLLATE NOCASE,
+    ListekPlatnost TEXT COLLATE NOCASE,
+    PovolenkuVydal TEXT COLLATE NOCASE,
+    ZMO TEXT COLLATE NOCASE,
     PlatnostOd DATETIME,
     PlatnostDo DATETIME,
     DatumVydani DATETIME,
@@ -314,17 +314,17 @@ CREATE TABLE Povolenky2017 (
 CREATE TABLE Povolenky2018 (
     ID INTEGER PRIMARY KEY AUTOINCREMENT,
     IDClena INT,
-    Drzitel TEXT,
-    Kupon TEXT,
+    Drzitel TEXT COLLATE NOCASE,
+    Kupon TEXT COLLATE NOCASE,
     Legitimace INT,
-    Adresa TEXT,
+    Adresa TEXT COLLATE NOCASE,
     DatumNarozeni DATETIME,
     Vraceno YESNO,
-    ListekCislo TEXT,
-    ListekVydal TEXT,
-    ListekPlatnost TEXT,
-    PovolenkuVydal TEXT,
-    ZMO TEXT,
+    ListekCislo TEXT COLLATE NOCASE,
+    ListekVydal TEXT COLLATE NOCASE,
+    ListekPlatnost TEXT COLLATE NOCASE,
+    PovolenkuVydal TEXT COLLATE NOCASE,
+    ZMO TEXT COLLATE NOCASE,
     PlatnostOd DATETIME,
     PlatnostDo DATETIME,
     DatumVydani DATETIME,
@@ -333,17 +333,17 @@ CREATE TABLE Povolenky2018 (
 CREATE TABLE Povolenky2019 (
     ID INTEGER PRIMARY KEY AUTOINCREMENT,
     IDClena INT,
-    Drzitel TEXT,
-    Kupon TEXT,
+    Drzitel TEXT COLLATE NOCASE,
+    Kupon TEXT COLLATE NOCASE,
     Legitimace INT,
-    Adresa TEXT,
+    Adresa TEXT COLLATE NOCASE,
     DatumNarozeni DATETIME,
     Vraceno YESNO,
-    ListekCislo TEXT,
-    ListekVydal TEXT,
-    ListekPlatnost TEXT,
-    PovolenkuVydal TEXT,
-    ZMO TEXT,
+    ListekCislo TEXT COLLATE NOCASE,
+    ListekVydal TEXT COLLATE NOCASE,
+    ListekPlatnost TEXT COLLATE NOCASE,
+    PovolenkuVydal TEXT COLLATE NOCASE,
+    ZMO TEXT COLLATE NOCASE,
     PlatnostOd DATETIME,
     PlatnostDo DATETIME,
     DatumVydani DATETIME,
@@ -352,17 +352,17 @@ CREATE TABLE Povolenky2019 (
 CREATE TABLE Povolenky2020 (
     ID INTEGER PRIMARY KEY AUTOINCREMENT,
     IDClena INT,
-    Drzitel TEXT,
-    Kupon TEXT,
+    Drzitel TEXT COLLATE NOCASE,
+    Kupon TEXT COLLATE NOCASE,
     Legitimace INT,
-    Adresa TEXT,
+    Adresa TEXT COLLATE NOCASE,
     DatumNarozeni DATETIME,
     Vraceno YESNO,
-    ListekCislo TEXT,
-    ListekVydal TEXT,
-    ListekPlatnost TEXT,
-    PovolenkuVydal TEXT,
-    ZMO TEXT,
+    ListekCislo TEXT COLLATE NOCASE,
+    ListekVydal TEXT COLLATE NOCASE,
+    ListekPlatnost TEXT COLLATE NOCASE,
+    PovolenkuVydal TEXT COLLATE NOCASE,
+    ZMO TEXT COLLATE NOCASE,
     PlatnostOd DATETIME,
     PlatnostDo DATETIME,
     DatumVydani DATETIME,
@@ -372,7 +372,7 @@ CREATE TABLE Povolenky2020 (
 CREATE TABLE Ulovky2014 (
     ID INTEGER PRIMARY KEY AUTOINCREMENT,
     IDClena INT,
-    Kupon TEXT,
+    Kupon TEXT COLLATE NOCASE,
     Revir INT,
     Podrevir SMALLINT,
     KaprKS INT,
@@ -433,7 +433,7 @@ CREATE TABLE Ulovky2014 (
 CREATE TABLE Ulovky2015 (
     ID INTEGER PRIMARY KEY AUTOINCREMENT,
     IDClena INT,
-    Kupon TEXT,
+    Kupon TEXT COLLATE NOCASE,
     Revir INT,
     Podrevir SMALLINT,
     KaprKS INT,
@@ -494,7 +494,7 @@ CREATE TABLE Ulovky2015 (
 CREATE TABLE Ulovky2016 (
     ID INTEGER PRIMARY KEY AUTOINCREMENT,
     IDClena INT,
-    Kupon TEXT,
+    Kupon TEXT COLLATE NOCASE,
     Revir INT,
     Podrevir SMALLINT,
     KaprKS INT,
@@ -555,7 +555,7 @@ CREATE TABLE Ulovky2016 (
 CREATE TABLE Ulovky2017 (
     ID INTEGER PRIMARY KEY AUTOINCREMENT,
     IDClena INT,
-    Kupon TEXT,
+    Kupon TEXT COLLATE NOCASE,
     Revir INT,
     Podrevir SMALLINT,
     KaprKS INT,
@@ -616,7 +616,7 @@ CREATE TABLE Ulovky2017 (
 CREATE TABLE Ulovky2018 (
     ID INTEGER PRIMARY KEY AUTOINCREMENT,
     IDClena INT,
-    Kupon TEXT,
+    Kupon TEXT COLLATE NOCASE,
     Revir INT,
     Podrevir SMALLINT,
     KaprKS INT,
@@ -677,7 +677,7 @@ CREATE TABLE Ulovky2018 (
 CREATE TABLE Ulovky2019 (
     ID INTEGER PRIMARY KEY AUTOINCREMENT,
     IDClena INT,
-    Kupon TEXT,
+    Kupon TEXT COLLATE NOCASE,
     Revir INT,
     Podrevir SMALLINT,
     KaprKS INT,
@@ -738,7 +738,7 @@ CREATE TABLE Ulovky2019 (
 CREATE TABLE Ulovky2020 (
     ID INTEGER PRIMARY KEY AUTOINCREMENT,
     IDClena INT,
-    Kupon TEXT,
+    Kupon TEXT COLLATE NOCASE,
     Revir INT,
     Podrevir SMALLINT,
     KaprKS INT,
@@ -799,36 +799,36 @@ CREATE TABLE Ulovky2020 (
 CREATE TABLE MimoradneUlovky (
     ID INTEGER PRIMARY KEY AUTOINCREMENT,
     IDClena INT,
-    Ryba TEXT,
+    Ryba TEXT COLLATE NOCASE,
     Hmotnost REAL,
     Delka REAL,
-    Lovec TEXT,
+    Lovec TEXT COLLATE NOCASE,
     Revir INT,
     Datum DATETIME
 );
 CREATE TABLE CiselnikReviru (
     ID INTEGER PRIMARY KEY AUTOINCREMENT,
     Cislo INT,
-    Nazev TEXT,
-    Hospodar TEXT,
+    Nazev TEXT COLLATE NOCASE,
+    Hospodar TEXT COLLATE NOCASE,
     PodrevirCislo SMALLINT,
-    PodrevirNazev TEXT
+    PodrevirNazev TEXT COLLATE NOCASE
 );
 
 -- Číselníky: úřady, skupiny členů, brigády, povolenku vydal, brigádní zátěž a nastavení (Nastaveni), číselník plateb
-CREATE TABLE CiselnikUrady (ID INTEGER PRIMARY KEY AUTOINCREMENT, Urad TEXT);
-CREATE TABLE CiselnikSkupinyClenu (ID INTEGER PRIMARY KEY AUTOINCREMENT, SkupinaClenu TEXT);
-CREATE TABLE CiselnikMistoPrace (ID INTEGER PRIMARY KEY AUTOINCREMENT, MistoPrace TEXT);
-CREATE TABLE CiselnikKontroloval (ID INTEGER PRIMARY KEY AUTOINCREMENT, Kontroloval TEXT);
-CREATE TABLE CiselnikPrace (ID INTEGER PRIMARY KEY AUTOINCREMENT, Prace TEXT);
-CREATE TABLE CiselnikPovolenkuVydal (ID INTEGER PRIMARY KEY AUTOINCREMENT, PovolenkuVydal TEXT);
-CREATE TABLE CiselnikPlatby (ID INTEGER PRIMARY KEY AUTOINCREMENT, TextPopis TEXT, Castka REAL, Pohyb TEXT, PlatnostRok SMALLINT);
-CREATE TABLE Nastaveni (Zadne2014 SMALLINT, Invalida2014 SMALLINT, ZTP2014 SMALLINT, Duchodce2014 SMALLINT, Sponzor2014 SMALLINT, Funkcionar2014 SMALLINT, Dite2014 SMALLINT, Zena2014 SMALLINT, Zadne2015 SMALLINT, Invalida2015 SMALLINT, ZTP2015 SMALLINT, Duchodce2015 SMALLINT, Sponzor2015 SMALLINT, Funkcionar2015 SMALLINT, Dite2015 SMALLINT, Zena2015 SMALLINT, Zadne2016 SMALLINT, Invalida2016 SMALLINT, ZTP2016 SMALLINT, Duchodce2016 SMALLINT, Sponzor2016 SMALLINT, Funkcionar2016 SMALLINT, Dite2016 SMALLINT, Zena2016 SMALLINT, Zadne2017 SMALLINT, Invalida2017 SMALLINT, ZTP2017 SMALLINT, Duchodce2017 SMALLINT, Sponzor2017 SMALLINT, Funkcionar2017 SMALLINT, Dite2017 SMALLINT, Zena2017 SMALLINT, Zadne2018 SMALLINT, Invalida2018 SMALLINT, ZTP2018 SMALLINT, Duchodce2018 SMALLINT, Sponzor2018 SMALLINT, Funkcionar2018 SMALLINT, Dite2018 SMALLINT, Zena2018 SMALLINT, Zadne2019 SMALLINT, Invalida2019 SMALLINT, ZTP2019 SMALLINT, Duchodce2019 SMALLINT, Sponzor2019 SMALLINT, Funkcionar2019 SMALLINT, Dite2019 SMALLINT, Zena2019 SMALLINT, Zadne2020 SMALLINT, Invalida2020 SMALLINT, ZTP2020 SMALLINT, Duchodce2020 SMALLINT, Sponzor2020 SMALLINT, Funkcionar2020 SMALLINT, Dite2020 SMALLINT, Zena2020 SMALLINT, DruhPovolenky TEXT, ID INTEGER PRIMARY KEY AUTOINCREMENT, Parametr1 YESNO, Parametr2 YESNO, Parametr3 YESNO, Parametr4 YESNO, Parametr5 YESNO, Dorost2014 INT, Dorost2015 INT, Dorost2016 INT, Dorost2017 INT, Dorost2018 INT, Dorost2019 INT, Dorost2020 INT, Osvobozen2014 INT, Osvobozen2015 INT, Osvobozen2016 INT, Osvobozen2017 INT, Osvobozen2018 INT, Osvobozen2019 INT, Osvobozen2020 INT);
+CREATE TABLE CiselnikUrady (ID INTEGER PRIMARY KEY AUTOINCREMENT, Urad TEXT COLLATE NOCASE);
+CREATE TABLE CiselnikSkupinyClenu (ID INTEGER PRIMARY KEY AUTOINCREMENT, SkupinaClenu TEXT COLLATE NOCASE);
+CREATE TABLE CiselnikMistoPrace (ID INTEGER PRIMARY KEY AUTOINCREMENT, MistoPrace TEXT COLLATE NOCASE);
+CREATE TABLE CiselnikKontroloval (ID INTEGER PRIMARY KEY AUTOINCREMENT, Kontroloval TEXT COLLATE NOCASE);
+CREATE TABLE CiselnikPrace (ID INTEGER PRIMARY KEY AUTOINCREMENT, Prace TEXT COLLATE NOCASE);
+CREATE TABLE CiselnikPovolenkuVydal (ID INTEGER PRIMARY KEY AUTOINCREMENT, PovolenkuVydal TEXT COLLATE NOCASE);
+CREATE TABLE CiselnikPlatby (ID INTEGER PRIMARY KEY AUTOINCREMENT, TextPopis TEXT COLLATE NOCASE, Castka REAL, Pohyb TEXT COLLATE NOCASE, PlatnostRok SMALLINT);
+CREATE TABLE Nastaveni (Zadne2014 SMALLINT, Invalida2014 SMALLINT, ZTP2014 SMALLINT, Duchodce2014 SMALLINT, Sponzor2014 SMALLINT, Funkcionar2014 SMALLINT, Dite2014 SMALLINT, Zena2014 SMALLINT, Zadne2015 SMALLINT, Invalida2015 SMALLINT, ZTP2015 SMALLINT, Duchodce2015 SMALLINT, Sponzor2015 SMALLINT, Funkcionar2015 SMALLINT, Dite2015 SMALLINT, Zena2015 SMALLINT, Zadne2016 SMALLINT, Invalida2016 SMALLINT, ZTP2016 SMALLINT, Duchodce2016 SMALLINT, Sponzor2016 SMALLINT, Funkcionar2016 SMALLINT, Dite2016 SMALLINT, Zena2016 SMALLINT, Zadne2017 SMALLINT, Invalida2017 SMALLINT, ZTP2017 SMALLINT, Duchodce2017 SMALLINT, Sponzor2017 SMALLINT, Funkcionar2017 SMALLINT, Dite2017 SMALLINT, Zena2017 SMALLINT, Zadne2018 SMALLINT, Invalida2018 SMALLINT, ZTP2018 SMALLINT, Duchodce2018 SMALLINT, Sponzor2018 SMALLINT, Funkcionar2018 SMALLINT, Dite2018 SMALLINT, Zena2018 SMALLINT, Zadne2019 SMALLINT, Invalida2019 SMALLINT, ZTP2019 SMALLINT, Duchodce2019 SMALLINT, Sponzor2019 SMALLINT, Funkcionar2019 SMALLINT, Dite2019 SMALLINT, Zena2019 SMALLINT, Zadne2020 SMALLINT, Invalida2020 SMALLINT, ZTP2020 SMALLINT, Duchodce2020 SMALLINT, Sponzor2020 SMALLINT, Funkcionar2020 SMALLINT, Dite2020 SMALLINT, Zena2020 SMALLINT, DruhPovolenky TEXT COLLATE NOCASE, ID INTEGER PRIMARY KEY AUTOINCREMENT, Parametr1 YESNO, Parametr2 YESNO, Parametr3 YESNO, Parametr4 YESNO, Parametr5 YESNO, Dorost2014 INT, Dorost2015 INT, Dorost2016 INT, Dorost2017 INT, Dorost2018 INT, Dorost2019 INT, Dorost2020 INT, Osvobozen2014 INT, Osvobozen2015 INT, Osvobozen2016 INT, Osvobozen2017 INT, Osvobozen2018 INT, Osvobozen2019 INT, Osvobozen2020 INT);
 -- Nastaveni má jediný řádek: formulář Brigádní zátěž ho upravuje (řádek nepřidává) a karty členů čtou jeho první řádek.
 INSERT INTO Nastaveni (Zadne2014, Invalida2014, ZTP2014, Duchodce2014, Sponzor2014, Funkcionar2014, Dite2014, Zena2014, Zadne2015, Invalida2015, ZTP2015, Duchodce2015, Sponzor2015, Funkcionar2015, Dite2015, Zena2015, Zadne2016, Invalida2016, ZTP2016, Duchodce2016, Sponzor2016, Funkcionar2016, Dite2016, Zena2016, Zadne2017, Invalida2017, ZTP2017, Duchodce2017, Sponzor2017, Funkcionar2017, Dite2017, Zena2017, Zadne2018, Invalida2018, ZTP2018, Duchodce2018, Sponzor2018, Funkcionar2018, Dite2018, Zena2018, Zadne2019, Invalida2019, ZTP2019, Duchodce2019, Sponzor2019, Funkcionar2019, Dite2019, Zena2019, Zadne2020, Invalida2020, ZTP2020, Duchodce2020, Sponzor2020, Funkcionar2020, Dite2020, Zena2020, Parametr1, Parametr2, Parametr3, Parametr4, Parametr5, Dorost2014, Dorost2015, Dorost2016, Dorost2017, Dorost2018, Dorost2019, Dorost2020, Osvobozen2014, Osvobozen2015, Osvobozen2016, Osvobozen2017, Osvobozen2018, Osvobozen2019, Osvobozen2020) VALUES (0, 0, 0, 0, 0, 0, 0, 0, 0, 0, 0, 0, 0, 0, 0, 0, 0, 0, 0, 0, 0, 0, 0, 0, 0, 0, 0, 0, 0, 0, 0, 0, 0, 0, 0, 0, 0, 0, 0, 0, 0, 0, 0, 0, 0, 0, 0, 0, 0, 0, 0, 0, 0, 0, 0, 0, 0, 0, 0, 0, 0, 0, 0, 0, 0, 0, 0, 0, 0, 0, 0, 0, 0, 0, 0);
 
 -- Rybářská stráž: číselník členů RS, kontroly RS (po rocích 2014-2020), přestupky
-CREATE TABLE CiselnikRS (ID INTEGER PRIMARY KEY AUTOINCREMENT, CisloRS INT, JmenoRS TEXT, Pusobnost TEXT, PlatiOd SMALLINT, PlatiDo SMALLINT, Poznamka TEXT);
+CREATE TABLE CiselnikRS (ID INTEGER PRIMARY KEY AUTOINCREMENT, CisloRS INT, JmenoRS TEXT COLLATE NOCASE, Pusobnost TEXT COLLATE NOCASE, PlatiOd SMALLINT, PlatiDo SMALLINT, Poznamka TEXT COLLATE NOCASE);
 CREATE TABLE KontrolyRS2014 (ID INTEGER PRIMARY KEY AUTOINCREMENT, CisloRS INT, Datum DATETIME, Revir INT, IDClena INT);
 CREATE TABLE KontrolyRS2015 (ID INTEGER PRIMARY KEY AUTOINCREMENT, CisloRS INT, Datum DATETIME, Revir INT, IDClena INT);
 CREATE TABLE KontrolyRS2016 (ID INTEGER PRIMARY KEY AUTOINCREMENT, CisloRS INT, Datum DATETIME, Revir INT, IDClena INT);
@@ -836,17 +836,17 @@ CREATE TABLE KontrolyRS2017 (ID INTEGER PRIMARY KEY AUTOINCREMENT, CisloRS INT, 
 CREATE TABLE KontrolyRS2018 (ID INTEGER PRIMARY KEY AUTOINCREMENT, CisloRS INT, Datum DATETIME, Revir INT, IDClena INT);
 CREATE TABLE KontrolyRS2019 (ID INTEGER PRIMARY KEY AUTOINCREMENT, CisloRS INT, Datum DATETIME, Revir INT, IDClena INT);
 CREATE TABLE KontrolyRS2020 (ID INTEGER PRIMARY KEY AUTOINCREMENT, CisloRS INT, Datum DATETIME, Revir INT, IDClena INT);
-CREATE TABLE Prestupky (ID INTEGER PRIMARY KEY AUTOINCREMENT, IDClena INT, Osoba TEXT, Datum DATETIME, Hodina TEXT, Místo TEXT, Popis TEXT, SetreniNaMiste TEXT, DatumProjednani TEXT, ReseneiPoProjednani TEXT);
+CREATE TABLE Prestupky (ID INTEGER PRIMARY KEY AUTOINCREMENT, IDClena INT, Osoba TEXT COLLATE NOCASE, Datum DATETIME, Hodina TEXT COLLATE NOCASE, Místo TEXT COLLATE NOCASE, Popis TEXT COLLATE NOCASE, SetreniNaMiste TEXT COLLATE NOCASE, DatumProjednani TEXT COLLATE NOCASE, ReseneiPoProjednani TEXT COLLATE NOCASE);
 
 -- Zarybnění, majetek a pošta: zarybňovací plán, záznamy zarybnění, majetek s jeho číselníky, kniha pošty, zpáteční adresa obálek
-CREATE TABLE ZarybnovaciPlan (ID INTEGER PRIMARY KEY AUTOINCREMENT, Rok SMALLINT, Revir INT, Podrevir SMALLINT, Ryba TEXT, Vek SMALLINT, RybaKS INT);
-CREATE TABLE Zarybneni (ID INTEGER PRIMARY KEY AUTOINCREMENT, Rok SMALLINT, Revir INT, Podrevir SMALLINT, Datum DATETIME, Ryba TEXT, Vek SMALLINT, RybaKS INT, RybaKG DOUBLE, RybaCena CURRENCY);
-CREATE TABLE Majetek (ID INTEGER PRIMARY KEY AUTOINCREMENT, Nazev TEXT, InventarniCislo TEXT, Skupina TEXT, DatumPorizeni DATETIME, Kusu INT, MernáJednotka TEXT, CenaZaJednotku CURRENCY, Misto TEXT, Osoba TEXT);
-CREATE TABLE CiselnikMajetekOsoby (ID INTEGER PRIMARY KEY AUTOINCREMENT, Osoba TEXT);
-CREATE TABLE CiselnikMajetekMista (ID INTEGER PRIMARY KEY AUTOINCREMENT, Misto TEXT);
-CREATE TABLE CiselnikMajetekSkupiny (ID INTEGER PRIMARY KEY AUTOINCREMENT, Skupina TEXT);
-CREATE TABLE Posta (ID INTEGER PRIMARY KEY AUTOINCREMENT, CJNase TEXT, CJVase TEXT, Adresa1 TEXT, Adresa2 TEXT, Adresa3 TEXT, Adresa4 TEXT, PSC TEXT, TerminVyrizeni DATETIME, ArchivCislo TEXT, RokSkartace SMALLINT, Dorucena YESNO, Odeslana YESNO, ZpusobDoruceni TEXT, Doruceno DATETIME, Vyrizeno YESNO, Postovne REAL, Osoba TEXT, Obsah TEXT);
-CREATE TABLE ZpetnaAdresa (ID INTEGER PRIMARY KEY AUTOINCREMENT, Adresa TEXT);
+CREATE TABLE ZarybnovaciPlan (ID INTEGER PRIMARY KEY AUTOINCREMENT, Rok SMALLINT, Revir INT, Podrevir SMALLINT, Ryba TEXT COLLATE NOCASE, Vek SMALLINT, RybaKS INT);
+CREATE TABLE Zarybneni (ID INTEGER PRIMARY KEY AUTOINCREMENT, Rok SMALLINT, Revir INT, Podrevir SMALLINT, Datum DATETIME, Ryba TEXT COLLATE NOCASE, Vek SMALLINT, RybaKS INT, RybaKG DOUBLE, RybaCena CURRENCY);
+CREATE TABLE Majetek (ID INTEGER PRIMARY KEY AUTOINCREMENT, Nazev TEXT COLLATE NOCASE, InventarniCislo TEXT COLLATE NOCASE, Skupina TEXT COLLATE NOCASE, DatumPorizeni DATETIME, Kusu INT, MernáJednotka TEXT COLLATE NOCASE, CenaZaJednotku CURRENCY, Misto TEXT COLLATE NOCASE, Osoba TEXT COLLATE NOCASE);
+CREATE TABLE CiselnikMajetekOsoby (ID INTEGER PRIMARY KEY AUTOINCREMENT, Osoba TEXT COLLATE NOCASE);
+CREATE TABLE CiselnikMajetekMista (ID INTEGER PRIMARY KEY AUTOINCREMENT, Misto TEXT COLLATE NOCASE);
+CREATE TABLE CiselnikMajetekSkupiny (ID INTEGER PRIMARY KEY AUTOINCREMENT, Skupina TEXT COLLATE NOCASE);
+CREATE TABLE Posta (ID INTEGER PRIMARY KEY AUTOINCREMENT, CJNase TEXT COLLATE NOCASE, CJVase TEXT COLLATE NOCASE, Adresa1 TEXT COLLATE NOCASE, Adresa2 TEXT COLLATE NOCASE, Adresa3 TEXT COLLATE NOCASE, Adresa4 TEXT COLLATE NOCASE, PSC TEXT COLLATE NOCASE, TerminVyrizeni DATETIME, ArchivCislo TEXT COLLATE NOCASE, RokSkartace SMALLINT, Dorucena YESNO, Odeslana YESNO, ZpusobDoruceni TEXT COLLATE NOCASE, Doruceno DATETIME, Vyrizeno YESNO, Postovne REAL, Osoba TEXT COLLATE NOCASE, Obsah TEXT COLLATE NOCASE);
+CREATE TABLE ZpetnaAdresa (ID INTEGER PRIMARY KEY AUTOINCREMENT, Adresa TEXT COLLATE NOCASE);
 -- Druhy ryb, které nabízejí formuláře zarybnění (kódy v pořadí druhů výkazu úlovků)
-CREATE TABLE CiselnikRybUlovky (KodRyby SMALLINT, Ryba TEXT);
+CREATE TABLE CiselnikRybUlovky (KodRyby SMALLINT, Ryba TEXT COLLATE NOCASE);
 INSERT INTO CiselnikRybUlovky (KodRyby, Ryba) VALUES (1, 'Kapr'), (2, 'Lín'), (3, 'Cejn'), (4, 'Tloušť'), (5, 'Okoun'), (6, 'Parma'), (7, 'Ostroretka'), (8, 'Podoustev'), (9, 'Štika'), (10, 'Candát'), (11, 'Sumec'), (12, 'Úhoř'), (13, 'Pstruh obecný'), (14, 'Pstruh duhový'), (15, 'Lipan'), (16, 'Siven'), (17, 'Bolen'), (18, 'Maréna'), (19, 'Hlavatka'), (20, 'Amur'), (21, 'Tolstolobik'), (22, 'Karas'), (23, 'Mník'), (24, 'Jesen'), (25, 'Ostatní');

@@ -4,8 +4,8 @@
 CREATE TABLE KontrolyRS (AutorMO INT, CisloRS INT, DatumKontroly DATETIME, RevirKontroly INT);
 
 -- Export dat do ÚS Ostrava (ExportUSO): data MO za rok, každý řádek s číslem MO; úlovky jako je čte ImportUSOUlovky (KodRyby 0 = docházky, 1-25 druhy)
-CREATE TABLE Ulovky (MO_Porizeni INT, Kupon TEXT, Revir INT, Podrevir SMALLINT, KodRyby SMALLINT, Ryba_KS INT, Ryba_KG DOUBLE, Dochazky INT);
-CREATE TABLE Cleni (MO INT, IDClena INT, Legitimace INT, TitulPred TEXT, Jmeno TEXT, Prijmeni TEXT, TitulZa TEXT, DatumNarozeni DATETIME, VekovaSkupina TEXT);
-CREATE TABLE CleniRS (MO INT, CisloRS INT, JmenoRS TEXT, Pusobnost TEXT, PlatiOd SMALLINT, PlatiDo SMALLINT);
-CREATE TABLE Vyznamenani (MO INT, IDClena INT, Datum DATETIME, Vyznamenani TEXT, Duvod TEXT);
-CREATE TABLE KarnaOpatreni (MO INT, IDClena INT, Datum DATETIME, Opatreni TEXT, Organ TEXT, Odklad TEXT, PlatiDo DATETIME, Duvod TEXT);
+CREATE TABLE Ulovky (MO_Porizeni INT, Kupon TEXT COLLATE NOCASE, Revir INT, Podrevir SMALLINT, KodRyby SMALLINT, Ryba_KS INT, Ryba_KG DOUBLE, Dochazky INT);
+CREATE TABLE Cleni (MO INT, IDClena INT, Legitimace INT, TitulPred TEXT COLLATE NOCASE, Jmeno TEXT COLLATE NOCASE, Prijmeni TEXT COLLATE NOCASE, TitulZa TEXT COLLATE NOCASE, DatumNarozeni DATETIME, VekovaSkupina TEXT COLLATE NOCASE);
+CREATE TABLE CleniRS (MO INT, CisloRS INT, JmenoRS TEXT COLLATE NOCASE, Pusobnost TEXT COLLATE NOCASE, PlatiOd SMALLINT, PlatiDo SMALLINT);
+CREATE TABLE Vyznamenani (MO INT, IDClena INT, Datum DATETIME, Vyznamenani TEXT COLLATE NOCASE, Duvod TEXT COLLATE NOCASE);
+CREATE TABLE KarnaOpatreni (MO INT, IDClena INT, Datum DATETIME, Opatreni TEXT COLLATE NOCASE, Organ TEXT COLLATE NOCASE, Odklad TEXT COLLATE NOCASE, PlatiDo DATETIME, Duvod TEXT COLLATE NOCASE);

@@ -3,6 +3,8 @@
 ' #m/d/yyyy# dates become the stored text form yyyy-MM-dd HH:mm:ss; True/False become 1/0; "text" literals
 ' become 'text'; ? parameters are numbered; + (adds numbers, joins texts) and & (joins, Null as empty) become
 ' JETPLUS and JETCAT; DELETE * FROM loses its *; INSERT INTO t SELECT names the columns it fills.
+' Texts compare as Jet compares them, without regard to case and in the Czech order: the schema's text columns
+' take the collation NOCASE, which these connections redefine so.
 Imports System.Globalization
 Imports System.Text
 Imports System.Text.RegularExpressions
@@ -28,7 +30,7 @@ Namespace Global.System.Data.OleDb
             If Registrovano Then Exit Sub
             Registrovano = True
             For Each typ As Type In {GetType(JetSwitch), GetType(JetPlus), GetType(JetCat), GetType(JetInStr), GetType(JetChr),
-                                     GetType(JetStr), GetType(JetYear), GetType(JetMonth), GetType(JetDay), GetType(JetDateDiff)}
+                                     GetType(JetStr), GetType(JetYear), GetType(JetMonth), GetType(JetDay), GetType(JetDateDiff), GetType(JetText)}
                 SqliteFunction.RegisterFunction(typ)
             Next
         End Sub
@@ -188,6 +190,14 @@ Namespace Global.System.Data.OleDb
         End Function
 
     End Module
+
+    <SqliteFunction(Name:="NOCASE", FuncType:=FunctionType.Collation)>
+    Friend Class JetText
+        Inherits SqliteFunction
+        Public Overrides Function Compare(param1 As String, param2 As String) As Integer
+            Return String.Compare(param1, param2, CultureInfo.GetCultureInfo("cs-CZ"), CompareOptions.IgnoreCase)
+        End Function
+    End Class
 
     <SqliteFunction(Name:="SWITCH", Arguments:=-1, FuncType:=FunctionType.Scalar)>
     Friend Class JetSwitch
