@@ -1,0 +1,87 @@
+Imports Ryby15
+
+Public Class PlatbyTests
+
+    ' A member's payment on his card, its item and amount taken from the 2014 price list.
+    <Fact>
+    Public Sub PlatbaClenaZCeniku()
+        NaUI(Sub()
+                 Dim data As String = NovaData15()
+                 Sql(data, "INSERT INTO CiselnikPlatby (TextPopis, Castka, Pohyb, PlatnostRok) VALUES ('Členský příspěvek', 500, 'Příjem', 2014)")
+                 ClenoveTests.Clen(data, 5, "Jan", "Novák")
+                 Using dialogy As New Dialogy()
+                     dialogy.JinyFormular = ClenoveTests.Ridit(
+                         Sub(f)
+                             If TypeOf f Is PlatbyDetail Then
+                                 Dim okno = CType(f, PlatbyDetail)
+                                 okno.BindingNavigatorAddNewItem.PerformClick()
+                                 ClenoveTests.Napis(okno.DatumTextBox, "3.3.2014")
+                                 okno.Button3.PerformClick()
+                                 okno.Close()
+                             Else
+                                 ' A double-click on the price list's row takes it into the payment.
+                                 Dim cenik = CType(f, PlatbaNacteniCiselnik)
+                                 cenik.CiselnikPlatbyDataGridView.CurrentCell = cenik.CiselnikPlatbyDataGridView.Rows(0).Cells(0)
+                                 cenik.GetType().GetMethod("CiselnikPlatbyDataGridView_CellContentDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(cenik, {cenik.CiselnikPlatbyDataGridView, New DataGridViewCellEventArgs(0, 0)})
+                             End If
+                         End Sub)
+                     Dim karta As KartyClenu = ClenoveTests.Karty()
+                     karta.TabControl1.SelectedTab = karta.TabPage7
+                     karta.Button3.PerformClick()
+                     Assert.Equal({"Byly provedeny změny v datatech. Mám změny uložit?", "Data uložena..."}, dialogy.Zpravy)
+                     Assert.Equal("500,00", karta.LabelPrijem.Text)
+                 End Using
+                 Assert.Equal("5|Členský příspěvek|500|0|03.03.2014 0:00:00", ClenoveTests.Radek(data, "SELECT IDClena, TextPopis, CastkaPrijem, CastkaVydej, Datum FROM Platby2014"))
+             End Sub)
+    End Sub
+
+    ' Záznamy plateb show the payments the filter selects; the closing report (uzávěrka) lists the year's payments.
+    <Fact>
+    Public Sub FiltrPlatebATiskUzaverky()
+        NaUI(Sub()
+                 Dim data As String = NovaData15()
+                 Sql(data, "INSERT INTO CiselnikPlatby (TextPopis, Castka, Pohyb, PlatnostRok) VALUES ('Členský příspěvek', 500, 'Příjem', 2014)")
+                 Sql(data, "INSERT INTO Platby2014 (IDClena, CastkaPrijem, CastkaVydej, Datum, Doklad, TextPopis, Hotovost) VALUES " &
+                     "(5, 500, 0, '2014-03-03 00:00:00', '1', 'Členský příspěvek', 0), (0, 0, 120, '2014-04-01 00:00:00', '2', 'Nákup vlasců', 1)")
+                 Using dialogy As New Dialogy()
+                     Dim filtr As FiltrPlateb = Ryby15.My.MyProject.Forms.FiltrPlateb
+                     filtr.Show() : Zpracuj()
+                     filtr.RadioButtonA2.Checked = True
+                     filtr.Button1.PerformClick()
+                     Dim platby As Platby = Ryby15.My.MyProject.Forms.Platby
+                     Zpracuj()
+                     Assert.Equal(1, platby.Platby2014BindingSource.Count)
+                     Assert.Equal("Členský příspěvek", CType(platby.Platby2014BindingSource.Current, DataRowView)("TextPopis"))
+
+                     Dim tisk As FiltrTiskPlateb = Ryby15.My.MyProject.Forms.FiltrTiskPlateb
+                     tisk.Show() : Zpracuj()
+                     tisk.RadioButtonD2.Checked = True
+                     tisk.Button1.PerformClick()
+                     Dim sestava As TiskoveSestavy = Ryby15.My.MyProject.Forms.TiskoveSestavy
+                     Zpracuj()
+                     Assert.IsType(Of CRUzaverkaPlateb)(sestava.CrystalReportViewer1.ReportSource)
+                     Dim radky As DataGridView = sestava.CrystalReportViewer1.Controls.OfType(Of DataGridView)().Single()
+                     Assert.Equal({"Členský příspěvek", "Nákup vlasců"}, radky.Rows.Cast(Of DataGridViewRow).Select(Function(r) CStr(r.Cells("TextPopis").Value)))
+                     Assert.Equal({"Hotově", "Převodem"}, radky.Rows.Cast(Of DataGridViewRow).Select(Function(r) CStr(r.Cells("ZpusobPlatby").Value)))
+                     Assert.Empty(dialogy.Zpravy)
+                 End Using
+             End Sub)
+    End Sub
+
+    ' Without a price list for the year the card's payments are refused, as the menu's check refuses them.
+    <Fact>
+    Public Sub BezCenikuKartaPlatbyOdmitne()
+        NaUI(Sub()
+                 Dim data As String = NovaData15()
+                 ClenoveTests.Clen(data, 5, "Jan", "Novák")
+                 Sql(data, "INSERT INTO CiselnikPlatby (TextPopis, Castka, Pohyb, PlatnostRok) VALUES ('Členský příspěvek', 500, 'Příjem', 2015)")
+                 Using dialogy As New Dialogy()
+                     Dim karta As KartyClenu = ClenoveTests.Karty()
+                     karta.TabControl1.SelectedTab = karta.TabPage7
+                     karta.Button3.PerformClick()
+                     Assert.Equal({"Nemáte naplněný číselník Platby pro tento rok! Nelze pokračovat...."}, dialogy.Zpravy)
+                 End Using
+             End Sub)
+    End Sub
+
+End Class
