@@ -230,23 +230,73 @@ Public Class ZarybneniMajetekPostaTests
              End Sub)
     End Sub
 
-    ' The return address typed in Zpáteční adresa is kept in ZpetnaAdresa; a second save changes that one row.
+    ' A double click on the first row of a window's grid, as the user chooses a row there.
+    Private Shared Sub DvojklikNaPrvniRadek(okno As Form)
+        Dim mrizka As DataGridView = okno.Controls.Find("PostaDataGridView", True).OfType(Of DataGridView).Single()
+        mrizka.CurrentCell = mrizka.Rows(0).Cells(0)
+        GetType(DataGridView).GetMethod("OnCellContentDoubleClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).
+            Invoke(mrizka, {New DataGridViewCellEventArgs(0, 0)})
+    End Sub
+
+    ' Záznamy pošty: the filter opens the post book, where a new record takes its address from an earlier record
+    ' (Vložit adresu) and its content from the list of contents (Vložit obsah), and is saved in Posta.
     <Fact>
-    Public Sub ZpatecniAdresaSeUlozi()
+    Public Sub KnihaPostyAdresaAObsahZDrivejsiPosty()
         NaUI(Sub()
                  Dim data As String = NovaData15()
+                 Sql(data, "INSERT INTO Posta (Adresa1, Adresa2, PSC, Obsah, Doruceno, Dorucena, Odeslana) VALUES ('Obec Lhota', 'Náves 1', '39701', 'Žádost o dotaci', @1, 1, 0)", New Date(2013, 3, 1))
                  Using dialogy As New Dialogy()
-                     For Each adresa As String In {"MO ČRS Test" & vbCrLf & "Hlavní 1", "MO ČRS Test" & vbCrLf & "Nábřežní 5"}
-                         Dim okno As New Ryby15.ZpatecniAdresa()
-                         okno.Show() : Zpracuj()
-                         okno.TextBox1.Text = adresa
-                         okno.Button1.PerformClick()
+                     dialogy.JinyFormular = AddressOf DvojklikNaPrvniRadek
+                     Dim filtr As New Ryby15.FiltrPosty()
+                     filtr.Show() : Zpracuj()
+                     filtr.Button1.PerformClick()
+                     Dim kniha As Ryby15.KnihaPosty = Ryby15.My.MyProject.Forms.KnihaPosty
+                     Zpracuj()
+                     Novy(kniha.PostaBindingNavigator)
+                     kniha.VložitAdresuToolStripMenuItem.PerformClick()
+                     kniha.VložitObsahToolStripMenuItem.PerformClick()
+                     For Each pole As TextBox In {kniha.Adresa1TextBox, kniha.Adresa2TextBox, kniha.Adresa3TextBox, kniha.Adresa4TextBox, kniha.PSCTextBox, kniha.ObsahTextBox}
+                         pole.DataBindings(0).WriteValue()
                      Next
-                     Dim znovu As New Ryby15.ZpatecniAdresa()
-                     znovu.Show() : Zpracuj()
-                     Assert.Equal("MO ČRS Test" & vbCrLf & "Nábřežní 5", znovu.TextBox1.Text)
+                     Vypln(kniha.DorucenoTextBox, "2.6.2014", kniha.CJNaseTextBox, "12/2014")
+                     kniha.PostaBindingNavigatorSaveItem.PerformClick()
+                     Assert.Equal({"Data uložena..."}, dialogy.Zpravy)
                  End Using
-                 Assert.Equal(1L, Tabulka(data, "SELECT COUNT(*) FROM ZpetnaAdresa").Rows(0)(0))
+                 Assert.Equal({"Obec Lhota", "Náves 1", "39701", "Žádost o dotaci", New Date(2014, 6, 2), "12/2014", True, "Obyčejně"},
+                              Tabulka(data, "SELECT Adresa1, Adresa2, PSC, Obsah, Doruceno, CJNase, Dorucena, ZpusobDoruceni FROM Posta WHERE ID = 2").Rows(0).ItemArray)
+             End Sub)
+    End Sub
+
+    ' Zpáteční adresa saved, then Tisknout adresu on a post record: VolbaObalky offers the saved return address and,
+    ' ticked, the envelope report (2011) shows it above the record's address.
+    <Fact>
+    Public Sub ObalkaZKnihyPostySeZpatecniAdresou()
+        NaUI(Sub()
+                 Dim data As String = NovaData15()
+                 Sql(data, "INSERT INTO Posta (Adresa1, Adresa2, PSC, Doruceno, Dorucena, Odeslana) VALUES ('Obec Lhota', 'Náves 1', '39701', @1, 0, 1)", Today)
+                 Using dialogy As New Dialogy()
+                     Dim zpatecni As New Ryby15.ZpatecniAdresa()
+                     zpatecni.Show() : Zpracuj()
+                     zpatecni.TextBox1.Text = "MO ČRS Test" & vbCrLf & "Hlavní 1"
+                     zpatecni.Button1.PerformClick()
+                     Dim filtr As New Ryby15.FiltrPosty()
+                     filtr.Show() : Zpracuj()
+                     filtr.RadioButton2.Checked = True
+                     filtr.Button1.PerformClick()
+                     Zpracuj()
+                     Ryby15.My.MyProject.Forms.KnihaPosty.TisknoutAdresuToolStripMenuItem.PerformClick()
+                     Dim obalka As Ryby15.VolbaObalky = Ryby15.My.MyProject.Forms.VolbaObalky
+                     Zpracuj()
+                     obalka.CheckBox1.Checked = True
+                     obalka.Button1.PerformClick()
+                     Zpracuj()
+                     Dim prohlizec = Ryby15.My.MyProject.Forms.TiskoveSestavy.CrystalReportViewer1
+                     Assert.Equal(2011, Ryby15.Module1.CisloSestavy)
+                     Assert.Equal("MO ČRS Test" & vbCrLf & "Hlavní 1", prohlizec.Controls.OfType(Of Label).Single().Text)
+                     Assert.Equal("Obec Lhota" & vbCrLf & "Náves 1" & vbCrLf & vbCrLf & vbCrLf & "39701",
+                                  prohlizec.Controls.OfType(Of DataGridView).Single().Rows(0).Cells("AdresaDoruceni").Value)
+                     Assert.Equal({"Data uložena..."}, dialogy.Zpravy)
+                 End Using
              End Sub)
     End Sub
 
