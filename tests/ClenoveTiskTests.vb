@@ -64,6 +64,33 @@ Public Class ClenoveTiskTests
              End Sub)
     End Sub
 
+    ' 07 - Adresy na obálky: VolbaObalky with the return address ticked opens the envelope report (C5, 2013) with the
+    ' selected members' addresses and the return address kept in ZpetnaAdresa.
+    <Fact>
+    Public Sub AdresyNaObalky_SeZpatecniAdresou()
+        NaUI(Sub()
+                 Sql(Data(), "INSERT INTO ZpetnaAdresa (Adresa) VALUES ('MO ČRS Písek')")
+                 Using dialogy As New Dialogy()
+                     Dim filtr = Otevri(Of FiltrTiskClenu)()
+                     filtr.ComboBoxSestava.Text = "07 - Adresy na obálky"
+                     filtr.RadioButtonPohlaviMuzi.Checked = True
+                     filtr.Button1.PerformClick()
+                     Dim obalka As VolbaObalky = Ryby15.My.MyProject.Forms.VolbaObalky
+                     Zpracuj()
+                     Assert.Equal("Jednotlivé adresy členů...", obalka.LabelAdresaDoruceni.Text)
+                     obalka.CheckBox1.Checked = True
+                     obalka.RadioButtonC5.Checked = True
+                     obalka.Button1.PerformClick()
+                     Dim zpatecni As String = Nothing
+                     Assert.Equal({"Petr Malý" & vbCrLf & "Nová 1" & vbCrLf & "Písek" & vbCrLf & "39701", "Ing. Jan Starý" & vbCrLf & "Dlouhá 5" & vbCrLf & "Písek" & vbCrLf & "39701"},
+                                  Sestava("AdresaDoruceni", zpatecni))
+                     Assert.Equal("MO ČRS Písek", zpatecni)
+                     Assert.Equal(2013, Module1.CisloSestavy)
+                     Assert.Empty(dialogy.Zpravy)
+                 End Using
+             End Sub)
+    End Sub
+
     <Fact>
     Public Sub PrukazyAStitky_VyberSkupiny_PrazdnyVyber()
         NaUI(Sub()
