@@ -128,7 +128,30 @@ Public Class StrazTests
                      okno.Close()
                  End Using
                  Assert.Equal("15|12.05.2014 0:00:00|461001", String.Join("|", Tabulka(data, "SELECT CisloRS, Datum, Revir FROM KontrolyRS2014").Rows(0).ItemArray))
-                 Sql(data, "INSERT INTO KontrolyRS2014 (CisloRS, Datum, Revir, IDClena) VALUES (16, '2014-06-03 00:00:00', 461002, 4521)")
+                 ' The second through the bulk entry that saving a catch report ("Uložit") opens, on the permit holder.
+                 Sql(data, "INSERT INTO Povolenky2014 (IDClena, Drzitel, Kupon, Legitimace, Adresa, DatumNarozeni, Vraceno) VALUES (4521, 'Jan Novák', '600001400001', 4521, 'Opava', @1, 0)", #1/1/1980#)
+                 Using dialogy As New Dialogy()
+                     Ryby15.Module1.MenuAkce = "K"
+                     Dim kupon As New KuponPovolenky()
+                     kupon.Show()
+                     kupon.TextBox1.Text = "600001400001"
+                     kupon.Button1.PerformClick()
+                     Zpracuj()
+                     Dim vykaz As NoveUlovky = Application.OpenForms.OfType(Of NoveUlovky)().Single()
+                     vykaz.RevirTextBox.Text = "461002"
+                     vykaz.PodrevirTextBox.Text = "0"
+                     vykaz.DochazkyTextBox.Text = "1"
+                     vykaz.UložitToolStripMenuItem.PerformClick()
+                     Zpracuj()
+                     Dim hromadne As HromadnyZaznamKontrolRS = Application.OpenForms.OfType(Of HromadnyZaznamKontrolRS)().Single()
+                     hromadne.TextBoxDatum1.Text = "0306"
+                     hromadne.TextBoxRevir1.Text = "461002"
+                     hromadne.TextBoxClenRS1.Text = "16"
+                     Assert.Equal({"4521", "03.06.2014", "Opava 2", "Karel Dozor"}, {hromadne.LabelIDClena.Text, hromadne.LabelDatum1.Text, hromadne.LabelRevir1.Text, hromadne.LabelClenRS1.Text})
+                     hromadne.Button1.PerformClick()
+                     Assert.Empty(dialogy.Zpravy)
+                 End Using
+                 Assert.Equal("16|03.06.2014 0:00:00|461002|4521", String.Join("|", Tabulka(data, "SELECT CisloRS, Datum, Revir, IDClena FROM KontrolyRS2014 WHERE CisloRS = 16").Rows(0).ItemArray))
 
                  Using dialogy As New Dialogy()
                      For Each pripad In {New With {.Volba = CType(Sub(f As FiltrKontrolRS) Vyber(f.ComboBoxRevir, "Odra"), Action(Of FiltrKontrolRS)), .RS = 15},
