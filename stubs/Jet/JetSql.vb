@@ -27,7 +27,7 @@ Namespace Global.System.Data.OleDb
         Public Sub RegisterFunctions()
             If Registrovano Then Exit Sub
             Registrovano = True
-            For Each typ As Type In {GetType(JetSwitch), GetType(JetPlus), GetType(JetCat), GetType(JetInStr), GetType(JetChr),
+            For Each typ As Type In {GetType(JetSwitch), GetType(JetPlus), GetType(JetCat), GetType(JetInStr), GetType(JetMid), GetType(JetChr),
                                      GetType(JetStr), GetType(JetYear), GetType(JetMonth), GetType(JetDay), GetType(JetDateDiff)}
                 SqliteFunction.RegisterFunction(typ)
             Next
@@ -233,6 +233,15 @@ Namespace Global.System.Data.OleDb
         Public Overrides Function Invoke(args() As Object) As Object
             If IsDBNull(args(1)) OrElse IsDBNull(args(2)) Then Return DBNull.Value
             Return CLng(InStr(CInt(args(0)), CStr(args(1)), CStr(args(2))))
+        End Function
+    End Class
+
+    <SqliteFunction(Name:="MID", Arguments:=3, FuncType:=FunctionType.Scalar)>
+    Friend Class JetMid
+        Inherits SqliteFunction
+        Public Overrides Function Invoke(args() As Object) As Object
+            If IsDBNull(args(0)) Then Return DBNull.Value
+            Return Mid(CStr(args(0)), CInt(args(1)), CInt(args(2)))
         End Function
     End Class
 
