@@ -327,10 +327,7 @@ Partial Public Class FiltrPovolenek
 
     End Sub
 
-    ''' <summary>
-    ''' This handler has no Handles clause, so it runs only if it is attached with AddHandler.
-    ''' </summary>
-    Private Sub RadioButton3_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub RadioButton3_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton3.CheckedChanged
 
         GroupBoxZaklad1.Enabled = 0
         GroupBoxZaklad2.Enabled = 0
@@ -339,5 +336,82 @@ Partial Public Class FiltrPovolenek
         GroupBoxRozsirene.Enabled = 0
         GroupBoxDrzitel.Enabled = 1
 
+    End Sub
+
+    Private Sub RadioButton1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton1.CheckedChanged
+
+        GroupBoxZaklad1.Enabled = 1
+        GroupBoxZaklad2.Enabled = 1
+        GroupBoxZaklad3.Enabled = 1
+        GroupBoxZaklad4.Enabled = 1
+        GroupBoxRozsirene.Enabled = 0
+        GroupBoxDrzitel.Enabled = 0
+
+    End Sub
+
+    Private Sub FiltrPovolenek_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
+        Me.Text = "Filtr vydaných povolenek - rok " & Letopocet
+
+        'naplnění seznamů Povolenku vydal a Skupina člena z číselníků
+        Dim Pripojeni As New OleDb.OleDbConnection
+        Pripojeni.ConnectionString = "PROVIDER=Microsoft.Jet.OLEDB.4.0;" & "Data Source = " & AdresaDatabaze
+        Dim Tabulka As New DataTable
+        Dim Adapter As New OleDb.OleDbDataAdapter("SELECT PovolenkuVydal FROM CiselnikPovolenkuVydal", Pripojeni)
+        Adapter.Fill(Tabulka)
+        Dim i As Integer
+        For i = 0 To Tabulka.Rows.Count - 1
+            ComboBox1.Items.Add(Tabulka.Rows(i).Item("PovolenkuVydal"))
+        Next
+        If ComboBox1.Items.Count > 0 Then ComboBox1.SelectedIndex = 0
+
+        Tabulka = New DataTable
+        Adapter = New OleDb.OleDbDataAdapter("SELECT SkupinaClenu FROM CiselnikSkupinyClenu", Pripojeni)
+        Adapter.Fill(Tabulka)
+        For i = 0 To Tabulka.Rows.Count - 1
+            ComboBoxSkupina.Items.Add(Tabulka.Rows(i).Item("SkupinaClenu"))
+        Next
+        If ComboBoxSkupina.Items.Count > 0 Then ComboBoxSkupina.SelectedIndex = 0
+        ComboBoxVekovaSkupina.SelectedIndex = 0
+    End Sub
+
+    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
+        Me.Close()
+    End Sub
+
+    ''' <summary>
+    ''' The button above each column of the detailed filter (A to E, one digit of the coupon) ticks
+    ''' the whole column, or clears it when every box in it is already ticked.
+    ''' </summary>
+    Private Sub OznacSloupec(ByVal Sloupec As String)
+        Dim Zatrhnout As Boolean = False
+        Dim Prvek As Control
+        For Each Prvek In GroupBoxRozsirene.Controls
+            If TypeOf Prvek Is CheckBox AndAlso Prvek.Name.StartsWith("CheckBox" & Sloupec) Then
+                If Not CType(Prvek, CheckBox).Checked Then Zatrhnout = True
+            End If
+        Next
+        For Each Prvek In GroupBoxRozsirene.Controls
+            If TypeOf Prvek Is CheckBox AndAlso Prvek.Name.StartsWith("CheckBox" & Sloupec) Then CType(Prvek, CheckBox).Checked = Zatrhnout
+        Next
+    End Sub
+
+    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
+        OznacSloupec("A")
+    End Sub
+
+    Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
+        OznacSloupec("B")
+    End Sub
+
+    Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
+        OznacSloupec("C")
+    End Sub
+
+    Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click
+        OznacSloupec("D")
+    End Sub
+
+    Private Sub Button7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button7.Click
+        OznacSloupec("E")
     End Sub
 End Class

@@ -549,7 +549,7 @@ Partial Class PovolenkyVydane
         '
         'HostCheckBox
         '
-        Me.HostCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.Povolenky2014BindingSource, "Host", True))
+        Me.HostCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Povolenky2014BindingSource, "Host", True))
         Me.HostCheckBox.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
         Me.HostCheckBox.Location = New System.Drawing.Point(565, 19)
         Me.HostCheckBox.Name = "HostCheckBox"
@@ -579,7 +579,7 @@ Partial Class PovolenkyVydane
         '
         'VracenoCheckBox
         '
-        Me.VracenoCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.Povolenky2014BindingSource, "Vraceno", True))
+        Me.VracenoCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Povolenky2014BindingSource, "Vraceno", True))
         Me.VracenoCheckBox.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
         Me.VracenoCheckBox.Location = New System.Drawing.Point(291, 22)
         Me.VracenoCheckBox.Name = "VracenoCheckBox"
