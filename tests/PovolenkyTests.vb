@@ -99,4 +99,61 @@ Public Class PovolenkyTests
              End Sub)
     End Sub
 
+    ' One print setting of a form: a field's X box set and saved, the table read, the form opened again.
+    Private Shared Sub Posun(Of T As {Form, New})(data As String, pole As String, nazevTabulky As String, sloupec As String, hodnota As String, dialogy As Dialogy)
+        Dim okno As New T()
+        okno.Show()
+        Zpracuj()
+        okno.Controls(pole).Text = hodnota
+        CType(okno.Controls("Button1"), Button).PerformClick()
+        okno.Close()
+        Assert.Equal(CLng(hodnota), CLng(Tabulka(data, "SELECT " & sloupec & " FROM " & nazevTabulky).Rows(0)(0)))
+        okno = New T()
+        okno.Show()
+        Zpracuj()
+        Assert.Equal(hodnota, okno.Controls(pole).Text)
+        okno.Close()
+    End Sub
+
+    <Fact>
+    Public Sub NastaveniPotiskuUloziPosunyKolonek()
+        NaUI(Sub()
+                 Dim data As String = NovaData15()
+                 Using dialogy As New Dialogy()
+                     Posun(Of Ryby15.NastaveniPotiskuPovolenkyMRS)(data, "TxtDrzitel_Y", "TiskPovolenkyMRS", "DrzitelY", "3150", dialogy)
+                     Posun(Of Ryby15.NastaveniPotiskuPovolenkyCRS)(data, "TxtVydal_X", "TiskPovolenkyCRS", "VydalX", "11500", dialogy)
+                     Posun(Of Ryby15.NastaveniPotiskuPrukazkyCRS)(data, "TxtMestoPSC_Y", "TiskPrukazuCRS", "MestoPSCY", "2700", dialogy)
+                     Posun(Of Ryby15.NastaveniPotiskuNalepkyPrukazkyCRS)(data, "TxtSkupinaClenu_X", "TiskNalepkyPrukazuCRS", "SkupinaClenuX", "0", dialogy)
+                     Assert.Equal({"Uloženo!", "Uloženo!", "Uloženo!", "Uloženo!"}, dialogy.Zpravy)
+                 End Using
+             End Sub)
+    End Sub
+
+    ' A position past a field's limit, or not a number, is refused with the field's name and nothing is saved.
+    <Fact>
+    Public Sub NastaveniPotiskuOdmitnePosunMimoRozsah()
+        NaUI(Sub()
+                 Dim data As String = NovaData15()
+                 Using dialogy As New Dialogy()
+                     Dim mrs As New Ryby15.NastaveniPotiskuPovolenkyMRS()
+                     mrs.Show()
+                     Zpracuj()
+                     mrs.TxtDrzitel_X.Text = "100"
+                     mrs.TxtAdresa2_Y.Text = "3301"
+                     mrs.Button1.PerformClick()
+                     Dim nalepka As New Ryby15.NastaveniPotiskuNalepkyPrukazkyCRS()
+                     nalepka.Show()
+                     Zpracuj()
+                     nalepka.TxtJmeno_X.Text = "100"
+                     nalepka.TxtUliceCP_Y.Text = "12a"
+                     nalepka.Button1.PerformClick()
+                     nalepka.TxtUliceCP_Y.Text = "4701"
+                     nalepka.Button1.PerformClick()
+                     Assert.Equal({"Nepovolený rozsah posunu (Adresa 2. řádek)!", "Nepovolený rozsah posunu (Ulice a č.p.)!", "Nepovolený rozsah posunu (Ulice a č.p.)!"}, dialogy.Zpravy)
+                     Assert.Equal(1000L, CLng(Tabulka(data, "SELECT DrzitelX FROM TiskPovolenkyMRS").Rows(0)(0)))
+                     Assert.Equal(200L, CLng(Tabulka(data, "SELECT JmenoX FROM TiskNalepkyPrukazuCRS").Rows(0)(0)))
+                 End Using
+             End Sub)
+    End Sub
+
 End Class
