@@ -156,4 +156,22 @@ Public Class PovolenkyTests
              End Sub)
     End Sub
 
+    <Fact>
+    Public Sub CislaKuponuJakoCarovyKod()
+        NaUI(Sub()
+                 TriPovolenky()
+                 Dim okno As New Ryby15.CarovyKodPovolenky()
+                 okno.Show()
+                 Zpracuj()
+                 Dim radky = okno.DataGridView1.Rows.Cast(Of DataGridViewRow).ToList()
+                 Assert.Equal({"111111400001", "112111400003", "113111400002"}, radky.Select(Function(r) CStr(r.Cells("Kupon").Value)))
+                 Assert.Equal("Karel Host", radky(1).Cells("Drzitel").Value)
+                 For Each r As DataGridViewRow In radky
+                     Dim kod = New ZXing.BarcodeReader().Decode(CType(r.Cells("CarovyKod").Value, System.Drawing.Bitmap))
+                     Assert.Equal(ZXing.BarcodeFormat.CODE_128, kod.BarcodeFormat)
+                     Assert.Equal(r.Cells("Kupon").Value, kod.Text)
+                 Next
+             End Sub)
+    End Sub
+
 End Class
