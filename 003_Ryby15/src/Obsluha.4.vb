@@ -115,6 +115,7 @@ Partial Public Class Obsluha
             End Try
             If PomocnyDatum1 < PomocnyDatum2 Then
                 MsgBox("Nelze vydat povolenku k lovu ryb na státní rybářský lístek s prošlou dobou platnosti!")
+                Exit Sub
             End If
         End If
 
@@ -732,40 +733,39 @@ Partial Public Class Obsluha
         End If
 
 
-        Dim AdapterPlatby2016 As OleDbDataAdapter
+        If Trim(ComboBoxText1.Text) <> "---" Then
+            Dim AdapterPlatby2016 As OleDbDataAdapter
 
-        ' The first payment row is inserted without testing ComboBoxText1. The later rows are
-        ' inserted only when their combo text is not "---".
-        AdapterPlatby2016 = New OleDbDataAdapter("SELECT * FROM Platby" & CStr(Letopocet), ConnectionZpracovaneKupony)
-        Dim CookieDatasetPlatby2016 As New DataSet
-        AdapterPlatby2016.Fill(CookieDatasetPlatby2016, "Platby" & CStr(Letopocet)) 'načtení dat z datasetu
+            AdapterPlatby2016 = New OleDbDataAdapter("SELECT * FROM Platby" & CStr(Letopocet), ConnectionZpracovaneKupony)
+            Dim CookieDatasetPlatby2016 As New DataSet
+            AdapterPlatby2016.Fill(CookieDatasetPlatby2016, "Platby" & CStr(Letopocet)) 'načtení dat z datasetu
 
-        Dim VlozViewPlatby2016 As OleDbCommandBuilder = New OleDbCommandBuilder(AdapterPlatby2016)
+            Dim VlozViewPlatby2016 As OleDbCommandBuilder = New OleDbCommandBuilder(AdapterPlatby2016)
 
 
-        Dim RadekPlatby2016 As DataRow = CookieDatasetPlatby2016.Tables("Platby" & CStr(Letopocet)).NewRow()
-        RadekPlatby2016.Item("IDClena") = LabelLegitimace.Text
-        RadekPlatby2016.Item("TextPopis") = ComboBoxText1.Text
-        RadekPlatby2016.Item("CastkaPrijem") = CSng(TextBoxPrijem1.Text)
-        RadekPlatby2016.Item("CastkaVydej") = CSng(TextBoxVydej1.Text)
-        RadekPlatby2016.Item("Datum") = CDate(TextBoxDatum.Text)
-        ' PlatilPrevzal keeps at most 49 characters of "card number, name". Example: "123, " plus
-        ' a 50-character name is 55 characters and is cut to the first 49.
-        RadekPlatby2016.Item("PlatilPrevzal") = Mid(LabelLegitimace.Text + ", " + LabelClen.Text, 1, 49)
-        ' Hotovost stores the cash tick box as True, and False for a bank payment.
-        If CheckBox1.Checked = True Then
-            RadekPlatby2016.Item("Hotovost") = True
-        Else
-            RadekPlatby2016.Item("Hotovost") = False
+            Dim RadekPlatby2016 As DataRow = CookieDatasetPlatby2016.Tables("Platby" & CStr(Letopocet)).NewRow()
+            RadekPlatby2016.Item("IDClena") = LabelLegitimace.Text
+            RadekPlatby2016.Item("TextPopis") = ComboBoxText1.Text
+            RadekPlatby2016.Item("CastkaPrijem") = CSng(TextBoxPrijem1.Text)
+            RadekPlatby2016.Item("CastkaVydej") = CSng(TextBoxVydej1.Text)
+            RadekPlatby2016.Item("Datum") = CDate(TextBoxDatum.Text)
+            ' PlatilPrevzal keeps at most 49 characters of "card number, name". Example: "123, " plus
+            ' a 50-character name is 55 characters and is cut to the first 49.
+            RadekPlatby2016.Item("PlatilPrevzal") = Mid(LabelLegitimace.Text + ", " + LabelClen.Text, 1, 49)
+            ' Hotovost stores the cash tick box as True, and False for a bank payment.
+            If CheckBox1.Checked = True Then
+                RadekPlatby2016.Item("Hotovost") = True
+            Else
+                RadekPlatby2016.Item("Hotovost") = False
+            End If
+            RadekPlatby2016.Item("Doklad") = TextBoxDoklad.Text
+            CookieDatasetPlatby2016.Tables("Platby" & CStr(Letopocet)).Rows.Add(RadekPlatby2016)
+            Try
+                AdapterPlatby2016.Update(CookieDatasetPlatby2016, "Platby" & CStr(Letopocet))
+            Catch ex As Exception
+                MsgBox("Nepodařilo se uložit záznam platby z prvního řádku!" + Chr(13) + ex.ToString)
+            End Try
         End If
-        RadekPlatby2016.Item("Doklad") = TextBoxDoklad.Text
-        CookieDatasetPlatby2016.Tables("Platby" & CStr(Letopocet)).Rows.Add(RadekPlatby2016)
-        Try
-            AdapterPlatby2016.Update(CookieDatasetPlatby2016, "Platby" & CStr(Letopocet))
-        Catch ex As Exception
-            MsgBox("Nepodařilo se uložit záznam platby z prvního řádku!" + Chr(13) + ex.ToString)
-        End Try
-
 
         If Trim(ComboBoxText2.Text) <> "---" Then
             Dim AdapterPlatby2017 As OleDbDataAdapter
@@ -842,7 +842,7 @@ Partial Public Class Obsluha
             RadekPlatby2019.Item("Datum") = CDate(TextBoxDatum.Text)
             RadekPlatby2019.Item("PlatilPrevzal") = Mid(LabelLegitimace.Text + ", " + LabelClen.Text, 1, 49)
             RadekPlatby2019.Item("Doklad") = TextBoxDoklad.Text
-            If CheckBox1.Checked = True Then
+            If CheckBox4.Checked = True Then
                 RadekPlatby2019.Item("Hotovost") = True
             Else
                 RadekPlatby2019.Item("Hotovost") = False
@@ -901,7 +901,7 @@ Partial Public Class Obsluha
             RadekPlatby2021.Item("CastkaVydej") = CSng(TextBoxVydej6.Text)
             RadekPlatby2021.Item("Datum") = CDate(TextBoxDatum.Text)
             RadekPlatby2021.Item("PlatilPrevzal") = Mid(LabelLegitimace.Text + ", " + LabelClen.Text, 1, 49)
-            If CheckBox1.Checked = True Then
+            If CheckBox6.Checked = True Then
                 RadekPlatby2021.Item("Hotovost") = True
             Else
                 RadekPlatby2021.Item("Hotovost") = False

@@ -20,7 +20,7 @@ Partial Class VydejHostovskePovolenky
     ''' Fills the issuer list and the price list for the year Letopocet from the database at
     ''' AdresaDatabaze.
     ''' </summary>
-    Private Sub VydejHostovskePovolenky_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub VydejHostovskePovolenky_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.Text = "Výdej povolenek a evidence plateb hosta na rok " & Letopocet
         Dim i As Long
         'deklarace připojení a 2 datových adaptérů k databázi
