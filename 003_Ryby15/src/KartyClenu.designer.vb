@@ -521,6 +521,7 @@ Partial Class KartyClenu
         Me.CleniBindingNavigator.AddNewItem = Nothing
         Me.CleniBindingNavigator.BindingSource = Me.CleniBindingSource
         Me.CleniBindingNavigator.CountItem = Me.BindingNavigatorCountItem
+        Me.CleniBindingNavigator.CountItemFormat = "z {0}"
         Me.CleniBindingNavigator.DeleteItem = Nothing
         Me.CleniBindingNavigator.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.BindingNavigatorMoveFirstItem, Me.BindingNavigatorMovePreviousItem, Me.BindingNavigatorSeparator, Me.BindingNavigatorPositionItem, Me.BindingNavigatorCountItem, Me.BindingNavigatorSeparator1, Me.BindingNavigatorMoveNextItem, Me.BindingNavigatorMoveLastItem, Me.BindingNavigatorSeparator2, Me.BindingNavigatorAddNewItem, Me.BindingNavigatorDeleteItem, Me.CleniBindingNavigatorSaveItem})
         Me.CleniBindingNavigator.Location = New System.Drawing.Point(0, 24)

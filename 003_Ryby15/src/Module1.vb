@@ -124,22 +124,23 @@ Module Module1
             Dim Sumare As Control = Karta.Controls.Find("lblNevraceneSumare" & Rok, True)(0)
             Dim Ulovky As Control = Karta.Controls.Find("lblUlovky" & Rok, True)(0)
             Try
-                Brigady.Text = Format(Soucet(Spojeni, "SELECT SUM(Hodiny) FROM Brigady" & Rok & " WHERE IDClena = ?"), "0.00")
-                Sumare.Text = Soucet(Spojeni, "SELECT COUNT(*) FROM Povolenky" & Rok & " WHERE IDClena = ? AND Vraceno = False")
-                Ulovky.Text = Soucet(Spojeni, "SELECT SUM(CelkemKS) FROM Ulovky" & Rok & " WHERE IDClena = ?") & " / " & Format(Soucet(Spojeni, "SELECT SUM(CelkemKG) FROM Ulovky" & Rok & " WHERE IDClena = ?"), "0.0")
+                Brigady.Text = Format(Soucty(Spojeni, "SELECT SUM(Hodiny) FROM Brigady" & Rok & " WHERE IDClena = ?")(0), "0.00")
+                Sumare.Text = Soucty(Spojeni, "SELECT COUNT(*) FROM Povolenky" & Rok & " WHERE IDClena = ? AND Vraceno = False")(0)
+                Dim KsKg() As Object = Soucty(Spojeni, "SELECT SUM(CelkemKS), SUM(CelkemKG) FROM Ulovky" & Rok & " WHERE IDClena = ?")
+                Ulovky.Text = KsKg(0) & " / " & Format(KsKg(1), "0.0")
             Catch ex As Exception
                 Brigady.Text = "" : Sumare.Text = "" : Ulovky.Text = ""
             End Try
         Next
     End Sub
 
-    Private Function Soucet(Spojeni As OleDb.OleDbConnection, Dotaz As String) As Double
+    ' Hodnoty jediného řádku součtového dotazu na člena HledanaLegitimace, prázdný součet jako 0.
+    Private Function Soucty(Spojeni As OleDb.OleDbConnection, Dotaz As String) As Object()
         Dim Adapter As New OleDb.OleDbDataAdapter(Dotaz, Spojeni)
         Adapter.SelectCommand.Parameters.Add("IDClena", OleDb.OleDbType.Integer).Value = HledanaLegitimace
         Dim Tabulka As New DataTable
         Adapter.Fill(Tabulka)
-        If IsDBNull(Tabulka.Rows(0)(0)) Then Return 0
-        Return Tabulka.Rows(0)(0)
+        Return Tabulka.Rows(0).ItemArray.Select(Function(Hodnota) If(IsDBNull(Hodnota), 0, Hodnota)).ToArray()
     End Function
 
     ' Při vypnutém sčítání (Parametr1 v Nastaveni) zůstanou součty na kartě člena prázdné
