@@ -125,6 +125,10 @@ Public Class ClenoveTests
                                      Dim okno = CType(f, UlovkyDetail)
                                      Napis(okno.KaprKSTextBox, "2")
                                      Napis(okno.KaprKGTextBox, "3,5")
+                                     ' A click on the total counts the totals again; they reach the row as .NET's EndEdit reads them.
+                                     GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(okno.CelkemKSLabel1, {EventArgs.Empty})
+                                     okno.CelkemKSLabel1.DataBindings(0).WriteValue()
+                                     okno.CelkemKGLabel1.DataBindings(0).WriteValue()
                                      okno.Ulovky2014BindingNavigatorSaveItem.PerformClick()
                                  Case TypeOf f Is PoznamkyDetail
                                      Dim okno = CType(f, PoznamkyDetail)
@@ -142,7 +146,7 @@ Public Class ClenoveTests
                                      Napis(okno.DatumTextBox, "3.7.2014")
                                      Napis(okno.OpatreniTextBox, "Důtka")
                              End Select
-                             ' A new record is saved on closing (Yes); the catch, saved with its button, again (Yes).
+                             ' A new record is saved on closing (Yes).
                              f.Close()
                          End Sub)
                      Dim karta As KartyClenu = Karty()

@@ -17,6 +17,10 @@ Public Class PlatbyTests
                                  okno.BindingNavigatorAddNewItem.PerformClick()
                                  ClenoveTests.Napis(okno.DatumTextBox, "3.3.2014")
                                  okno.Button3.PerformClick()
+                                 ' The values taken from the price list reach the row as .NET's EndEdit reads them.
+                                 For Each pole As Control In {okno.TextPopisLabel1, okno.CastkaPrijemTextBox, okno.CastkaVydejTextBox}
+                                     pole.DataBindings(0).WriteValue()
+                                 Next
                                  okno.Close()
                              Else
                                  ' A double-click on the price list's row takes it into the payment.

@@ -41,10 +41,6 @@ Public Class PlatbaNacteniCiselnik
             PlatbyDetail.CastkaPrijemTextBox.Text = 0
             PlatbyDetail.CastkaVydejTextBox.Text = CiselnikPlatbyDataGridView.Rows(CiselnikPlatbyDataGridView.CurrentRow.Index).Cells(1).Value()
         End If
-        ' Převzaté hodnoty se zapíší do záznamu platby hned (EndEdit pod Mono hodnoty z polí nepřebírá).
-        For Each Pole As Control In {PlatbyDetail.TextPopisLabel1, PlatbyDetail.CastkaPrijemTextBox, PlatbyDetail.CastkaVydejTextBox}
-            Pole.DataBindings(0).WriteValue()
-        Next
         Me.Close()
     End Sub
 End Class

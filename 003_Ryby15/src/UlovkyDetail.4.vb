@@ -75,9 +75,6 @@ Partial Public Class UlovkyDetail
         ' Reached only after every box converted, so a partial sum is never displayed.
         CelkemKSLabel1.Text = SeznamKS
         CelkemKGLabel1.Text = SeznamKG
-        ' Popisky součtů samy do záznamu nezapisují (EndEdit pod Mono hodnoty z polí nepřebírá).
-        CelkemKSLabel1.DataBindings(0).WriteValue()
-        CelkemKGLabel1.DataBindings(0).WriteValue()
         ' Without this exit, execution would fall through into the error block and replace valid
         ' totals with dashes.
         Exit Sub
