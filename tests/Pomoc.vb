@@ -36,7 +36,8 @@ Public Module Pomoc
                            Catch ex As Exception
                                chyba = ex
                            Finally
-                               For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+                               ' Every form the test left, open or not: an undisposed form that Mono finalizes at exit fails.
+                               For Each f As Form In Application.OpenForms.Cast(Of Form).Concat(VychoziFormulare()).ToList()
                                    f.Dispose()
                                Next
                                hotovo.Set()
@@ -46,6 +47,17 @@ Public Module Pomoc
         End Using
         If chyba IsNot Nothing Then Throw New TargetInvocationException(chyba.Message, chyba)
     End Sub
+
+    ' The default instances (My.Forms) of the programs' forms.
+    Private Iterator Function VychoziFormulare() As IEnumerable(Of Form)
+        For Each program As Type In {GetType(Ryby15.Module1), GetType(Prevod14do15.Module1)}
+            Dim formulare As Object = program.Assembly.GetType(program.Namespace & ".My.MyProject").GetProperty("Forms", BindingFlags.Static Or BindingFlags.NonPublic).GetValue(Nothing)
+            For Each pole As FieldInfo In formulare.GetType().GetFields(BindingFlags.Instance Or BindingFlags.Public Or BindingFlags.NonPublic)
+                Dim f As Form = TryCast(pole.GetValue(formulare), Form)
+                If f IsNot Nothing Then Yield f
+            Next
+        Next
+    End Function
 
     ' Lets the forms handle what is waiting for them (Load, Shown, timers).
     Public Sub Zpracuj()
