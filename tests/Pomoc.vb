@@ -116,7 +116,7 @@ End Module
 
 ' Answers the dialogs the program opens while a test drives it: message boxes (by button text: "Yes", "No",
 ' "OK", "Cancel"; without an answer queued, OK or Yes), InputBox (the text queued), file dialogs (the path
-' queued) and, through JinyFormular, the program's own modal forms. Every message shown is kept in Zpravy.
+' queued; without one, Cancel) and, through JinyFormular, the program's own modal forms. Every message shown is kept in Zpravy.
 Public Class Dialogy
     Implements IDisposable
 
@@ -152,8 +152,9 @@ Public Class Dialogy
                 Zpravy.Add(CStr(f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f)))
                 Klikni(f, Dalsi("OK"), "OK", "Yes")
             ElseIf typ = "DialogForm" Then
-                f.Controls.OfType(Of ComboBox).First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = Dalsi("")
-                Klikni(f, "Open", "Save")
+                Dim cesta As String = Dalsi("")
+                f.Controls.OfType(Of ComboBox).First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = cesta
+                Klikni(f, If(cesta = "", "Cancel", "Open"), "Save")
             ElseIf f.GetType().Assembly Is GetType(Form).Assembly Then
                 f.Controls.OfType(Of TextBox).First().Text = Dalsi("")
                 Klikni(f, "OK")

@@ -10,6 +10,7 @@ Namespace Global.System.Data.OleDb
         Inherits DbConnection
 
         Private _connectionString As String = ""
+        Private _soubor As String = ""
         Friend ReadOnly Sqlite As New SqliteConnection()
 
         Shared Sub New()
@@ -34,7 +35,8 @@ Namespace Global.System.Data.OleDb
                 builder.ConnectionString = _connectionString
                 Dim soubor As Object = Nothing
                 If builder.TryGetValue("Data Source", soubor) Then
-                    Sqlite.ConnectionString = "Data Source=" & CStr(soubor).Trim().Replace("\", "/") & ";FailIfMissing=True"
+                    _soubor = CStr(soubor).Trim().Replace("\", "/")
+                    Sqlite.ConnectionString = "Data Source=" & _soubor & ";FailIfMissing=True"
                 End If
             End Set
         End Property
@@ -53,7 +55,7 @@ Namespace Global.System.Data.OleDb
 
         Public Overrides ReadOnly Property DataSource As String
             Get
-                Return Sqlite.DataSource
+                Return _soubor
             End Get
         End Property
 

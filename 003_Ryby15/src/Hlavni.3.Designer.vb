@@ -1,4 +1,0 @@
-Partial Class Hlavni
-    Inherits System.Windows.Forms.Form
-
-End Class
