@@ -127,7 +127,9 @@ Namespace Global.System.Data.OleDb
         End Function
 
         Protected Overrides Function ExecuteDbDataReader(behavior As CommandBehavior) As DbDataReader
-            Return SqliteCommand().ExecuteReader(behavior)
+            Dim prikaz As SqliteCommand = SqliteCommand()
+            _connection.Prikazy.Add(prikaz)
+            Return prikaz.ExecuteReader(behavior)
         End Function
 
         Public Overrides Function ExecuteNonQuery() As Integer

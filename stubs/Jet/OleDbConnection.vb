@@ -12,6 +12,9 @@ Namespace Global.System.Data.OleDb
         Private _connectionString As String = ""
         Private _soubor As String = ""
         Friend ReadOnly Sqlite As New SqliteConnection()
+        ' The SQLite commands behind the readers this connection gave: disposed when it closes, here, and not
+        ' later by the finalizer, where SQLite's statements must not be freed.
+        Friend ReadOnly Prikazy As New List(Of SqliteCommand)
 
         Shared Sub New()
             JetSql.RegisterFunctions()
@@ -80,6 +83,10 @@ Namespace Global.System.Data.OleDb
         End Sub
 
         Public Overrides Sub Close()
+            For Each prikaz As SqliteCommand In Prikazy
+                prikaz.Dispose()
+            Next
+            Prikazy.Clear()
             Sqlite.Close()
         End Sub
 
@@ -100,7 +107,7 @@ Namespace Global.System.Data.OleDb
         End Function
 
         Protected Overrides Sub Dispose(disposing As Boolean)
-            If disposing Then Sqlite.Dispose()
+            If disposing Then Close() : Sqlite.Dispose()
             MyBase.Dispose(disposing)
         End Sub
     End Class
