@@ -216,6 +216,47 @@ Public Class StrazTests
              End Sub)
     End Sub
 
+    ' Rybářská stráž > Záznamy přestupků: the filter's records (the year's, by default), as the menu opens them.
+    Private Shared Function ZaznamyPrestupku() As ZaznamyPrestupku
+        Dim filtr As FiltrPrestupku = Ryby15.My.MyProject.Forms.FiltrPrestupku
+        filtr.Show()
+        filtr.Button4.PerformClick()
+        Zpracuj()
+        Return Ryby15.My.MyProject.Forms.ZaznamyPrestupku
+    End Function
+
+    ' An offence of a member picked in IdentifikaceClena (a double-click on his row), saved, then printed (710)
+    ' from the records opened again: a row saved in the same session keeps its temporary ID.
+    <Fact>
+    Public Sub PrestupekClenaUlozeniATisk()
+        NaUI(Sub()
+                 Dim data As String = DataStraze()
+                 Using dialogy As New Dialogy("OK", "No")
+                     Dim okno As ZaznamyPrestupku = ZaznamyPrestupku()
+                     okno.BindingNavigatorAddNewItem.PerformClick()
+                     Napis(okno.OsobaTextBox, "Jan Novák")
+                     Napis(okno.DatumTextBox, "12.05.2014")
+                     Napis(okno.PopisTextBox, "lov bez povolenky")
+                     okno.Button1.PerformClick()
+                     Dim identifikace As IdentifikaceClena = Ryby15.My.MyProject.Forms.IdentifikaceClena
+                     Zpracuj()
+                     identifikace.CleniDataGridView.CurrentCell = identifikace.CleniDataGridView.Rows(1).Cells(0)
+                     identifikace.GetType().GetMethod("CleniDataGridView_CellContentDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(identifikace, {identifikace.CleniDataGridView, New DataGridViewCellEventArgs(0, 1)})
+                     okno.IDClenaLabel1.DataBindings(0).WriteValue()
+                     okno.PrestupkyBindingNavigatorSaveItem.PerformClick()
+                     okno.Close()
+                     Assert.Equal({"Data uložena...", "Byly provedeny změny v datatech. Mám změny uložit?"}, dialogy.Zpravy)
+                 End Using
+                 Assert.Equal("4521|Jan Novák|12.05.2014 0:00:00|lov bez povolenky", String.Join("|", Tabulka(data, "SELECT IDClena, Osoba, Datum, Popis FROM Prestupky").Rows(0).ItemArray))
+                 Using dialogy As New Dialogy()
+                     ZaznamyPrestupku().TiskToolStripMenuItem.PerformClick()
+                     Assert.IsType(Of CRPrestupek)(Ryby15.My.MyProject.Forms.TiskoveSestavy.CrystalReportViewer1.ReportSource)
+                     Assert.Equal({"1|4521|Jan Novák|12.05.2014 0:00:00|||lov bez povolenky|||"}, RadkySestavy())
+                     Assert.Empty(dialogy.Zpravy)
+                 End Using
+             End Sub)
+    End Sub
+
     ' ÚS Ostrava > Import dat > Kontroly RS on a file of the ExportUSO format for 2014.
     ' The file dialog in Load is answered by the Dialogy in use.
     Private Shared Sub ImportKontrol()
