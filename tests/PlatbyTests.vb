@@ -88,4 +88,24 @@ Public Class PlatbyTests
              End Sub)
     End Sub
 
+    ' Platby > Záznamy plateb in the main window: refused while the price list has no row for the year, open once it has one.
+    <Fact>
+    Public Sub ZaznamyPlatebAzSCenikemRoku()
+        NaUI(Sub()
+                 Dim data As String = NovaData15()
+                 Using dialogy As New Dialogy()
+                     Dim hlavni = Ryby15.My.MyProject.Forms.Hlavni
+                     hlavni.Show() : Zpracuj()
+                     hlavni.ZáznamyPlatebToolStripMenuItem.PerformClick()
+                     Assert.Equal({"Nemáte naplněný číselník Platby pro tento rok! Nelze pokračovat...."}, dialogy.Zpravy)
+                     Assert.Empty(Application.OpenForms.OfType(Of FiltrPlateb))
+                     Sql(data, "INSERT INTO CiselnikPlatby (TextPopis, Castka, Pohyb, PlatnostRok) VALUES ('Členský příspěvek', 500, 'Příjem', 2014)")
+                     hlavni.ZáznamyPlatebToolStripMenuItem.PerformClick()
+                     Zpracuj()
+                     Assert.Single(Application.OpenForms.OfType(Of FiltrPlateb))
+                     Assert.Single(dialogy.Zpravy)
+                 End Using
+             End Sub)
+    End Sub
+
 End Class
