@@ -16,12 +16,6 @@ Public Class CiselnikyTests
         okno.Controls.OfType(Of BindingNavigator).Single().Items(jmeno).PerformClick()
     End Sub
 
-    Private Shared Function Otevri(Of T As {Form, New})() As T
-        Dim okno As New T()
-        okno.Show()
-        Zpracuj()
-        Return okno
-    End Function
 
     ' A new row from the navigator, and on to it (Mono's AddNew stays on the row it was on).
     Private Shared Sub Novy(okno As Form)

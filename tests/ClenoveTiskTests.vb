@@ -34,12 +34,6 @@ Public Class ClenoveTiskTests
         Return hodnoty
     End Function
 
-    Private Shared Function Otevri(Of T As {Form, New})() As T
-        Dim formular As New T()
-        formular.Show()
-        Zpracuj()
-        Return formular
-    End Function
 
     <Fact>
     Public Sub SeznamyClenu_VyberFiltru_PrazdnyVyber()

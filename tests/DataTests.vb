@@ -2,14 +2,14 @@ Public Class DataTests
 
     ' A second database of the Data15 format, beside the working one that NovaData15 makes.
     Private Shared Function DruhaData15() As String
-        Dim soubor As String = Path.Combine(Path.GetTempPath(), "Data15-" & Guid.NewGuid().ToString("N") & ".mdb")
+        Dim soubor As String = Path.Combine(Docasne, "Data15-" & Guid.NewGuid().ToString("N") & ".mdb")
         File.Copy(Path.Combine(SlozkaTestu, "Data15.mdb"), soubor)
         Return soubor
     End Function
 
     ' The working database as Data15.mdb in a folder of its own, with the export template beside it, as installed.
     Private Shared Function SlozkaSeSablonou(sablona As String) As String
-        Dim slozka As String = Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString("N"))
+        Dim slozka As String = Path.Combine(Docasne, Guid.NewGuid().ToString("N"))
         Directory.CreateDirectory(slozka)
         File.Move(NovaData15(), Path.Combine(slozka, "Data15.mdb"))
         Ryby15.Module1.AdresaDatabaze = Path.Combine(slozka, "Data15.mdb")

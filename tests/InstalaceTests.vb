@@ -15,7 +15,7 @@ Public Class InstalaceTests
     <Fact>
     Public Sub InstalujeDoNoveSlozky()
         NaUI(Sub()
-                 Dim disk As String = Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString("N")) & "/"
+                 Dim disk As String = Path.Combine(Docasne, Guid.NewGuid().ToString("N")) & "/"
                  Directory.CreateDirectory(disk)
                  Using dialogy As New Dialogy()
                      Dim okno = Instalator(disk, "Ryby15", dialogy)
@@ -43,7 +43,7 @@ Public Class InstalaceTests
     <Fact>
     Public Sub OdmitneExistujiciSlozku()
         NaUI(Sub()
-                 Dim disk As String = Path.GetTempPath()
+                 Dim disk As String = Docasne & "/"
                  Dim slozka As String = Guid.NewGuid().ToString("N")
                  Directory.CreateDirectory(disk & slozka)
                  Using dialogy As New Dialogy()

@@ -66,12 +66,22 @@ Public Module Pomoc
         Next
     End Sub
 
+    ' A folder for this run's temporary files, removed when the run ends.
+    Public ReadOnly Docasne As String = DocasnaSlozka()
+
+    Private Function DocasnaSlozka() As String
+        Dim slozka As String = Path.Combine(Path.GetTempPath(), "Ryby15-testy-" & Process.GetCurrentProcess().Id)
+        Directory.CreateDirectory(slozka)
+        AddHandler AppDomain.CurrentDomain.ProcessExit, Sub() Directory.Delete(slozka, True)
+        Return slozka
+    End Function
+
     ' The folder of the tests' build, where the programs and Data15.mdb are copied.
     Public ReadOnly SlozkaTestu As String = Path.GetDirectoryName(GetType(Dialogy).Assembly.Location)
 
     ' A temporary copy of the empty Data15.mdb the build makes, as the start of the program leaves it in demo mode.
     Public Function NovaData15() As String
-        Dim soubor As String = Path.Combine(Path.GetTempPath(), "Data15-" & Guid.NewGuid().ToString("N") & ".mdb")
+        Dim soubor As String = Path.Combine(Docasne, "Data15-" & Guid.NewGuid().ToString("N") & ".mdb")
         File.Copy(Path.Combine(SlozkaTestu, "Data15.mdb"), soubor)
         Ryby15.Module1.AdresaDatabaze = soubor
         Ryby15.Module1.LicenceUzivatel = "Demoverze"
@@ -82,6 +92,19 @@ Public Module Pomoc
         Ryby15.Module1.MaxLetopocet = 2014
         Ryby15.Module1.Letopocet = 2014
         Return soubor
+    End Function
+
+    ' A form opened as the program opens it, its Load done.
+    Public Function Otevri(Of T As {Form, New})() As T
+        Dim okno As New T()
+        okno.Show()
+        Zpracuj()
+        Return okno
+    End Function
+
+    ' The rows a query gives, columns joined by | and rows by "; ".
+    Public Function Radky(databaze As String, dotaz As String) As String
+        Return String.Join("; ", Tabulka(databaze, dotaz).Rows.Cast(Of DataRow).Select(Function(r) String.Join("|", r.ItemArray)))
     End Function
 
     Private Function Prikaz(spojeni As SqliteConnection, sql As String, hodnoty() As Object) As SqliteCommand
@@ -143,27 +166,39 @@ Public Class Dialogy
         Next
     End Sub
 
+    ' The newest form first, and a message box before any other: it stands above the form that opened it. The answer
+    ' is posted, so that the timer goes on answering what the answer itself opens.
     Private Sub Casovac_Tick(sender As Object, e As EventArgs) Handles Casovac.Tick
-        For Each f As Form In Application.OpenForms.Cast(Of Form).Reverse().ToList()
-            If Not f.Modal OrElse Not f.Visible Then Continue For
-            Casovac.Stop()
-            Dim typ As String = f.GetType().Name
-            If typ = "MessageBoxForm" Then
-                Zpravy.Add(CStr(f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f)))
-                Klikni(f, Dalsi("OK"), "OK", "Yes")
-            ElseIf typ = "DialogForm" Then
-                Dim cesta As String = Dalsi("")
-                f.Controls.OfType(Of ComboBox).First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = cesta
-                Klikni(f, If(cesta = "", "Cancel", "Open"), "Save")
-            ElseIf f.GetType().Assembly Is GetType(Form).Assembly Then
-                f.Controls.OfType(Of TextBox).First().Text = Dalsi("")
-                Klikni(f, "OK")
-            ElseIf JinyFormular IsNot Nothing Then
-                JinyFormular(f)
-            End If
-            Casovac.Start()
+        For Each f As Form In Application.OpenForms.Cast(Of Form).Reverse().OrderBy(Function(o) o.GetType().Name <> "MessageBoxForm").ToList()
+            If Not f.Modal OrElse Not f.Visible OrElse Rozpracovane.Contains(f) Then Continue For
+            Rozpracovane.Add(f)
+            f.BeginInvoke(Sub()
+                              Odpovez(f)
+                              Rozpracovane.Remove(f)
+                          End Sub)
             Exit For
         Next
+    End Sub
+
+    Private ReadOnly Rozpracovane As New HashSet(Of Form)
+
+    Private Sub Odpovez(f As Form)
+        Dim typ As String = f.GetType().Name
+        If typ = "MessageBoxForm" AndAlso Application.OpenForms.Cast(Of Form).Any(Function(o) o.GetType().Name = "DialogForm") Then
+            Klikni(f, "OK") ' the file dialog's own message, such as a last folder that is gone
+        ElseIf typ = "MessageBoxForm" Then
+            Zpravy.Add(CStr(f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f)))
+            Klikni(f, Dalsi("OK"), "OK", "Yes")
+        ElseIf typ = "DialogForm" Then
+            Dim cesta As String = Dalsi("")
+            f.Controls.OfType(Of ComboBox).First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = cesta
+            Klikni(f, If(cesta = "", "Cancel", "Open"), "Save")
+        ElseIf f.GetType().Assembly Is GetType(Form).Assembly Then
+            f.Controls.OfType(Of TextBox).First().Text = Dalsi("")
+            Klikni(f, "OK")
+        ElseIf JinyFormular IsNot Nothing Then
+            JinyFormular(f)
+        End If
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose

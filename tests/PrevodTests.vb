@@ -7,7 +7,7 @@ Public Class PrevodTests
 
     ' A version-14 database: an SQLite file with just the tables and columns the converter reads.
     Private Shared Function Verze14(ParamArray prikazy() As String) As String
-        Dim soubor As String = Path.Combine(Path.GetTempPath(), "Data14-" & Guid.NewGuid().ToString("N") & ".mdb")
+        Dim soubor As String = Path.Combine(Docasne, "Data14-" & Guid.NewGuid().ToString("N") & ".mdb")
         For Each prikaz As String In prikazy
             Sql(soubor, prikaz)
         Next
@@ -108,9 +108,6 @@ Public Class PrevodTests
         Return data15
     End Function
 
-    Private Shared Function Radky(databaze As String, dotaz As String) As String
-        Return String.Join("; ", Tabulka(databaze, dotaz).Rows.Cast(Of DataRow).Select(Function(r) String.Join("|", r.ItemArray)))
-    End Function
 
     Private Shared Function Prevod() As FRMPrevodDatAaCiselniku
         Dim okno As New FRMPrevodDatAaCiselniku()

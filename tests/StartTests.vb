@@ -73,7 +73,7 @@ Public Class StartTests
     Public Sub ZalohaANacteniZalohyVratiData()
         NaUI(Sub()
                  Dim data As String = NovaData15()
-                 Dim zaloha As String = Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString("N") & ".mdb")
+                 Dim zaloha As String = Path.Combine(Docasne, Guid.NewGuid().ToString("N") & ".mdb")
                  Sql(data, "INSERT INTO CiselnikUrady (Urad) VALUES ('MÚ Frýdek-Místek')")
                  Using dialogy As New Dialogy(zaloha, "OK", zaloha, "No", zaloha, "Yes", "Yes")
                      Dim okno = Hlavni()

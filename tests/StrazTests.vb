@@ -272,7 +272,7 @@ Public Class StrazTests
         NaUI(Sub()
                  Dim data As String = DataStraze()
                  Ryby15.Module1.LicenceCisloMO = 401
-                 Dim soubor As String = Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString("N"), "KontrolyRS2014.mdb")
+                 Dim soubor As String = Path.Combine(Docasne, Guid.NewGuid().ToString("N"), "KontrolyRS2014.mdb")
                  Directory.CreateDirectory(Path.GetDirectoryName(soubor))
                  File.Copy(Path.Combine(SlozkaTestu, "../../../003_Ryby15/src/bin/Debug/ExportUSO.mdb"), soubor)
                  Sql(soubor, "INSERT INTO KontrolyRS (AutorMO, CisloRS, DatumKontroly, RevirKontroly) VALUES " &

@@ -8,9 +8,6 @@ Public Class UlovkyTests
         Return Application.OpenForms.OfType(Of T)().Single()
     End Function
 
-    Private Shared Function Radky(data As String, dotaz As String) As String
-        Return String.Join(";", Tabulka(data, dotaz).Rows.Cast(Of DataRow).Select(Function(r) String.Join("|", r.ItemArray)))
-    End Function
 
     ' Three catch reports of 2014 on two districts.
     Private Shared Function DataUlovku() As String
@@ -105,7 +102,7 @@ Public Class UlovkyTests
 
     ' An ÚS data file of 2014: a copy of the ExportUSO.mdb template named with its year, as the import reads it.
     Private Shared Function SouborUS() As String
-        Dim soubor As String = Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString("N"), "Ulovky2014.mdb")
+        Dim soubor As String = Path.Combine(Docasne, Guid.NewGuid().ToString("N"), "Ulovky2014.mdb")
         Directory.CreateDirectory(Path.GetDirectoryName(soubor))
         File.Copy(Path.Combine(SlozkaTestu, "ExportUSO.mdb"), soubor)
         Return soubor
