@@ -17,17 +17,12 @@ Public Class CiselnikyTests
     End Sub
 
 
-    ' A new row from the navigator, and on to it (Mono's AddNew stays on the row it was on).
     Private Shared Sub Novy(okno As Form)
-        Klikni(okno, "BindingNavigatorAddNewItem")
-        Klikni(okno, "BindingNavigatorMoveLastItem")
+        Pomoc.Novy(okno.Controls.OfType(Of BindingNavigator).Single())
     End Sub
 
-    ' A value typed into a bound box and written into its row, as leaving the box or the form's Validate() does.
     Private Shared Sub Napis(okno As Form, jmeno As String, text As String)
-        Dim pole As Control = Prvek(Of Control)(okno, jmeno)
-        pole.Text = text
-        pole.DataBindings(0).WriteValue()
+        Pomoc.Napis(Prvek(Of Control)(okno, jmeno), text)
     End Sub
 
     ' Delete pressed on a row picked in the grid.

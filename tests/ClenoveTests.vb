@@ -2,12 +2,6 @@ Imports Ryby15
 
 Public Class ClenoveTests
 
-    ' Typing into a field: the value is written to the bound row as when the focus leaves the field.
-    Friend Shared Sub Napis(pole As Control, text As String)
-        pole.Text = text
-        pole.DataBindings(0).WriteValue()
-    End Sub
-
     ' Drives each of the program's modal forms once, after the tick that found it, so that the message
     ' boxes it shows are answered too.
     Friend Shared Function Ridit(kroky As Action(Of Form)) As Action(Of Form)

@@ -15,7 +15,7 @@ Public Class PlatbyTests
                              If TypeOf f Is PlatbyDetail Then
                                  Dim okno = CType(f, PlatbyDetail)
                                  okno.BindingNavigatorAddNewItem.PerformClick()
-                                 ClenoveTests.Napis(okno.DatumTextBox, "3.3.2014")
+                                 Napis(okno.DatumTextBox, "3.3.2014")
                                  okno.Button3.PerformClick()
                                  ' The values taken from the price list reach the row as .NET's EndEdit reads them.
                                  For Each pole As Control In {okno.TextPopisLabel1, okno.CastkaPrijemTextBox, okno.CastkaVydejTextBox}

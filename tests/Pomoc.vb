@@ -102,6 +102,19 @@ Public Module Pomoc
         Return okno
     End Function
 
+    ' A value typed into a bound field and written into its row, as leaving the field or .NET's Validate() and
+    ' EndEdit do (Mono's do not: README, Under Mono).
+    Public Sub Napis(pole As Control, text As String)
+        pole.Text = text
+        pole.DataBindings(0).WriteValue()
+    End Sub
+
+    ' A new row from the navigator, and on to it (Mono's AddNew stays on the row it was on).
+    Public Sub Novy(navigator As BindingNavigator)
+        navigator.AddNewItem.PerformClick()
+        navigator.MoveLastItem.PerformClick()
+    End Sub
+
     ' The rows a query gives, columns joined by | and rows by "; ".
     Public Function Radky(databaze As String, dotaz As String) As String
         Return String.Join("; ", Tabulka(databaze, dotaz).Rows.Cast(Of DataRow).Select(Function(r) String.Join("|", r.ItemArray)))

@@ -79,9 +79,7 @@ Public Class UlovkyTests
                      Dim pole() As Control = {okno.RybaComboBox, okno.HmotnostTextBox, okno.DelkaTextBox, okno.LovecTextBox, okno.RevirTextBox, okno.DatumTextBox}
                      Dim hodnoty() As String = {"kapr obecný", "12,5", "95", "Eva Nová", "471002", "14.06.2014"}
                      For i As Integer = 0 To pole.Length - 1
-                         ' As leaving the box writes it (Mono's Validate does not).
-                         pole(i).Text = hodnoty(i)
-                         pole(i).DataBindings(0).WriteValue()
+                         Napis(pole(i), hodnoty(i))
                      Next
                      okno.Close()
                      Assert.Equal({"Byly provedeny změny v datatech. Mám změny uložit?", "Data uložena..."}, dialogy.Zpravy)

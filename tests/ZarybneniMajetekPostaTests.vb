@@ -7,15 +7,8 @@ Public Class ZarybneniMajetekPostaTests
     ' Values typed into bound boxes and written into their row, as leaving a box or the form's Validate() does.
     Private Shared Sub Vypln(ParamArray pole() As Object)
         For i As Integer = 0 To pole.Length - 1 Step 2
-            CType(pole(i), Control).Text = CStr(pole(i + 1))
-            CType(pole(i), Control).DataBindings(0).WriteValue()
+            Napis(CType(pole(i), Control), CStr(pole(i + 1)))
         Next
-    End Sub
-
-    ' A new record from the navigator, and on to it (Mono's AddNew stays on the record it was on).
-    Private Shared Sub Novy(navigator As BindingNavigator)
-        navigator.AddNewItem.PerformClick()
-        navigator.MoveLastItem.PerformClick()
     End Sub
 
     ' Each property lookup: a row typed in and saved reaches its table.
