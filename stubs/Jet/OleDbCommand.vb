@@ -7,7 +7,6 @@ Namespace Global.System.Data.OleDb
 
     Public Class OleDbCommand
         Inherits DbCommand
-        Implements ICloneable
 
         Private _connection As OleDbConnection
         Private _transaction As OleDbTransaction
@@ -16,18 +15,9 @@ Namespace Global.System.Data.OleDb
         Public Sub New()
         End Sub
 
-        Public Sub New(cmdText As String)
-            CommandText = cmdText
-        End Sub
-
         Public Sub New(cmdText As String, connection As OleDbConnection)
             CommandText = cmdText
             _connection = connection
-        End Sub
-
-        Public Sub New(cmdText As String, connection As OleDbConnection, transaction As OleDbTransaction)
-            Me.New(cmdText, connection)
-            _transaction = transaction
         End Sub
 
         Public Overrides Property CommandText As String = ""
@@ -143,19 +133,10 @@ Namespace Global.System.Data.OleDb
                 Return prikaz.ExecuteScalar()
             End Using
         End Function
-
-        Public Function Clone() As Object Implements ICloneable.Clone
-            Dim kopie As New OleDbCommand(CommandText, _connection, _transaction)
-            For Each parametr As OleDbParameter In _parameters
-                kopie.Parameters.Add(CType(parametr.Clone(), OleDbParameter))
-            Next
-            Return kopie
-        End Function
     End Class
 
     Public Class OleDbParameter
         Inherits DbParameter
-        Implements ICloneable
 
         Private _oleDbType As OleDbType = OleDbType.VarWChar
 
@@ -172,20 +153,12 @@ Namespace Global.System.Data.OleDb
             OleDbType = dataType
         End Sub
 
-        Public Sub New(name As String, dataType As OleDbType, size As Integer)
-            Me.New(name, dataType)
-            Me.Size = size
-        End Sub
-
-        Public Sub New(name As String, dataType As OleDbType, size As Integer, srcColumn As String)
-            Me.New(name, dataType, size)
-            SourceColumn = srcColumn
-        End Sub
-
         Public Sub New(parameterName As String, dbType As OleDbType, size As Integer, direction As ParameterDirection,
                        precision As Byte, scale As Byte, sourceColumn As String, sourceVersion As DataRowVersion,
                        sourceColumnNullMapping As Boolean, value As Object)
-            Me.New(parameterName, dbType, size, sourceColumn)
+            Me.New(parameterName, dbType)
+            Me.Size = size
+            Me.SourceColumn = sourceColumn
             Me.Direction = direction
             Me.Precision = precision
             Me.Scale = scale
@@ -218,10 +191,6 @@ Namespace Global.System.Data.OleDb
         Public Overrides Sub ResetDbType()
             DbType = DbType.String
         End Sub
-
-        Public Function Clone() As Object Implements ICloneable.Clone
-            Return MemberwiseClone()
-        End Function
     End Class
 
     Public Class OleDbParameterCollection
@@ -236,14 +205,6 @@ Namespace Global.System.Data.OleDb
 
         Public Overloads Function Add(name As String, dataType As OleDbType) As OleDbParameter
             Return Add(New OleDbParameter(name, dataType))
-        End Function
-
-        Public Overloads Function Add(name As String, dataType As OleDbType, size As Integer) As OleDbParameter
-            Return Add(New OleDbParameter(name, dataType, size))
-        End Function
-
-        Public Overloads Function Add(name As String, dataType As OleDbType, size As Integer, sourceColumn As String) As OleDbParameter
-            Return Add(New OleDbParameter(name, dataType, size, sourceColumn))
         End Function
 
         Public Function AddWithValue(name As String, value As Object) As OleDbParameter

@@ -44,12 +44,6 @@ Namespace Global.System.Data.OleDb
             End Set
         End Property
 
-        Public ReadOnly Property Provider As String
-            Get
-                Return "Microsoft.Jet.OLEDB.4.0"
-            End Get
-        End Property
-
         Public Overrides ReadOnly Property Database As String
             Get
                 Return ""
