@@ -127,7 +127,7 @@ Public Class StrazTests
                      ' Under Mono, closing validates every box again and the saved row counts as changed: "No" keeps it.
                      okno.Close()
                  End Using
-                 Assert.Equal("15|12.05.2014 0:00:00|461001", String.Join("|", Tabulka(data, "SELECT CisloRS, Datum, Revir FROM KontrolyRS2014").Rows(0).ItemArray))
+                 Assert.Equal("15|12.05.2014 0:00:00|461001|4521", String.Join("|", Tabulka(data, "SELECT CisloRS, Datum, Revir, IDClena FROM KontrolyRS2014").Rows(0).ItemArray))
                  ' The second through the bulk entry that saving a catch report ("Uložit") opens, on the permit holder.
                  Sql(data, "INSERT INTO Povolenky2014 (IDClena, Drzitel, Kupon, Legitimace, Adresa, DatumNarozeni, Vraceno) VALUES (4521, 'Jan Novák', '600001400001', 4521, 'Opava', @1, 0)", #1/1/1980#)
                  Using dialogy As New Dialogy()
@@ -154,11 +154,11 @@ Public Class StrazTests
                  Assert.Equal("16|03.06.2014 0:00:00|461002|4521", String.Join("|", Tabulka(data, "SELECT CisloRS, Datum, Revir, IDClena FROM KontrolyRS2014 WHERE CisloRS = 16").Rows(0).ItemArray))
 
                  Using dialogy As New Dialogy()
-                     For Each pripad In {New With {.Volba = CType(Sub(f As FiltrKontrolRS) Vyber(f.ComboBoxRevir, "Odra"), Action(Of FiltrKontrolRS)), .RS = 15},
-                                         New With {.Volba = CType(Sub(f As FiltrKontrolRS) Vyber(f.ComboBoxClenRS, "Dozor"), Action(Of FiltrKontrolRS)), .RS = 16},
-                                         New With {.Volba = CType(Sub(f As FiltrKontrolRS) Vyber(f.ComboBoxClenMO, "Novák"), Action(Of FiltrKontrolRS)), .RS = 16}}
+                     For Each pripad In {New With {.Volba = CType(Sub(f As FiltrKontrolRS) Vyber(f.ComboBoxRevir, "Odra"), Action(Of FiltrKontrolRS)), .RS = {15}},
+                                         New With {.Volba = CType(Sub(f As FiltrKontrolRS) Vyber(f.ComboBoxClenRS, "Dozor"), Action(Of FiltrKontrolRS)), .RS = {16}},
+                                         New With {.Volba = CType(Sub(f As FiltrKontrolRS) Vyber(f.ComboBoxClenMO, "Novák"), Action(Of FiltrKontrolRS)), .RS = {15, 16}}}
                          Dim nalezeno As ZaznamyKontrolRS = ZaznamyKontrol(pripad.Volba)
-                         Assert.Equal({pripad.RS}, nalezeno.KontrolyRSDataSet.Tables("KontrolyRS2014").Rows.Cast(Of DataRow).Select(Function(r) CInt(r("CisloRS"))))
+                         Assert.Equal(pripad.RS, nalezeno.KontrolyRSDataSet.Tables("KontrolyRS2014").Rows.Cast(Of DataRow).Select(Function(r) CInt(r("CisloRS"))))
                          nalezeno.Close()
                      Next
                  End Using

@@ -14,6 +14,7 @@ Public Class BrigadyDetail
         ' EndEdit commits the current row into the table. Without both, Update would not see the
         ' last edit.
         Me.Validate()
+        ZapisVazeb(Me)
         Brigady2014BindingSource.EndEdit()
         ' The concurrency catch must stay above the general Exception catch, since VB takes the
         ' first matching Catch. Update raises DBConcurrencyException when an update or delete
@@ -63,6 +64,7 @@ Public Class BrigadyDetail
     Private Sub ZavriTo()
 
         Me.Validate()
+        ZapisVazeb(Me)
         Brigady2014BindingSource.EndEdit()
         ' HasChanges covers every table in the dataset, but only the chosen year's table is filled
         ' here. Answering No drops the changes, and closing always goes on, whatever the save
@@ -86,6 +88,7 @@ Public Class BrigadyDetail
     ''' their own tables.
     ''' </summary>
     Private Sub BrigadyDetail_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
+        PrazdnaPole(Me)
 
         GroupBox1.Text = "Brigády " & CStr(Letopocet) & " člena " & PrenosClena
 

@@ -100,6 +100,7 @@ Partial Public Class CiselnikBrigadniZatez
         ' Validate and EndEdit push the value still being typed in the focused text box into the
         ' table, so without them Update and HasChanges would miss the last edit.
         Me.Validate()
+        ZapisVazeb(Me)
         Me.NastaveniBindingSource.EndEdit()
         Try
             Me.NastaveniTableAdapter.Update(Me.BrigadniZatezDataSet.Nastaveni)
@@ -169,6 +170,7 @@ Partial Public Class CiselnikBrigadniZatez
     'Při zavírání formuláře nabídne uložení neuložených změn
     Private Sub ZavriTo()
         Me.Validate()
+        ZapisVazeb(Me)
         Me.NastaveniBindingSource.EndEdit()
         ' HasChanges sees the last typed value only because EndEdit has already run.
         If Me.BrigadniZatezDataSet.HasChanges Then
@@ -185,6 +187,7 @@ Partial Public Class CiselnikBrigadniZatez
     End Sub
 
     Private Sub CiselnikBrigadniZatez_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        PrazdnaPole(Me)
         Try
             Me.NastaveniBindingSource.DataMember = "Nastaveni"
             ' The connection string must be set before Fill. The Jet 4.0 provider opens the .mdb

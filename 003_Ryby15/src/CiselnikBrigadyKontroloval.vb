@@ -12,6 +12,7 @@ Public Class CiselnikBrigadyKontroloval
     Private Sub UpdateDatabase()
         ' Prvek se validuje
         Me.Validate()
+        ZapisVazeb(Me)
         ' Provedu uložení
         Me.CiselnikKontrolovalBindingSource.EndEdit()
         Try
@@ -77,6 +78,7 @@ Public Class CiselnikBrigadyKontroloval
     Private Sub ZavriTo()
         ' Prvek se validuje
         Me.Validate()
+        ZapisVazeb(Me)
         ' Provedu uložení
         Me.CiselnikKontrolovalBindingSource.EndEdit()
 

@@ -5,6 +5,7 @@ Public Class CiselnikMajetekSkupiny
     Private Sub UpdateDatabase()
         ' Pushes a pending text box edit into the row before Update reads it.
         Me.Validate()
+        ZapisVazeb(Me)
         Me.CiselnikMajetekSkupinyBindingSource.EndEdit()
         Try
             Me.CiselnikMajetekSkupinyTableAdapter.Update(Me.CiselnikMajetekSkupinyDataSet.CiselnikMajetekSkupiny)
@@ -71,6 +72,7 @@ Public Class CiselnikMajetekSkupiny
     'Pokud jsou změny, které nebyly odeslány, pak se pokud si to na nich uživatel vyžádá uloží
     Private Sub ZavriTo()
         Me.Validate()
+        ZapisVazeb(Me)
         Me.CiselnikMajetekSkupinyBindingSource.EndEdit()
         ' The form closes whatever the answer or save outcome, because Cancel is never set.
         If Me.CiselnikMajetekSkupinyDataSet.HasChanges Then

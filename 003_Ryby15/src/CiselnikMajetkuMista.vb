@@ -8,6 +8,7 @@ Public Class CiselnikMajetkuMista
     ' Validate and EndEdit push a pending text box edit into the DataTable; without them the last
     ' typed value is not sent by Update.
     Me.Validate()
+    ZapisVazeb(Me)
     CiselnikMajetekMistaBindingSource.EndEdit()
 
     Try
@@ -73,6 +74,7 @@ Public Class CiselnikMajetkuMista
 
   Private Sub ZavriTo()
     Me.Validate()
+    ZapisVazeb(Me)
     CiselnikMajetekMistaBindingSource.EndEdit()
     If Me.CiselnikMajetekMistaDataSet.HasChanges() Then
       ' Answering No leaves changes unsaved, and the window closes anyway.

@@ -6,6 +6,7 @@ Public Class CiselnikMajetkuOsoby
         ' Validate and EndEdit first, so an edit still in the text box reaches the row before
         ' Update or HasChanges sees it.
         Me.Validate()
+        ZapisVazeb(Me)
         CiselnikMajetekOsobyBindingSource.EndEdit()
 
         Try
@@ -70,6 +71,7 @@ Public Class CiselnikMajetkuOsoby
 
     Private Sub ZavriTo()
         Me.Validate()
+        ZapisVazeb(Me)
         CiselnikMajetekOsobyBindingSource.EndEdit()
         If Me.CiselnikmajetekOsobyDataSet.HasChanges Then
             Dim odpoved As MsgBoxResult

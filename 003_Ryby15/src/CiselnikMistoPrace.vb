@@ -4,6 +4,7 @@ Public Class CiselnikMistoPrace
         ' Validate and EndEdit commit the pending text box edit to the row; without them Update
         ' and HasChanges miss the last edit.
         Me.Validate()
+        ZapisVazeb(Me)
         CiselnikMistoPraceBindingSource.EndEdit()
 
         Try
@@ -66,6 +67,7 @@ Public Class CiselnikMistoPrace
     End Sub
     Private Sub ZavriTo()
         Me.Validate()
+        ZapisVazeb(Me)
         CiselnikMistoPraceBindingSource.EndEdit()
         If Me.MistoPraceDataSet.HasChanges = True Then
             If MsgBox("Byly provedeny změny v datatech. Mám změny uložit?", MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then

@@ -9,6 +9,7 @@ Public Class CiselnikPlateb
         ' Validate and EndEdit push the value still being edited into the dataset. Without them
         ' Update would miss it.
         Me.Validate()
+        ZapisVazeb(Me)
         CiselnikPlatbyBindingSource.EndEdit()
 
         ' If there are no validation errors,
@@ -80,6 +81,7 @@ Public Class CiselnikPlateb
     'Exit form
     Private Sub ZavriTo()
         Me.Validate()
+        ZapisVazeb(Me)
         Me.CiselnikPlatbyBindingSource.EndEdit()
         'Pokud v datatabulce nastaly nejake zmeny
         If CiselnikPlatebDataSet.HasChanges Then
@@ -98,6 +100,7 @@ Public Class CiselnikPlateb
 
     ' First data read
     Private Sub CiselnikPlateb_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        PrazdnaPole(Me)
         Try
             CiselnikPlatbyBindingSource.DataMember = "CiselnikPlatby"
             ' The connection string must be set before any Fill.

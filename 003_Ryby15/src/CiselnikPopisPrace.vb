@@ -8,6 +8,7 @@ Public Class CiselnikPopisPrace
         ' Commits the text box edit into the row first. Without it the last typed value is not
         ' sent.
         Me.Validate()
+        ZapisVazeb(Me)
         Me.CiselnikPraceBindingSource.EndEdit()
 
         Try
@@ -97,6 +98,7 @@ Public Class CiselnikPopisPrace
 
         ' Must run before HasChanges, or an edit still in the text box is not counted.
         Me.Validate()
+        ZapisVazeb(Me)
         Me.CiselnikPraceBindingSource.EndEdit()
 
         ' values changed - asc if we want save it.

@@ -11,6 +11,7 @@ Public Class CiselnikPovolenkuVydal
         ' úrovni kontrolu ale ne na úrovni datového zdroje
         ' opravdové nejvyšší úrovni.
         Me.Validate()
+        ZapisVazeb(Me)
         ' Aby se validovaly i změny na úrovni datové bindovaný
         ' řádek musí se ukončit editace aktuálního řádku na
         ' úrovni datového řádku
@@ -109,6 +110,7 @@ Public Class CiselnikPovolenkuVydal
         ' úrovni kontrolu ale ne na úrovni datového zdroje
         ' opravdové nejvyšší úrovni.
         Me.Validate()
+        ZapisVazeb(Me)
         ' Aby se validovaly i změny na úrovni datové bindovaný
         ' řádek musí se ukončit editace aktuálního řádku na
         ' úrovni datového řádku

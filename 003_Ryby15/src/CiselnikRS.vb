@@ -11,6 +11,7 @@ Public Class CiselnikRS
         ' Validate and EndEdit push the value still being typed into the dataset; without them the
         ' last edit would not be saved.
         Me.Validate()
+        ZapisVazeb(Me)
         Me.CiselnikRSBindingSource.EndEdit()
         Try
             Me.CiselnikRSTableAdapter.Update(Me.CiselnikRSDataSet.CiselnikRS)
@@ -78,6 +79,7 @@ Public Class CiselnikRS
     End Sub
     Private Sub ZavriTo()
         Me.Validate()
+        ZapisVazeb(Me)
         Me.CiselnikRSBindingSource.EndEdit()
         ' The user is asked only when the dataset holds unsaved changes.
         If Me.CiselnikRSDataSet.HasChanges Then
@@ -96,6 +98,7 @@ Public Class CiselnikRS
     End Sub
 
     Private Sub CiselnikRS_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        PrazdnaPole(Me)
         ' Rows added from the navigator start with the first combo item as their default.
         CiselnikRSDataSet.Tables(0).Columns.Item("Pusobnost").DefaultValue = "místní"
 

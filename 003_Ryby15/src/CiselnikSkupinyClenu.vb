@@ -3,6 +3,7 @@ Public Class CiselnikSkupinyClenu
 
     Private Sub UpdateDatabase()
         Me.Validate()
+        ZapisVazeb(Me)
         CiselnikSkupinyClenuBindingSource.EndEdit()
         Try
             Me.CiselnikSkupinyClenuTableAdapter.Update(Me.SkupinyClenuDataSet.CiselnikSkupinyClenu)
@@ -59,6 +60,7 @@ Public Class CiselnikSkupinyClenu
 
     Private Sub ZavriTo()
         Me.Validate()
+        ZapisVazeb(Me)
         CiselnikSkupinyClenuBindingSource.EndEdit()
         ' Validate and EndEdit run first so that an unfinished text box edit counts as a change.
         If Me.SkupinyClenuDataSet.HasChanges() Then

@@ -7,6 +7,7 @@ Public Class CiselnikUrady
     Private Sub UpdateDatabase()
         ' Validate the textboxes.
         Validate()
+        ZapisVazeb(Me)
 
         ' Save the changes.
         CiselnikUradyBindingSource.EndEdit()
@@ -95,6 +96,7 @@ Public Class CiselnikUrady
     Private Sub ZavriTo()
         ' Validate the textboxes.
         Validate()
+        ZapisVazeb(Me)
 
         ' Save the changes.
         CiselnikUradyBindingSource.EndEdit()

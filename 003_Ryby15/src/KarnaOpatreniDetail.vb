@@ -11,6 +11,7 @@ Public Class KarnaOpatreniDetail
         ' Validate and EndEdit move edits still sitting in the bound text boxes into the row;
         ' without them the last typed value would not be saved.
         Me.Validate()
+        ZapisVazeb(Me)
         Me.KarnaOpatreniBindingSource.EndEdit()
 
         Try
@@ -124,6 +125,7 @@ Public Class KarnaOpatreniDetail
         ' Edits must be committed to the table first, otherwise HasChanges misses an edit still in
         ' a text box.
         Me.Validate()
+        ZapisVazeb(Me)
         Me.KarnaOpatreniBindingSource.EndEdit()
 
         'Pokud jsou data pozměněna nabídne jejich uložení
@@ -145,6 +147,7 @@ Public Class KarnaOpatreniDetail
     End Sub
 
     Private Sub KarnaOpatreniDetail_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        PrazdnaPole(Me)
 
         'Naplnění ID Člena ve formě Default
 

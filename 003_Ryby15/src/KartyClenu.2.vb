@@ -40,6 +40,7 @@ Partial Public Class KartyClenu
         ' binding source's pending edit into the DataRow. Without these two steps, the last edit
         ' would not be saved.
         Me.Validate()
+        ZapisVazeb(Me)
         Me.CleniBindingSource.EndEdit()
 
         Try
@@ -68,6 +69,7 @@ CreateMessage(CType(ex.Row, KartyClenuDataSet.CleniRow)), _
     Public Sub UpdateDatabaseObsluha()
 
         Me.Validate()
+        ZapisVazeb(Me)
         Me.CleniBindingSource.EndEdit()
 
         Try
@@ -141,6 +143,7 @@ CreateMessage(CType(ex.Row, KartyClenuDataSet.CleniRow)), _
 
     Private Sub ZavriTo()
         Me.Validate()
+        ZapisVazeb(Me)
         Me.CleniBindingSource.EndEdit()
         ' HasChanges covers every table in the dataset, while the save writes only Cleni.
         If Me.KartyClenuDataSet.HasChanges Then

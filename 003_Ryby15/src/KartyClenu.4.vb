@@ -14,6 +14,7 @@ Partial Public Class KartyClenu
     ''' the year and sets defaults for new member rows.
     ''' </summary>
     Private Sub KartyClenu_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        PrazdnaPole(Me)
         'Nastavení připojení k databázi
         Dim cn As New OleDbConnection
         ' This separate connection serves only the lookup lists and settings read after the Try.

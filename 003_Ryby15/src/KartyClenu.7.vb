@@ -233,6 +233,7 @@ Partial Public Class KartyClenu
     Private Sub BindingNavigatorAddNewItem_Click(sender As Object, e As EventArgs) Handles BindingNavigatorAddNewItem.Click
         ' kontrola počtu karet členů podle licence (demoverze nejvýše 10 karet), počítají se i přidané neuložené karty
         Me.Validate()
+        ZapisVazeb(Me)
         CleniBindingSource.EndEdit()
         Dim Spojeni As New OleDbConnection("PROVIDER=Microsoft.Jet.OLEDB.4.0;" & "Data Source = " & AdresaDatabaze)
         Dim Adapter As New OleDbDataAdapter("SELECT ID FROM Cleni", Spojeni)

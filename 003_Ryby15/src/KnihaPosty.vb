@@ -23,6 +23,7 @@ Public Class KnihaPosty
 
         ' Insure that the last row entered/edited is written to the DataSet.
         Me.Validate()
+        ZapisVazeb(Me)
         ' Commits the pending edit of the bound controls. Without it, the last change stays out of
         ' the DataSet and is neither saved nor seen by HasChanges.
         PostaBindingSource.EndEdit()
@@ -147,6 +148,7 @@ Public Class KnihaPosty
     Private Sub ZavriTo()
         ' Insure that the last row entered/edited is written to the DataSet.
         Me.Validate()
+        ZapisVazeb(Me)
         PostaBindingSource.EndEdit()
 
         ' Tested only after EndEdit, so an edit still in the bound controls counts as a change.
@@ -180,6 +182,7 @@ Public Class KnihaPosty
     '   Open OleDB connections and load data
     '
     Private Sub KnihaPosty_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
+        PrazdnaPole(Me)
 
         Dim vpravo As OleDbConnection = New OleDbConnection()
         Dim ia As OleDbDataAdapter

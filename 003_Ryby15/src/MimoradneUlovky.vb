@@ -8,6 +8,7 @@ Public Class MimoradneUlovky
         ' Pushes pending textbox edits into the row first, otherwise the last edit would not be
         ' saved.
         Me.Validate()
+        ZapisVazeb(Me)
         Me.MimoradneUlovkyBindingSource.EndEdit()
 
         Try
@@ -89,6 +90,7 @@ Public Class MimoradneUlovky
 
     Private Sub ZavriTo()
         Me.Validate()
+        ZapisVazeb(Me)
         Me.MimoradneUlovkyBindingSource.EndEdit()
         ' Closing is never cancelled, so the form closes even if the save fails.
         If Me.MimoradneUlovkyDataSet.HasChanges Then
@@ -107,6 +109,7 @@ Public Class MimoradneUlovky
     End Sub
 
     Private Sub MimoradneUlovky_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        PrazdnaPole(Me)
         Dim TempConn As New OleDb.OleDbConnection
         Dim TempAdapter As OleDb.OleDbDataAdapter
         Dim TempM, TempD As String

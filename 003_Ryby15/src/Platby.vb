@@ -9,6 +9,7 @@ Public Class Platby
         'Sub spustí aktualizaci vazby mezi datasetem a adaptérem datové tabulky
 
         Me.Validate()
+        ZapisVazeb(Me)
         ' Validate pushes the focused control's value into the row. EndEdit commits the pending
         ' row edit. Without these, the last typed change would be missing from Update and from
         ' HasChanges.
@@ -46,6 +47,7 @@ Public Class Platby
 
     Private Sub ZavriTo()
         Me.Validate()
+        ZapisVazeb(Me)
         Platby2014BindingSource.EndEdit()
 
         If Me.PlatbyDataSet.HasChanges Then
@@ -61,6 +63,7 @@ Public Class Platby
     End Sub
 
     Private Sub Platby_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
+        PrazdnaPole(Me)
         'naplnění datové tabulky podle zvoleného letopočtu
 
         Dim Connection As New OleDb.OleDbConnection

@@ -13,6 +13,7 @@ Public Class PlatbyDetail
         ' Validate and EndEdit must come first so a value still being typed is pushed into the
         ' row; otherwise Update would miss the last edit.
         Me.Validate()
+        ZapisVazeb(Me)
         Platby2014BindingSource.EndEdit()
         Try
             Select Case Letopocet
@@ -49,6 +50,7 @@ Public Class PlatbyDetail
     ''' </summary>
     Private Sub ZavriTo()
         Me.Validate()
+        ZapisVazeb(Me)
         ' Committing the edit before HasChanges makes a field still being typed count as a change.
         Platby2014BindingSource.EndEdit()
         If Me.KartyClenuDataSet.HasChanges() = True Then
@@ -66,6 +68,7 @@ Public Class PlatbyDetail
     ''' Sets defaults for new rows, then loads this member's payments for the chosen year.
     ''' </summary>
     Private Sub PlatbyDetail_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        PrazdnaPole(Me)
         Dim ConPlatby As OleDb.OleDbConnection
         Dim DataAdapterPlatby As OleDb.OleDbDataAdapter
 

@@ -14,6 +14,7 @@ Public Class PovolenkyDetail
     Private Sub UpdateDatabase()
         ' Ověří všechna pole, zda podporují data nabindovaná ke spojovacímu objektu
         Me.Validate()
+        ZapisVazeb(Me)
 
         ' Uloží aktuální data z BindingSource obejktu do databáze
         Povolenky2014BindingSource.EndEdit()
@@ -87,6 +88,7 @@ Public Class PovolenkyDetail
     Private Sub ZavriTo()
         ' Ověří všechna pole, zda podporují data nabindovaná ke spojovacímu objektu
         Me.Validate()
+        ZapisVazeb(Me)
         ' Uloží aktuální data z BindingSource obejktu do databáze
         Povolenky2014BindingSource.EndEdit()
 
@@ -115,6 +117,7 @@ Public Class PovolenkyDetail
     ''' defaults touch only rows made later by AddNew.
     ''' </summary>
     Private Sub PovolenkyDetail_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        PrazdnaPole(Me)
 
         ' nastaveni caption v GroupBox 1 ... obsahuje ID clena ..
         GroupBox1.Text = "Povolenky " & Letopocet & " člena " & PrenosClena

@@ -17,6 +17,7 @@ Public Class PovolenkyVydane
         ' Validate and EndEdit push the value still being typed in a bound control into the row.
         ' Without them the last edit would be left out of Update.
         Me.Validate()
+        ZapisVazeb(Me)
         Povolenky2014BindingSource.EndEdit()
 
         Try
@@ -113,6 +114,7 @@ Public Class PovolenkyVydane
     ''' </summary>
     Private Sub ZavriTo()  'Poslední uložení
         Me.Validate()
+        ZapisVazeb(Me)
         Povolenky2014BindingSource.EndEdit()
 
         ' HasChanges covers the whole dataset, including rows removed with the delete button.
@@ -135,6 +137,7 @@ Public Class PovolenkyVydane
     End Sub 'Uložení obsahu DB
 
     Private Sub PovolenkyVydane_Load(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
+        PrazdnaPole(Me)
         Dim oleDBConn As New OleDbConnection
         'nadefinování připojení k DB
         Dim ConnParamStringBuffer As String = "PROVIDER=Microsoft.Jet.OLEDB.4.0;"

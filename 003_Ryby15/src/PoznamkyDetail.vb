@@ -11,6 +11,7 @@ Public Class PoznamkyDetail
         ' Validate and EndEdit push the text still being typed into the row. Without them the last
         ' edit is neither saved nor seen by HasChanges.
         Me.Validate()
+        ZapisVazeb(Me)
         Me.PoznamkyBindingSource.EndEdit()
 
         Try
@@ -107,6 +108,7 @@ Public Class PoznamkyDetail
 
     Private Sub ZavriTo()
         Me.Validate()
+        ZapisVazeb(Me)
         Me.PoznamkyBindingSource.EndEdit()
 
         If Me.KartyClenuDataSet.HasChanges() = True Then
@@ -123,6 +125,7 @@ Public Class PoznamkyDetail
     End Sub
 
     Private Sub PoznamkyDetail_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        PrazdnaPole(Me)
         ' New rows from Add new belong to the member being shown and are dated today.
         Me.KartyClenuDataSet.Poznamky.Columns("IDClena").DefaultValue = HledanyClenID
         Me.KartyClenuDataSet.Poznamky.Columns("Datum").DefaultValue = Today.Date

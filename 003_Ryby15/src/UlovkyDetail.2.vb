@@ -5,6 +5,7 @@ Partial Public Class UlovkyDetail
         ' Validate and EndEdit push a value still being typed into the DataSet; without them
         ' Update would miss the last edit.
         Me.Validate()
+        ZapisVazeb(Me)
         Ulovky2014BindingSource.EndEdit()
         Try
             ' Only the table for the selected year is written. A Letopocet outside 2014–2020
@@ -39,6 +40,7 @@ Partial Public Class UlovkyDetail
     Private Sub ZavriTo()
         ' Pending edits are committed first so HasChanges also counts a value still in a text box.
         Me.Validate()
+        ZapisVazeb(Me)
         Ulovky2014BindingSource.EndEdit()
         ' HasChanges checks every table in the DataSet, but UpdateDatabase writes only the
         ' Letopocet table. Answering No leaves the changes unsaved in memory.

@@ -11,6 +11,7 @@ Partial Public Class UlovkyDetail
     ''' box.
     ''' </summary>
     Private Sub UlovkyDetail_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        PrazdnaPole(Me)
         ' The & operator turns a numeric Letopocet into text, so the title shows the year even
         ' when no case below matches it.
         GroupBox1.Text = "Úlovky " & Letopocet & " člena " & PrenosClena

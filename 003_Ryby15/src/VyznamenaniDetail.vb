@@ -13,6 +13,7 @@ Public Class VyznamenaniDetail
         ' Validate and EndEdit push a pending edit from the bound controls into the row, so Update
         ' can see it.
         Me.Validate()
+        ZapisVazeb(Me)
 
         Me.VyznamenaniBindingSource.EndEdit()
         Try
@@ -87,6 +88,7 @@ Public Class VyznamenaniDetail
 
     Private Sub ZavriTo()
         Me.Validate()
+        ZapisVazeb(Me)
         Me.VyznamenaniBindingSource.EndEdit()
         ' Answering No lets the form close and drops the unsaved changes.
         If Me.KartyClenuDataSet.HasChanges Then
@@ -101,6 +103,7 @@ Public Class VyznamenaniDetail
     End Sub
 
     Private Sub VyznamenaniDetail_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        PrazdnaPole(Me)
         ' New rows from "Add new" get the current member's ID from this default, so it must be set
         ' before the user can add a row.
         Me.KartyClenuDataSet.Vyznamenani.Columns("IDClena").DefaultValue = HledanyClenID

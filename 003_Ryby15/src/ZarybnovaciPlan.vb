@@ -9,6 +9,7 @@ Public Class ZarybnovaciPlan
         ' Pending edits in the bound text and combo boxes reach the DataTable only after Validate
         ' and EndEdit, so without them the field being edited would not be saved.
         Me.Validate()
+        ZapisVazeb(Me)
         Me.ZarybnovaciPlanBindingSource.EndEdit()
 
         Try
@@ -84,6 +85,7 @@ Public Class ZarybnovaciPlan
     'Kontrola uložení dat....
     Private Sub ZavriTo()
         Me.Validate()
+        ZapisVazeb(Me)
         Me.ZarybnovaciPlanBindingSource.EndEdit()
 
         ' HasChanges is read only after EndEdit, so an edit still in a control is counted.
@@ -103,6 +105,7 @@ Public Class ZarybnovaciPlan
     '========================================================
     'Chování při načtení dat do formuláře!
     Private Sub ZarybnovaciPlan_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        PrazdnaPole(Me)
 
         Me.Text = "Zarybňovací plán na rok " & Letopocet
         Dim conn As New OleDb.OleDbConnection

@@ -12,6 +12,7 @@ Public Class ZaznamyKontrolRS
         ' Validate pushes the text still typed in a box into the bound row, and EndEdit commits
         ' the current row. Without these, Update would not see the last edit.
         Me.Validate()                   'Uzavření vstupu
+        ZapisVazeb(Me)
         KontrolyRS2014BindingSource.EndEdit()           'Uzavření editace
         KontrolyRS2014TableAdapter.Update(Me.KontrolyRSDataSet.KontrolyRS2014)          'uložení dat
 
@@ -44,6 +45,7 @@ Public Class ZaznamyKontrolRS
     ' Procedura pro úložení dat před zavřením
     Private Sub ZavriTo()
         Me.Validate()
+        ZapisVazeb(Me)
         KontrolyRS2014BindingSource.EndEdit()
         ' HasChanges is checked after EndEdit, so an edit that was only just typed also counts as
         ' a change.
@@ -65,6 +67,7 @@ Public Class ZaznamyKontrolRS
     ''' Loads the table for the chosen year from AdresaDatabaze and points the binding source at it.
     ''' </summary>
     Private Sub ZaznamyKontrolRS_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
+        PrazdnaPole(Me)
         Me.Text = "Záznamy kontrol RS za rok " & Letopocet        'Radši ho dám do textu formuláře ... pro informaci 
         Dim PripojeniKDatabazi As New OleDbConnection
         Dim RadkyOtevreneKontrolyRS As OleDbDataAdapter

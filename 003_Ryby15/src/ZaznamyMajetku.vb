@@ -8,6 +8,7 @@ Public Class ZaznamyMajetku
     Private Sub UpdateDatabase() ' uloží data do databáze a handluje možnou chyby
         ' Column and row binding can be completed on the BindingSource
         Me.Validate()
+        ZapisVazeb(Me)
         Me.MajetekBindingSource.EndEdit()
         Try ' zkusí provést update záznamu
             ' Update sends inserts, updates and deletes from Majetek. A command that affects no
@@ -102,6 +103,7 @@ Public Class ZaznamyMajetku
 
     Private Sub ZavriTo()
         Me.Validate()
+        ZapisVazeb(Me)
         Me.MajetekBindingSource.EndEdit()
         ' Checked after EndEdit so the edit still open in the bound controls counts as a change.
         If Me.MajetekDataSet.HasChanges Then
@@ -121,6 +123,7 @@ Public Class ZaznamyMajetku
     End Sub
 
     Private Sub ZaznamyMajetku_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        PrazdnaPole(Me)
         ' v datagridview jsou pouze potřebná data
 
         Dim AktualniRadek As Long            ' Varianta: AktualniRadek = 0 - první záznam

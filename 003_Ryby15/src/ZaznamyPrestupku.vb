@@ -14,6 +14,7 @@ Public Class ZaznamyPrestupku
         ' the pending row edit to the DataTable. Without both steps, Update would not see the last
         ' change.
         Me.Validate()                               ' Uloží všechny změny provedené na formuláři
+        ZapisVazeb(Me)
         Me.PrestupkyBindingSource.EndEdit()         ' Ukončí jakýkoliv edit
         Try
             ' Pokus o uložení
@@ -94,6 +95,7 @@ Public Class ZaznamyPrestupku
 
         ' Ověření zda jsou v datatabulce nějaké změny ke uložení (pokud byly provedeny čekej na uložení - pokud ne pokračuj dál 
         Me.Validate()                            ' Uložení všech změn prve provedených
+        ZapisVazeb(Me)
         ' HasChanges sees an edit only after EndEdit has committed it.
         Me.PrestupkyBindingSource.EndEdit()      ' Ukončení rozpracované editace
 
@@ -125,6 +127,7 @@ Public Class ZaznamyPrestupku
 
     ' ///////////// PŘIPOJENÍ K DATABÁZI A DATATABULKÁM
     Private Sub ZaznamyPrestupku_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
+        PrazdnaPole(Me)
 
 
         ' ///////////////// SESTAVENÍ PŘIPOJENÍ K DATABÁZI

@@ -12,6 +12,7 @@ Partial Public Class ZaznamyUlovku
         ' Validate and EndEdit push the value still being typed into the DataTable. Without them
         ' the last edited field would not be a pending change and Update would skip it.
         Me.Validate()
+        ZapisVazeb(Me)
         Me.Ulovky2014BindingSource.EndEdit()
         Me.Ulovky2014TableAdapter.Update(Me.UlovkyDataSet.Ulovky2014)
 
@@ -52,6 +53,7 @@ Partial Public Class ZaznamyUlovku
         ' Same commit as in UpdateDatabase, so that HasChanges also sees the edit in the focused
         ' field.
         Me.Validate()
+        ZapisVazeb(Me)
         Me.Ulovky2014BindingSource.EndEdit()
         ' HasChanges covers every table in UlovkyDataSet, not only the year being shown.
         If Me.UlovkyDataSet.HasChanges = True Then
@@ -70,6 +72,7 @@ Partial Public Class ZaznamyUlovku
     End Sub
 
     Private Sub ZaznamyUlovku_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        PrazdnaPole(Me)
 
         Me.Text = "Záznamy úlovků za rok " & Letopocet
 

@@ -17,6 +17,7 @@ Public Class ZaznamyZarybneni
 
         '   Vyřady pro jistotu všechny chybně nacitatelne hodnoty
         Validate()
+        ZapisVazeb(Me)
 
         '   Uložení musíme provézt na dataview
         ZarybneniBindingSource.EndEdit()
@@ -102,6 +103,7 @@ Public Class ZaznamyZarybneni
     Private Sub ZavriTo()
         '   Optimisticky se zeptame na ulozeni dat pred zavreni formu
         Validate()
+        ZapisVazeb(Me)
         ' Commits the edit still pending in the bound controls, so HasChanges sees it.
         ZarybneniBindingSource.EndEdit()
         '   a teď otázka na uložení
@@ -117,6 +119,7 @@ Public Class ZaznamyZarybneni
 #Region " F O R M "
 
     Private Sub ZaznamyZarybneni_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        PrazdnaPole(Me)
         '   Nadpis formulare uprav podle letopoctu
         Me.Text = "Záznamy zarybnění na rok " & Letopocet
         Dim PrippojeniKdatabazi As New OleDb.OleDbConnection
