@@ -19,7 +19,7 @@ Public Class InstalaceTests
                  Directory.CreateDirectory(disk)
                  Using dialogy As New Dialogy()
                      Dim okno = Instalator(disk, "Ryby15", dialogy)
-                     For Each soubor As String In {"Ryby15.exe", "Prevod14do15.exe", "Ryby15.exe.config", "Manual.pdf", "Data15.mdb", "ExportUSO.mdb"}
+                     For Each soubor As String In {"Ryby15.exe", "Prevod14do15.exe", "Ryby15.exe.config", "Manual.pdf", "Data15.mdb", "ExportUSO.mdb", "zxing.dll"}
                          Assert.True(File.Exists(disk & "Ryby15/" & soubor), soubor)
                          Assert.Contains(soubor & " - nainstalováno...!", okno.TextBox2.Text)
                      Next

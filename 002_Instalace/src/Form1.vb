@@ -153,6 +153,16 @@ Public Class Form1
         End Try
         TextBox2.Refresh()
 
+        Try
+            FileCopy("zxing.dll", Kazda & "\zxing.dll")
+            SetAttr(Kazda & "\zxing.dll", vbNormal)
+            TextBox2.Text = TextBox2.Text & "zxing.dll - nainstalováno...!" & vbCrLf
+        Catch ex As Exception
+            sk = sk + 1
+            TextBox2.Text = TextBox2.Text & "zxing.dll - CHYBA!" & vbCrLf
+        End Try
+        TextBox2.Refresh()
+
         If sk = 0 Then
             MsgBox("Intalace souborů aplikace Ryby15 byla úspěšně dokončena!" & vbNewLine & "Nyní podle manálu doinstalujte komponenty Framework 4 Full a Crystal Report Engine. Bez těchto komponent není možné aplikaci Ryby15 provozovat!")
             End

@@ -203,14 +203,23 @@ Partial Public Class Hlavni
     End Sub
 
     Private Sub OtevřiWebToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OtevřiWebToolStripMenuItem.Click
-        System.Diagnostics.Process.Start("www.vyrobce-aplikace.example")
+        Try
+            System.Diagnostics.Process.Start("www.vyrobce-aplikace.example")
+        Catch ex As Exception
+            ' Bez přiřazeného programu (Mono) adresu otevře systém jako webovou
+            System.Diagnostics.Process.Start("xdg-open", "http://www.vyrobce-aplikace.example")
+        End Try
 
     End Sub
 
     Private Sub OtevřiPříručkuToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OtevřiPříručkuToolStripMenuItem.Click
         ' The relative path resolves against the current working directory and opens with whatever
         ' program is associated with PDF files.
-        System.Diagnostics.Process.Start("Manual.pdf")
+        Try
+            System.Diagnostics.Process.Start("Manual.pdf")
+        Catch ex As Exception
+            System.Diagnostics.Process.Start("xdg-open", "Manual.pdf")
+        End Try
     End Sub
 
     Private Sub PovolenkaČRToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PovolenkaČRToolStripMenuItem.Click
