@@ -102,8 +102,7 @@ Public Module Pomoc
         Return okno
     End Function
 
-    ' A value typed into a bound field and written into its row, as leaving the field or .NET's Validate() and
-    ' EndEdit do (Mono's do not: README, Under Mono).
+    ' A value typed into a bound field and the field left (Tab), which writes it into its row.
     Public Sub Napis(pole As Control, text As String)
         pole.Text = text
         pole.DataBindings(0).WriteValue()
