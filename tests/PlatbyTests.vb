@@ -15,12 +15,8 @@ Public Class PlatbyTests
                              If TypeOf f Is PlatbyDetail Then
                                  Dim okno = CType(f, PlatbyDetail)
                                  okno.BindingNavigatorAddNewItem.PerformClick()
-                                 Napis(okno.DatumTextBox, "3.3.2014")
+                                 okno.DatumTextBox.Text = "3.3.2014"
                                  okno.Button3.PerformClick()
-                                 ' The values taken from the price list reach the row as .NET's EndEdit reads them.
-                                 For Each pole As Control In {okno.TextPopisLabel1, okno.CastkaPrijemTextBox, okno.CastkaVydejTextBox}
-                                     pole.DataBindings(0).WriteValue()
-                                 Next
                                  okno.Close()
                              Else
                                  ' A double-click on the price list's row takes it into the payment.
@@ -69,6 +65,44 @@ Public Class PlatbyTests
                      Assert.Equal({"Hotově", "Převodem"}, radky.Rows.Cast(Of DataGridViewRow).Select(Function(r) CStr(r.Cells("ZpusobPlatby").Value)))
                      Assert.Empty(dialogy.Zpravy)
                  End Using
+             End Sub)
+    End Sub
+
+    ' Platby > Záznamy plateb from the main window shows the year's payment in its fields and grid; one added with
+    ' Nový, typed in, ticked and given a member picked in IdentifikaceClena is saved as the form shows it.
+    <Fact>
+    Public Sub ZaznamyPlatebUkazouAPridaji()
+        NaUI(Sub()
+                 Dim data As String = NovaData15()
+                 Sql(data, "INSERT INTO CiselnikPlatby (TextPopis, Castka, Pohyb, PlatnostRok) VALUES ('Členský příspěvek', 500, 'Příjem', 2014)")
+                 Sql(data, "INSERT INTO Platby2014 (IDClena, CastkaPrijem, CastkaVydej, Datum, Doklad, TextPopis, Hotovost) VALUES (0, 0, 120, '2014-04-01 00:00:00', '2', 'Nákup vlasců', 1)")
+                 ClenoveTests.Clen(data, 5, "Jan", "Novák")
+                 Using dialogy As New Dialogy()
+                     Dim hlavni = Ryby15.My.MyProject.Forms.Hlavni
+                     hlavni.Show() : Zpracuj()
+                     hlavni.ZáznamyPlatebToolStripMenuItem.PerformClick()
+                     Zpracuj()
+                     Ryby15.My.MyProject.Forms.FiltrPlateb.Button1.PerformClick()
+                     Dim platby As Platby = Ryby15.My.MyProject.Forms.Platby
+                     Zpracuj()
+                     Assert.Equal({"01.04.2014", "2", "0", "120"}, {platby.DatumTextBox.Text, platby.DokladTextBox.Text, platby.CastkaPrijemTextBox.Text, platby.CastkaVydejTextBox.Text})
+                     Assert.True(platby.HotovostCheckBox.Checked)
+                     Assert.Equal("Nákup vlasců", platby.Platby2014DataGridView.Rows.Cast(Of DataGridViewRow).Single().Cells("TextPopis").Value)
+                     Novy(platby.Platby2014BindingNavigator)
+                     Assert.False(platby.HotovostCheckBox.Checked)
+                     platby.DatumTextBox.Text = "5.5.2014"
+                     platby.DokladTextBox.Text = "3"
+                     platby.CastkaPrijemTextBox.Text = "500"
+                     platby.HotovostCheckBox.Checked = True
+                     platby.Button1.PerformClick()
+                     Dim identifikace As IdentifikaceClena = Ryby15.My.MyProject.Forms.IdentifikaceClena
+                     Zpracuj()
+                     identifikace.CleniDataGridView.CurrentCell = identifikace.CleniDataGridView.Rows(0).Cells(0)
+                     identifikace.GetType().GetMethod("CleniDataGridView_CellContentDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(identifikace, {identifikace.CleniDataGridView, New DataGridViewCellEventArgs(0, 0)})
+                     platby.Platby2014BindingNavigatorSaveItem.PerformClick()
+                     Assert.Equal({"Data uložena..."}, dialogy.Zpravy)
+                 End Using
+                 Assert.Equal("5|05.05.2014 0:00:00|3|500|True", Radky(data, "SELECT IDClena, Datum, Doklad, CastkaPrijem, Hotovost FROM Platby2014 WHERE Doklad = '3'"))
              End Sub)
     End Sub
 

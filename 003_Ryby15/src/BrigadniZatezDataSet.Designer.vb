@@ -1465,6 +1465,11 @@ Partial Public Class BrigadniZatezDataSet
             Me.columnID.AutoIncrementStep = -1
             Me.columnID.AllowDBNull = false
             Me.columnID.Unique = true
+            Me.columnParametr1.DefaultValue = CType(False, Boolean)
+            Me.columnParametr2.DefaultValue = CType(False, Boolean)
+            Me.columnParametr3.DefaultValue = CType(False, Boolean)
+            Me.columnParametr4.DefaultValue = CType(False, Boolean)
+            Me.columnParametr5.DefaultValue = CType(False, Boolean)
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _

@@ -3356,11 +3356,13 @@ Partial Public Class KartyClenuDataSet
             Me.columnDrzitel.MaxLength = 40
             Me.columnKupon.MaxLength = 12
             Me.columnAdresa.MaxLength = 60
+            Me.columnVraceno.DefaultValue = CType(False, Boolean)
             Me.columnListekCislo.MaxLength = 15
             Me.columnListekVydal.MaxLength = 40
             Me.columnListekPlatnost.MaxLength = 10
             Me.columnPovolenkuVydal.MaxLength = 35
             Me.columnZMO.MaxLength = 30
+            Me.columnHost.DefaultValue = CType(False, Boolean)
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -7080,11 +7082,13 @@ Partial Public Class KartyClenuDataSet
             Me.columnDrzitel.MaxLength = 40
             Me.columnKupon.MaxLength = 12
             Me.columnAdresa.MaxLength = 60
+            Me.columnVraceno.DefaultValue = CType(False, Boolean)
             Me.columnListekCislo.MaxLength = 15
             Me.columnListekVydal.MaxLength = 40
             Me.columnListekPlatnost.MaxLength = 10
             Me.columnPovolenkuVydal.MaxLength = 35
             Me.columnZMO.MaxLength = 30
+            Me.columnHost.DefaultValue = CType(False, Boolean)
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -7555,11 +7559,13 @@ Partial Public Class KartyClenuDataSet
             Me.columnDrzitel.MaxLength = 40
             Me.columnKupon.MaxLength = 12
             Me.columnAdresa.MaxLength = 60
+            Me.columnVraceno.DefaultValue = CType(False, Boolean)
             Me.columnListekCislo.MaxLength = 15
             Me.columnListekVydal.MaxLength = 40
             Me.columnListekPlatnost.MaxLength = 10
             Me.columnPovolenkuVydal.MaxLength = 35
             Me.columnZMO.MaxLength = 30
+            Me.columnHost.DefaultValue = CType(False, Boolean)
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -8030,11 +8036,13 @@ Partial Public Class KartyClenuDataSet
             Me.columnDrzitel.MaxLength = 40
             Me.columnKupon.MaxLength = 12
             Me.columnAdresa.MaxLength = 60
+            Me.columnVraceno.DefaultValue = CType(False, Boolean)
             Me.columnListekCislo.MaxLength = 15
             Me.columnListekVydal.MaxLength = 40
             Me.columnListekPlatnost.MaxLength = 10
             Me.columnPovolenkuVydal.MaxLength = 35
             Me.columnZMO.MaxLength = 30
+            Me.columnHost.DefaultValue = CType(False, Boolean)
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -8513,11 +8521,13 @@ Partial Public Class KartyClenuDataSet
             Me.columnDrzitel.MaxLength = 40
             Me.columnKupon.MaxLength = 12
             Me.columnAdresa.MaxLength = 60
+            Me.columnVraceno.DefaultValue = CType(False, Boolean)
             Me.columnListekCislo.MaxLength = 15
             Me.columnListekVydal.MaxLength = 40
             Me.columnListekPlatnost.MaxLength = 10
             Me.columnPovolenkuVydal.MaxLength = 35
             Me.columnZMO.MaxLength = 30
+            Me.columnHost.DefaultValue = CType(False, Boolean)
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -8996,11 +9006,13 @@ Partial Public Class KartyClenuDataSet
             Me.columnDrzitel.MaxLength = 40
             Me.columnKupon.MaxLength = 12
             Me.columnAdresa.MaxLength = 60
+            Me.columnVraceno.DefaultValue = CType(False, Boolean)
             Me.columnListekCislo.MaxLength = 15
             Me.columnListekVydal.MaxLength = 40
             Me.columnListekPlatnost.MaxLength = 10
             Me.columnPovolenkuVydal.MaxLength = 35
             Me.columnZMO.MaxLength = 30
+            Me.columnHost.DefaultValue = CType(False, Boolean)
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -9479,11 +9491,13 @@ Partial Public Class KartyClenuDataSet
             Me.columnDrzitel.MaxLength = 40
             Me.columnKupon.MaxLength = 12
             Me.columnAdresa.MaxLength = 60
+            Me.columnVraceno.DefaultValue = CType(False, Boolean)
             Me.columnListekCislo.MaxLength = 15
             Me.columnListekVydal.MaxLength = 40
             Me.columnListekPlatnost.MaxLength = 10
             Me.columnPovolenkuVydal.MaxLength = 35
             Me.columnZMO.MaxLength = 30
+            Me.columnHost.DefaultValue = CType(False, Boolean)
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -9856,6 +9870,7 @@ Partial Public Class KartyClenuDataSet
             Me.columnID.AllowDBNull = false
             Me.columnID.Unique = true
             Me.columnPlatilPrevzal.MaxLength = 50
+            Me.columnHotovost.DefaultValue = CType(False, Boolean)
             Me.columnDoklad.MaxLength = 10
             Me.columnTextPopis.MaxLength = 50
         End Sub
@@ -10230,6 +10245,7 @@ Partial Public Class KartyClenuDataSet
             Me.columnID.AllowDBNull = false
             Me.columnID.Unique = true
             Me.columnPlatilPrevzal.MaxLength = 50
+            Me.columnHotovost.DefaultValue = CType(False, Boolean)
             Me.columnDoklad.MaxLength = 10
             Me.columnTextPopis.MaxLength = 50
         End Sub
@@ -10604,6 +10620,7 @@ Partial Public Class KartyClenuDataSet
             Me.columnID.AllowDBNull = false
             Me.columnID.Unique = true
             Me.columnPlatilPrevzal.MaxLength = 50
+            Me.columnHotovost.DefaultValue = CType(False, Boolean)
             Me.columnDoklad.MaxLength = 10
             Me.columnTextPopis.MaxLength = 50
         End Sub
@@ -10978,6 +10995,7 @@ Partial Public Class KartyClenuDataSet
             Me.columnID.AllowDBNull = false
             Me.columnID.Unique = true
             Me.columnPlatilPrevzal.MaxLength = 50
+            Me.columnHotovost.DefaultValue = CType(False, Boolean)
             Me.columnDoklad.MaxLength = 10
             Me.columnTextPopis.MaxLength = 50
         End Sub
@@ -11352,6 +11370,7 @@ Partial Public Class KartyClenuDataSet
             Me.columnID.AllowDBNull = false
             Me.columnID.Unique = true
             Me.columnPlatilPrevzal.MaxLength = 50
+            Me.columnHotovost.DefaultValue = CType(False, Boolean)
             Me.columnDoklad.MaxLength = 10
             Me.columnTextPopis.MaxLength = 50
         End Sub
@@ -11726,6 +11745,7 @@ Partial Public Class KartyClenuDataSet
             Me.columnID.AllowDBNull = false
             Me.columnID.Unique = true
             Me.columnPlatilPrevzal.MaxLength = 50
+            Me.columnHotovost.DefaultValue = CType(False, Boolean)
             Me.columnDoklad.MaxLength = 10
             Me.columnTextPopis.MaxLength = 50
         End Sub
@@ -12100,6 +12120,7 @@ Partial Public Class KartyClenuDataSet
             Me.columnID.AllowDBNull = false
             Me.columnID.Unique = true
             Me.columnPlatilPrevzal.MaxLength = 50
+            Me.columnHotovost.DefaultValue = CType(False, Boolean)
             Me.columnDoklad.MaxLength = 10
             Me.columnTextPopis.MaxLength = 50
         End Sub

@@ -419,7 +419,7 @@ Partial Class Platby
         '
         'HotovostCheckBox
         '
-        Me.HotovostCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.Platby2014BindingSource, "Hotovost", True))
+        Me.HotovostCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Platby2014BindingSource, "Hotovost", True))
         Me.HotovostCheckBox.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
         Me.HotovostCheckBox.ForeColor = System.Drawing.Color.Red
         Me.HotovostCheckBox.Location = New System.Drawing.Point(481, 96)

@@ -713,6 +713,7 @@ Partial Public Class PlatbyDataSet
             Me.columnID.AllowDBNull = false
             Me.columnID.Unique = true
             Me.columnPlatilPrevzal.MaxLength = 50
+            Me.columnHotovost.DefaultValue = CType(False, Boolean)
             Me.columnDoklad.MaxLength = 10
             Me.columnTextPopis.MaxLength = 50
         End Sub
@@ -1084,6 +1085,7 @@ Partial Public Class PlatbyDataSet
             Me.columnID.AllowDBNull = false
             Me.columnID.Unique = true
             Me.columnPlatilPrevzal.MaxLength = 50
+            Me.columnHotovost.DefaultValue = CType(False, Boolean)
             Me.columnDoklad.MaxLength = 10
             Me.columnTextPopis.MaxLength = 50
         End Sub
@@ -1455,6 +1457,7 @@ Partial Public Class PlatbyDataSet
             Me.columnID.AllowDBNull = false
             Me.columnID.Unique = true
             Me.columnPlatilPrevzal.MaxLength = 50
+            Me.columnHotovost.DefaultValue = CType(False, Boolean)
             Me.columnDoklad.MaxLength = 10
             Me.columnTextPopis.MaxLength = 50
         End Sub
@@ -1826,6 +1829,7 @@ Partial Public Class PlatbyDataSet
             Me.columnID.AllowDBNull = false
             Me.columnID.Unique = true
             Me.columnPlatilPrevzal.MaxLength = 50
+            Me.columnHotovost.DefaultValue = CType(False, Boolean)
             Me.columnDoklad.MaxLength = 10
             Me.columnTextPopis.MaxLength = 50
         End Sub
@@ -2197,6 +2201,7 @@ Partial Public Class PlatbyDataSet
             Me.columnID.AllowDBNull = false
             Me.columnID.Unique = true
             Me.columnPlatilPrevzal.MaxLength = 50
+            Me.columnHotovost.DefaultValue = CType(False, Boolean)
             Me.columnDoklad.MaxLength = 10
             Me.columnTextPopis.MaxLength = 50
         End Sub
@@ -2568,6 +2573,7 @@ Partial Public Class PlatbyDataSet
             Me.columnID.AllowDBNull = false
             Me.columnID.Unique = true
             Me.columnPlatilPrevzal.MaxLength = 50
+            Me.columnHotovost.DefaultValue = CType(False, Boolean)
             Me.columnDoklad.MaxLength = 10
             Me.columnTextPopis.MaxLength = 50
         End Sub
@@ -2939,6 +2945,7 @@ Partial Public Class PlatbyDataSet
             Me.columnID.AllowDBNull = false
             Me.columnID.Unique = true
             Me.columnPlatilPrevzal.MaxLength = 50
+            Me.columnHotovost.DefaultValue = CType(False, Boolean)
             Me.columnDoklad.MaxLength = 10
             Me.columnTextPopis.MaxLength = 50
         End Sub

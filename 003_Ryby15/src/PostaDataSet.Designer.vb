@@ -658,7 +658,10 @@ Partial Public Class PostaDataSet
             Me.columnAdresa4.MaxLength = 25
             Me.columnPSC.MaxLength = 6
             Me.columnArchivCislo.MaxLength = 40
+            Me.columnDorucena.DefaultValue = CType(False, Boolean)
+            Me.columnOdeslana.DefaultValue = CType(False, Boolean)
             Me.columnZpusobDoruceni.MaxLength = 10
+            Me.columnVyrizeno.DefaultValue = CType(False, Boolean)
             Me.columnOsoba.MaxLength = 30
             Me.columnObsah.MaxLength = 200
         End Sub

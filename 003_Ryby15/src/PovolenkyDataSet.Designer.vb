@@ -835,11 +835,13 @@ Partial Public Class PovolenkyDataSet
             Me.columnDrzitel.MaxLength = 40
             Me.columnKupon.MaxLength = 12
             Me.columnAdresa.MaxLength = 60
+            Me.columnVraceno.DefaultValue = CType(False, Boolean)
             Me.columnListekCislo.MaxLength = 15
             Me.columnListekVydal.MaxLength = 40
             Me.columnListekPlatnost.MaxLength = 10
             Me.columnPovolenkuVydal.MaxLength = 35
             Me.columnZMO.MaxLength = 30
+            Me.columnHost.DefaultValue = CType(False, Boolean)
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -1331,11 +1333,13 @@ Partial Public Class PovolenkyDataSet
             Me.columnDrzitel.MaxLength = 40
             Me.columnKupon.MaxLength = 12
             Me.columnAdresa.MaxLength = 60
+            Me.columnVraceno.DefaultValue = CType(False, Boolean)
             Me.columnListekCislo.MaxLength = 15
             Me.columnListekVydal.MaxLength = 40
             Me.columnListekPlatnost.MaxLength = 10
             Me.columnPovolenkuVydal.MaxLength = 35
             Me.columnZMO.MaxLength = 30
+            Me.columnHost.DefaultValue = CType(False, Boolean)
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -1827,11 +1831,13 @@ Partial Public Class PovolenkyDataSet
             Me.columnDrzitel.MaxLength = 40
             Me.columnKupon.MaxLength = 12
             Me.columnAdresa.MaxLength = 60
+            Me.columnVraceno.DefaultValue = CType(False, Boolean)
             Me.columnListekCislo.MaxLength = 15
             Me.columnListekVydal.MaxLength = 40
             Me.columnListekPlatnost.MaxLength = 10
             Me.columnPovolenkuVydal.MaxLength = 35
             Me.columnZMO.MaxLength = 30
+            Me.columnHost.DefaultValue = CType(False, Boolean)
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -2307,11 +2313,13 @@ Partial Public Class PovolenkyDataSet
             Me.columnDrzitel.MaxLength = 40
             Me.columnKupon.MaxLength = 12
             Me.columnAdresa.MaxLength = 60
+            Me.columnVraceno.DefaultValue = CType(False, Boolean)
             Me.columnListekCislo.MaxLength = 15
             Me.columnListekVydal.MaxLength = 40
             Me.columnListekPlatnost.MaxLength = 10
             Me.columnPovolenkuVydal.MaxLength = 35
             Me.columnZMO.MaxLength = 30
+            Me.columnHost.DefaultValue = CType(False, Boolean)
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -2803,11 +2811,13 @@ Partial Public Class PovolenkyDataSet
             Me.columnDrzitel.MaxLength = 40
             Me.columnKupon.MaxLength = 12
             Me.columnAdresa.MaxLength = 60
+            Me.columnVraceno.DefaultValue = CType(False, Boolean)
             Me.columnListekCislo.MaxLength = 15
             Me.columnListekVydal.MaxLength = 40
             Me.columnListekPlatnost.MaxLength = 10
             Me.columnPovolenkuVydal.MaxLength = 35
             Me.columnZMO.MaxLength = 30
+            Me.columnHost.DefaultValue = CType(False, Boolean)
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -3288,11 +3298,13 @@ Partial Public Class PovolenkyDataSet
             Me.columnDrzitel.MaxLength = 40
             Me.columnKupon.MaxLength = 12
             Me.columnAdresa.MaxLength = 60
+            Me.columnVraceno.DefaultValue = CType(False, Boolean)
             Me.columnListekCislo.MaxLength = 15
             Me.columnListekVydal.MaxLength = 40
             Me.columnListekPlatnost.MaxLength = 10
             Me.columnPovolenkuVydal.MaxLength = 35
             Me.columnZMO.MaxLength = 30
+            Me.columnHost.DefaultValue = CType(False, Boolean)
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -3768,11 +3780,13 @@ Partial Public Class PovolenkyDataSet
             Me.columnDrzitel.MaxLength = 40
             Me.columnKupon.MaxLength = 12
             Me.columnAdresa.MaxLength = 60
+            Me.columnVraceno.DefaultValue = CType(False, Boolean)
             Me.columnListekCislo.MaxLength = 15
             Me.columnListekVydal.MaxLength = 40
             Me.columnListekPlatnost.MaxLength = 10
             Me.columnPovolenkuVydal.MaxLength = 35
             Me.columnZMO.MaxLength = 30
+            Me.columnHost.DefaultValue = CType(False, Boolean)
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _

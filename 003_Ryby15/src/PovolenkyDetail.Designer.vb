@@ -491,7 +491,7 @@ Partial Class PovolenkyDetail
         '
         'VracenoCheckBox
         '
-        Me.VracenoCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.Povolenky2014BindingSource, "Vraceno", True))
+        Me.VracenoCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Povolenky2014BindingSource, "Vraceno", True))
         Me.VracenoCheckBox.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, CType((System.Drawing.FontStyle.Bold Or System.Drawing.FontStyle.Italic), System.Drawing.FontStyle), System.Drawing.GraphicsUnit.Point, CType(238, Byte))
         Me.VracenoCheckBox.Location = New System.Drawing.Point(232, 176)
         Me.VracenoCheckBox.Name = "VracenoCheckBox"
