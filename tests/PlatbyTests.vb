@@ -26,7 +26,7 @@ Public Class PlatbyTests
                                  ' A double-click on the price list's row takes it into the payment.
                                  Dim cenik = CType(f, PlatbaNacteniCiselnik)
                                  cenik.CiselnikPlatbyDataGridView.CurrentCell = cenik.CiselnikPlatbyDataGridView.Rows(0).Cells(0)
-                                 cenik.GetType().GetMethod("CiselnikPlatbyDataGridView_CellContentDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(cenik, {cenik.CiselnikPlatbyDataGridView, New DataGridViewCellEventArgs(0, 0)})
+                                 GetType(DataGridView).GetMethod("OnCellDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(cenik.CiselnikPlatbyDataGridView, {New DataGridViewCellEventArgs(0, 0)})
                              End If
                          End Sub)
                      Dim karta As KartyClenu = ClenoveTests.Karty()

@@ -359,7 +359,7 @@ Public Class PovolenkyTests
                      Dim mrizka As DataGridView = hoste.Povolenky2014DataGridView
                      Assert.Equal(1, mrizka.Rows.Count)
                      mrizka.CurrentCell = mrizka.Rows(0).Cells(0)
-                     GetType(DataGridView).GetMethod("OnCellContentDoubleClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(mrizka, {New DataGridViewCellEventArgs(0, 0)})
+                     GetType(DataGridView).GetMethod("OnCellDoubleClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(mrizka, {New DataGridViewCellEventArgs(0, 0)})
                      Assert.Equal({"Petr Host", "0", "Dlouhá 5, Brno", "MO Brno", "A 123456", "31.12.2015", "MěÚ Brno"}, {vydej.TextBox1.Text, vydej.TextBox2.Text, vydej.TextBox3.Text, vydej.TextBox5.Text, vydej.TextBox6.Text, vydej.TextBox7.Text, vydej.TextBox8.Text})
                      Assert.Equal(#2/1/1980#, CDate(vydej.TextBox4.Text))
                      Assert.False(hoste.Visible)

@@ -241,7 +241,7 @@ Public Class StrazTests
                      Dim identifikace As IdentifikaceClena = Ryby15.My.MyProject.Forms.IdentifikaceClena
                      Zpracuj()
                      identifikace.CleniDataGridView.CurrentCell = identifikace.CleniDataGridView.Rows(1).Cells(0)
-                     identifikace.GetType().GetMethod("CleniDataGridView_CellContentDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(identifikace, {identifikace.CleniDataGridView, New DataGridViewCellEventArgs(0, 1)})
+                     GetType(DataGridView).GetMethod("OnCellDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(identifikace.CleniDataGridView, {New DataGridViewCellEventArgs(0, 1)})
                      okno.IDClenaLabel1.DataBindings(0).WriteValue()
                      okno.PrestupkyBindingNavigatorSaveItem.PerformClick()
                      okno.Close()
@@ -252,6 +252,34 @@ Public Class StrazTests
                      ZaznamyPrestupku().TiskToolStripMenuItem.PerformClick()
                      Assert.IsType(Of CRPrestupek)(Ryby15.My.MyProject.Forms.TiskoveSestavy.CrystalReportViewer1.ReportSource)
                      Assert.Equal({"1|4521|Jan Novák|12.05.2014 0:00:00|||lov bez povolenky|||"}, RadkySestavy())
+                     Assert.Empty(dialogy.Zpravy)
+                 End Using
+             End Sub)
+    End Sub
+
+    ' Filtr přestupků > identifikace: the member double-clicked in IdentifikaceClena as Mono delivers it (the pointer on
+    ' his row, the grid's own handling of button down, up, double-click, up) selects his offences only.
+    <Fact>
+    Public Sub FiltrPrestupkuClenaZDvojkliku()
+        NaUI(Sub()
+                 Dim data As String = DataStraze()
+                 Sql(data, "INSERT INTO Prestupky (IDClena, Osoba, Datum) VALUES (4521, 'Jan Novák', @1), (4600, 'Eva Malá', @1)", #5/12/2014#)
+                 Using dialogy As New Dialogy()
+                     Dim filtr As FiltrPrestupku = Ryby15.My.MyProject.Forms.FiltrPrestupku
+                     filtr.Show()
+                     filtr.Button3.PerformClick()
+                     Zpracuj()
+                     Dim mrizka As DataGridView = Ryby15.My.MyProject.Forms.IdentifikaceClena.CleniDataGridView
+                     Dim bod As Drawing.Point = mrizka.GetCellDisplayRectangle(0, 1, False).Location + New Drawing.Size(5, 5)
+                     Cursor.Position = mrizka.PointToScreen(bod)
+                     For Each zprava As Integer In {&H201, &H202, &H203, &H202}
+                         GetType(Control).GetMethod("WndProc", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).
+                             Invoke(mrizka, {Message.Create(mrizka.Handle, zprava, New IntPtr(1), New IntPtr(bod.Y << 16 Or bod.X))})
+                     Next
+                     filtr.RadioButtonB3.Checked = True
+                     filtr.Button4.PerformClick()
+                     Zpracuj()
+                     Assert.Equal({"Jan Novák"}, Ryby15.My.MyProject.Forms.ZaznamyPrestupku.PrestupkyBindingSource.Cast(Of DataRowView).Select(Function(r) r("Osoba")))
                      Assert.Empty(dialogy.Zpravy)
                  End Using
              End Sub)

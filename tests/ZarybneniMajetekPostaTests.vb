@@ -227,7 +227,7 @@ Public Class ZarybneniMajetekPostaTests
     Private Shared Sub DvojklikNaPrvniRadek(okno As Form)
         Dim mrizka As DataGridView = okno.Controls.Find("PostaDataGridView", True).OfType(Of DataGridView).Single()
         mrizka.CurrentCell = mrizka.Rows(0).Cells(0)
-        GetType(DataGridView).GetMethod("OnCellContentDoubleClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).
+        GetType(DataGridView).GetMethod("OnCellDoubleClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).
             Invoke(mrizka, {New DataGridViewCellEventArgs(0, 0)})
     End Sub
 

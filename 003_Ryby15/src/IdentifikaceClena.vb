@@ -41,7 +41,7 @@ Public Class IdentifikaceClena
 
     End Sub
 
-    Private Sub CleniDataGridView_CellContentDoubleClick(sender As Object, e As DataGridViewCellEventArgs) Handles CleniDataGridView.CellContentDoubleClick
+    Private Sub CleniDataGridView_CellContentDoubleClick(sender As Object, e As DataGridViewCellEventArgs) Handles CleniDataGridView.CellDoubleClick
         If AkceIdentifikace = "P" Then
             ' Cells(0) holds Legitimace only because that column is first in the grid's column
             ' order; reordering the columns changes which value is passed.

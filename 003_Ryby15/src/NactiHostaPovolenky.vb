@@ -63,7 +63,7 @@ Public Class NactiHostaPovolenky
 
     End Sub
 
-    Private Sub Povolenky2014DataGridView_CellContentDoubleClick(sender As Object, e As DataGridViewCellEventArgs) Handles Povolenky2014DataGridView.CellContentDoubleClick
+    Private Sub Povolenky2014DataGridView_CellContentDoubleClick(sender As Object, e As DataGridViewCellEventArgs) Handles Povolenky2014DataGridView.CellDoubleClick
         ' Grid columns follow the designer order: 0 Drzitel, 1 Adresa, 2 DatumNarozeni, 3 ZMO, 4
         ' Legitimace, 5 ListekCislo, 6 ListekVydal, 7 ListekPlatnost. Reordering the columns in
         ' the designer changes which text box each value goes to.

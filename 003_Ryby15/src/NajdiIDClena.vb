@@ -30,9 +30,9 @@ Public Class NajdiIDClena
     End Sub
 
     ''' <summary>
-    ''' Fires only for a double-click on cell content, which is what Label2 tells the user to do.
+    ''' Fires for a double-click on any of a row's cells, which is what Label2 tells the user to do.
     ''' </summary>
-    Private Sub CleniDataGridView_CellContentDoubleClick(sender As System.Object, e As System.Windows.Forms.DataGridViewCellEventArgs) Handles CleniDataGridView.CellContentDoubleClick
+    Private Sub CleniDataGridView_CellContentDoubleClick(sender As System.Object, e As System.Windows.Forms.DataGridViewCellEventArgs) Handles CleniDataGridView.CellDoubleClick
 
         ' Cells(0) is the first grid column, bound to Legitimace; reordering the grid's columns
         ' changes what is written to the payment form.

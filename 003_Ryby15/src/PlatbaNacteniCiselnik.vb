@@ -28,7 +28,7 @@ Public Class PlatbaNacteniCiselnik
         Me.Text = "Načtení platby z číselníku za rok " & Letopocet
     End Sub
 
-    Private Sub CiselnikPlatbyDataGridView_CellContentDoubleClick(sender As Object, e As System.Windows.Forms.DataGridViewCellEventArgs) Handles CiselnikPlatbyDataGridView.CellContentDoubleClick
+    Private Sub CiselnikPlatbyDataGridView_CellContentDoubleClick(sender As Object, e As System.Windows.Forms.DataGridViewCellEventArgs) Handles CiselnikPlatbyDataGridView.CellDoubleClick
         ' Cell indexes follow the grid's column order: 0 description, 1 amount, 2 Pohyb.
         ' Reordering the columns breaks this copy.
         PlatbyDetail.TextPopisLabel1.Text = CiselnikPlatbyDataGridView.Rows(CiselnikPlatbyDataGridView.CurrentRow.Index).Cells(0).Value

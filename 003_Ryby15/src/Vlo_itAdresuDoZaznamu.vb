@@ -20,7 +20,7 @@ Public Class VložitAdresuDoZaznamu
 
     End Sub
 
-    Private Sub PostaDataGridView_CellContentDoubleClick(sender As Object, e As System.Windows.Forms.DataGridViewCellEventArgs) Handles PostaDataGridView.CellContentDoubleClick
+    Private Sub PostaDataGridView_CellContentDoubleClick(sender As Object, e As System.Windows.Forms.DataGridViewCellEventArgs) Handles PostaDataGridView.CellDoubleClick
         If KnihaPosty.Adresa1TextBox.Text <> "" Or KnihaPosty.Adresa2TextBox.Text <> "" Or KnihaPosty.Adresa3TextBox.Text <> "" Or KnihaPosty.Adresa4TextBox.Text <> "" Or KnihaPosty.PSCTextBox.Text <> "" Then
             Dim Upozornění As MsgBoxResult = MsgBox("Formulář adresy není prázdný! Chcete stávající adresu přepsat?", MsgBoxStyle.YesNo)
             ' Answering No leaves the mail form untouched and this dialog open.

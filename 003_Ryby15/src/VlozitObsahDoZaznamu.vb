@@ -32,7 +32,7 @@ Public Class VlozitObsahDoZaznamu
     Private Sub Button1_Click(sender As System.Object, e As System.EventArgs) Handles Button1.Click
         Me.Close()
     End Sub
-    Private Sub PostaDataGridView_CellContentDoubleClick(sender As System.Object, e As System.Windows.Forms.DataGridViewCellEventArgs) Handles PostaDataGridView.CellContentDoubleClick
+    Private Sub PostaDataGridView_CellContentDoubleClick(sender As System.Object, e As System.Windows.Forms.DataGridViewCellEventArgs) Handles PostaDataGridView.CellDoubleClick
         If KnihaPosty.ObsahTextBox.Text <> "" Then
             ' Answering No leaves the field and this window as they are.
             If MsgBox("Kolonka Obsah pošty není prázdná! Chcete stávající údaj přepsat?", MsgBoxStyle.YesNo) = MsgBoxResult.No Then
