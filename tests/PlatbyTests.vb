@@ -98,7 +98,7 @@ Public Class PlatbyTests
                      Dim identifikace As IdentifikaceClena = Ryby15.My.MyProject.Forms.IdentifikaceClena
                      Zpracuj()
                      identifikace.CleniDataGridView.CurrentCell = identifikace.CleniDataGridView.Rows(0).Cells(0)
-                     identifikace.GetType().GetMethod("CleniDataGridView_CellContentDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(identifikace, {identifikace.CleniDataGridView, New DataGridViewCellEventArgs(0, 0)})
+                     GetType(DataGridView).GetMethod("OnCellDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(identifikace.CleniDataGridView, {New DataGridViewCellEventArgs(0, 0)})
                      platby.Platby2014BindingNavigatorSaveItem.PerformClick()
                      Assert.Equal({"Data uložena..."}, dialogy.Zpravy)
                  End Using
