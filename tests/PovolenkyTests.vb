@@ -222,6 +222,34 @@ Public Class PovolenkyTests
              End Sub)
     End Sub
 
+    ' Karty členů > Povolenky člena: a returned permit shows its coupon; 1.1. and 31.12. fill its validity, and the
+    ' form's save keeps the dates with the coupon and the tick.
+    <Fact>
+    Public Sub PovolenkaClenaPlatnostTlacitky()
+        NaUI(Sub()
+                 Dim data As String = NovaData15()
+                 ClenoveTests.Clen(data, 5, "Jan", "Novák")
+                 Sql(data, "INSERT INTO Povolenky2014 (IDClena, Kupon, Vraceno) VALUES (5, '600001400001', 1)")
+                 Dim kupon As String = Nothing
+                 Using dialogy As New Dialogy("OK", "No")
+                     dialogy.JinyFormular = ClenoveTests.Ridit(Sub(f)
+                                                                   Dim okno = CType(f, Ryby15.PovolenkyDetail)
+                                                                   kupon = okno.KuponTextBox.Text
+                                                                   okno.Button4.PerformClick()
+                                                                   okno.Button6.PerformClick()
+                                                                   okno.Povolenky2014BindingNavigatorSaveItem.PerformClick()
+                                                                   f.Close()
+                                                               End Sub)
+                     Dim karta As Ryby15.KartyClenu = ClenoveTests.Karty()
+                     karta.TabControl1.SelectedTab = CType(karta.Button2.Parent, TabPage)
+                     karta.Button2.PerformClick()
+                     Assert.Equal("Data uložena...", dialogy.Zpravy(0))
+                 End Using
+                 Assert.Equal("600001400001", kupon)
+                 Assert.Equal("600001400001|01.01.2014 0:00:00|31.12.2014 0:00:00|True", ClenoveTests.Radek(data, "SELECT Kupon, PlatnostOd, PlatnostDo, Vraceno FROM Povolenky2014"))
+             End Sub)
+    End Sub
+
     ' Member 11 with his fishing licence valid to 2099.
     Private Shared Sub Clen(data As String)
         Sql(data, "INSERT INTO Cleni (Legitimace, Jmeno, Prijmeni, DatumNarozeni, Ulice, CP, Mesto, PSC, ListekCislo, ListekVydal, ListekPlatnost) " &

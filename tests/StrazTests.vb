@@ -242,7 +242,6 @@ Public Class StrazTests
                      Zpracuj()
                      identifikace.CleniDataGridView.CurrentCell = identifikace.CleniDataGridView.Rows(1).Cells(0)
                      identifikace.GetType().GetMethod("CleniDataGridView_CellContentDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(identifikace, {identifikace.CleniDataGridView, New DataGridViewCellEventArgs(0, 1)})
-                     okno.IDClenaLabel1.DataBindings(0).WriteValue()
                      okno.PrestupkyBindingNavigatorSaveItem.PerformClick()
                      okno.Close()
                      Assert.Equal({"Data uložena...", "Byly provedeny změny v datatech. Mám změny uložit?"}, dialogy.Zpravy)

@@ -38,6 +38,27 @@ Public Class UlovkyTests
              End Sub)
     End Sub
 
+    ' Záznamy úlovků: a catch changed in its boxes and saved with the form's button keeps the totals the form shows.
+    <Fact>
+    Public Sub ZaznamyUlovkuUloziSoucty()
+        NaUI(Sub()
+                 Dim data As String = DataUlovku()
+                 Using dialogy As New Dialogy()
+                     Dim filtr As New FiltrUlovku()
+                     filtr.Show()
+                     filtr.Button1.PerformClick()
+                     Dim okno As ZaznamyUlovku = Otevreno(Of ZaznamyUlovku)()
+                     okno.KaprKsTextBox.Text = "3"
+                     okno.StikaKsTextBox.Text = "1"
+                     okno.StikaKgTextBox.Text = "3"
+                     Assert.Equal({"4 ", "7,50 "}, {okno.CelkemKsLabel.Text, okno.CelkemKgLabel.Text})
+                     okno.Ulovky2014BindingNavigatorSaveItem.PerformClick()
+                     Assert.Equal({"Data uložena..."}, dialogy.Zpravy)
+                 End Using
+                 Assert.Equal("3|4,5|1|3|4|7,5", Radky(data, "SELECT KaprKS, KaprKG, StikaKS, StikaKG, CelkemKS, CelkemKG FROM Ulovky2014 WHERE IDClena = 11"))
+             End Sub)
+    End Sub
+
     ' Úlovky > Sumáře úlovků > za povolenky vydané ve vlastní MO, one district: report 501 gets its two reports,
     ' whose catches add up.
     <Fact>

@@ -172,9 +172,11 @@ Module Module1
     End Sub
 
     ' Prázdné pole zapíše do číselného nebo datového sloupce Null, jak to dělá .NET, a formulář lze opustit a zavřít.
+    ' Zaškrtávací pole vázané přes CheckState převádí Ano/Ne (Null je neurčité) jako .NET; Mono to neumí a vazby po něm zůstanou prázdné.
     Public Sub PrazdnaPole(ByVal Prvek As Control)
         For Each Vazba As Binding In Prvek.DataBindings
             AddHandler Vazba.Parse, AddressOf PrazdnaHodnota
+            AddHandler Vazba.Format, AddressOf StavZaskrtnuti
         Next
         For Each Dalsi As Control In Prvek.Controls
             PrazdnaPole(Dalsi)
@@ -183,6 +185,11 @@ Module Module1
 
     Private Sub PrazdnaHodnota(ByVal sender As Object, ByVal e As ConvertEventArgs)
         If "".Equals(e.Value) AndAlso e.DesiredType IsNot GetType(String) Then e.Value = DBNull.Value
+        If TypeOf e.Value Is CheckState Then e.Value = If(e.Value = CheckState.Indeterminate, CObj(DBNull.Value), e.Value = CheckState.Checked)
+    End Sub
+
+    Private Sub StavZaskrtnuti(ByVal sender As Object, ByVal e As ConvertEventArgs)
+        If e.DesiredType Is GetType(CheckState) Then e.Value = If(IsDBNull(e.Value), CheckState.Indeterminate, If(CBool(e.Value), CheckState.Checked, CheckState.Unchecked))
     End Sub
 
 End Module
