@@ -75,12 +75,13 @@ Public Class ClenoveTests
                      karta.CleniBindingNavigatorSaveItem.PerformClick()
                      Napis(karta.MestoTextBox, "Ostrava")
                      karta.BindingNavigatorAddNewItem.PerformClick()
-                     Napis(karta.JmenoTextBox, "Eva")
-                     Napis(karta.PrijmeniTextBox, "Malá")
-                     Napis(karta.DatumNarozeniTextBox, "2.3.2005")
+                     ' The number first: NovaLegitimace reads every field of the card again from its row.
                      Dim cislo = karta.GetType().GetMethod("CisloLegitimaceLabel_Click", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
                      cislo.Invoke(karta, {Nothing, EventArgs.Empty})
                      Assert.Equal("6", karta.CisloLegitimaceLabel.Text)
+                     Napis(karta.JmenoTextBox, "Eva")
+                     Napis(karta.PrijmeniTextBox, "Malá")
+                     Napis(karta.DatumNarozeniTextBox, "2.3.2005")
                      karta.CleniBindingNavigatorSaveItem.PerformClick()
                      Assert.Equal({"Chystáte se odstranit kartu člena! Opravdu odstranit?", "Data uložena...", "Data uložena..."}, dialogy.Zpravy.Where(Function(z) Not z.StartsWith("Pozor")))
                  End Using
@@ -119,10 +120,8 @@ Public Class ClenoveTests
                                      Dim okno = CType(f, UlovkyDetail)
                                      Napis(okno.KaprKSTextBox, "2")
                                      Napis(okno.KaprKGTextBox, "3,5")
-                                     ' A click on the total counts the totals again; they reach the row as .NET's EndEdit reads them.
+                                     ' A click on the total counts the totals again.
                                      GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(okno.CelkemKSLabel1, {EventArgs.Empty})
-                                     okno.CelkemKSLabel1.DataBindings(0).WriteValue()
-                                     okno.CelkemKGLabel1.DataBindings(0).WriteValue()
                                      okno.Ulovky2014BindingNavigatorSaveItem.PerformClick()
                                  Case TypeOf f Is PoznamkyDetail
                                      Dim okno = CType(f, PoznamkyDetail)
@@ -159,6 +158,24 @@ Public Class ClenoveTests
                  Assert.Equal("5|10.08.2014 0:00:00|Vrátil klíč", Radek(data, "SELECT IDClena, Datum, Poznamka FROM Poznamky"))
                  Assert.Equal("5|Čestné uznání", Radek(data, "SELECT IDClena, Vyznamenani FROM Vyznamenani"))
                  Assert.Equal("5|Důtka", Radek(data, "SELECT IDClena, Opatreni FROM KarnaOpatreni"))
+             End Sub)
+    End Sub
+
+    ' Filtr SQL on cards whose PSČ and Člen od roku are empty: the cards close and open again with the chosen member.
+    <Fact>
+    Public Sub FiltrSQLPrazdnePSC()
+        NaUI(Sub()
+                 Dim data As String = NovaData15()
+                 Clen(data, 1, "Jan", "Zelený")
+                 Clen(data, 2, "Eva", "Bílá")
+                 ' The question on closing (Mono's closing validation marks the card changed) is answered No.
+                 Using New Dialogy("SELECT * FROM Cleni WHERE Legitimace = 2", "No")
+                     Karty().FiltrSQLToolStripMenuItem1.PerformClick()
+                     Dim karta As KartyClenu = Ryby15.My.MyProject.Forms.KartyClenu
+                     Zpracuj()
+                     Assert.Equal(1, karta.CleniBindingSource.Count)
+                     Assert.Equal("Eva", karta.JmenoTextBox.Text)
+                 End Using
              End Sub)
     End Sub
 

@@ -248,15 +248,43 @@ Public Class ZarybneniMajetekPostaTests
                      Novy(kniha.PostaBindingNavigator)
                      kniha.VložitAdresuToolStripMenuItem.PerformClick()
                      kniha.VložitObsahToolStripMenuItem.PerformClick()
-                     For Each pole As TextBox In {kniha.Adresa1TextBox, kniha.Adresa2TextBox, kniha.Adresa3TextBox, kniha.Adresa4TextBox, kniha.PSCTextBox, kniha.ObsahTextBox}
-                         pole.DataBindings(0).WriteValue()
-                     Next
                      Vypln(kniha.DorucenoTextBox, "2.6.2014", kniha.CJNaseTextBox, "12/2014")
                      kniha.PostaBindingNavigatorSaveItem.PerformClick()
                      Assert.Equal({"Data uložena..."}, dialogy.Zpravy)
                  End Using
                  Assert.Equal({"Obec Lhota", "Náves 1", "39701", "Žádost o dotaci", New Date(2014, 6, 2), "12/2014", True, "Obyčejně"},
                               Tabulka(data, "SELECT Adresa1, Adresa2, PSC, Obsah, Doruceno, CJNase, Dorucena, ZpusobDoruceni FROM Posta WHERE ID = 2").Rows(0).ItemArray)
+             End Sub)
+    End Sub
+
+    ' An outgoing letter typed into a new record, Odeslaná clicked and saved with the form's button: it is saved as sent
+    ' only, and the Odeslaná filter finds it.
+    <Fact>
+    Public Sub KnihaPostyOdeslanyDopis()
+        NaUI(Sub()
+                 Dim data As String = NovaData15()
+                 ' The question on closing (see the top), asked by both of the form's closing handlers, is answered No.
+                 Using New Dialogy("OK", "No", "No")
+                     Dim filtr As New Ryby15.FiltrPosty()
+                     filtr.Show() : Zpracuj()
+                     filtr.Button1.PerformClick()
+                     Dim kniha As Ryby15.KnihaPosty = Ryby15.My.MyProject.Forms.KnihaPosty
+                     Zpracuj()
+                     Novy(kniha.PostaBindingNavigator)
+                     kniha.Adresa1TextBox.Text = "Obec Lhota"
+                     kniha.DorucenoTextBox.Text = Today.ToShortDateString()
+                     kniha.OdeslanaRadioButton.PerformClick()
+                     kniha.PostaBindingNavigatorSaveItem.PerformClick()
+                     kniha.Close()
+                     filtr = New Ryby15.FiltrPosty()
+                     filtr.Show() : Zpracuj()
+                     filtr.RadioButton2.Checked = True
+                     filtr.Button1.PerformClick()
+                     kniha = Ryby15.My.MyProject.Forms.KnihaPosty
+                     Zpracuj()
+                     Assert.Equal("Obec Lhota", kniha.Adresa1TextBox.Text)
+                 End Using
+                 Assert.Equal("Obec Lhota|False|True", Radky(data, "SELECT Adresa1, Dorucena, Odeslana FROM Posta"))
              End Sub)
     End Sub
 
