@@ -3,8 +3,8 @@ Imports System.Reflection
 ' The lookup tables (Číselníky), the brigade load with the activation switch, the payments price list and its copy
 ' to the next year, and the clean-up of unused lookup entries.
 ' Three steps stand in for what Mono's Windows Forms leave out (see Novy, Napis and the closing in Ciselnik):
-' BindingSource.AddNew leaves Position on the row it was on, ContainerControl.Validate does nothing (the forms'
-' Validate() does not write the box being typed in into its row), and closing a form validates every bound
+' BindingSource.AddNew leaves Position on the row it was on, a box typed in reaches its row when it is left or the
+' form saves, not when the navigator moves to another row, and closing a form validates every bound
 ' control, which marks its row changed even where nothing was changed.
 Public Class CiselnikyTests
 
@@ -117,7 +117,6 @@ Public Class CiselnikyTests
                      Napis(okno, "Duchodce2015TextBox", "10")
                      Napis(okno, "Dorost2015TextBox", "5")
                      okno.Parametr1CheckBox.Checked = True
-                     okno.Parametr1CheckBox.DataBindings(0).WriteValue()
                      okno.NastaveniBindingNavigatorSaveItem.PerformClick()
                      Assert.Equal("Data uložena...", dialogy.Zpravy.Last())
                      Assert.False(Ryby15.Module1.VyhledaniParametru)

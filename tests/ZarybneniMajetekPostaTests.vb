@@ -1,10 +1,10 @@
 ' Zarybnění (stocking plan, stocking records, their reports), Majetek (lookups, records, filter, report) and Pošta (post
 ' book, its report, the return address on envelopes). As in CiselnikyTests, Vypln, Novy and the answer to the closing
-' question stand in for what Mono's Windows Forms leave out: AddNew stays on the row it was on, Validate() writes no box
-' into its row, and closing a form validates every bound box, which marks its row changed.
+' question stand in for what Mono's Windows Forms leave out: AddNew stays on the row it was on, a box typed in reaches its
+' row when it is left or the form saves, and closing a form validates every bound box, which marks its row changed.
 Public Class ZarybneniMajetekPostaTests
 
-    ' Values typed into bound boxes and written into their row, as leaving a box or the form's Validate() does.
+    ' Values typed into bound boxes, each box left (Tab).
     Private Shared Sub Vypln(ParamArray pole() As Object)
         For i As Integer = 0 To pole.Length - 1 Step 2
             Napis(CType(pole(i), Control), CStr(pole(i + 1)))

@@ -161,8 +161,7 @@ Module Module1
         For Each Vazba As Binding In Prvek.DataBindings
             Try
                 Dim Hodnota As Object = Vazba.BindingManagerBase.Current(Vazba.BindingMemberInfo.BindingField)
-                If TypeOf Hodnota Is IFormattable Then Hodnota = CType(Hodnota, IFormattable).ToString(Vazba.FormatString, Vazba.FormatInfo)
-                If Not Equals(CallByName(Prvek, Vazba.PropertyName, CallType.Get), If(IsDBNull(Hodnota), "", Hodnota)) Then Vazba.WriteValue()
+                If CStr(CallByName(Prvek, Vazba.PropertyName, CallType.Get)) <> ComponentModel.TypeDescriptor.GetConverter(Hodnota).ConvertToString(Hodnota) Then Vazba.WriteValue()
             Catch ex As Exception
             End Try
         Next
