@@ -4,6 +4,16 @@
 ' row when it is left or the form saves, and closing a form validates every bound box, which marks its row changed.
 Public Class ZarybneniMajetekPostaTests
 
+    ' Ostatní > Pošta > Záznamy pošty: the filter (on sent post where asked), Pokračuj, and the post book it opens.
+    Private Shared Function KnihaPosty(Optional odeslana As Boolean = False) As Ryby15.KnihaPosty
+        Dim filtr As New Ryby15.FiltrPosty()
+        filtr.Show() : Zpracuj()
+        filtr.RadioButton2.Checked = odeslana
+        filtr.Button1.PerformClick()
+        Zpracuj()
+        Return Ryby15.My.MyProject.Forms.KnihaPosty
+    End Function
+
     ' Values typed into bound boxes, each box left (Tab).
     Private Shared Sub Vypln(ParamArray pole() As Object)
         For i As Integer = 0 To pole.Length - 1 Step 2
@@ -240,11 +250,7 @@ Public Class ZarybneniMajetekPostaTests
                  Sql(data, "INSERT INTO Posta (Adresa1, Adresa2, PSC, Obsah, Doruceno, Dorucena, Odeslana) VALUES ('Obec Lhota', 'Náves 1', '39701', 'Žádost o dotaci', @1, 1, 0)", New Date(2013, 3, 1))
                  Using dialogy As New Dialogy()
                      dialogy.JinyFormular = AddressOf DvojklikNaPrvniRadek
-                     Dim filtr As New Ryby15.FiltrPosty()
-                     filtr.Show() : Zpracuj()
-                     filtr.Button1.PerformClick()
-                     Dim kniha As Ryby15.KnihaPosty = Ryby15.My.MyProject.Forms.KnihaPosty
-                     Zpracuj()
+                     Dim kniha As Ryby15.KnihaPosty = KnihaPosty()
                      Novy(kniha.PostaBindingNavigator)
                      kniha.VložitAdresuToolStripMenuItem.PerformClick()
                      kniha.VložitObsahToolStripMenuItem.PerformClick()
@@ -265,23 +271,14 @@ Public Class ZarybneniMajetekPostaTests
                  Dim data As String = NovaData15()
                  ' The question on closing (see the top), asked by both of the form's closing handlers, is answered No.
                  Using New Dialogy("OK", "No", "No")
-                     Dim filtr As New Ryby15.FiltrPosty()
-                     filtr.Show() : Zpracuj()
-                     filtr.Button1.PerformClick()
-                     Dim kniha As Ryby15.KnihaPosty = Ryby15.My.MyProject.Forms.KnihaPosty
-                     Zpracuj()
+                     Dim kniha As Ryby15.KnihaPosty = KnihaPosty()
                      Novy(kniha.PostaBindingNavigator)
                      kniha.Adresa1TextBox.Text = "Obec Lhota"
                      kniha.DorucenoTextBox.Text = Today.ToShortDateString()
                      kniha.OdeslanaRadioButton.PerformClick()
                      kniha.PostaBindingNavigatorSaveItem.PerformClick()
                      kniha.Close()
-                     filtr = New Ryby15.FiltrPosty()
-                     filtr.Show() : Zpracuj()
-                     filtr.RadioButton2.Checked = True
-                     filtr.Button1.PerformClick()
-                     kniha = Ryby15.My.MyProject.Forms.KnihaPosty
-                     Zpracuj()
+                     kniha = KnihaPosty(True)
                      Assert.Equal("Obec Lhota", kniha.Adresa1TextBox.Text)
                  End Using
                  Assert.Equal("Obec Lhota|False|True", Radky(data, "SELECT Adresa1, Dorucena, Odeslana FROM Posta"))
@@ -300,12 +297,7 @@ Public Class ZarybneniMajetekPostaTests
                      zpatecni.Show() : Zpracuj()
                      zpatecni.TextBox1.Text = "MO ČRS Test" & vbCrLf & "Hlavní 1"
                      zpatecni.Button1.PerformClick()
-                     Dim filtr As New Ryby15.FiltrPosty()
-                     filtr.Show() : Zpracuj()
-                     filtr.RadioButton2.Checked = True
-                     filtr.Button1.PerformClick()
-                     Zpracuj()
-                     Ryby15.My.MyProject.Forms.KnihaPosty.TisknoutAdresuToolStripMenuItem.PerformClick()
+                     KnihaPosty(True).TisknoutAdresuToolStripMenuItem.PerformClick()
                      Dim obalka As Ryby15.VolbaObalky = Ryby15.My.MyProject.Forms.VolbaObalky
                      Zpracuj()
                      obalka.CheckBox1.Checked = True

@@ -157,31 +157,30 @@ Module Module1
     ' Zápis vázaných prvků do řádků, jak ho při uložení dělá .NET (EndEdit zde prvky nečte): hodnota každého
     ' změněného vázaného prvku formuláře jde do svého řádku, hodnota, kterou nelze převést, zůstane v řádku, jaká byla.
     ' Prvek, který ukazuje hodnotu svého řádku, se nezapisuje, aby se řádek neoznačil za změněný.
-    Public Sub ZapisVazeb(ByVal Prvek As Control)
-        For Each Vazba As Binding In Prvek.DataBindings
+    Public Sub ZapisVazeb(ByVal Formular As Control)
+        For Each Vazba As Binding In Vazby(Formular)
             Try
                 Dim Hodnota As Object = Vazba.BindingManagerBase.Current(Vazba.BindingMemberInfo.BindingField)
-                If CStr(CallByName(Prvek, Vazba.PropertyName, CallType.Get)) <> ComponentModel.TypeDescriptor.GetConverter(Hodnota).ConvertToString(Hodnota) Then Vazba.WriteValue()
+                If CStr(CallByName(Vazba.Control, Vazba.PropertyName, CallType.Get)) <> ComponentModel.TypeDescriptor.GetConverter(Hodnota).ConvertToString(Hodnota) Then Vazba.WriteValue()
             Catch ex As Exception
             End Try
-        Next
-        For Each Dalsi As Control In Prvek.Controls
-            ZapisVazeb(Dalsi)
         Next
     End Sub
 
     ' Prázdné pole zapíše do číselného nebo datového sloupce Null, jak to dělá .NET, a formulář lze opustit a zavřít.
-    Public Sub PrazdnaPole(ByVal Prvek As Control)
-        For Each Vazba As Binding In Prvek.DataBindings
+    Public Sub PrazdnaPole(ByVal Formular As Control)
+        For Each Vazba As Binding In Vazby(Formular)
             AddHandler Vazba.Parse, AddressOf PrazdnaHodnota
-        Next
-        For Each Dalsi As Control In Prvek.Controls
-            PrazdnaPole(Dalsi)
         Next
     End Sub
 
     Private Sub PrazdnaHodnota(ByVal sender As Object, ByVal e As ConvertEventArgs)
         If "".Equals(e.Value) AndAlso e.DesiredType IsNot GetType(String) Then e.Value = DBNull.Value
     End Sub
+
+    ' Vazby prvku a všech prvků v něm
+    Private Function Vazby(ByVal Prvek As Control) As IEnumerable(Of Binding)
+        Return Prvek.DataBindings.Cast(Of Binding)().Concat(Prvek.Controls.Cast(Of Control)().SelectMany(Function(Dalsi) Vazby(Dalsi)))
+    End Function
 
 End Module
