@@ -313,6 +313,23 @@ Public Class PovolenkyTests
              End Sub)
     End Sub
 
+    ' Obsluha člena v síti while the member cards are open on a filter that leaves the member out: the service is his.
+    <Fact>
+    Public Sub ObsluhaClenaPriOtevrenychKartach()
+        NaUI(Sub()
+                 Dim data As String = DataProVydej()
+                 Clen(data)
+                 ClenoveTests.Clen(data, 3, "Eva", "Bílá")
+                 Using dialogy As New Dialogy("No")
+                     Ryby15.Module1.VyhledaniParametru = False
+                     Ryby15.Module1.SQLKartyClenu = "SELECT * FROM Cleni WHERE Legitimace = 3"
+                     Ryby15.My.MyProject.Forms.KartyClenu.Show()
+                     Zpracuj()
+                     Assert.Equal("Jan Starý", Obsluz("11", dialogy).LabelClen.Text)
+                 End Using
+             End Sub)
+    End Sub
+
     ' The guest form filled as for a guest with a valid licence and one coupon, then changed by zmen and saved.
     Private Shared Function Vydat(zmen As Action(Of Ryby15.VydejHostovskePovolenky)) As Ryby15.VydejHostovskePovolenky
         Dim vydej As Ryby15.VydejHostovskePovolenky = Ryby15.My.MyProject.Forms.VydejHostovskePovolenky

@@ -33,8 +33,9 @@ Public Class FiltrClenaSit
             Exit Sub
         End If
 
-        'karty všech členů, postavené na nalezeného člena, a z nich obsluha člena
+        'karty všech členů, postavené na nalezeného člena, a z nich obsluha člena (otevřené karty se zavřou, aby se načetly znovu)
         SQLKartyClenu = "SELECT * FROM Cleni WHERE ID>0 ORDER BY Prijmeni, Jmeno"
+        KartyClenu.Close()
         Me.Close()
         ZpracovaniDat.Show()
         Application.DoEvents()
