@@ -2,10 +2,9 @@ Imports System.Reflection
 
 ' The lookup tables (Číselníky), the brigade load with the activation switch, the payments price list and its copy
 ' to the next year, and the clean-up of unused lookup entries.
-' Three steps stand in for what Mono's Windows Forms leave out (see Novy, Napis and the closing in Ciselnik):
-' BindingSource.AddNew leaves Position on the row it was on, a box typed in reaches its row when it is left or the
-' form saves, not when the navigator moves to another row, and closing a form validates every bound
-' control, which marks its row changed even where nothing was changed.
+' Two steps stand in for what Mono's Windows Forms leave out (see Napis and the closing in Ciselnik):
+' a box typed in reaches its row when it is left or the form saves, not when the navigator moves to another row,
+' and closing a form validates every bound control, which marks its row changed even where nothing was changed.
 Public Class CiselnikyTests
 
     Private Shared Function Prvek(Of T As Control)(okno As Form, jmeno As String) As T

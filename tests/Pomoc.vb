@@ -108,10 +108,9 @@ Public Module Pomoc
         pole.DataBindings(0).WriteValue()
     End Sub
 
-    ' A new row from the navigator, and on to it (Mono's AddNew stays on the row it was on).
+    ' A new row from the navigator's "+".
     Public Sub Novy(navigator As BindingNavigator)
         navigator.AddNewItem.PerformClick()
-        navigator.MoveLastItem.PerformClick()
     End Sub
 
     ' The rows a query gives, columns joined by | and rows by "; ".

@@ -96,7 +96,6 @@ Public Class UlovkyTests
                      filtr.Button1.PerformClick()
                      Dim okno As MimoradneUlovky = Otevreno(Of MimoradneUlovky)()
                      okno.BindingNavigatorAddNewItem.PerformClick()
-                     okno.BindingNavigatorMoveLastItem.PerformClick()
                      Dim pole() As Control = {okno.RybaComboBox, okno.HmotnostTextBox, okno.DelkaTextBox, okno.LovecTextBox, okno.RevirTextBox, okno.DatumTextBox}
                      Dim hodnoty() As String = {"kapr obecný", "12,5", "95", "Eva Nová", "471002", "14.06.2014"}
                      For i As Integer = 0 To pole.Length - 1

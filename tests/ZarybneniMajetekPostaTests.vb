@@ -1,7 +1,7 @@
 ' Zarybnění (stocking plan, stocking records, their reports), Majetek (lookups, records, filter, report) and Pošta (post
-' book, its report, the return address on envelopes). As in CiselnikyTests, Vypln, Novy and the answer to the closing
-' question stand in for what Mono's Windows Forms leave out: AddNew stays on the row it was on, a box typed in reaches its
-' row when it is left or the form saves, and closing a form validates every bound box, which marks its row changed.
+' book, its report, the return address on envelopes). As in CiselnikyTests, Vypln and the answer to the closing
+' question stand in for what Mono's Windows Forms leave out: a box typed in reaches its row when it is left or the form
+' saves, and closing a form validates every bound box, which marks its row changed.
 Public Class ZarybneniMajetekPostaTests
 
     ' Ostatní > Pošta > Záznamy pošty: the filter (on sent post where asked), Pokračuj, and the post book it opens.
@@ -260,6 +260,25 @@ Public Class ZarybneniMajetekPostaTests
                  End Using
                  Assert.Equal({"Obec Lhota", "Náves 1", "39701", "Žádost o dotaci", New Date(2014, 6, 2), "12/2014", True, "Obyčejně"},
                               Tabulka(data, "SELECT Adresa1, Adresa2, PSC, Obsah, Doruceno, CJNase, Dorucena, ZpusobDoruceni FROM Posta WHERE ID = 2").Rows(0).ItemArray)
+             End Sub)
+    End Sub
+
+    ' A second letter typed after "+" is a new row: the letter that was current stays as it was.
+    <Fact>
+    Public Sub KnihaPostyNovyDopisVedlePrvniho()
+        NaUI(Sub()
+                 Dim data As String = NovaData15()
+                 Sql(data, "INSERT INTO Posta (CJNase, Obsah, Doruceno, Dorucena, Odeslana) VALUES ('1/2014', 'Prvni dopis', @1, 1, 0)", Today)
+                 Using dialogy As New Dialogy()
+                     Dim kniha As Ryby15.KnihaPosty = KnihaPosty()
+                     Novy(kniha.PostaBindingNavigator)
+                     kniha.CJNaseTextBox.Text = "2/2014"
+                     kniha.ObsahTextBox.Text = "Druhy dopis"
+                     kniha.DorucenoTextBox.Text = Today.ToShortDateString()
+                     kniha.PostaBindingNavigatorSaveItem.PerformClick()
+                     Assert.Equal({"Data uložena..."}, dialogy.Zpravy)
+                 End Using
+                 Assert.Equal("1/2014|Prvni dopis; 2/2014|Druhy dopis", Radky(data, "SELECT CJNase, Obsah FROM Posta ORDER BY ID"))
              End Sub)
     End Sub
 

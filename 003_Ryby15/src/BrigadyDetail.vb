@@ -89,6 +89,7 @@ Public Class BrigadyDetail
     ''' </summary>
     Private Sub BrigadyDetail_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
         PrazdnaPole(Me)
+        NovyRadekAktualni(Me)
 
         GroupBox1.Text = "Brigády " & CStr(Letopocet) & " člena " & PrenosClena
 

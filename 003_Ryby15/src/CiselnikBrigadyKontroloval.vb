@@ -106,6 +106,7 @@ Public Class CiselnikBrigadyKontroloval
     End Sub
 
     Private Sub CiselnikBrigadyKontroloval_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        NovyRadekAktualni(Me)
         Try
             ' Načtení dat do TableAdaptéru...
             Me.CiselnikKontrolovalBindingSource.DataMember = "CiselnikKontroloval"

@@ -91,6 +91,7 @@ Public Class CiselnikMajetekSkupiny
 
     'Načte data
     Private Sub CiselnikMajetekSkupiny_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        NovyRadekAktualni(Me)
         Try
             Me.CiselnikMajetekSkupinyBindingSource.DataMember = "CiselnikMajetekSkupiny"
             ' Fill opens the connection with this string, so it must be set first.

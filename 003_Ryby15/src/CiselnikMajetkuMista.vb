@@ -95,6 +95,7 @@ Public Class CiselnikMajetkuMista
   End Sub
 
   Private Sub CiselnikMajetkuMista_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    NovyRadekAktualni(Me)
     Try
       Me.CiselnikMajetekMistaBindingSource.DataMember = "CiselnikMajetekMista"
       ' The path must be set before any Fill or Update.

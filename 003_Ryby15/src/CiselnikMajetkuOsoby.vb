@@ -96,6 +96,7 @@ Public Class CiselnikMajetkuOsoby
 
 
     Private Sub CiselnikMajetkuOsoby_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        NovyRadekAktualni(Me)
         Try
             ' Naplním tabulku daty
             CiselnikMajetekOsobyBindingSource.DataMember = "CiselnikMajetekOsoby"

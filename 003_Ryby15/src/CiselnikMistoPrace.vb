@@ -82,6 +82,7 @@ Public Class CiselnikMistoPrace
     End Sub
 
     Private Sub CiselnikMistoPrace_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        NovyRadekAktualni(Me)
         Try
             CiselnikMistoPraceBindingSource.DataMember = "CiselnikMistoPrace"
             ' The connection string must be set before Fill opens the connection.

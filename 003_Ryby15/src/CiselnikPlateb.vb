@@ -101,6 +101,7 @@ Public Class CiselnikPlateb
     ' First data read
     Private Sub CiselnikPlateb_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         PrazdnaPole(Me)
+        NovyRadekAktualni(Me)
         Try
             CiselnikPlatbyBindingSource.DataMember = "CiselnikPlatby"
             ' The connection string must be set before any Fill.

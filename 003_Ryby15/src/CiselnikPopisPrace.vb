@@ -118,6 +118,7 @@ Public Class CiselnikPopisPrace
 
     End Sub
     Private Sub CiselnikPopisPrace_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        NovyRadekAktualni(Me)
 
         Try
             Me.CiselnikPraceBindingSource.DataMember = "CiselnikPrace"

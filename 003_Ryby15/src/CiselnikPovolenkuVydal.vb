@@ -132,6 +132,7 @@ Public Class CiselnikPovolenkuVydal
     End Sub
 
     Private Sub PovolenkuVydal_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        NovyRadekAktualni(Me)
         Try
             ' Nastavení propojovací entitky na hlavní události datového propojení
             Me.CiselnikPovolenkuVydalBindingSource.DataMember = "CiselnikPovolenkuVydal"

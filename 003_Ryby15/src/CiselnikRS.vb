@@ -99,6 +99,7 @@ Public Class CiselnikRS
 
     Private Sub CiselnikRS_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         PrazdnaPole(Me)
+        NovyRadekAktualni(Me)
         ' Rows added from the navigator start with the first combo item as their default.
         CiselnikRSDataSet.Tables(0).Columns.Item("Pusobnost").DefaultValue = "místní"
 

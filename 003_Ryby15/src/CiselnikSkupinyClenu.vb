@@ -80,6 +80,7 @@ Public Class CiselnikSkupinyClenu
     End Sub
 
     Private Sub CiselnikSkupinyClenu_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
+        NovyRadekAktualni(Me)
         Try
             CiselnikSkupinyClenuBindingSource.DataMember = "CiselnikSkupinyClenu"
             CiselnikSkupinyClenuTableAdapter.Connection.ConnectionString = "PROVIDER=Microsoft.Jet.OLEDB.4.0; Data Source = " + AdresaDatabaze

@@ -115,6 +115,7 @@ Public Class CiselnikUrady
 
 
     Private Sub CiselnikUrady_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        NovyRadekAktualni(Me)
         Try
             CiselnikUradyBindingSource.DataMember = "CiselnikUrady"
             ' The connection string is set here, before the first Fill, from the path in

@@ -148,6 +148,7 @@ Public Class KarnaOpatreniDetail
 
     Private Sub KarnaOpatreniDetail_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         PrazdnaPole(Me)
+        NovyRadekAktualni(Me)
 
         'Naplnění ID Člena ve formě Default
 

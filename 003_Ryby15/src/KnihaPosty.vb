@@ -183,6 +183,7 @@ Public Class KnihaPosty
     '
     Private Sub KnihaPosty_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
         PrazdnaPole(Me)
+        NovyRadekAktualni(Me)
 
         Dim vpravo As OleDbConnection = New OleDbConnection()
         Dim ia As OleDbDataAdapter

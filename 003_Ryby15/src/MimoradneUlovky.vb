@@ -110,6 +110,7 @@ Public Class MimoradneUlovky
 
     Private Sub MimoradneUlovky_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         PrazdnaPole(Me)
+        NovyRadekAktualni(Me)
         Dim TempConn As New OleDb.OleDbConnection
         Dim TempAdapter As OleDb.OleDbDataAdapter
         Dim TempM, TempD As String

@@ -178,6 +178,18 @@ Module Module1
         If "".Equals(e.Value) AndAlso e.DesiredType IsNot GetType(String) Then e.Value = DBNull.Value
     End Sub
 
+    ' Řádek přidaný přes zdroj vazeb formuláře (Nový) se stane aktuálním, jak to dělá .NET (AddNew zde zůstane na dosavadním řádku).
+    Public Sub NovyRadekAktualni(ByVal Formular As Control)
+        For Each Zdroj As BindingSource In Vazby(Formular).Select(Function(Vazba) Vazba.DataSource).OfType(Of BindingSource)().Distinct()
+            AddHandler Zdroj.ListChanged, AddressOf NovyRadek
+        Next
+    End Sub
+
+    Private Sub NovyRadek(ByVal sender As Object, ByVal e As ComponentModel.ListChangedEventArgs)
+        Dim Zdroj As BindingSource = sender
+        If e.ListChangedType = ComponentModel.ListChangedType.ItemAdded AndAlso CType(Zdroj(e.NewIndex), DataRowView).IsNew Then Zdroj.Position = e.NewIndex
+    End Sub
+
     ' Vazby prvku a všech prvků v něm
     Private Function Vazby(ByVal Prvek As Control) As IEnumerable(Of Binding)
         Return Prvek.DataBindings.Cast(Of Binding)().Concat(Prvek.Controls.Cast(Of Control)().SelectMany(Function(Dalsi) Vazby(Dalsi)))

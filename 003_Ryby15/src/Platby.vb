@@ -64,6 +64,7 @@ Public Class Platby
 
     Private Sub Platby_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
         PrazdnaPole(Me)
+        NovyRadekAktualni(Me)
         'naplnění datové tabulky podle zvoleného letopočtu
 
         Dim Connection As New OleDb.OleDbConnection

@@ -69,6 +69,7 @@ Public Class PlatbyDetail
     ''' </summary>
     Private Sub PlatbyDetail_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         PrazdnaPole(Me)
+        NovyRadekAktualni(Me)
         Dim ConPlatby As OleDb.OleDbConnection
         Dim DataAdapterPlatby As OleDb.OleDbDataAdapter
 

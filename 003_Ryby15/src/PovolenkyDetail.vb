@@ -118,6 +118,7 @@ Public Class PovolenkyDetail
     ''' </summary>
     Private Sub PovolenkyDetail_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         PrazdnaPole(Me)
+        NovyRadekAktualni(Me)
 
         ' nastaveni caption v GroupBox 1 ... obsahuje ID clena ..
         GroupBox1.Text = "Povolenky " & Letopocet & " člena " & PrenosClena

@@ -126,6 +126,7 @@ Public Class PoznamkyDetail
 
     Private Sub PoznamkyDetail_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         PrazdnaPole(Me)
+        NovyRadekAktualni(Me)
         ' New rows from Add new belong to the member being shown and are dated today.
         Me.KartyClenuDataSet.Poznamky.Columns("IDClena").DefaultValue = HledanyClenID
         Me.KartyClenuDataSet.Poznamky.Columns("Datum").DefaultValue = Today.Date

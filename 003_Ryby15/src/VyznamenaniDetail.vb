@@ -104,6 +104,7 @@ Public Class VyznamenaniDetail
 
     Private Sub VyznamenaniDetail_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         PrazdnaPole(Me)
+        NovyRadekAktualni(Me)
         ' New rows from "Add new" get the current member's ID from this default, so it must be set
         ' before the user can add a row.
         Me.KartyClenuDataSet.Vyznamenani.Columns("IDClena").DefaultValue = HledanyClenID

@@ -106,6 +106,7 @@ Public Class ZarybnovaciPlan
     'Chování při načtení dat do formuláře!
     Private Sub ZarybnovaciPlan_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         PrazdnaPole(Me)
+        NovyRadekAktualni(Me)
 
         Me.Text = "Zarybňovací plán na rok " & Letopocet
         Dim conn As New OleDb.OleDbConnection

@@ -68,6 +68,7 @@ Public Class ZaznamyKontrolRS
     ''' </summary>
     Private Sub ZaznamyKontrolRS_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
         PrazdnaPole(Me)
+        NovyRadekAktualni(Me)
         Me.Text = "Záznamy kontrol RS za rok " & Letopocet        'Radši ho dám do textu formuláře ... pro informaci 
         Dim PripojeniKDatabazi As New OleDbConnection
         Dim RadkyOtevreneKontrolyRS As OleDbDataAdapter

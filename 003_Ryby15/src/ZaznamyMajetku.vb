@@ -124,6 +124,7 @@ Public Class ZaznamyMajetku
 
     Private Sub ZaznamyMajetku_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         PrazdnaPole(Me)
+        NovyRadekAktualni(Me)
         ' v datagridview jsou pouze potřebná data
 
         Dim AktualniRadek As Long            ' Varianta: AktualniRadek = 0 - první záznam

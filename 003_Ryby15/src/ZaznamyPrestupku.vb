@@ -128,6 +128,7 @@ Public Class ZaznamyPrestupku
     ' ///////////// PŘIPOJENÍ K DATABÁZI A DATATABULKÁM
     Private Sub ZaznamyPrestupku_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
         PrazdnaPole(Me)
+        NovyRadekAktualni(Me)
 
 
         ' ///////////////// SESTAVENÍ PŘIPOJENÍ K DATABÁZI

@@ -73,6 +73,7 @@ Partial Public Class ZaznamyUlovku
 
     Private Sub ZaznamyUlovku_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         PrazdnaPole(Me)
+        NovyRadekAktualni(Me)
 
         Me.Text = "Záznamy úlovků za rok " & Letopocet
 

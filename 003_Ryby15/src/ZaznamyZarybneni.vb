@@ -120,6 +120,7 @@ Public Class ZaznamyZarybneni
 
     Private Sub ZaznamyZarybneni_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         PrazdnaPole(Me)
+        NovyRadekAktualni(Me)
         '   Nadpis formulare uprav podle letopoctu
         Me.Text = "Záznamy zarybnění na rok " & Letopocet
         Dim PrippojeniKdatabazi As New OleDb.OleDbConnection
