@@ -250,6 +250,32 @@ Public Class PovolenkyTests
              End Sub)
     End Sub
 
+    ' Karty členů > Povolenky člena: two new permits one after the other, the issuer of each picked in its list as a
+    ' click picks it (the second time it is the item picked for the permit before), each kept by the form's save.
+    <Fact>
+    Public Sub PovolenkyClenaVydavatelDvakratZaSebou()
+        NaUI(Sub()
+                 Dim data As String = DataProVydej()
+                 ClenoveTests.Clen(data, 2, "Petr", "Adam")
+                 Using dialogy As New Dialogy("OK", "No")
+                     dialogy.JinyFormular = ClenoveTests.Ridit(Sub(f)
+                                                                   Dim okno = CType(f, Ryby15.PovolenkyDetail)
+                                                                   For Each kupon As String In {"K22", "K23"}
+                                                                       okno.BindingNavigatorAddNewItem.PerformClick()
+                                                                       okno.KuponTextBox.Text = kupon
+                                                                       okno.PovolenkuVydalComboBox.SelectedIndex = 0
+                                                                       okno.Povolenky2014BindingNavigatorSaveItem.PerformClick()
+                                                                   Next
+                                                                   f.Close()
+                                                               End Sub)
+                     Dim karta As Ryby15.KartyClenu = ClenoveTests.Karty()
+                     karta.TabControl1.SelectedTab = CType(karta.Button2.Parent, TabPage)
+                     karta.Button2.PerformClick()
+                 End Using
+                 Assert.Equal("K22|Pokladna; K23|Pokladna", Radky(data, "SELECT Kupon, PovolenkuVydal FROM Povolenky2014 ORDER BY Kupon"))
+             End Sub)
+    End Sub
+
     ' Member 11 with his fishing licence valid to 2099.
     Private Shared Sub Clen(data As String)
         Sql(data, "INSERT INTO Cleni (Legitimace, Jmeno, Prijmeni, DatumNarozeni, Ulice, CP, Mesto, PSC, ListekCislo, ListekVydal, ListekPlatnost) " &

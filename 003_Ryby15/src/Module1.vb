@@ -168,14 +168,21 @@ Module Module1
     End Sub
 
     ' Prázdné pole zapíše do číselného nebo datového sloupce Null, jak to dělá .NET, a formulář lze opustit a zavřít.
+    ' Seznam na prázdné hodnotě řádku nemá vybranou položku, jak to dělá .NET, takže klepnutí na položku zvolenou předtím ji zapíše;
+    ' seznamy, které zapisují každou změnu hned (karty členů), zůstávají, jak jsou.
     Public Sub PrazdnaPole(ByVal Formular As Control)
         For Each Vazba As Binding In Vazby(Formular)
             AddHandler Vazba.Parse, AddressOf PrazdnaHodnota
+            If TypeOf Vazba.Control Is ComboBox AndAlso Vazba.DataSourceUpdateMode = DataSourceUpdateMode.OnValidation Then AddHandler Vazba.Format, AddressOf PrazdnyVyber
         Next
     End Sub
 
     Private Sub PrazdnaHodnota(ByVal sender As Object, ByVal e As ConvertEventArgs)
         If "".Equals(e.Value) AndAlso e.DesiredType IsNot GetType(String) Then e.Value = DBNull.Value
+    End Sub
+
+    Private Sub PrazdnyVyber(ByVal sender As Object, ByVal e As ConvertEventArgs)
+        If IsDBNull(e.Value) OrElse "".Equals(e.Value) Then CType(CType(sender, Binding).Control, ComboBox).SelectedIndex = -1
     End Sub
 
     ' Řádek přidaný přes zdroj vazeb formuláře (Nový) se stane aktuálním, jak to dělá .NET (AddNew zde zůstane na dosavadním řádku).
