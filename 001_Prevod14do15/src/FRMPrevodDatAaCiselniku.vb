@@ -81,7 +81,10 @@ Partial Public Class FRMPrevodDatAaCiselniku
             LabelPozice.Text = dtCleni.Rows.Count - i
             LabelPozice.Refresh()
             ' NewRow only builds a detached row, which joins the table at Rows.Add. If an
-            ' assignment below throws, the half-built row is dropped and nothing is written.
+            ' assignment below throws, the half-built row is dropped and nothing is written. A
+            ' record the database refused stays Added; RejectChanges drops it, so that the next
+            ' Update does not send it again. Every section does the same.
+            dsVyznamenani.RejectChanges()
             RadVyznamenani = dsVyznamenani.Tables("Vyznamenani").NewRow
             ' prenesení dat do vyznamenani
 
@@ -146,6 +149,7 @@ Partial Public Class FRMPrevodDatAaCiselniku
         For i = 0 To dtCleni.Rows.Count - 1
             LabelPozice.Text = dtCleni.Rows.Count - i
             LabelPozice.Refresh()
+            dsVyznamenani.RejectChanges()
             RadVyznamenani = dsVyznamenani.Tables("Prestupky").NewRow
             ' Every offence is stored with IDClena 0, as the warning in the log says offences
             ' cannot be tied to members.
@@ -255,6 +259,7 @@ Partial Public Class FRMPrevodDatAaCiselniku
         For i = 0 To dtCleni.Rows.Count - 1
             LabelPozice.Text = dtCleni.Rows.Count - i
             LabelPozice.Refresh()
+            dsVyznamenani.RejectChanges()
             RadVyznamenani = dsVyznamenani.Tables("Poznamky").NewRow
 
             ' kontrola zda na prislusnem radku je nejaka poznamka
@@ -326,6 +331,7 @@ Partial Public Class FRMPrevodDatAaCiselniku
             LabelPozice.Refresh()
             ' All property fields sit in one Try with no fallbacks, so a single unusable value
             ' fails the whole record. No IDClena is assigned to property.
+            dsVyznamenani.RejectChanges()
             RadVyznamenani = dsVyznamenani.Tables("Majetek").NewRow
             ' prenesení dat do Majetek
             Try
@@ -386,6 +392,7 @@ Partial Public Class FRMPrevodDatAaCiselniku
         For i = 0 To dtCleni.Rows.Count - 1
             LabelPozice.Text = dtCleni.Rows.Count - i
             LabelPozice.Refresh()
+            dsVyznamenani.RejectChanges()
             RadVyznamenani = dsVyznamenani.Tables("KarnaOpatreni").NewRow
             ' prenesení dat do Kárná Opatření
             Try
@@ -443,6 +450,7 @@ Partial Public Class FRMPrevodDatAaCiselniku
             LabelPozice.Refresh()
             ' Hours go through CSng and keep their fractions, so 2.5 hours stays 2.5. A null or
             ' non-numeric PočetHodin, date or membership number fails the record.
+            dsVyznamenani.RejectChanges()
             RadVyznamenani = dsVyznamenani.Tables("Brigady2014").NewRow
             ' prenesení dat do Brigády2014
             Try
@@ -504,6 +512,7 @@ Partial Public Class FRMPrevodDatAaCiselniku
         For i = 0 To dtCleni.Rows.Count - 1
             LabelPozice.Text = dtCleni.Rows.Count - i
             LabelPozice.Refresh()
+            dsVyznamenani.RejectChanges()
             RadVyznamenani = dsVyznamenani.Tables("Brigady2015").NewRow
             ' prenesení dat do Brigády2015
             Try
@@ -566,6 +575,7 @@ Partial Public Class FRMPrevodDatAaCiselniku
         For i = 0 To dtCleni.Rows.Count - 1
             LabelPozice.Text = dtCleni.Rows.Count - i
             LabelPozice.Refresh()
+            dsVyznamenani.RejectChanges()
             RadVyznamenani = dsVyznamenani.Tables("KontrolyRS2014").NewRow
             ' prenesení dat do KontrolyRS2014
             Try
@@ -619,6 +629,7 @@ Partial Public Class FRMPrevodDatAaCiselniku
         For i = 0 To dtCleni.Rows.Count - 1
             LabelPozice.Text = dtCleni.Rows.Count - i
             LabelPozice.Refresh()
+            dsVyznamenani.RejectChanges()
             RadVyznamenani = dsVyznamenani.Tables("KontrolyRS2015").NewRow
             ' prenesení dat do KontrolyRS2015
             Try
@@ -672,12 +683,13 @@ Partial Public Class FRMPrevodDatAaCiselniku
         For i = 0 To dtCleni.Rows.Count - 1
             LabelPozice.Text = dtCleni.Rows.Count - i
             LabelPozice.Refresh()
-            ' Amounts 2 to 5 are only examined inside this If, so a row whose first amount is zero
-            ' or negative transfers nothing at all. The test goes through CLng, which rounds to a
+            ' Amounts 2 to 5 are only examined inside this If, so a row whose first amount is empty,
+            ' zero or negative transfers nothing at all. The test goes through CLng, which rounds to a
             ' whole number with halves to even: 0.4 and 0.5 give 0 and the row is skipped, while
             ' 1.5 gives 2. The amount stored below goes through CSng instead and keeps its
             ' fraction.
-            If CLng(dtCleni.Rows.Item(i)("Částka1")) > 0 Then
+            If Not IsDBNull(dtCleni.Rows.Item(i)("Částka1")) AndAlso CLng(dtCleni.Rows.Item(i)("Částka1")) > 0 Then
+                dsVyznamenani.RejectChanges()
                 RadVyznamenani = dsVyznamenani.Tables("Platby2014").NewRow
                 ' prenesení dat do Platby2014 (1)
                 ' ID clena
@@ -733,7 +745,8 @@ Partial Public Class FRMPrevodDatAaCiselniku
 
                 ' Entry 2 repeats the rules of entry 1 with Kapitola2 and Částka2. Entries 3 to 5
                 ' follow the same pattern with their own Kapitola and Částka columns.
-                If CLng(dtCleni.Rows.Item(i)("Částka2")) > 0 Then
+                If Not IsDBNull(dtCleni.Rows.Item(i)("Částka2")) AndAlso CLng(dtCleni.Rows.Item(i)("Částka2")) > 0 Then
+                    dsVyznamenani.RejectChanges()
                     RadVyznamenani = dsVyznamenani.Tables("Platby2014").NewRow
                     ' prenesení dat do Platby2014 (2)
                     ' ID clena
@@ -765,7 +778,8 @@ Partial Public Class FRMPrevodDatAaCiselniku
                     End Try
                 End If
 
-                If CLng(dtCleni.Rows.Item(i)("Částka3")) > 0 Then
+                If Not IsDBNull(dtCleni.Rows.Item(i)("Částka3")) AndAlso CLng(dtCleni.Rows.Item(i)("Částka3")) > 0 Then
+                    dsVyznamenani.RejectChanges()
                     RadVyznamenani = dsVyznamenani.Tables("Platby2014").NewRow
                     ' prenesení dat do Platby2014 (3)
                     ' ID clena
@@ -797,7 +811,8 @@ Partial Public Class FRMPrevodDatAaCiselniku
                     End Try
                 End If
 
-                If CLng(dtCleni.Rows.Item(i)("Částka4")) > 0 Then
+                If Not IsDBNull(dtCleni.Rows.Item(i)("Částka4")) AndAlso CLng(dtCleni.Rows.Item(i)("Částka4")) > 0 Then
+                    dsVyznamenani.RejectChanges()
                     RadVyznamenani = dsVyznamenani.Tables("Platby2014").NewRow
                     ' prenesení dat do Platby2014 (4)
                     ' ID clena
@@ -829,7 +844,8 @@ Partial Public Class FRMPrevodDatAaCiselniku
                     End Try
                 End If
 
-                If CLng(dtCleni.Rows.Item(i)("Částka5")) > 0 Then
+                If Not IsDBNull(dtCleni.Rows.Item(i)("Částka5")) AndAlso CLng(dtCleni.Rows.Item(i)("Částka5")) > 0 Then
+                    dsVyznamenani.RejectChanges()
                     RadVyznamenani = dsVyznamenani.Tables("Platby2014").NewRow
                     ' prenesení dat do Platby2014 (5)
                     ' ID clena
@@ -901,7 +917,8 @@ Partial Public Class FRMPrevodDatAaCiselniku
         For i = 0 To dtCleni.Rows.Count - 1
             LabelPozice.Text = dtCleni.Rows.Count - i
             LabelPozice.Refresh()
-            If CLng(dtCleni.Rows.Item(i)("Částka1")) > 0 Then
+            If Not IsDBNull(dtCleni.Rows.Item(i)("Částka1")) AndAlso CLng(dtCleni.Rows.Item(i)("Částka1")) > 0 Then
+                dsVyznamenani.RejectChanges()
                 RadVyznamenani = dsVyznamenani.Tables("Platby2015").NewRow
                 ' prenesení dat do Platby2015 (1)
                 ' ID clena
@@ -941,7 +958,8 @@ Partial Public Class FRMPrevodDatAaCiselniku
                     End Try
                 End If
 
-                If CLng(dtCleni.Rows.Item(i)("Částka2")) > 0 Then
+                If Not IsDBNull(dtCleni.Rows.Item(i)("Částka2")) AndAlso CLng(dtCleni.Rows.Item(i)("Částka2")) > 0 Then
+                    dsVyznamenani.RejectChanges()
                     RadVyznamenani = dsVyznamenani.Tables("Platby2015").NewRow
                     ' prenesení dat do Platby2015 (2)
                     ' ID clena
@@ -973,7 +991,8 @@ Partial Public Class FRMPrevodDatAaCiselniku
                     End Try
                 End If
 
-                If CLng(dtCleni.Rows.Item(i)("Částka3")) > 0 Then
+                If Not IsDBNull(dtCleni.Rows.Item(i)("Částka3")) AndAlso CLng(dtCleni.Rows.Item(i)("Částka3")) > 0 Then
+                    dsVyznamenani.RejectChanges()
                     RadVyznamenani = dsVyznamenani.Tables("Platby2015").NewRow
                     ' prenesení dat do Platby2015 (3)
                     ' ID clena
@@ -1005,7 +1024,8 @@ Partial Public Class FRMPrevodDatAaCiselniku
                     End Try
                 End If
 
-                If CLng(dtCleni.Rows.Item(i)("Částka4")) > 0 Then
+                If Not IsDBNull(dtCleni.Rows.Item(i)("Částka4")) AndAlso CLng(dtCleni.Rows.Item(i)("Částka4")) > 0 Then
+                    dsVyznamenani.RejectChanges()
                     RadVyznamenani = dsVyznamenani.Tables("Platby2015").NewRow
                     ' prenesení dat do Platby2015 (4)
                     ' ID clena
@@ -1037,7 +1057,8 @@ Partial Public Class FRMPrevodDatAaCiselniku
                     End Try
                 End If
 
-                If CLng(dtCleni.Rows.Item(i)("Částka5")) > 0 Then
+                If Not IsDBNull(dtCleni.Rows.Item(i)("Částka5")) AndAlso CLng(dtCleni.Rows.Item(i)("Částka5")) > 0 Then
+                    dsVyznamenani.RejectChanges()
                     RadVyznamenani = dsVyznamenani.Tables("Platby2015").NewRow
                     ' prenesení dat do Platby2015 (5)
                     ' ID clena
@@ -1113,6 +1134,7 @@ Partial Public Class FRMPrevodDatAaCiselniku
         For i = 0 To dtCleni.Rows.Count - 1
             LabelPozice.Text = dtCleni.Rows.Count - i
             LabelPozice.Refresh()
+            dsVyznamenani.RejectChanges()
             RadVyznamenani = dsVyznamenani.Tables("Povolenky2014").NewRow
             ' prenesení dat do Povolenky2014 (1)
             ' ID clena
@@ -1253,6 +1275,7 @@ Partial Public Class FRMPrevodDatAaCiselniku
         For i = 0 To dtCleni.Rows.Count - 1
             LabelPozice.Text = dtCleni.Rows.Count - i
             LabelPozice.Refresh()
+            dsVyznamenani.RejectChanges()
             RadVyznamenani = dsVyznamenani.Tables("Povolenky2015").NewRow
             ' prenesení dat do Povolenky2015 (1)
             ' ID clena
@@ -1382,16 +1405,16 @@ Partial Public Class FRMPrevodDatAaCiselniku
         ' contain it, RybaJesen is 3. It stays 0 when none does. The value is computed once here
         ' and also decides the split for 2015, so the 2015 catch block depends on this one running
         ' first.
-        If InStr(1, dtNastaveni.Rows.Item(0)("Ryba1"), "Jesen", vbTextCompare) > 0 Then
+        If InStr(1, dtNastaveni.Rows.Item(0)("Ryba1").ToString(), "Jesen", vbTextCompare) > 0 Then
             RybaJesen = 1
         End If
-        If InStr(1, dtNastaveni.Rows.Item(0)("Ryba2"), "Jesen", vbTextCompare) > 0 Then
+        If InStr(1, dtNastaveni.Rows.Item(0)("Ryba2").ToString(), "Jesen", vbTextCompare) > 0 Then
             RybaJesen = 2
         End If
-        If InStr(1, dtNastaveni.Rows.Item(0)("Ryba3"), "Jesen", vbTextCompare) > 0 Then
+        If InStr(1, dtNastaveni.Rows.Item(0)("Ryba3").ToString(), "Jesen", vbTextCompare) > 0 Then
             RybaJesen = 3
         End If
-        If InStr(1, dtNastaveni.Rows.Item(0)("Ryba4"), "Jesen", vbTextCompare) > 0 Then
+        If InStr(1, dtNastaveni.Rows.Item(0)("Ryba4").ToString(), "Jesen", vbTextCompare) > 0 Then
             RybaJesen = 4
         End If
 
@@ -1403,6 +1426,7 @@ Partial Public Class FRMPrevodDatAaCiselniku
         For i = 0 To dtCleni.Rows.Count - 1
             LabelPozice.Text = dtCleni.Rows.Count - i
             LabelPozice.Refresh()
+            dsVyznamenani.RejectChanges()
             RadVyznamenani = dsVyznamenani.Tables("Ulovky2014").NewRow
             ' prenesení dat do Ulovky2014
             ' ID clena
@@ -1637,6 +1661,7 @@ Partial Public Class FRMPrevodDatAaCiselniku
         For i = 0 To dtCleni.Rows.Count - 1
             LabelPozice.Text = dtCleni.Rows.Count - i
             LabelPozice.Refresh()
+            dsVyznamenani.RejectChanges()
             RadVyznamenani = dsVyznamenani.Tables("Ulovky2015").NewRow
             ' prenesení dat do Ulovky2015
             ' ID clena
@@ -1846,6 +1871,7 @@ Partial Public Class FRMPrevodDatAaCiselniku
             LabelPozice.Text = dtCleni.Rows.Count - i
             LabelPozice.Refresh()
             ' IDClena is always 0 here; the catcher is kept only as the Lovec text.
+            dsVyznamenani.RejectChanges()
             RadVyznamenani = dsVyznamenani.Tables("MimoradneUlovky").NewRow
             ' prenesení dat do MimoradneUlovky
             Try
@@ -2010,6 +2036,7 @@ Partial Public Class FRMPrevodDatAaCiselniku
         For i = 0 To dtCleni.Rows.Count - 1
             LabelPozice.Text = dtCleni.Rows.Count - i
             LabelPozice.Refresh()
+            dsVyznamenani.RejectChanges()
             RadVyznamenani = dsVyznamenani.Tables("MimoradneUlovky").NewRow
             ' prenesení dat do MimoradneUlovky
             Try
@@ -2669,7 +2696,8 @@ Partial Public Class FRMPrevodDatAaCiselniku
                 daRybarskaStraz.Update(dsRybarskaStraz, "CiselnikRS")
                 StazenoRybarskaStraz = StazenoRybarskaStraz + 1
             Catch ex As Exception
-
+                ' A slot the database refused is dropped, so the next Update does not send it again.
+                dsRybarskaStraz.RejectChanges()
             End Try
 
             Try
@@ -2685,7 +2713,7 @@ Partial Public Class FRMPrevodDatAaCiselniku
                 daRybarskaStraz.Update(dsRybarskaStraz, "CiselnikRS")
                 StazenoRybarskaStraz = StazenoRybarskaStraz + 1
             Catch ex As Exception
-
+                dsRybarskaStraz.RejectChanges()
             End Try
 
 
@@ -2702,7 +2730,7 @@ Partial Public Class FRMPrevodDatAaCiselniku
                 daRybarskaStraz.Update(dsRybarskaStraz, "CiselnikRS")
                 StazenoRybarskaStraz = StazenoRybarskaStraz + 1
             Catch ex As Exception
-
+                dsRybarskaStraz.RejectChanges()
             End Try
 
             Try
@@ -2718,7 +2746,7 @@ Partial Public Class FRMPrevodDatAaCiselniku
                 daRybarskaStraz.Update(dsRybarskaStraz, "CiselnikRS")
                 StazenoRybarskaStraz = StazenoRybarskaStraz + 1
             Catch ex As Exception
-
+                dsRybarskaStraz.RejectChanges()
             End Try
 
             Try
@@ -2734,7 +2762,7 @@ Partial Public Class FRMPrevodDatAaCiselniku
                 daRybarskaStraz.Update(dsRybarskaStraz, "CiselnikRS")
                 StazenoRybarskaStraz = StazenoRybarskaStraz + 1
             Catch ex As Exception
-
+                dsRybarskaStraz.RejectChanges()
             End Try
 
             Try
@@ -2750,7 +2778,7 @@ Partial Public Class FRMPrevodDatAaCiselniku
                 daRybarskaStraz.Update(dsRybarskaStraz, "CiselnikRS")
                 StazenoRybarskaStraz = StazenoRybarskaStraz + 1
             Catch ex As Exception
-
+                dsRybarskaStraz.RejectChanges()
             End Try
 
             Try
@@ -2766,7 +2794,7 @@ Partial Public Class FRMPrevodDatAaCiselniku
                 daRybarskaStraz.Update(dsRybarskaStraz, "CiselnikRS")
                 StazenoRybarskaStraz = StazenoRybarskaStraz + 1
             Catch ex As Exception
-
+                dsRybarskaStraz.RejectChanges()
             End Try
 
             Try
@@ -2782,7 +2810,7 @@ Partial Public Class FRMPrevodDatAaCiselniku
                 daRybarskaStraz.Update(dsRybarskaStraz, "CiselnikRS")
                 StazenoRybarskaStraz = StazenoRybarskaStraz + 1
             Catch ex As Exception
-
+                dsRybarskaStraz.RejectChanges()
             End Try
 
             Try
@@ -2798,7 +2826,7 @@ Partial Public Class FRMPrevodDatAaCiselniku
                 daRybarskaStraz.Update(dsRybarskaStraz, "CiselnikRS")
                 StazenoRybarskaStraz = StazenoRybarskaStraz + 1
             Catch ex As Exception
-
+                dsRybarskaStraz.RejectChanges()
             End Try
 
             Try
@@ -2814,6 +2842,7 @@ Partial Public Class FRMPrevodDatAaCiselniku
                 daRybarskaStraz.Update(dsRybarskaStraz, "CiselnikRS")
                 StazenoRybarskaStraz = StazenoRybarskaStraz + 1
             Catch ex As Exception
+                dsRybarskaStraz.RejectChanges()
             End Try
 
             Try
@@ -2829,6 +2858,7 @@ Partial Public Class FRMPrevodDatAaCiselniku
                 daRybarskaStraz.Update(dsRybarskaStraz, "CiselnikRS")
                 StazenoRybarskaStraz = StazenoRybarskaStraz + 1
             Catch ex As Exception
+                dsRybarskaStraz.RejectChanges()
             End Try
 
             Try
@@ -2844,6 +2874,7 @@ Partial Public Class FRMPrevodDatAaCiselniku
                 daRybarskaStraz.Update(dsRybarskaStraz, "CiselnikRS")
                 StazenoRybarskaStraz = StazenoRybarskaStraz + 1
             Catch ex As Exception
+                dsRybarskaStraz.RejectChanges()
             End Try
 
             Try
@@ -2859,6 +2890,7 @@ Partial Public Class FRMPrevodDatAaCiselniku
                 daRybarskaStraz.Update(dsRybarskaStraz, "CiselnikRS")
                 StazenoRybarskaStraz = StazenoRybarskaStraz + 1
             Catch ex As Exception
+                dsRybarskaStraz.RejectChanges()
             End Try
 
             Try
@@ -2874,6 +2906,7 @@ Partial Public Class FRMPrevodDatAaCiselniku
                 daRybarskaStraz.Update(dsRybarskaStraz, "CiselnikRS")
                 StazenoRybarskaStraz = StazenoRybarskaStraz + 1
             Catch ex As Exception
+                dsRybarskaStraz.RejectChanges()
             End Try
 
             Try
@@ -2889,6 +2922,7 @@ Partial Public Class FRMPrevodDatAaCiselniku
                 daRybarskaStraz.Update(dsRybarskaStraz, "CiselnikRS")
                 StazenoRybarskaStraz = StazenoRybarskaStraz + 1
             Catch ex As Exception
+                dsRybarskaStraz.RejectChanges()
             End Try
             Try
                 Revir = dtCleni.Rows.Item(0)("ČísloRS16")
@@ -2903,6 +2937,7 @@ Partial Public Class FRMPrevodDatAaCiselniku
                 daRybarskaStraz.Update(dsRybarskaStraz, "CiselnikRS")
                 StazenoRybarskaStraz = StazenoRybarskaStraz + 1
             Catch ex As Exception
+                dsRybarskaStraz.RejectChanges()
             End Try
             Try
                 Revir = dtCleni.Rows.Item(0)("ČísloRS17")
@@ -2917,6 +2952,7 @@ Partial Public Class FRMPrevodDatAaCiselniku
                 daRybarskaStraz.Update(dsRybarskaStraz, "CiselnikRS")
                 StazenoRybarskaStraz = StazenoRybarskaStraz + 1
             Catch ex As Exception
+                dsRybarskaStraz.RejectChanges()
             End Try
             Try
                 Revir = dtCleni.Rows.Item(0)("ČísloRS18")
@@ -2931,6 +2967,7 @@ Partial Public Class FRMPrevodDatAaCiselniku
                 daRybarskaStraz.Update(dsRybarskaStraz, "CiselnikRS")
                 StazenoRybarskaStraz = StazenoRybarskaStraz + 1
             Catch ex As Exception
+                dsRybarskaStraz.RejectChanges()
             End Try
             Try
                 Revir = dtCleni.Rows.Item(0)("ČísloRS19")
@@ -2945,6 +2982,7 @@ Partial Public Class FRMPrevodDatAaCiselniku
                 daRybarskaStraz.Update(dsRybarskaStraz, "CiselnikRS")
                 StazenoRybarskaStraz = StazenoRybarskaStraz + 1
             Catch ex As Exception
+                dsRybarskaStraz.RejectChanges()
             End Try
             Try
                 Revir = dtCleni.Rows.Item(0)("ČísloRS20")
@@ -2959,6 +2997,7 @@ Partial Public Class FRMPrevodDatAaCiselniku
                 daRybarskaStraz.Update(dsRybarskaStraz, "CiselnikRS")
                 StazenoRybarskaStraz = StazenoRybarskaStraz + 1
             Catch ex As Exception
+                dsRybarskaStraz.RejectChanges()
             End Try
             Try
                 Revir = dtCleni.Rows.Item(0)("ČísloRS21")
@@ -2973,6 +3012,7 @@ Partial Public Class FRMPrevodDatAaCiselniku
                 daRybarskaStraz.Update(dsRybarskaStraz, "CiselnikRS")
                 StazenoRybarskaStraz = StazenoRybarskaStraz + 1
             Catch ex As Exception
+                dsRybarskaStraz.RejectChanges()
             End Try
             Try
                 Revir = dtCleni.Rows.Item(0)("ČísloRS22")
@@ -2987,6 +3027,7 @@ Partial Public Class FRMPrevodDatAaCiselniku
                 daRybarskaStraz.Update(dsRybarskaStraz, "CiselnikRS")
                 StazenoRybarskaStraz = StazenoRybarskaStraz + 1
             Catch ex As Exception
+                dsRybarskaStraz.RejectChanges()
             End Try
             Try
                 Revir = dtCleni.Rows.Item(0)("ČísloRS23")
@@ -3001,6 +3042,7 @@ Partial Public Class FRMPrevodDatAaCiselniku
                 daRybarskaStraz.Update(dsRybarskaStraz, "CiselnikRS")
                 StazenoRybarskaStraz = StazenoRybarskaStraz + 1
             Catch ex As Exception
+                dsRybarskaStraz.RejectChanges()
             End Try
             Try
                 Revir = dtCleni.Rows.Item(0)("ČísloRS24")
@@ -3015,6 +3057,7 @@ Partial Public Class FRMPrevodDatAaCiselniku
                 daRybarskaStraz.Update(dsRybarskaStraz, "CiselnikRS")
                 StazenoRybarskaStraz = StazenoRybarskaStraz + 1
             Catch ex As Exception
+                dsRybarskaStraz.RejectChanges()
             End Try
             Try
                 Revir = dtCleni.Rows.Item(0)("ČísloRS25")
@@ -3029,6 +3072,7 @@ Partial Public Class FRMPrevodDatAaCiselniku
                 daRybarskaStraz.Update(dsRybarskaStraz, "CiselnikRS")
                 StazenoRybarskaStraz = StazenoRybarskaStraz + 1
             Catch ex As Exception
+                dsRybarskaStraz.RejectChanges()
             End Try
             Try
                 Revir = dtCleni.Rows.Item(0)("ČísloRS26")
@@ -3043,6 +3087,7 @@ Partial Public Class FRMPrevodDatAaCiselniku
                 daRybarskaStraz.Update(dsRybarskaStraz, "CiselnikRS")
                 StazenoRybarskaStraz = StazenoRybarskaStraz + 1
             Catch ex As Exception
+                dsRybarskaStraz.RejectChanges()
             End Try
             Try
                 Revir = dtCleni.Rows.Item(0)("ČísloRS27")
@@ -3057,6 +3102,7 @@ Partial Public Class FRMPrevodDatAaCiselniku
                 daRybarskaStraz.Update(dsRybarskaStraz, "CiselnikRS")
                 StazenoRybarskaStraz = StazenoRybarskaStraz + 1
             Catch ex As Exception
+                dsRybarskaStraz.RejectChanges()
             End Try
             Try
                 Revir = dtCleni.Rows.Item(0)("ČísloRS28")
@@ -3071,6 +3117,7 @@ Partial Public Class FRMPrevodDatAaCiselniku
                 daRybarskaStraz.Update(dsRybarskaStraz, "CiselnikRS")
                 StazenoRybarskaStraz = StazenoRybarskaStraz + 1
             Catch ex As Exception
+                dsRybarskaStraz.RejectChanges()
             End Try
             Try
                 Revir = dtCleni.Rows.Item(0)("ČísloRS29")
@@ -3085,6 +3132,7 @@ Partial Public Class FRMPrevodDatAaCiselniku
                 daRybarskaStraz.Update(dsRybarskaStraz, "CiselnikRS")
                 StazenoRybarskaStraz = StazenoRybarskaStraz + 1
             Catch ex As Exception
+                dsRybarskaStraz.RejectChanges()
             End Try
             Try
                 Revir = dtCleni.Rows.Item(0)("ČísloRS30")
@@ -3099,6 +3147,7 @@ Partial Public Class FRMPrevodDatAaCiselniku
                 daRybarskaStraz.Update(dsRybarskaStraz, "CiselnikRS")
                 StazenoRybarskaStraz = StazenoRybarskaStraz + 1
             Catch ex As Exception
+                dsRybarskaStraz.RejectChanges()
             End Try
         Next
         TextBox1.Text = TextBox1.Text & "V číselníku členů rybářské stráže bylo vytvořeno " & StazenoRybarskaStraz & " záznamů." & vbNewLine
