@@ -110,8 +110,8 @@ Public Class FRMPrevodKaret
             JmenoOsoby = TextBoxJmeno.Text
             ' Each title is searched case-sensitively, and only its first occurrence is removed.
             ' The cut assumes the title is preceded by ", ". For "Novák Jan, Ing." the title sits
-            ' at 12, Mid(1, 9) keeps "Novák Jan" and Mid(16) adds nothing. Titles found before the
-            ' name are joined with ", " in TextBox1.
+            ' at 12, Mid(1, 9) keeps "Novák Jan" and Mid(16) adds nothing. A title at the start of
+            ' the name is cut alone. Titles found before the name are joined with ", " in TextBox1.
             If InStr(1, JmenoOsoby, "Bc.", CompareMethod.Binary) > 0 Then
                 If TextBox1.Text <> "" Then
                     TextBox1.Text = TextBox1.Text + ", Bc."
@@ -119,7 +119,7 @@ Public Class FRMPrevodKaret
                     TextBox1.Text = "Bc."
                 End If
 
-                JmenoOsoby = Mid(JmenoOsoby, 1, InStr(1, JmenoOsoby, "Bc.", CompareMethod.Binary) - 3) + Mid(JmenoOsoby, InStr(1, JmenoOsoby, "Bc.", CompareMethod.Binary) + 3)
+                JmenoOsoby = Mid(JmenoOsoby, 1, Math.Max(0, InStr(1, JmenoOsoby, "Bc.", CompareMethod.Binary) - 3)) + Mid(JmenoOsoby, InStr(1, JmenoOsoby, "Bc.", CompareMethod.Binary) + 3)
             End If
             If InStr(1, JmenoOsoby, "BcA.", CompareMethod.Binary) > 0 Then
                 If TextBox1.Text <> "" Then
@@ -128,7 +128,7 @@ Public Class FRMPrevodKaret
                     TextBox1.Text = "BcA."
                 End If
 
-                JmenoOsoby = Mid(JmenoOsoby, 1, InStr(1, JmenoOsoby, "BcA.", CompareMethod.Binary) - 3) + Mid(JmenoOsoby, InStr(1, JmenoOsoby, "BcA.", CompareMethod.Binary) + 4)
+                JmenoOsoby = Mid(JmenoOsoby, 1, Math.Max(0, InStr(1, JmenoOsoby, "BcA.", CompareMethod.Binary) - 3)) + Mid(JmenoOsoby, InStr(1, JmenoOsoby, "BcA.", CompareMethod.Binary) + 4)
             End If
             ' "Ing. arch." must be tested before "Ing.". Otherwise only "Ing." would be cut and "
             ' arch." would stay in the name. The +10 skips the whole phrase.
@@ -139,7 +139,7 @@ Public Class FRMPrevodKaret
                     TextBox1.Text = "Ing. arch."
                 End If
 
-                JmenoOsoby = Mid(JmenoOsoby, 1, InStr(1, JmenoOsoby, "Ing. arch.", CompareMethod.Binary) - 3) + Mid(JmenoOsoby, InStr(1, JmenoOsoby, "Ing. arch.", CompareMethod.Binary) + 10)
+                JmenoOsoby = Mid(JmenoOsoby, 1, Math.Max(0, InStr(1, JmenoOsoby, "Ing. arch.", CompareMethod.Binary) - 3)) + Mid(JmenoOsoby, InStr(1, JmenoOsoby, "Ing. arch.", CompareMethod.Binary) + 10)
             End If
             If InStr(1, JmenoOsoby, "Ing.", CompareMethod.Binary) > 0 Then
                 If TextBox1.Text <> "" Then
@@ -148,7 +148,7 @@ Public Class FRMPrevodKaret
                     TextBox1.Text = "Ing."
                 End If
 
-                JmenoOsoby = Mid(JmenoOsoby, 1, InStr(1, JmenoOsoby, "Ing.", CompareMethod.Binary) - 3) + Mid(JmenoOsoby, InStr(1, JmenoOsoby, "Ing.", CompareMethod.Binary) + 4)
+                JmenoOsoby = Mid(JmenoOsoby, 1, Math.Max(0, InStr(1, JmenoOsoby, "Ing.", CompareMethod.Binary) - 3)) + Mid(JmenoOsoby, InStr(1, JmenoOsoby, "Ing.", CompareMethod.Binary) + 4)
             End If
             If InStr(1, JmenoOsoby, "MUDr.", CompareMethod.Binary) > 0 Then
                 If TextBox1.Text <> "" Then
@@ -157,7 +157,7 @@ Public Class FRMPrevodKaret
                     TextBox1.Text = "MUDr."
                 End If
 
-                JmenoOsoby = Mid(JmenoOsoby, 1, InStr(1, JmenoOsoby, "MUDr.", CompareMethod.Binary) - 3) + Mid(JmenoOsoby, InStr(1, JmenoOsoby, "MUDr.", CompareMethod.Binary) + 5)
+                JmenoOsoby = Mid(JmenoOsoby, 1, Math.Max(0, InStr(1, JmenoOsoby, "MUDr.", CompareMethod.Binary) - 3)) + Mid(JmenoOsoby, InStr(1, JmenoOsoby, "MUDr.", CompareMethod.Binary) + 5)
             End If
             If InStr(1, JmenoOsoby, "MVDr.", CompareMethod.Binary) > 0 Then
                 If TextBox1.Text <> "" Then
@@ -166,7 +166,7 @@ Public Class FRMPrevodKaret
                     TextBox1.Text = "MVDr."
                 End If
 
-                JmenoOsoby = Mid(JmenoOsoby, 1, InStr(1, JmenoOsoby, "MVDr.", CompareMethod.Binary) - 3) + Mid(JmenoOsoby, InStr(1, JmenoOsoby, "MVDr.", CompareMethod.Binary) + 5)
+                JmenoOsoby = Mid(JmenoOsoby, 1, Math.Max(0, InStr(1, JmenoOsoby, "MVDr.", CompareMethod.Binary) - 3)) + Mid(JmenoOsoby, InStr(1, JmenoOsoby, "MVDr.", CompareMethod.Binary) + 5)
             End If
             If InStr(1, JmenoOsoby, "MgA.", CompareMethod.Binary) > 0 Then
                 If TextBox1.Text <> "" Then
@@ -175,7 +175,7 @@ Public Class FRMPrevodKaret
                     TextBox1.Text = "MgA."
                 End If
 
-                JmenoOsoby = Mid(JmenoOsoby, 1, InStr(1, JmenoOsoby, "MgA.", CompareMethod.Binary) - 3) + Mid(JmenoOsoby, InStr(1, JmenoOsoby, "MgA.", CompareMethod.Binary) + 4)
+                JmenoOsoby = Mid(JmenoOsoby, 1, Math.Max(0, InStr(1, JmenoOsoby, "MgA.", CompareMethod.Binary) - 3)) + Mid(JmenoOsoby, InStr(1, JmenoOsoby, "MgA.", CompareMethod.Binary) + 4)
             End If
             If InStr(1, JmenoOsoby, "Mgr.", CompareMethod.Binary) > 0 Then
                 If TextBox1.Text <> "" Then
@@ -184,7 +184,7 @@ Public Class FRMPrevodKaret
                     TextBox1.Text = "Mgr."
                 End If
 
-                JmenoOsoby = Mid(JmenoOsoby, 1, InStr(1, JmenoOsoby, "Mgr.", CompareMethod.Binary) - 3) + Mid(JmenoOsoby, InStr(1, JmenoOsoby, "Mgr.", CompareMethod.Binary) + 4)
+                JmenoOsoby = Mid(JmenoOsoby, 1, Math.Max(0, InStr(1, JmenoOsoby, "Mgr.", CompareMethod.Binary) - 3)) + Mid(JmenoOsoby, InStr(1, JmenoOsoby, "Mgr.", CompareMethod.Binary) + 4)
             End If
             If InStr(1, JmenoOsoby, "JUDr.", CompareMethod.Binary) > 0 Then
                 If TextBox1.Text <> "" Then
@@ -193,7 +193,7 @@ Public Class FRMPrevodKaret
                     TextBox1.Text = "JUDr."
                 End If
 
-                JmenoOsoby = Mid(JmenoOsoby, 1, InStr(1, JmenoOsoby, "JUDr.", CompareMethod.Binary) - 3) + Mid(JmenoOsoby, InStr(1, JmenoOsoby, "JUDr.", CompareMethod.Binary) + 5)
+                JmenoOsoby = Mid(JmenoOsoby, 1, Math.Max(0, InStr(1, JmenoOsoby, "JUDr.", CompareMethod.Binary) - 3)) + Mid(JmenoOsoby, InStr(1, JmenoOsoby, "JUDr.", CompareMethod.Binary) + 5)
             End If
 
             If InStr(1, JmenoOsoby, "PhDr.", CompareMethod.Binary) > 0 Then
@@ -203,7 +203,7 @@ Public Class FRMPrevodKaret
                     TextBox1.Text = "PhDr."
                 End If
 
-                JmenoOsoby = Mid(JmenoOsoby, 1, InStr(1, JmenoOsoby, "PhDr.", CompareMethod.Binary) - 3) + Mid(JmenoOsoby, InStr(1, JmenoOsoby, "PhDr.", CompareMethod.Binary) + 5)
+                JmenoOsoby = Mid(JmenoOsoby, 1, Math.Max(0, InStr(1, JmenoOsoby, "PhDr.", CompareMethod.Binary) - 3)) + Mid(JmenoOsoby, InStr(1, JmenoOsoby, "PhDr.", CompareMethod.Binary) + 5)
             End If
             If InStr(1, JmenoOsoby, "RNDr.", CompareMethod.Binary) > 0 Then
                 If TextBox1.Text <> "" Then
@@ -212,7 +212,7 @@ Public Class FRMPrevodKaret
                     TextBox1.Text = "RNDr."
                 End If
 
-                JmenoOsoby = Mid(JmenoOsoby, 1, InStr(1, JmenoOsoby, "RNDr.", CompareMethod.Binary) - 3) + Mid(JmenoOsoby, InStr(1, JmenoOsoby, "RNDr.", CompareMethod.Binary) + 5)
+                JmenoOsoby = Mid(JmenoOsoby, 1, Math.Max(0, InStr(1, JmenoOsoby, "RNDr.", CompareMethod.Binary) - 3)) + Mid(JmenoOsoby, InStr(1, JmenoOsoby, "RNDr.", CompareMethod.Binary) + 5)
             End If
 
             If InStr(1, JmenoOsoby, "PharmDr.", CompareMethod.Binary) > 0 Then
@@ -222,7 +222,7 @@ Public Class FRMPrevodKaret
                     TextBox1.Text = "PharmDr."
                 End If
 
-                JmenoOsoby = Mid(JmenoOsoby, 1, InStr(1, JmenoOsoby, "PharmDr.", CompareMethod.Binary) - 3) + Mid(JmenoOsoby, InStr(1, JmenoOsoby, "PharmDr.", CompareMethod.Binary) + 8)
+                JmenoOsoby = Mid(JmenoOsoby, 1, Math.Max(0, InStr(1, JmenoOsoby, "PharmDr.", CompareMethod.Binary) - 3)) + Mid(JmenoOsoby, InStr(1, JmenoOsoby, "PharmDr.", CompareMethod.Binary) + 8)
             End If
             If InStr(1, JmenoOsoby, "ThLic.", CompareMethod.Binary) > 0 Then
                 If TextBox1.Text <> "" Then
@@ -231,7 +231,7 @@ Public Class FRMPrevodKaret
                     TextBox1.Text = "ThLic."
                 End If
 
-                JmenoOsoby = Mid(JmenoOsoby, 1, InStr(1, JmenoOsoby, "ThLic.", CompareMethod.Binary) - 3) + Mid(JmenoOsoby, InStr(1, JmenoOsoby, "ThLic.", CompareMethod.Binary) + 6)
+                JmenoOsoby = Mid(JmenoOsoby, 1, Math.Max(0, InStr(1, JmenoOsoby, "ThLic.", CompareMethod.Binary) - 3)) + Mid(JmenoOsoby, InStr(1, JmenoOsoby, "ThLic.", CompareMethod.Binary) + 6)
             End If
             If InStr(1, JmenoOsoby, "ThDr.", CompareMethod.Binary) > 0 Then
                 If TextBox1.Text <> "" Then
@@ -240,7 +240,7 @@ Public Class FRMPrevodKaret
                     TextBox1.Text = "ThDr."
                 End If
 
-                JmenoOsoby = Mid(JmenoOsoby, 1, InStr(1, JmenoOsoby, "ThDr.", CompareMethod.Binary) - 3) + Mid(JmenoOsoby, InStr(1, JmenoOsoby, "ThDr.", CompareMethod.Binary) + 5)
+                JmenoOsoby = Mid(JmenoOsoby, 1, Math.Max(0, InStr(1, JmenoOsoby, "ThDr.", CompareMethod.Binary) - 3)) + Mid(JmenoOsoby, InStr(1, JmenoOsoby, "ThDr.", CompareMethod.Binary) + 5)
             End If
             If InStr(1, JmenoOsoby, "prof.", CompareMethod.Binary) > 0 Then
                 If TextBox1.Text <> "" Then
@@ -249,7 +249,7 @@ Public Class FRMPrevodKaret
                     TextBox1.Text = "prof."
                 End If
 
-                JmenoOsoby = Mid(JmenoOsoby, 1, InStr(1, JmenoOsoby, "prof.", CompareMethod.Binary) - 3) + Mid(JmenoOsoby, InStr(1, JmenoOsoby, "prof.", CompareMethod.Binary) + 5)
+                JmenoOsoby = Mid(JmenoOsoby, 1, Math.Max(0, InStr(1, JmenoOsoby, "prof.", CompareMethod.Binary) - 3)) + Mid(JmenoOsoby, InStr(1, JmenoOsoby, "prof.", CompareMethod.Binary) + 5)
             End If
             If InStr(1, JmenoOsoby, "doc.", CompareMethod.Binary) > 0 Then
                 If TextBox1.Text <> "" Then
@@ -258,7 +258,7 @@ Public Class FRMPrevodKaret
                     TextBox1.Text = "doc."
                 End If
 
-                JmenoOsoby = Mid(JmenoOsoby, 1, InStr(1, JmenoOsoby, "doc.", CompareMethod.Binary) - 3) + Mid(JmenoOsoby, InStr(1, JmenoOsoby, "doc.", CompareMethod.Binary) + 4)
+                JmenoOsoby = Mid(JmenoOsoby, 1, Math.Max(0, InStr(1, JmenoOsoby, "doc.", CompareMethod.Binary) - 3)) + Mid(JmenoOsoby, InStr(1, JmenoOsoby, "doc.", CompareMethod.Binary) + 4)
             End If
             If InStr(1, JmenoOsoby, "PeadDr.", CompareMethod.Binary) > 0 Then
                 If TextBox1.Text <> "" Then
@@ -267,9 +267,18 @@ Public Class FRMPrevodKaret
                     TextBox1.Text = "PeadDr."
                 End If
 
-                JmenoOsoby = Mid(JmenoOsoby, 1, InStr(1, JmenoOsoby, "PeadDr.", CompareMethod.Binary) - 3) + Mid(JmenoOsoby, InStr(1, JmenoOsoby, "PeadDr.", CompareMethod.Binary) + 7)
+                JmenoOsoby = Mid(JmenoOsoby, 1, Math.Max(0, InStr(1, JmenoOsoby, "PeadDr.", CompareMethod.Binary) - 3)) + Mid(JmenoOsoby, InStr(1, JmenoOsoby, "PeadDr.", CompareMethod.Binary) + 7)
             End If
-            ' Every longer title ending in "Dr." (MUDr., JUDr., PhDr., ThDr., PeadDr. and the
+            If InStr(1, JmenoOsoby, "PaedDr.", CompareMethod.Binary) > 0 Then
+                If TextBox1.Text <> "" Then
+                    TextBox1.Text = TextBox1.Text + ", PaedDr."
+                Else
+                    TextBox1.Text = "PaedDr."
+                End If
+
+                JmenoOsoby = Mid(JmenoOsoby, 1, Math.Max(0, InStr(1, JmenoOsoby, "PaedDr.", CompareMethod.Binary) - 3)) + Mid(JmenoOsoby, InStr(1, JmenoOsoby, "PaedDr.", CompareMethod.Binary) + 7)
+            End If
+            ' Every longer title ending in "Dr." (MUDr., JUDr., PhDr., ThDr., PaedDr. and the
             ' rest) is removed above. Plain "Dr." therefore only matches what is left, and those
             ' titles are not counted twice.
             If InStr(1, JmenoOsoby, "Dr.", CompareMethod.Binary) > 0 Then
@@ -279,7 +288,7 @@ Public Class FRMPrevodKaret
                     TextBox1.Text = "Dr."
                 End If
 
-                JmenoOsoby = Mid(JmenoOsoby, 1, InStr(1, JmenoOsoby, "Dr.", CompareMethod.Binary) - 3) + Mid(JmenoOsoby, InStr(1, JmenoOsoby, "Dr.", CompareMethod.Binary) + 3)
+                JmenoOsoby = Mid(JmenoOsoby, 1, Math.Max(0, InStr(1, JmenoOsoby, "Dr.", CompareMethod.Binary) - 3)) + Mid(JmenoOsoby, InStr(1, JmenoOsoby, "Dr.", CompareMethod.Binary) + 3)
             End If
             If InStr(1, JmenoOsoby, "PhMr.", CompareMethod.Binary) > 0 Then
                 If TextBox1.Text <> "" Then
@@ -288,7 +297,7 @@ Public Class FRMPrevodKaret
                     TextBox1.Text = "PhMr."
                 End If
 
-                JmenoOsoby = Mid(JmenoOsoby, 1, InStr(1, JmenoOsoby, "PhMr.", CompareMethod.Binary) - 3) + Mid(JmenoOsoby, InStr(1, JmenoOsoby, "PhMr.", CompareMethod.Binary) + 5)
+                JmenoOsoby = Mid(JmenoOsoby, 1, Math.Max(0, InStr(1, JmenoOsoby, "PhMr.", CompareMethod.Binary) - 3)) + Mid(JmenoOsoby, InStr(1, JmenoOsoby, "PhMr.", CompareMethod.Binary) + 5)
             End If
 
             ' Titles written after the name go to TextBox4 (Titul za), with the same ", " joining
@@ -300,7 +309,7 @@ Public Class FRMPrevodKaret
                     TextBox4.Text = "CSc."
                 End If
 
-                JmenoOsoby = Mid(JmenoOsoby, 1, InStr(1, JmenoOsoby, "CSc.", CompareMethod.Binary) - 3) + Mid(JmenoOsoby, InStr(1, JmenoOsoby, "CSc.", CompareMethod.Binary) + 4)
+                JmenoOsoby = Mid(JmenoOsoby, 1, Math.Max(0, InStr(1, JmenoOsoby, "CSc.", CompareMethod.Binary) - 3)) + Mid(JmenoOsoby, InStr(1, JmenoOsoby, "CSc.", CompareMethod.Binary) + 4)
             End If
             If InStr(1, JmenoOsoby, "Ph.D.", CompareMethod.Binary) > 0 Then
                 If TextBox4.Text <> "" Then
@@ -309,7 +318,7 @@ Public Class FRMPrevodKaret
                     TextBox4.Text = "Ph.D."
                 End If
 
-                JmenoOsoby = Mid(JmenoOsoby, 1, InStr(1, JmenoOsoby, "Ph.D.", CompareMethod.Binary) - 3) + Mid(JmenoOsoby, InStr(1, JmenoOsoby, "Ph.D.", CompareMethod.Binary) + 5)
+                JmenoOsoby = Mid(JmenoOsoby, 1, Math.Max(0, InStr(1, JmenoOsoby, "Ph.D.", CompareMethod.Binary) - 3)) + Mid(JmenoOsoby, InStr(1, JmenoOsoby, "Ph.D.", CompareMethod.Binary) + 5)
             End If
             If InStr(1, JmenoOsoby, "Th.D.", CompareMethod.Binary) > 0 Then
                 If TextBox4.Text <> "" Then
@@ -318,7 +327,7 @@ Public Class FRMPrevodKaret
                     TextBox4.Text = "Th.D."
                 End If
 
-                JmenoOsoby = Mid(JmenoOsoby, 1, InStr(1, JmenoOsoby, "Th.D.", CompareMethod.Binary) - 3) + Mid(JmenoOsoby, InStr(1, JmenoOsoby, "Th.D.", CompareMethod.Binary) + 5)
+                JmenoOsoby = Mid(JmenoOsoby, 1, Math.Max(0, InStr(1, JmenoOsoby, "Th.D.", CompareMethod.Binary) - 3)) + Mid(JmenoOsoby, InStr(1, JmenoOsoby, "Th.D.", CompareMethod.Binary) + 5)
             End If
             If InStr(1, JmenoOsoby, "DrSc.", CompareMethod.Binary) > 0 Then
                 If TextBox4.Text <> "" Then
@@ -327,7 +336,7 @@ Public Class FRMPrevodKaret
                     TextBox4.Text = "DrSc."
                 End If
 
-                JmenoOsoby = Mid(JmenoOsoby, 1, InStr(1, JmenoOsoby, "DrSc.", CompareMethod.Binary) - 3) + Mid(JmenoOsoby, InStr(1, JmenoOsoby, "DrSc.", CompareMethod.Binary) + 5)
+                JmenoOsoby = Mid(JmenoOsoby, 1, Math.Max(0, InStr(1, JmenoOsoby, "DrSc.", CompareMethod.Binary) - 3)) + Mid(JmenoOsoby, InStr(1, JmenoOsoby, "DrSc.", CompareMethod.Binary) + 5)
             End If
             ' Lower case keeps this title from matching the case-sensitive "Dr." test above. The
             ' +10 skips the phrase and the character after it.
@@ -338,7 +347,7 @@ Public Class FRMPrevodKaret
                     TextBox4.Text = "dr. h. c."
                 End If
 
-                JmenoOsoby = Mid(JmenoOsoby, 1, InStr(1, JmenoOsoby, "dr. h. c.", CompareMethod.Binary) - 3) + Mid(JmenoOsoby, InStr(1, JmenoOsoby, "dr. h. c.", CompareMethod.Binary) + 10)
+                JmenoOsoby = Mid(JmenoOsoby, 1, Math.Max(0, InStr(1, JmenoOsoby, "dr. h. c.", CompareMethod.Binary) - 3)) + Mid(JmenoOsoby, InStr(1, JmenoOsoby, "dr. h. c.", CompareMethod.Binary) + 10)
             End If
             If InStr(1, JmenoOsoby, "DiS.", CompareMethod.Binary) > 0 Then
                 If TextBox4.Text <> "" Then
@@ -347,14 +356,17 @@ Public Class FRMPrevodKaret
                     TextBox4.Text = "DiS."
                 End If
 
-                JmenoOsoby = Mid(JmenoOsoby, 1, InStr(1, JmenoOsoby, "DiS.", CompareMethod.Binary) - 3) + Mid(JmenoOsoby, InStr(1, JmenoOsoby, "DiS.", CompareMethod.Binary) + 4)
+                JmenoOsoby = Mid(JmenoOsoby, 1, Math.Max(0, InStr(1, JmenoOsoby, "DiS.", CompareMethod.Binary) - 3)) + Mid(JmenoOsoby, InStr(1, JmenoOsoby, "DiS.", CompareMethod.Binary) + 4)
             End If
 
             ' The card stores the surname first. The text before the first space becomes the
             ' surname and the rest the first name, so "Novák Jan" gives Jméno "Jan" and Příjmení
-            ' "Novák".
-            TextBox2.Text = Mid(JmenoOsoby, InStr(1, JmenoOsoby, " ", CompareMethod.Binary) + 1)
-            TextBox3.Text = Mid(JmenoOsoby, 1, InStr(1, JmenoOsoby, " ", CompareMethod.Binary) - 1)
+            ' "Novák". A name of one word is taken as the surname.
+            JmenoOsoby = Trim(JmenoOsoby)
+            Dim Mezera As Integer = InStr(1, JmenoOsoby, " ", CompareMethod.Binary)
+            If Mezera = 0 Then Mezera = Len(JmenoOsoby) + 1
+            TextBox2.Text = Mid(JmenoOsoby, Mezera + 1)
+            TextBox3.Text = Mid(JmenoOsoby, 1, Mezera - 1)
             '-------rozpracování kontaktu --------------
             Kontakt = TextBoxKontakt.Text
 
@@ -751,7 +763,7 @@ Public Class FRMPrevodKaret
         DataRow("BrigadniOmezeni2020") = "---"
 
         'tady nastavím, zda zde není nějaká známka. když ano, dám True jinak False
-        If DataTable.Rows(0).Item("ČlenskéPříspěvky2014") = "A" Or DataTable.Rows(0).Item("ČlenskéPříspěvky2014") = "Z" Then
+        If DataTable.Rows(0).Item("ČlenskéPříspěvky2014").ToString() = "A" Or DataTable.Rows(0).Item("ČlenskéPříspěvky2014").ToString() = "Z" Then
             DataRow("Znamka2014") = True
         Else
             DataRow("Znamka2014") = False
@@ -759,7 +771,7 @@ Public Class FRMPrevodKaret
 
         ' A stamp counts as paid when the card's fee mark is "A" or "Z". The years after 2015
         ' start unpaid.
-        If DataTable.Rows(0).Item("ČlenskéPříspěvky2015") = "A" Or DataTable.Rows(0).Item("ČlenskéPříspěvky2015") = "Z" Then
+        If DataTable.Rows(0).Item("ČlenskéPříspěvky2015").ToString() = "A" Or DataTable.Rows(0).Item("ČlenskéPříspěvky2015").ToString() = "Z" Then
             DataRow("Znamka2015") = True
         Else
             DataRow("Znamka2015") = False
