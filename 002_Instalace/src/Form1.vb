@@ -17,8 +17,8 @@ Public Class Form1
             MsgBox("Je třeba zvolit disk, na který bude aplikace instalována!")
             Exit Sub
         End If
-        ' The match is exact, so a typed "c:\" skips this warning.
-        If ComboBox1.Text = "C:\" Then
+        ' The match ignores case and a missing trailing backslash.
+        If UCase(ComboBox1.Text.TrimEnd("\"c)) = "C:" Then
             If MsgBox("V případě instalace na stejný disk, na jakém máte naistalovaný operační systém, může dojít k potížím spojeným se zabezpečením operačního systému. Doporučuji provést instalaci na jiný HDD! Pokračovat v instalci na disk C:\ ?", MsgBoxStyle.YesNo) = MsgBoxResult.No Then Exit Sub
         End If
 
@@ -47,10 +47,14 @@ Public Class Form1
         Button2.Enabled = False
         sk = 0
 
+        ' The files are taken from the installer's own folder, wherever the installer was started
+        ' from; only where Ryby15.exe is not there, from the working directory.
+        Dim Zdroj As String = Application.StartupPath
+        If Not IO.File.Exists(IO.Path.Combine(Zdroj, "Ryby15.exe")) Then Zdroj = CurDir()
+
         ' Each file has its own Try so one failure does not stop the rest. sk counts the failures.
         Try
-            ' Source names are relative, so they resolve against the current working directory.
-            FileCopy("Ryby15.exe", Kazda & "\Ryby15.exe")
+            FileCopy(IO.Path.Combine(Zdroj, "Ryby15.exe"), Kazda & "\Ryby15.exe")
             ' The copy keeps the source's attributes. Setting them to normal keeps a read-only
             ' source from giving read-only copies.
             SetAttr(Kazda & "\Ryby15.exe", vbNormal)
@@ -64,7 +68,7 @@ Public Class Form1
         TextBox2.Refresh()
 
         Try
-            FileCopy("Prevod14do15.exe", Kazda & "\Prevod14do15.exe")
+            FileCopy(IO.Path.Combine(Zdroj, "Prevod14do15.exe"), Kazda & "\Prevod14do15.exe")
             SetAttr(Kazda & "\Prevod14do15.exe", vbNormal)
             TextBox2.Text = TextBox2.Text & "Prevod14do15.exe - nainstalováno...!" & vbCrLf
         Catch ex As Exception
@@ -74,7 +78,7 @@ Public Class Form1
         TextBox2.Refresh()
 
         Try
-            FileCopy("Microsoft.VisualBasic.PowerPacks.Vs.dll", Kazda & "\Microsoft.VisualBasic.PowerPacks.Vs.dll")
+            FileCopy(IO.Path.Combine(Zdroj, "Microsoft.VisualBasic.PowerPacks.Vs.dll"), Kazda & "\Microsoft.VisualBasic.PowerPacks.Vs.dll")
             SetAttr(Kazda & "\Microsoft.VisualBasic.PowerPacks.Vs.dll", vbNormal)
             TextBox2.Text = TextBox2.Text & "Microsoft.VisualBasic.PowerPacks.Vs.dll - nainstalováno...!" & vbCrLf
         Catch ex As Exception
@@ -84,7 +88,7 @@ Public Class Form1
         TextBox2.Refresh()
 
         Try
-            FileCopy("Ryby15.exe.config", Kazda & "\Ryby15.exe.config")
+            FileCopy(IO.Path.Combine(Zdroj, "Ryby15.exe.config"), Kazda & "\Ryby15.exe.config")
             SetAttr(Kazda & "\Ryby15.exe.config", vbNormal)
             TextBox2.Text = TextBox2.Text & "Ryby15.exe.config - nainstalováno...!" & vbCrLf
         Catch ex As Exception
@@ -94,7 +98,7 @@ Public Class Form1
         TextBox2.Refresh()
 
         Try
-            FileCopy("Manual.pdf", Kazda & "\Manual.pdf")
+            FileCopy(IO.Path.Combine(Zdroj, "Manual.pdf"), Kazda & "\Manual.pdf")
             SetAttr(Kazda & "\Manual.pdf", vbNormal)
             TextBox2.Text = TextBox2.Text & "Manual.pdf - nainstalováno...!" & vbCrLf
         Catch ex As Exception
@@ -104,7 +108,7 @@ Public Class Form1
         TextBox2.Refresh()
 
         Try
-            FileCopy("Data15.mdb", Kazda & "\Data15.mdb")
+            FileCopy(IO.Path.Combine(Zdroj, "Data15.mdb"), Kazda & "\Data15.mdb")
             SetAttr(Kazda & "\Data15.mdb", vbNormal)
             TextBox2.Text = TextBox2.Text & "Data15.mdb - nainstalováno...!" & vbCrLf
         Catch ex As Exception
@@ -114,7 +118,7 @@ Public Class Form1
         TextBox2.Refresh()
 
         Try
-            FileCopy("ExportUSO.mdb", Kazda & "\ExportUSO.mdb")
+            FileCopy(IO.Path.Combine(Zdroj, "ExportUSO.mdb"), Kazda & "\ExportUSO.mdb")
             SetAttr(Kazda & "\ExportUSO.mdb", vbNormal)
             TextBox2.Text = TextBox2.Text & "ExportUSO.mdb - nainstalováno...!" & vbCrLf
         Catch ex As Exception
@@ -124,7 +128,7 @@ Public Class Form1
         TextBox2.Refresh()
 
         Try
-            FileCopy("ExportDoMO.mdb", Kazda & "\ExportDoMO.mdb")
+            FileCopy(IO.Path.Combine(Zdroj, "ExportDoMO.mdb"), Kazda & "\ExportDoMO.mdb")
             SetAttr(Kazda & "\ExportDoMO.mdb", vbNormal)
             TextBox2.Text = TextBox2.Text & "ExportDoMO.mdb - nainstalováno...!" & vbCrLf
         Catch ex As Exception
@@ -134,7 +138,7 @@ Public Class Form1
         TextBox2.Refresh()
 
         Try
-            FileCopy("VzorSumareCRS.mdb", Kazda & "\VzorSumareCRS.mdb")
+            FileCopy(IO.Path.Combine(Zdroj, "VzorSumareCRS.mdb"), Kazda & "\VzorSumareCRS.mdb")
             SetAttr(Kazda & "\VzorSumareCRS.mdb", vbNormal)
             TextBox2.Text = TextBox2.Text & "VzorSumareCRS.mdb - nainstalováno...!" & vbCrLf
         Catch ex As Exception
@@ -144,7 +148,7 @@ Public Class Form1
         TextBox2.Refresh()
 
         Try
-            FileCopy("Spire.Barcode.dll", Kazda & "\Spire.Barcode.dll")
+            FileCopy(IO.Path.Combine(Zdroj, "Spire.Barcode.dll"), Kazda & "\Spire.Barcode.dll")
             SetAttr(Kazda & "\Spire.Barcode.dll", vbNormal)
             TextBox2.Text = TextBox2.Text & "Spire.Barcode.dll - nainstalováno...!" & vbCrLf
         Catch ex As Exception
@@ -154,7 +158,7 @@ Public Class Form1
         TextBox2.Refresh()
 
         Try
-            FileCopy("zxing.dll", Kazda & "\zxing.dll")
+            FileCopy(IO.Path.Combine(Zdroj, "zxing.dll"), Kazda & "\zxing.dll")
             SetAttr(Kazda & "\zxing.dll", vbNormal)
             TextBox2.Text = TextBox2.Text & "zxing.dll - nainstalováno...!" & vbCrLf
         Catch ex As Exception
