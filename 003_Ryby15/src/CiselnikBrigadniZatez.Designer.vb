@@ -579,7 +579,7 @@ Partial Class CiselnikBrigadniZatez
         Me.Zena2017TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.NastaveniBindingSource, "Zena2017", True))
         Me.Zena2017TextBox.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
         Me.Zena2017TextBox.Location = New System.Drawing.Point(309, 221)
-        Me.Zena2017TextBox.MaxLength = 30
+        Me.Zena2017TextBox.MaxLength = 2
         Me.Zena2017TextBox.Name = "Zena2017TextBox"
         Me.Zena2017TextBox.Size = New System.Drawing.Size(35, 26)
         Me.Zena2017TextBox.TabIndex = 56
@@ -589,7 +589,7 @@ Partial Class CiselnikBrigadniZatez
         Me.Funkcionar2017TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.NastaveniBindingSource, "Funkcionar2017", True))
         Me.Funkcionar2017TextBox.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
         Me.Funkcionar2017TextBox.Location = New System.Drawing.Point(309, 171)
-        Me.Funkcionar2017TextBox.MaxLength = 30
+        Me.Funkcionar2017TextBox.MaxLength = 2
         Me.Funkcionar2017TextBox.Name = "Funkcionar2017TextBox"
         Me.Funkcionar2017TextBox.Size = New System.Drawing.Size(35, 26)
         Me.Funkcionar2017TextBox.TabIndex = 54
@@ -599,7 +599,7 @@ Partial Class CiselnikBrigadniZatez
         Me.Dite2017TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.NastaveniBindingSource, "Dite2017", True))
         Me.Dite2017TextBox.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
         Me.Dite2017TextBox.Location = New System.Drawing.Point(309, 196)
-        Me.Dite2017TextBox.MaxLength = 30
+        Me.Dite2017TextBox.MaxLength = 2
         Me.Dite2017TextBox.Name = "Dite2017TextBox"
         Me.Dite2017TextBox.Size = New System.Drawing.Size(35, 26)
         Me.Dite2017TextBox.TabIndex = 55
@@ -609,7 +609,7 @@ Partial Class CiselnikBrigadniZatez
         Me.Sponzor2017TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.NastaveniBindingSource, "Sponzor2017", True))
         Me.Sponzor2017TextBox.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
         Me.Sponzor2017TextBox.Location = New System.Drawing.Point(309, 146)
-        Me.Sponzor2017TextBox.MaxLength = 30
+        Me.Sponzor2017TextBox.MaxLength = 2
         Me.Sponzor2017TextBox.Name = "Sponzor2017TextBox"
         Me.Sponzor2017TextBox.Size = New System.Drawing.Size(35, 26)
         Me.Sponzor2017TextBox.TabIndex = 53
@@ -619,7 +619,7 @@ Partial Class CiselnikBrigadniZatez
         Me.Duchodce2017TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.NastaveniBindingSource, "Duchodce2017", True))
         Me.Duchodce2017TextBox.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
         Me.Duchodce2017TextBox.Location = New System.Drawing.Point(309, 121)
-        Me.Duchodce2017TextBox.MaxLength = 30
+        Me.Duchodce2017TextBox.MaxLength = 2
         Me.Duchodce2017TextBox.Name = "Duchodce2017TextBox"
         Me.Duchodce2017TextBox.Size = New System.Drawing.Size(35, 26)
         Me.Duchodce2017TextBox.TabIndex = 52
@@ -629,7 +629,7 @@ Partial Class CiselnikBrigadniZatez
         Me.ZTP2017TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.NastaveniBindingSource, "ZTP2017", True))
         Me.ZTP2017TextBox.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
         Me.ZTP2017TextBox.Location = New System.Drawing.Point(309, 96)
-        Me.ZTP2017TextBox.MaxLength = 30
+        Me.ZTP2017TextBox.MaxLength = 2
         Me.ZTP2017TextBox.Name = "ZTP2017TextBox"
         Me.ZTP2017TextBox.Size = New System.Drawing.Size(35, 26)
         Me.ZTP2017TextBox.TabIndex = 51
@@ -639,7 +639,7 @@ Partial Class CiselnikBrigadniZatez
         Me.Invalida2017TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.NastaveniBindingSource, "Invalida2017", True))
         Me.Invalida2017TextBox.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
         Me.Invalida2017TextBox.Location = New System.Drawing.Point(309, 71)
-        Me.Invalida2017TextBox.MaxLength = 30
+        Me.Invalida2017TextBox.MaxLength = 2
         Me.Invalida2017TextBox.Name = "Invalida2017TextBox"
         Me.Invalida2017TextBox.Size = New System.Drawing.Size(35, 26)
         Me.Invalida2017TextBox.TabIndex = 50
@@ -649,7 +649,7 @@ Partial Class CiselnikBrigadniZatez
         Me.Zadne2017TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.NastaveniBindingSource, "Zadne2017", True))
         Me.Zadne2017TextBox.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
         Me.Zadne2017TextBox.Location = New System.Drawing.Point(309, 46)
-        Me.Zadne2017TextBox.MaxLength = 30
+        Me.Zadne2017TextBox.MaxLength = 2
         Me.Zadne2017TextBox.Name = "Zadne2017TextBox"
         Me.Zadne2017TextBox.Size = New System.Drawing.Size(35, 26)
         Me.Zadne2017TextBox.TabIndex = 49
