@@ -1,5 +1,7 @@
 Public Class CiselnikMajetekSkupiny
     Private TempCiselnikMajetekSkupinyDataTable As New CiselnikMajetekSkupinyDataSet.CiselnikMajetekSkupinyDataTable
+    Private ConflictRow As CiselnikMajetekSkupinyDataSet.CiselnikMajetekSkupinyRow
+    Private UlozeniSelhalo As Boolean = False
 
     'Jedna metoda pro uložení dat do databáze
     Private Sub UpdateDatabase()
@@ -13,11 +15,13 @@ Public Class CiselnikMajetekSkupiny
         Catch ex As DBConcurrencyException
             ' ex.Row is the row that failed. Update stops at it, so rows before it are already
             ' saved and rows after it are not sent.
+            ConflictRow = ex.Row
             Dim response As DialogResult = MessageBox.Show(CreateMessage(CType(ex.Row, CiselnikMajetekSkupinyDataSet.CiselnikMajetekSkupinyRow)), "Varování: Původní data byla před uložení změněna!", _
             MessageBoxButtons.YesNo)
             ProcessDialogResult(response)
         Catch ex As Exception
-            MsgBox("Chyba při pokusu o uložení dat..." & vbCr & "UPOZORNĚNÍ: Nelze provádět změny v již uložených datech!")
+            UlozeniSelhalo = True
+            MsgBox("Chyba při pokusu o uložení dat..." & vbCr & ex.Message)
         End Try
     End Sub
 
@@ -34,13 +38,14 @@ Public Class CiselnikMajetekSkupiny
         ' ClearBeforeFill is True, so the side table holds only a fresh copy of the database and
         ' never the user's edits.
         Me.CiselnikMajetekSkupinyTableAdapter.Fill(Me.TempCiselnikMajetekSkupinyDataTable)
-        GetCurrentRowInDB = Me.TempCiselnikMajetekSkupinyDataTable.FindByID(RowWithError.ID)
+        GetCurrentRowInDB = Me.TempCiselnikMajetekSkupinyDataTable.FindByID(RowWithError("ID", DataRowVersion.Original))
     End Function
 
     Private Function GetRowData(ByVal custRow As CiselnikMajetekSkupinyDataSet.CiselnikMajetekSkupinyRow, ByVal RowVersion As DataRowVersion) As String
         Dim sTemp As String = ""
+        If custRow Is Nothing OrElse Not custRow.HasVersion(RowVersion) Then Return "(záznam odstraněn)"
         ' One value per column, each followed by a space, e.g. ID 3 and "Stroje" give "3 Stroje ".
-        For i As Integer = 0 To custRow.ItemArray.Length() - 1
+        For i As Integer = 0 To custRow.Table.Columns.Count - 1
             sTemp = sTemp & custRow(i, RowVersion).ToString() & " "
         Next
         Return sTemp
@@ -61,9 +66,12 @@ Public Class CiselnikMajetekSkupiny
             ' User doesn't want to save, therefore only merge pending rows
             ' into table.
             Case System.Windows.Forms.DialogResult.No
-                ' Without preserveChanges, the stored values replace the local edits to rows
-                ' present in the database.
-                Me.CiselnikMajetekSkupinyDataSet.CiselnikMajetekSkupiny.Merge(TempCiselnikMajetekSkupinyDataTable)
+                ' Only the conflicting row takes the database values (or goes, if the database no
+                ' longer has it); the other rows keep their pending edits.
+                ConflictRow.RejectChanges()
+                Dim DbRow As DataRow = TempCiselnikMajetekSkupinyDataTable.FindByID(ConflictRow.ID)
+                If DbRow IsNot Nothing Then ConflictRow.Table.LoadDataRow(DbRow.ItemArray, True) Else ConflictRow.Table.Rows.Remove(ConflictRow)
+                Me.CiselnikMajetekSkupinyBindingSource.ResetBindings(False)
                 MsgBox("Uložení dta bylo zrušeno!")
         End Select
     End Sub
@@ -74,14 +82,16 @@ Public Class CiselnikMajetekSkupiny
         Me.Validate()
         ZapisVazeb(Me)
         Me.CiselnikMajetekSkupinyBindingSource.EndEdit()
-        ' The form closes whatever the answer or save outcome, because Cancel is never set.
+        ' The form closes whatever the answer, unless the save fails with an error.
         If Me.CiselnikMajetekSkupinyDataSet.HasChanges Then
             If MsgBox("Byly provedeny změny v datatech. Mám změny uložit?", vbYesNo) = MsgBoxResult.Yes Then UpdateDatabase()
         End If
     End Sub
 
     Private Sub CiselnikMajetkuSkupiny_FormClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+        UlozeniSelhalo = False
         ZavriTo()
+        If UlozeniSelhalo Then e.Cancel = True
     End Sub
 
     'Událost při kliknutí na uložení na navigátoru
