@@ -3,6 +3,8 @@ Public Class CiselnikMajetkuMista
 #Region "Code to avoid data concurrency..."
 
   Private TempCiselnikMajetekMistaDataTable As New CiselnikMajetekMistaDataSet.CiselnikMajetekMistaDataTable
+  Private ConflictRow As CiselnikMajetekMistaDataSet.CiselnikMajetekMistaRow
+  Private UlozeniSelhalo As Boolean = False
 
   Private Sub UpdateDatabase()
     ' Validate and EndEdit push a pending text box edit into the DataTable; without them the last
@@ -15,12 +17,14 @@ Public Class CiselnikMajetkuMista
       CiselnikMajetekMistaTableAdapter.Update(Me.CiselnikMajetekMistaDataSet.CiselnikMajetekMista)
       MsgBox("Data uložena...")
     Catch ex As DBConcurrencyException
+      ConflictRow = ex.Row
       Dim response As DialogResult = MessageBox.Show(CreateMessage(ex.Row), _
                 "Varování: Původní data byla před uložení změněna!", _
                 MessageBoxButtons.YesNo)
       ProcessDialogResult(response)
     Catch ex As Exception
-      MsgBox("Chyba při pokusu o uložení dat..." & vbCr & "UPOZORNĚNÍ: Nelze provádět změny v již uložených datech!")
+      UlozeniSelhalo = True
+      MsgBox("Chyba při pokusu o uložení dat..." & vbCr & ex.Message)
     End Try
   End Sub
   Private Function CreateMessage(ByVal cr As CiselnikMajetekMistaDataSet.CiselnikMajetekMistaRow) As String
@@ -39,16 +43,17 @@ Public Class CiselnikMajetkuMista
     ' table.
     CiselnikMajetekMistaTableAdapter.Fill(TempCiselnikMajetekMistaDataTable)
     Dim FreshRow As CiselnikMajetekMistaDataSet.CiselnikMajetekMistaRow = _
-       TempCiselnikMajetekMistaDataTable.FindByID(RowWithError.ID)
+       TempCiselnikMajetekMistaDataTable.FindByID(RowWithError("ID", DataRowVersion.Original))
     Return FreshRow
   End Function
 
   Private Function GetRowData(ByVal custRow As CiselnikMajetekMistaDataSet.CiselnikMajetekMistaRow, _
                  ByVal RowVersion As DataRowVersion) As String
     Dim buff As String = ""
+    If custRow Is Nothing OrElse Not custRow.HasVersion(RowVersion) Then Return "(záznam odstraněn)"
     ' Joins every column of the chosen row version with trailing spaces, e.g. ID 3 and Misto
     ' "Sklad" give "3 Sklad ".
-    For i As Integer = 0 To custRow.ItemArray.Length - 1
+    For i As Integer = 0 To custRow.Table.Columns.Count - 1
       buff += custRow(i, RowVersion).ToString() + " "
     Next
         Return buff
@@ -63,8 +68,12 @@ Public Class CiselnikMajetkuMista
         Me.CiselnikMajetekMistaDataSet.CiselnikMajetekMista.Merge(TempCiselnikMajetekMistaDataTable, True)
         UpdateDatabase()
       Case System.Windows.Forms.DialogResult.No
-        ' Without preserveChanges the database values replace the local edits.
-        Me.CiselnikMajetekMistaDataSet.CiselnikMajetekMista.Merge(TempCiselnikMajetekMistaDataTable)
+        ' Only the conflicting row takes the database values (or goes, if the database no
+        ' longer has it); the other rows keep their pending edits.
+        ConflictRow.RejectChanges()
+        Dim DbRow As DataRow = TempCiselnikMajetekMistaDataTable.FindByID(ConflictRow.ID)
+        If DbRow IsNot Nothing Then ConflictRow.Table.LoadDataRow(DbRow.ItemArray, True) Else ConflictRow.Table.Rows.Remove(ConflictRow)
+        CiselnikMajetekMistaBindingSource.ResetBindings(False)
         MsgBox("Uložení dta bylo zrušeno!")
     End Select
   End Sub
@@ -77,7 +86,7 @@ Public Class CiselnikMajetkuMista
     ZapisVazeb(Me)
     CiselnikMajetekMistaBindingSource.EndEdit()
     If Me.CiselnikMajetekMistaDataSet.HasChanges() Then
-      ' Answering No leaves changes unsaved, and the window closes anyway.
+      ' Answering No leaves changes unsaved, and the window closes anyway; a failed save keeps it open.
       If MsgBox("Byly provedeny změny v datatech. Mám změny uložit?", MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
         UpdateDatabase()
       End If
@@ -86,7 +95,9 @@ Public Class CiselnikMajetkuMista
 
   ' Před uzavřením okna uložím data
   Private Sub CiselnikMajetkuMista_FormClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+    UlozeniSelhalo = False
     ZavriTo()
+    If UlozeniSelhalo Then e.Cancel = True
   End Sub
 
   Private Sub CiselnikMajetekMistaBindingNavigatorSaveItem_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CiselnikMajetekMistaBindingNavigatorSaveItem.Click
