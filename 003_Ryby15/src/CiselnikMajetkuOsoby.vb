@@ -1,6 +1,8 @@
 Public Class CiselnikMajetkuOsoby
     ' Create a temporary table
     Dim TempCiselnikMajetekOsobyDataTable As New CiselnikmajetekOsobyDataSet.CiselnikMajetekOsobyDataTable
+    Private ConflictRow As CiselnikmajetekOsobyDataSet.CiselnikMajetekOsobyRow
+    Private UlozeniSelhalo As Boolean = False
     ' Update the database.
     Private Sub UpdateDatabase()
         ' Validate and EndEdit first, so an edit still in the text box reaches the row before
@@ -16,13 +18,15 @@ Public Class CiselnikMajetkuOsoby
 
         Catch ex As DBConcurrencyException
             ' Update to DB failed.
+            ConflictRow = ex.Row
             Dim response As DialogResult = MessageBox.Show(CreateMessage(DirectCast(ex.Row, CiselnikmajetekOsobyDataSet.CiselnikMajetekOsobyRow)), "Varování: Původní data byla před uložení změněna!", _
                 MessageBoxButtons.YesNo)
             ' ex.Row is the first row whose update hit no matching record; Update stops there and
             ' rows sent before it stay saved.
             ProcessDialogResult(response)
         Catch ex As Exception
-            MsgBox("Chyba při pokusu o uložení dat..." & Chr(13) & "UPOZORNĚNÍ: Nelze provádět změny v již uložených datech!")
+            UlozeniSelhalo = True
+            MsgBox("Chyba při pokusu o uložení dat..." & Chr(13) & ex.Message)
         End Try
     End Sub
     ' Create user message.
@@ -39,14 +43,15 @@ Public Class CiselnikMajetkuOsoby
         ' Copy the DB version of that row to the temporary table.
         Me.CiselnikMajetekOsobyTableAdapter.Fill(TempCiselnikMajetekOsobyDataTable)
         Dim custRow As CiselnikmajetekOsobyDataSet.CiselnikMajetekOsobyRow
-        custRow = TempCiselnikMajetekOsobyDataTable.FindByID(RowWithError.ID)
+        custRow = TempCiselnikMajetekOsobyDataTable.FindByID(RowWithError("ID", DataRowVersion.Original))
         Return custRow
     End Function
     ' Get text for the message box from the given row version.
     Private Function GetRowData(ByVal custRow As CiselnikmajetekOsobyDataSet.CiselnikMajetekOsobyRow, _
    ByVal RowVersion As DataRowVersion) As String
         Dim rowData As String = ""
-        For i As Integer = 0 To custRow.ItemArray.Length - 1
+        If custRow Is Nothing OrElse Not custRow.HasVersion(RowVersion) Then Return "(záznam odstraněn)"
+        For i As Integer = 0 To custRow.Table.Columns.Count - 1
             ' Each value is followed by a space, e.g. ID 3 and "Novák" give "3 Novák ".
             rowData &= custRow(i, RowVersion).ToString() & " "
         Next
@@ -62,8 +67,12 @@ Public Class CiselnikMajetkuOsoby
                 Me.CiselnikmajetekOsobyDataSet.CiselnikMajetekOsoby.Merge(TempCiselnikMajetekOsobyDataTable, True)
                 UpdateDatabase()
             Case DialogResult.No
-                ' User doesn't want to save.
-                Me.CiselnikmajetekOsobyDataSet.CiselnikMajetekOsoby.Merge(TempCiselnikMajetekOsobyDataTable)
+                ' Only the conflicting row takes the database values (or goes, if the database no
+                ' longer has it); the other rows keep their pending edits.
+                ConflictRow.RejectChanges()
+                Dim DbRow As DataRow = TempCiselnikMajetekOsobyDataTable.FindByID(ConflictRow.ID)
+                If DbRow IsNot Nothing Then ConflictRow.Table.LoadDataRow(DbRow.ItemArray, True) Else ConflictRow.Table.Rows.Remove(ConflictRow)
+                CiselnikMajetekOsobyBindingSource.ResetBindings(False)
                 MsgBox("Uložení dta bylo zrušeno!")
         End Select
     End Sub
@@ -85,8 +94,10 @@ Public Class CiselnikMajetkuOsoby
 
 
     Private Sub CiselnikMajetkuOsoby_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
-        ' Closing is never cancelled; the form closes whatever the answer or save result.
+        ' Closing is cancelled only when the save fails; the form closes whatever the answer.
+        UlozeniSelhalo = False
         ZavriTo()
+        If UlozeniSelhalo Then e.Cancel = True
     End Sub
 
 
