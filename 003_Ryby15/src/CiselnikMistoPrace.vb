@@ -1,5 +1,7 @@
 Public Class CiselnikMistoPrace
     Private TempMistoPraceDataTable As New MistoPraceDataSet.CiselnikMistoPraceDataTable()
+    Private ConflictRow As MistoPraceDataSet.CiselnikMistoPraceRow
+    Private UlozeniSelhalo As Boolean = False
     Private Sub UpdateDatabase()
         ' Validate and EndEdit commit the pending text box edit to the row; without them Update
         ' and HasChanges miss the last edit.
@@ -11,11 +13,13 @@ Public Class CiselnikMistoPrace
             CiselnikMistoPraceTableAdapter.Update(Me.MistoPraceDataSet.CiselnikMistoPrace)
             MsgBox("Data uložena...")
         Catch dbcEx As DBConcurrencyException
+            ConflictRow = CType(dbcEx.Row, MistoPraceDataSet.CiselnikMistoPraceRow)
             Dim response As DialogResult = MessageBox.Show _
                 (CreateMessage(CType(dbcEx.Row, MistoPraceDataSet.CiselnikMistoPraceRow)), "Varování: Původní data byla před uložení změněna!", MessageBoxButtons.YesNo)
             ProcessDialogResult(response)
         Catch ex As Exception
-            MsgBox("Chyba při pokusu o uložení dat..." & vbCr & "UPOZORNĚNÍ: Nelze provádět změny v již uložených datech!")
+            UlozeniSelhalo = True
+            MsgBox("Chyba při pokusu o uložení dat..." & vbCr & ex.Message)
         End Try
     End Sub
 
@@ -34,15 +38,16 @@ Public Class CiselnikMistoPrace
         ' Reloads the whole table into the separate temp table so the bound data set is not
         ' touched before the user answers.
         CiselnikMistoPraceTableAdapter.Fill(TempMistoPraceDataTable)
-        Dim TempRow As MistoPraceDataSet.CiselnikMistoPraceRow = TempMistoPraceDataTable.FindByID(RowWithError.ID)
+        Dim TempRow As MistoPraceDataSet.CiselnikMistoPraceRow = TempMistoPraceDataTable.FindByID(RowWithError("ID", DataRowVersion.Original))
         Return TempRow
     End Function
 
     Private Function GetRowData(ByVal custRow As MistoPraceDataSet.CiselnikMistoPraceRow, _
     ByVal RowVersion As DataRowVersion) As String
         Dim RowData As String = ""
+        If custRow Is Nothing OrElse Not custRow.HasVersion(RowVersion) Then Return "(záznam odstraněn)"
         ' Joins every column in the requested version, separated by spaces.
-        For i As Integer = 0 To custRow.ItemArray.Length - 1
+        For i As Integer = 0 To custRow.Table.Columns.Count - 1
             RowData &= custRow(i, RowVersion).ToString & " "
         Next
         Return RowData
@@ -59,9 +64,12 @@ Public Class CiselnikMistoPrace
                 UpdateDatabase()
                 'obnovíme data v datové sadě podle aktuálních dat v databázi.
             Case Windows.Forms.DialogResult.No
-                ' Without preserveChanges the database values overwrite the user's edits, so the
-                ' rejected change is dropped.
-                Me.MistoPraceDataSet.CiselnikMistoPrace.Merge(TempMistoPraceDataTable)
+                ' Only the conflicting row takes the database values (or goes, if the database no
+                ' longer has it); the other rows keep their pending edits.
+                ConflictRow.RejectChanges()
+                Dim DbRow As DataRow = TempMistoPraceDataTable.FindByID(ConflictRow.ID)
+                If DbRow IsNot Nothing Then ConflictRow.Table.LoadDataRow(DbRow.ItemArray, True) Else ConflictRow.Table.Rows.Remove(ConflictRow)
+                CiselnikMistoPraceBindingSource.ResetBindings(False)
                 MsgBox("Uložení dta bylo zrušeno!")
         End Select
     End Sub
@@ -77,8 +85,10 @@ Public Class CiselnikMistoPrace
     End Sub
 
     Private Sub CiselnikMistoPrace_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
-        ' The close is never cancelled, so the form closes even if the save fails or is declined.
+        ' The close is cancelled only when the save fails, so answering No still closes the form.
+        UlozeniSelhalo = False
         ZavriTo()
+        If UlozeniSelhalo Then e.Cancel = True
     End Sub
 
     Private Sub CiselnikMistoPrace_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
