@@ -3,6 +3,8 @@ Imports Ryby15.CiselnikPlatebDataSetTableAdapters
 Public Class CiselnikPlateb
 
     Private TempCiselnikPlatebDataTable As New CiselnikPlatebDataSet.CiselnikPlatbyDataTable ' filled with data (used for invalidating recognized row's data)
+    Private ConflictRow As CiselnikPlatebDataSet.CiselnikPlatbyRow
+    Private UlozeniSelhalo As Boolean = False
 
     'Update changes from Dataset to original database
     Private Sub UpdateDatabase()
@@ -18,11 +20,13 @@ Public Class CiselnikPlateb
             CiselnikPlatbyTableAdapter.Update(Me.CiselnikPlatebDataSet.CiselnikPlatby)
             MsgBox("Data uložena...")
         Catch ex As DBConcurrencyException
+            ConflictRow = ex.Row
             Dim DialogResult As DialogResult = MessageBox.Show(CreateMessage(CType(ex.Row, CiselnikPlatebDataSet.CiselnikPlatbyRow)), "Varování: Původní data byla před uložení změněna!", MessageBoxButtons.YesNo)
             ProcessDialogResult(DialogResult)
         Catch ex As Exception
             ' On other errors the changes stay pending in the dataset.
-            MsgBox("Chyba při pokusu o uložení dat..." + vbCr + "UPOZORNĚNÍ: Nelze provádět změny v již uložených datech!")
+            UlozeniSelhalo = True
+            MsgBox("Chyba při pokusu o uložení dat..." + vbCr + ex.Message)
         End Try
 
     End Sub
@@ -49,14 +53,15 @@ Public Class CiselnikPlateb
         ' Fill uses the year-filtered SELECT set in Load, so the temp table holds only rows of
         ' Letopocet. ClearBeforeFill empties it on each call.
         CiselnikPlatbyTableAdapter.Fill(TempCiselnikPlatebDataTable)
-        CurrentRowInDB = TempCiselnikPlatebDataTable.FindByID(RowWithError.ID)
+        CurrentRowInDB = TempCiselnikPlatebDataTable.FindByID(RowWithError("ID", DataRowVersion.Original))
         Return CurrentRowInDB
     End Function
 
     'Read data from a single data row
     Private Function GetRowData(ByVal custRow As CiselnikPlatebDataSet.CiselnikPlatbyRow, ByVal RowVersion As DataRowVersion) As String
         GetRowData = ""
-        For i As Integer = 0 To custRow.ItemArray.Length - 1
+        If custRow Is Nothing OrElse Not custRow.HasVersion(RowVersion) Then Return "(záznam odstraněn)"
+        For i As Integer = 0 To custRow.Table.Columns.Count - 1
             GetRowData += custRow(i, RowVersion).ToString + " "
         Next
     End Function
@@ -71,9 +76,12 @@ Public Class CiselnikPlateb
                 CiselnikPlatebDataSet.CiselnikPlatby.Merge(TempCiselnikPlatebDataTable, True)
                 UpdateDatabase()
             Case Windows.Forms.DialogResult.No
-                ' Without preserveChanges the database values replace the local edits, so the
-                ' user's change is discarded.
-                CiselnikPlatebDataSet.CiselnikPlatby.Merge(TempCiselnikPlatebDataTable)
+                ' Only the conflicting row takes the database values (or goes, if the database no
+                ' longer has it); the other rows keep their pending edits.
+                ConflictRow.RejectChanges()
+                Dim DbRow As DataRow = TempCiselnikPlatebDataTable.FindByID(ConflictRow.ID)
+                If DbRow IsNot Nothing Then ConflictRow.Table.LoadDataRow(DbRow.ItemArray, True) Else ConflictRow.Table.Rows.Remove(ConflictRow)
+                CiselnikPlatbyBindingSource.ResetBindings(False)
                 MsgBox("Uložení dta bylo zrušeno!")
         End Select
     End Sub
@@ -131,8 +139,10 @@ Public Class CiselnikPlateb
 
     ' Exit form
     Private Sub CiselnikPlateb_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
-        ' Closing is never cancelled, even when the save fails or the user declines.
+        ' Closing is cancelled only when the save fails; the user declining still closes.
+        UlozeniSelhalo = False
         ZavriTo()
+        If UlozeniSelhalo Then e.Cancel = True
     End Sub
 
     'Validation of closing form
