@@ -2,6 +2,10 @@ Public Class CiselnikPopisPrace
 
     'Global temporary DataTable with values from the database
     Dim TempPopisPraceDataTable As New Ryby15.PopisPraceDataSet.CiselnikPraceDataTable
+    Private ConflictRow As Ryby15.PopisPraceDataSet.CiselnikPraceRow
+
+    'Set when the last save ended with an error
+    Private UlozeniSelhalo As Boolean = False
 
     Private Sub UpdateDatabase()
 
@@ -19,6 +23,7 @@ Public Class CiselnikPopisPrace
         Catch DBCE As DBConcurrencyException
             Dim response As DialogResult
 
+            ConflictRow = DBCE.Row
             response = MessageBox.Show(CreateMessage(DBCE.Row), _
                 "Varování: Původní data byla před uložení změněna!", _
                 MessageBoxButtons.YesNo)
@@ -27,7 +32,8 @@ Public Class CiselnikPopisPrace
 
         Catch ex As Exception
 
-            MsgBox("Chyba při pokusu o uložení dat..." & Chr(13) & "UPOZORNĚNÍ: Nelze provádět změny v již uložených datech!")
+            UlozeniSelhalo = True
+            MsgBox("Chyba při pokusu o uložení dat..." & Chr(13) & ex.Message)
 
         End Try
 
@@ -58,7 +64,7 @@ Public Class CiselnikPopisPrace
         Me.CiselnikPraceTableAdapter.Fill(TempPopisPraceDataTable)
         ' Get the actual values based on the ID column.
 
-        TempCustRow = TempPopisPraceDataTable.FindByID(RowWithError.ID)
+        TempCustRow = TempPopisPraceDataTable.FindByID(RowWithError("ID", DataRowVersion.Original))
         Return TempCustRow
     End Function 'GetCurrentRowInDB
 
@@ -67,9 +73,10 @@ Public Class CiselnikPopisPrace
         Dim txt As String
         txt = ""
         Dim i As Integer
+        If custRow Is Nothing OrElse Not custRow.HasVersion(RowVersion) Then Return "(záznam odstraněn)"
 
         ' Lists one value per column in column order, separated by spaces.
-        For i = 0 To custRow.ItemArray.Length - 1
+        For i = 0 To custRow.Table.Columns.Count - 1
             txt = txt & custRow(i, RowVersion).ToString & " "
         Next
 
@@ -87,7 +94,12 @@ Public Class CiselnikPopisPrace
 
             Case DialogResult.No
                 'Load database you didn't update into the Data Set to refresh data        
-                Me.PopisPraceDataSet.CiselnikPrace.Merge(TempPopisPraceDataTable)
+                ' Only the conflicting row takes the database values (or goes, if the database no
+                ' longer has it); the other rows keep their pending edits.
+                ConflictRow.RejectChanges()
+                Dim DbRow As DataRow = TempPopisPraceDataTable.FindByID(ConflictRow.ID)
+                If DbRow IsNot Nothing Then ConflictRow.Table.LoadDataRow(DbRow.ItemArray, True) Else ConflictRow.Table.Rows.Remove(ConflictRow)
+                Me.CiselnikPraceBindingSource.ResetBindings(False)
                 MsgBox("Uložení dta bylo zrušeno!")
 
 
@@ -132,8 +144,12 @@ Public Class CiselnikPopisPrace
     End Sub
 
     Private Sub CiselnikPopisPrace_FormClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
-        ' Closing is never cancelled, so answering No drops the unsaved changes.
+        ' Closing is cancelled only when the save fails, so answering No drops the unsaved changes.
+        UlozeniSelhalo = False
         ZavriTo()
+        If UlozeniSelhalo Then
+            e.Cancel = True
+        End If
     End Sub
 
 End Class
