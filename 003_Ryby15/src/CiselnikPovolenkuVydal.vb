@@ -4,6 +4,8 @@ Public Class CiselnikPovolenkuVydal
     ''' it back into the data set.
     ''' </summary>
     Private TempPovolenkuVydalDataTable As New PovolenkuVydalDataSet.CiselnikPovolenkuVydalDataTable
+    Private ConflictRow As PovolenkuVydalDataSet.CiselnikPovolenkuVydalRow
+    Private UlozeniSelhalo As Boolean
 
     Private Sub UpdateDatabase()
         ' Nejdríve se data Validují ale to samo o sobě
@@ -26,6 +28,7 @@ Public Class CiselnikPovolenkuVydal
             ' Vyjímka vznikla ran doutfunkcí Update, když došlo k chybě při aktualizaci
             ' typicky v okamžiku, kdy se někdo pokusil zapsat o záměna původního záznamu.
             Dim userResponse As DialogResult
+            ConflictRow = ex.Row
 
             ' Funkce CreteMessage() sestavuje komunikační řetězec s dotazem 
             ' a volba která byla vybrána.
@@ -33,7 +36,8 @@ Public Class CiselnikPovolenkuVydal
             ProcessDialogResult(userResponse)
         Catch ex As Exception
             ' After any other error, the changes stay pending in the data set and are not written.
-            MsgBox("Chyba při pokusu o uložení dat..." & vbCr & "UPOZORNĚNÍ: Nelze provádět změny v již uložených datech!")
+            UlozeniSelhalo = True
+            MsgBox("Chyba při pokusu o uložení dat..." & vbCr & ex.Message)
         End Try
     End Sub
 
@@ -59,7 +63,7 @@ Public Class CiselnikPovolenkuVydal
         Me.CiselnikPovolenkuVydalTableAdapter.Fill(TempPovolenkuVydalDataTable)
         ' Je nová metoda
         ' Je ozančuje konkrétní řádek v databázi
-        Return TempPovolenkuVydalDataTable.FindByID(RowWithError.ID)
+        Return TempPovolenkuVydalDataTable.FindByID(RowWithError("ID", DataRowVersion.Original))
     End Function
 
     Private Function GetRowData(ByVal custRow As PovolenkuVydalDataSet.CiselnikPovolenkuVydalRow, ByVal RowVersion As DataRowVersion) As String
@@ -68,7 +72,8 @@ Public Class CiselnikPovolenkuVydal
         ' Výčet prvků se dějě pomocí objektu ItemArray()
         Dim s As String = ""
         Dim i As Integer
-        For i = 0 To custRow.ItemArray.Length - 1
+        If custRow Is Nothing OrElse Not custRow.HasVersion(RowVersion) Then Return "(záznam odstraněn)"
+        For i = 0 To custRow.Table.Columns.Count - 1
             ' The version is read column by column, so the text follows the table's column order
             ' with a space after each value.
             s = s & custRow(i, RowVersion).ToString() & " "
@@ -97,9 +102,12 @@ Public Class CiselnikPovolenkuVydal
                 UpdateDatabase()
 
             Case DialogResult.No
-                ' Merge without preserveChanges overwrites the user's values with the database
-                ' values, so the rejected edits are thrown away.
-                Me.PovolenkuVydalDataSet.CiselnikPovolenkuVydal.Merge(TempPovolenkuVydalDataTable)
+                ' Only the conflicting row takes the database values (or goes, if the database no
+                ' longer has it); the other rows keep their pending edits.
+                ConflictRow.RejectChanges()
+                Dim DbRow As DataRow = TempPovolenkuVydalDataTable.FindByID(ConflictRow.ID)
+                If DbRow IsNot Nothing Then ConflictRow.Table.LoadDataRow(DbRow.ItemArray, True) Else ConflictRow.Table.Rows.Remove(ConflictRow)
+                Me.CiselnikPovolenkuVydalBindingSource.ResetBindings(False)
                 MsgBox("Uložení dta bylo zrušeno!")
         End Select
     End Sub
@@ -124,8 +132,8 @@ Public Class CiselnikPovolenkuVydal
             ' Provádí se update() ale v této verzi je vedle vyplnění datového
             ' objektu Merge()
             If Response = MsgBoxResult.Yes Then
-                ' The form closes whatever the answer and whatever the save outcome, because the
-                ' closing event is never cancelled.
+                ' The form closes whatever the answer, unless the save fails; then the closing
+                ' event is cancelled so the pending changes stay.
                 UpdateDatabase()
             End If
         End If
@@ -147,7 +155,9 @@ Public Class CiselnikPovolenkuVydal
     End Sub
 
     Private Sub CiselnikPovolenkuVydal_FormClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
+        UlozeniSelhalo = False
         ZavriTo()
+        If UlozeniSelhalo Then e.Cancel = True
     End Sub
 
     Private Sub CiselnikPovolenkuVydalBindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CiselnikPovolenkuVydalBindingNavigatorSaveItem.Click
@@ -158,6 +168,6 @@ Public Class CiselnikPovolenkuVydal
         Dim Otazka As String = "Chystáte se odstranit záznam číselníku! Jednou pro vždy. Opravdu odstranit?"
         Dim Response = MsgBox(Otazka, MsgBoxStyle.YesNo)
         If Response = MsgBoxResult.No Then Exit Sub
-        Me.CiselnikPovolenkuVydalBindingSource.RemoveCurrent()
+        If Me.CiselnikPovolenkuVydalBindingSource.Current IsNot Nothing Then Me.CiselnikPovolenkuVydalBindingSource.RemoveCurrent()
     End Sub
 End Class
