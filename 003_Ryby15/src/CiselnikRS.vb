@@ -6,6 +6,8 @@ Public Class CiselnikRS
     ''' conflict message is built and merged back in ProcessDialogResult, so that order must stay.
     ''' </summary>
     Dim TempCiselnikRSDataTable As New CiselnikRSDataSet.CiselnikRSDataTable
+    Private ConflictRow As CiselnikRSDataSet.CiselnikRSRow
+    Private UlozeniSelhalo As Boolean = False
   
     Private Sub UpdateDatabase()
         ' Validate and EndEdit push the value still being typed into the dataset; without them the
@@ -20,12 +22,14 @@ Public Class CiselnikRS
         Catch WhichException As System.Data.DBConcurrencyException
             Dim TempCiselnikRSRow As CiselnikRSDataSet.CiselnikRSRow
             TempCiselnikRSRow = WhichException.Row
+            ConflictRow = TempCiselnikRSRow
             Dim response As System.Windows.Forms.DialogResult
             ' Yes means keep the user's change and save again. No means drop it and take the
             ' database values.
             response = MessageBox.Show(CreateMessage(TempCiselnikRSRow), "Varování: Původní data byla před uložení změněna!", MessageBoxButtons.YesNo)
             ProcessDialogResult(response)
         Catch TempException As Exception
+            UlozeniSelhalo = True
             MsgBox("Chyba při pokusu o uložení dat..." & vbCr & TempException.ToString)
         End Try
 
@@ -49,15 +53,16 @@ Public Class CiselnikRS
         ' The adapter has ClearBeforeFill set, so each conflict rereads the whole table and
         ' replaces the earlier copy.
         CiselnikRSTableAdapter.Fill(TempCiselnikRSDataTable)
-        Return TempCiselnikRSDataTable.FindByID(RowWithError.ID)
+        Return TempCiselnikRSDataTable.FindByID(RowWithError("ID", DataRowVersion.Original))
     End Function
     Private Function GetRowData(ByVal custRow As CiselnikRSDataSet.CiselnikRSRow, _
         ByVal RowVersion As DataRowVersion) As String
         Dim Temp As String = ""
         Dim index As Integer
+        If custRow Is Nothing OrElse Not custRow.HasVersion(RowVersion) Then Return "(záznam odstraněn)"
         ' Joins every field of the given version, each followed by a space, so the fields a, b and
         ' c give "a b c ".
-        For index = 0 To custRow.ItemArray.Length - 1
+        For index = 0 To custRow.Table.Columns.Count - 1
             Temp &= custRow(index, RowVersion).ToString & " "
         Next
         Return Temp
@@ -71,9 +76,12 @@ Public Class CiselnikRS
                 Me.CiselnikRSDataSet.CiselnikRS.Merge(TempCiselnikRSDataTable, True)
                 Call UpdateDatabase()
             Case DialogResult.No
-                ' Without preserveChanges, the database values overwrite the local edit, so the
-                ' change is dropped.
-                Me.CiselnikRSDataSet.CiselnikRS.Merge(TempCiselnikRSDataTable)
+                ' Only the conflicting row takes the database values (or goes, if the database no
+                ' longer has it); the other rows keep their pending edits.
+                ConflictRow.RejectChanges()
+                Dim DbRow As DataRow = TempCiselnikRSDataTable.FindByID(ConflictRow.ID)
+                If DbRow IsNot Nothing Then ConflictRow.Table.LoadDataRow(DbRow.ItemArray, True) Else ConflictRow.Table.Rows.Remove(ConflictRow)
+                Me.CiselnikRSBindingSource.ResetBindings(False)
                 MsgBox("Uložení dta bylo zrušeno!")
         End Select
     End Sub
@@ -90,7 +98,9 @@ Public Class CiselnikRS
     End Sub
 
     Private Sub CiselnikRS_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+        UlozeniSelhalo = False
         Call ZavriTo()
+        If UlozeniSelhalo Then e.Cancel = True
     End Sub
 
     Private Sub CiselnikRSBindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CiselnikRSBindingNavigatorSaveItem.Click
@@ -125,7 +135,7 @@ Public Class CiselnikRS
         If MsgBox("Chystáte se odstranit záznam člena rybářské stráže!" + vbCr + vbCr + "POZOR, záznam v číselníku doporučujeme ponechat i v případě, kdy člen RS ukončil činnost. Důvodem je možná existence záznamů jeho kontrol v minulosti. Pokud záznam odstraníte, odstraníte zároveň i možnost provedení statistiky jeho činnosti v minulosti!" + vbCr + vbCr + "Chcete přesto záznam tohoto člena RS odstranit z číselníku členů RS?", MsgBoxStyle.YesNo) = MsgBoxResult.No Then Exit Sub
         If MsgBox("Pozor! Je připraveno odstranění záznamu! Mám odstranění zrušit?" + vbCr + "Pokud kliknete na << Ne >>, bude záznam definitivně odstraněn!", MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then Exit Sub
         ' Only marks the row deleted in the dataset. The database changes on the next save.
-        Me.CiselnikRSBindingSource.RemoveCurrent()
+        If Me.CiselnikRSBindingSource.Current IsNot Nothing Then Me.CiselnikRSBindingSource.RemoveCurrent()
     End Sub
     '1. zaznam, 2.jmeno, 3.pusobnost, 4.plati od, 5. plati do, 6.poznamka
     Private Sub CisloRSTextBox_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles CisloRSTextBox.KeyDown
