@@ -2,6 +2,8 @@ Public Class CiselnikUrady
 
     ' Create a temporary DataTable.
     Dim TempUradyDataTable As New UradyDataSet.CiselnikUradyDataTable
+    Private ConflictRow As UradyDataSet.CiselnikUradyRow
+    Private UlozeniSelhalo As Boolean = False
 
     ' Update the database, or cancel changes.
     Private Sub UpdateDatabase()
@@ -22,11 +24,13 @@ Public Class CiselnikUrady
 
         Catch conc As System.Data.DBConcurrencyException
             ' Check if data has been changed by another user.
+            ConflictRow = conc.Row
             Dim response As DialogResult = MessageBox.Show(CreateMessage(CType(conc.Row,
                 UradyDataSet.CiselnikUradyRow)), "Varování: Původní data byla před uložení změněna!", MessageBoxButtons.YesNo)
             ProcessDialogResult(response)
         Catch e As Exception
-            MsgBox("Chyba při pokusu o uložení dat..." & Chr(13) & "UPOZORNĚNÍ: Nelze provádět změny v již uložených datech!")
+            UlozeniSelhalo = True
+            MsgBox("Chyba při pokusu o uložení dat..." & Chr(13) & e.Message)
         End Try
     End Sub
 
@@ -47,7 +51,7 @@ Public Class CiselnikUrady
         ' now.
         CiselnikUradyTableAdapter.Fill(TempUradyDataTable)
         Dim custRow As UradyDataSet.CiselnikUradyRow =
-            TempUradyDataTable.FindByID(RowWithError.ID)
+            TempUradyDataTable.FindByID(RowWithError("ID", DataRowVersion.Original))
         Return custRow
     End Function
 
@@ -56,8 +60,9 @@ Public Class CiselnikUrady
         ByVal RowVersion As DataRowVersion) As String
 
         Dim builder As String = ""
+        If custRow Is Nothing OrElse Not custRow.HasVersion(RowVersion) Then Return "(záznam odstraněn)"
 
-        For i As Integer = 0 To custRow.ItemArray.Length - 1
+        For i As Integer = 0 To custRow.Table.Columns.Count - 1
             ' For a row with values 5 and "X" this gives "5 X ".
             builder = builder & custRow(i, RowVersion).ToString() & " "
         Next
@@ -69,8 +74,8 @@ Public Class CiselnikUrady
     Private Sub ProcessDialogResult(ByVal response As DialogResult)
         ' Yes merges the database values in with preserveChanges, so the user's edits stay current
         ' while the original values now match the database for the retried update. A further
-        ' conflict reopens this dialog. No merges without preserveChanges, replacing the edits
-        ' with the database values.
+        ' conflict reopens this dialog. No puts the database values back into the conflicting row
+        ' only, so the other rows keep their pending edits.
         Select Case (response)
             Case System.Windows.Forms.DialogResult.Yes
                 ' Merge current data with the temp table to facilitate
@@ -83,9 +88,12 @@ Public Class CiselnikUrady
                 Exit Select
 
             Case System.Windows.Forms.DialogResult.No
-                ' Clear the changes by merging the temp table
-                ' with the original data.
-                UradyDataSet.CiselnikUrady.Merge(TempUradyDataTable)
+                ' Only the conflicting row takes the database values (or goes, if the database no
+                ' longer has it); the other rows keep their pending edits.
+                ConflictRow.RejectChanges()
+                Dim DbRow As DataRow = TempUradyDataTable.FindByID(ConflictRow.ID)
+                If DbRow IsNot Nothing Then ConflictRow.Table.LoadDataRow(DbRow.ItemArray, True) Else ConflictRow.Table.Rows.Remove(ConflictRow)
+                CiselnikUradyBindingSource.ResetBindings(False)
 
                 MsgBox("Uložení dat bylo zrušeno!")
                 Exit Select
@@ -135,17 +143,19 @@ Public Class CiselnikUrady
     End Sub
 
     ''' <summary>
-    ''' Closing is never cancelled; answering No leaves the changes unsaved.
+    ''' Closing is cancelled only when the save fails; answering No leaves the changes unsaved.
     ''' </summary>
     Private Sub CiselnikUrady_FormClosing(sender As Object, e As FormClosingEventArgs) Handles MyBase.FormClosing
+        UlozeniSelhalo = False
         ZavriTo()
+        If UlozeniSelhalo Then e.Cancel = True
     End Sub
 
     Private Sub BindingNavigatorDeleteItem_Click(sender As Object, e As EventArgs) Handles BindingNavigatorDeleteItem.Click
         Dim MyVar As MsgBoxResult
         MyVar = MsgBox("Je připraveno odstranění tohoto záznamu z číselníku. Opravdu odstranit?", MsgBoxStyle.YesNo)
         If MyVar = MsgBoxResult.No Then Exit Sub
-        CiselnikUradyBindingSource.RemoveCurrent()
+        If CiselnikUradyBindingSource.Current IsNot Nothing Then CiselnikUradyBindingSource.RemoveCurrent()
     End Sub
 
 End Class
