@@ -34,9 +34,10 @@ Public Class FiltrClenuSmart
         For i = 0 To table.Rows.Count - 1
             ComboSkupina.Items.Add(table.Rows(i).Item("SkupinaClenu"))
         Next i
-        ' Preselects the first group; with an empty CiselnikSkupinyClenu, Rows(0) throws and the
-        ' dialog does not load.
-        ComboSkupina.Text = table.Rows(0).Item("SkupinaClenu")
+        ' Preselects the first group; with an empty CiselnikSkupinyClenu, nothing is preselected.
+        If table.Rows.Count > 0 Then
+            ComboSkupina.Text = table.Rows(0).Item("SkupinaClenu")
+        End If
 
 
         ' Nastaveni checkboxu a radiobuttonu
