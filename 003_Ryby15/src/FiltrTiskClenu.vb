@@ -21,8 +21,8 @@ Public Class FiltrTiskClenu
         For i = 0 To Cteni.Rows.Count - 1
             ComboSkupina.Items.Add(Cteni.Rows(i).Item("SkupinaClenu"))
         Next i
-        ' Rows(0) throws when CiselnikSkupinyClenu is empty.
-        ComboSkupina.Text = Cteni.Rows(0).Item("SkupinaClenu")
+        ' Rows(0) exists only when CiselnikSkupinyClenu is not empty.
+        If Cteni.Rows.Count > 0 Then ComboSkupina.Text = Cteni.Rows(0).Item("SkupinaClenu")
 
         ' With DropDownList, this text must match an item exactly for it to be selected.
         ComboBoxSestava.Text = "01 - Seznam členů (jméno, příjmení, dat. naroz., legitimace)"
