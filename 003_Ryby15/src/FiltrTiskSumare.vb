@@ -45,7 +45,7 @@ Public Class FiltrTiskSumare
                 SQLTiskSumare = SQLTiskSumare & " AND (InStr(5,Kupon,'1')=5)"
             End If
             If Me.RadioButtonD3.Checked = True Then
-                SQLTiskSumare = SQLTiskSumare & " AND (InStr(5,Kupon,'1')=0)"
+                SQLTiskSumare = SQLTiskSumare & " AND (InStr(5,Kupon,'1')<>5)"
             End If
             If Me.CheckBox2.Checked = True Then
                 Dim Revir As Long
@@ -94,7 +94,7 @@ Public Class FiltrTiskSumare
             End Try   'Check CLng
             ' The parsed value only rejects non-numeric input. The raw text goes into the query so
             ' leading zeros are kept; "01234" would parse to 1234.
-            SQLTiskSumare = SQLTiskSumare & " AND (InStr(1, Ulovky" & Letopocet & ".Kupon,'" & TextBox1.Text & "') > 0)"
+            SQLTiskSumare = SQLTiskSumare & " AND (InStr(1, Ulovky" & Letopocet & ".Kupon,'" & TextBox1.Text & "') = 1)"
             If Me.CheckBox2.Checked = True Then
                 Try
                     Revir = CLng(Me.TextBox2.Text)
