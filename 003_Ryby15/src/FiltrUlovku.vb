@@ -16,7 +16,12 @@ Public Class FiltrUlovku
         If RadioButtonA2.Checked = True Then
             ' Reads the membership number from the first ten characters of the chosen item, so a
             ' member must be selected.
-            SQLUlovky = "SELECT * FROM Ulovky" & Letopocet & " WHERE IDClena = " & CLng(Trim(Mid(ComboBoxClen.Text, 1, 10)))
+            Dim Clen As Long
+            If Not Long.TryParse(Trim(Mid(ComboBoxClen.Text, 1, 10)), Clen) Then
+                MsgBox("Vyberte člena ze seznamu.")
+                Exit Sub
+            End If
+            SQLUlovky = "SELECT * FROM Ulovky" & Letopocet & " WHERE IDClena = " & Clen
         End If
 
         If RadioButtonA3.Checked = True Then
@@ -25,15 +30,20 @@ Public Class FiltrUlovku
 
         If RadioButtonB2.Checked Then
             ' The ground number is the six-digit prefix written when the list is filled.
-            SQLUlovky = SQLUlovky & " AND Ulovky" & Letopocet & ".Revir = " & CLng(Trim(Mid(ComboBoxReviry.Text, 1, 6)))
+            Dim Revir As Long
+            If Not Long.TryParse(Trim(Mid(ComboBoxReviry.Text, 1, 6)), Revir) Then
+                MsgBox("Vyberte revír ze seznamu.")
+                Exit Sub
+            End If
+            SQLUlovky = SQLUlovky & " AND Ulovky" & Letopocet & ".Revir = " & Revir
         End If
 
         If RadioButtonB3.Checked Then
             If ComboBoxVody.Text = "MP" Then
-                SQLUlovky = SQLUlovky & " AND InStr(3,Ulovky" & Letopocet & ".Revir,'1') = 1"
+                SQLUlovky = SQLUlovky & " AND InStr(3,Ulovky" & Letopocet & ".Revir,'1') = 3"
             End If
             If ComboBoxVody.Text = "P" Then
-                SQLUlovky = SQLUlovky & " AND InStr(3,Ulovky" & Letopocet & ".Revir,'3') = 1"
+                SQLUlovky = SQLUlovky & " AND InStr(3,Ulovky" & Letopocet & ".Revir,'3') = 3"
             End If
         End If
 
