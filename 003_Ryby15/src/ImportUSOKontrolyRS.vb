@@ -50,6 +50,7 @@ Public Class ImportUSOKontrolyRS
                 Exit Sub
             Catch Exc As Exception
                 MsgBox("Nepodařilo se vytvořit zálohu databáze!" & vbCr & Exc.ToString)
+                Exit Sub
             End Try
         Else : End If
 
@@ -86,6 +87,7 @@ Public Class ImportUSOKontrolyRS
             If CondRS <> "" Then CondRS = CondRS & " OR "
             CondRS = CondRS & "CisloRS = " & TabulkaKontrolRS.Rows(i).Item("CisloRS")
         Next
+        If CondRS = "" Then CondRS = "1 = 0"
 
         ' Rows with member number 999999999 exist only if an earlier import wrote them, so finding
         ' any means this year was already imported.
@@ -136,6 +138,7 @@ Public Class ImportUSOKontrolyRS
                 Da.Update(DSKontroly, "KontrolyRS" & CStr(RokImportuUSO))
             Catch Exc As Exception
                 MsgBox("Nepodařilo se uložit data!" & vbCrLf & Exc.ToString)
+                NewRowK.RejectChanges()
             End Try
         Next
 
