@@ -29,6 +29,7 @@ Public Class ImportUSOUlovky
                 End If
             Catch ex As Exception
                 MsgBox("Nepodařilo se vytvořit zálohu databáze!" & Chr(13) & ex.ToString)
+                Exit Sub
             End Try
         End If
 
@@ -260,11 +261,21 @@ Public Class ImportUSOUlovky
             DataSetVzdUS.Tables("Ulovky" & RokImportuUSO).Rows(0).Item("CelkemKS") = DataSetVzdUS.Tables("Ulovky" & RokImportuUSO).Rows(0).Item("CelkemKS") + DataTable.Rows(PocatekRadku).Item("Ryba_KS")
             DataSetVzdUS.Tables("Ulovky" & RokImportuUSO).Rows(0).Item("CelkemKG") = Format(DataSetVzdUS.Tables("Ulovky" & RokImportuUSO).Rows(0).Item("CelkemKG") + DataTable.Rows(PocatekRadku).Item("Ryba_KG"), "0.00")
             Try
-                ' The summary row is saved after every source row. A failed save is reported and
-                ' the loop goes on; the next successful Update writes the totals held in memory.
+                ' The summary row is saved after every source row. A failed save is reported, the
+                ' incomplete summary row is removed so the district can be imported again, and the
+                ' sub exits.
                 AdapterVzdUS.Update(DataSetVzdUS, "Ulovky" & RokImportuUSO)
             Catch ex As Exception
                 MsgBox("Nepodařilo se uložit data!" & Chr(13) & Chr(10) & ex.ToString)
+                Try
+                    ProvPripVzdUS.Open()
+                    Dim PrikazSmazaniVzdUS As New OleDbCommand("DELETE FROM " & TabulkaULoviciUSO & " WHERE Revir = ? AND IDClena = 999999999", ProvPripVzdUS)
+                    PrikazSmazaniVzdUS.Parameters.AddWithValue("Revir", Revir)
+                    PrikazSmazaniVzdUS.ExecuteNonQuery()
+                Catch
+                End Try
+                ProvPripVzdUS.Close()
+                Exit Sub
             End Try
         Next
         LabelZbyva.Text = 0
