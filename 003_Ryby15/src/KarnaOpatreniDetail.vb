@@ -1,10 +1,12 @@
 Public Class KarnaOpatreniDetail
 
     ''' <summary>
-    ''' Holds the database state read when a save conflict occurs; ProcessDialogResult merges it
-    ''' into the form's table.
+    ''' Holds the database state read when a save conflict occurs; ProcessDialogResult loads the
+    ''' conflicting row from it into the form's table.
     ''' </summary>
     Dim TempKarnaOpatreniDataTable As New KartyClenuDataSet.KarnaOpatreniDataTable
+    Dim KonfliktniRadekDB As KartyClenuDataSet.KarnaOpatreniRow ' Aktuální stav kolizního záznamu v DB
+    Dim UlozeniSelhalo As Boolean ' Uložení při zavírání nechalo neuložené změny
 
     'Metoda pro ukládání dat
     Private Sub UpdateDatabase()
@@ -67,9 +69,10 @@ Public Class KarnaOpatreniDetail
 
         'Získá jeden řádek stavu databáze shodný s řádkem s chybou a vrátí ho
 
-        Dim temp As KartyClenuDataSet.KarnaOpatreniRow = TempKarnaOpatreniDataTable.FindByID(RowWithError.ID)
-        ' Nothing when the row no longer exists in the database.
-        Return temp
+        ' The ID is read from the Original version, which a deleted row still has. Nothing when
+        ' the row no longer exists in the database.
+        KonfliktniRadekDB = TempKarnaOpatreniDataTable.FindByID(RowWithError("ID", DataRowVersion.Original))
+        Return KonfliktniRadekDB
 
     End Function
 
@@ -78,8 +81,9 @@ Public Class KarnaOpatreniDetail
 
         Dim diffRowData As String = ""
         Dim i As Integer
+        If custRow Is Nothing OrElse Not custRow.HasVersion(RowVersion) Then Return diffRowData
 
-        For i = 0 To custRow.ItemArray.Length - 1
+        For i = 0 To custRow.Table.Columns.Count - 1
 
             ' Default version for the database row, Original and Current for the edited one, so
             ' the message shows all three states column by column.
@@ -93,25 +97,25 @@ Public Class KarnaOpatreniDetail
     'Metoda pro ošetření nejednoznačné konkurence
     Private Sub ProcessDialogResult(ByVal response As Windows.Forms.DialogResult)
         Select Case response
-            ' preserveChanges = True takes the database values as the row's original values and
-            ' keeps the edited ones as current, so the next Update no longer sees a mismatch and
-            ' overwrites the database.
+            ' PreserveChanges takes the database values as the conflicting row's original values
+            ' and keeps the edited ones as current, so the next Update no longer sees a mismatch
+            ' and overwrites the database. Other rows are left as they are.
             Case DialogResult.Yes
 
                 'Pokud se uloží
                 'Sloučí aktuální stav databáze se zachováním provedených změn
-                Me.KartyClenuDataSet.KarnaOpatreni.Merge(TempKarnaOpatreniDataTable, True)
+                If KonfliktniRadekDB IsNot Nothing Then Me.KartyClenuDataSet.KarnaOpatreni.LoadDataRow(KonfliktniRadekDB.ItemArray, LoadOption.PreserveChanges)
 
                 'Pokus o uložení
                 UpdateDatabase()
 
-            ' Without preserveChanges the database values replace the local edits, so the
-            ' discarded changes are gone from the form as well.
+            ' OverwriteChanges lets the database values replace the local edits of the conflicting
+            ' row, so the discarded changes are gone from the form as well.
             Case DialogResult.No
 
                 'Pokud se neuloží
 
-                Me.KartyClenuDataSet.KarnaOpatreni.Merge(TempKarnaOpatreniDataTable)
+                If KonfliktniRadekDB IsNot Nothing Then Me.KartyClenuDataSet.KarnaOpatreni.LoadDataRow(KonfliktniRadekDB.ItemArray, LoadOption.OverwriteChanges)
                 MsgBox("Uložení dat bylo zrušeno!")
 
         End Select
@@ -131,9 +135,10 @@ Public Class KarnaOpatreniDetail
         'Pokud jsou data pozměněna nabídne jejich uložení
 
         If Me.KartyClenuDataSet.HasChanges() Then
-            ' Closing goes on whatever is answered; No leaves the changes unsaved.
+            ' No lets the form close and leaves the changes unsaved; a failed save cancels closing.
             If MsgBox("Byly provedeny změny v datatech. Mám změny uložit?", MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
                 UpdateDatabase()
+                UlozeniSelhalo = Me.KartyClenuDataSet.HasChanges()
             End If
         End If
 
@@ -199,7 +204,9 @@ Public Class KarnaOpatreniDetail
     End Sub
 
     Private Sub KarnaOpatreniDetail_FormClosing(ByVal sender As Object, ByVal e As FormClosingEventArgs) Handles Me.FormClosing
+        UlozeniSelhalo = False
         ZavriTo()
+        If UlozeniSelhalo Then e.Cancel = True
     End Sub
 
     Private Sub DatumTextBox_KeyDown(ByVal sender As Object, ByVal e As KeyEventArgs) Handles DatumTextBox.KeyDown
