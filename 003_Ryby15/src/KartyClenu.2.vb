@@ -104,7 +104,8 @@ CreateMessage(CType(ex.Row, KartyClenuDataSet.CleniRow)), _
         ' result is handled.
         CleniTableAdapter.Fill(TempCleniDataTable)
 
-        Dim cr As KartyClenuDataSet.CleniRow = TempCleniDataTable.FindByID(RowWithError.ID)
+        ' A row deleted on this card has only its Original version.
+        Dim cr As KartyClenuDataSet.CleniRow = TempCleniDataTable.FindByID(CInt(RowWithError("ID", If(RowWithError.RowState = DataRowState.Deleted, DataRowVersion.Original, DataRowVersion.Current))))
 
         Return cr
     End Function
@@ -112,7 +113,8 @@ CreateMessage(CType(ex.Row, KartyClenuDataSet.CleniRow)), _
     Private Function GetRowData(ByVal custRow As KartyClenuDataSet.CleniRow, ByVal RowVersion As DataRowVersion) As String
         Dim s As String = ""
         Dim i As Integer
-        For i = 0 To custRow.ItemArray.Length - 1
+        If custRow Is Nothing OrElse Not custRow.HasVersion(RowVersion) Then Return s
+        For i = 0 To custRow.Table.Columns.Count - 1
             ' Each field is followed by a space, including the last one. For example, fields 5 and
             ' "Novak" give "5 Novak ".
             s &= custRow(i, RowVersion).ToString() & " "
