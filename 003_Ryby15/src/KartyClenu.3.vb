@@ -24,7 +24,9 @@ Partial Public Class KartyClenu
             Dim oDataAdapter As New OleDbDataAdapter(SQLKartyClenu, CleniTableAdapter.Connection)
             ' Fill merges into rows already in Cleni. With a primary key on the table, rows with
             ' the same key are refreshed instead of duplicated, but members deleted from the
-            ' database stay in the table until it is cleared.
+            ' database stay in the table until it is cleared, so the whole dataset is cleared first,
+            ' unless it holds changes not yet saved (such as a new card).
+            If Not KartyClenuDataSet.HasChanges Then KartyClenuDataSet.Clear()
             oDataAdapter.Fill(KartyClenuDataSet.Cleni)
 
             'Načte karné opatření
