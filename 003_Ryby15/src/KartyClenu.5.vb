@@ -5,8 +5,8 @@ Partial Public Class KartyClenu
         Try
             ' Any failure reading the current row ends the handler with the message, so the dialog
             ' opens only after both shared values are set for this member.
-            HledanyClenID = KartyClenuDataSet.Cleni.Rows(CleniBindingSource.Position).Item("Legitimace")
-            PrenosClena = KartyClenuDataSet.Cleni.Rows(CleniBindingSource.Position).Item("Legitimace") & ", " & KartyClenuDataSet.Cleni.Rows(CleniBindingSource.Position).Item("TitulPred") & " " & KartyClenuDataSet.Cleni.Rows(CleniBindingSource.Position).Item("Jmeno") & " " & KartyClenuDataSet.Cleni.Rows(CleniBindingSource.Position).Item("Prijmeni") & ", " & KartyClenuDataSet.Cleni.Rows(CleniBindingSource.Position).Item("TitulZa")
+            HledanyClenID = CType(CleniBindingSource.Current, DataRowView).Item("Legitimace")
+            PrenosClena = CType(CleniBindingSource.Current, DataRowView).Item("Legitimace") & ", " & CType(CleniBindingSource.Current, DataRowView).Item("TitulPred") & " " & CType(CleniBindingSource.Current, DataRowView).Item("Jmeno") & " " & CType(CleniBindingSource.Current, DataRowView).Item("Prijmeni") & ", " & CType(CleniBindingSource.Current, DataRowView).Item("TitulZa")
         Catch ex As Exception
             MsgBox("Nelze zobrazit detail člena, protože nemá dokončené založení (uložení) karty člena!")
             Exit Sub
@@ -17,8 +17,8 @@ Partial Public Class KartyClenu
 
     Private Sub Button5_Click(sender As Object, e As EventArgs) Handles Button5.Click
         Try
-            HledanyClenID = KartyClenuDataSet.Cleni.Rows(CleniBindingSource.Position).Item("Legitimace")
-            PrenosClena = KartyClenuDataSet.Cleni.Rows(CleniBindingSource.Position).Item("Legitimace") & ", " & KartyClenuDataSet.Cleni.Rows(CleniBindingSource.Position).Item("TitulPred") & " " & KartyClenuDataSet.Cleni.Rows(CleniBindingSource.Position).Item("Jmeno") & " " & KartyClenuDataSet.Cleni.Rows(CleniBindingSource.Position).Item("Prijmeni") & ", " & KartyClenuDataSet.Cleni.Rows(CleniBindingSource.Position).Item("TitulZa")
+            HledanyClenID = CType(CleniBindingSource.Current, DataRowView).Item("Legitimace")
+            PrenosClena = CType(CleniBindingSource.Current, DataRowView).Item("Legitimace") & ", " & CType(CleniBindingSource.Current, DataRowView).Item("TitulPred") & " " & CType(CleniBindingSource.Current, DataRowView).Item("Jmeno") & " " & CType(CleniBindingSource.Current, DataRowView).Item("Prijmeni") & ", " & CType(CleniBindingSource.Current, DataRowView).Item("TitulZa")
         Catch ex As Exception
             MsgBox("Nelze zobrazit detail člena, protože nemá dokončené založení (uložení) karty člena!")
             Exit Sub
@@ -29,8 +29,8 @@ Partial Public Class KartyClenu
 
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
         Try
-            HledanyClenID = KartyClenuDataSet.Cleni.Rows(CleniBindingSource.Position).Item("Legitimace")
-            PrenosClena = KartyClenuDataSet.Cleni.Rows(CleniBindingSource.Position).Item("Legitimace") & ", " & KartyClenuDataSet.Cleni.Rows(CleniBindingSource.Position).Item("TitulPred") & " " & KartyClenuDataSet.Cleni.Rows(CleniBindingSource.Position).Item("Jmeno") & " " & KartyClenuDataSet.Cleni.Rows(CleniBindingSource.Position).Item("Prijmeni") & ", " & KartyClenuDataSet.Cleni.Rows(CleniBindingSource.Position).Item("TitulZa")
+            HledanyClenID = CType(CleniBindingSource.Current, DataRowView).Item("Legitimace")
+            PrenosClena = CType(CleniBindingSource.Current, DataRowView).Item("Legitimace") & ", " & CType(CleniBindingSource.Current, DataRowView).Item("TitulPred") & " " & CType(CleniBindingSource.Current, DataRowView).Item("Jmeno") & " " & CType(CleniBindingSource.Current, DataRowView).Item("Prijmeni") & ", " & CType(CleniBindingSource.Current, DataRowView).Item("TitulZa")
         Catch ex As Exception
             MsgBox("Nelze zobrazit detail člena, protože nemá dokončené založení (uložení) karty člena!")
             Exit Sub
@@ -67,9 +67,16 @@ Partial Public Class KartyClenu
         BrigadyOsvobozen = datainvit1.Rows(0).Item(9)
     End Sub
 
+    Private Function NaCislo(hodnota As Object) As Single
+        If IsDBNull(hodnota) Then Return 0
+        Return CSng(hodnota)
+    End Function
+
     Private Sub Vypocty()
         'pocty hodin, CisloDochazky a ulovky
-        If CisloLegitimaceLabel.Text = "" Then
+        ' With no current card (an empty list, or while the list is being reloaded) there is
+        ' nothing to count.
+        If CisloLegitimaceLabel.Text = "" OrElse CleniBindingSource.Position < 0 Then
             Exit Sub
         End If
 
@@ -86,16 +93,17 @@ Partial Public Class KartyClenu
         ' it adds nothing.
         For radek = 0 To Brigady2014DataGridView.Rows.Count - 1
             'hodiny
-            CelkemHodinProzatim = CelkemHodinProzatim + CSng(Brigady2014DataGridView.Rows(radek).Cells(0).Value)
+            CelkemHodinProzatim = CelkemHodinProzatim + NaCislo(Brigady2014DataGridView.Rows(radek).Cells(0).Value)
         Next
         ' The total is written to the label first because the balance below parses the label texts
         ' back. It therefore works on the values rounded to two decimals.
         LabelCelkemHodin.Text = Format(CelkemHodinProzatim, "0.00")
 
         'vypocet povinnosti
-        Dim Povinnost As Object = KartyClenuDataSet.Cleni.Rows(CleniBindingSource.Position).Item("BrigadniOmezeni" & Letopocet)
-        ' Only these exact category texts set a duty. For any other value LabelPovinnost keeps the
-        ' text it already had.
+        Dim Povinnost As Object = CType(CleniBindingSource.Current, DataRowView).Item("BrigadniOmezeni" & Letopocet)
+        If IsDBNull(Povinnost) Then Povinnost = ""
+        ' Only these exact category texts set a duty. Any other value, including an empty one,
+        ' sets no duty, as in the service window and the list of unmet duties.
         If Povinnost = "Žádné" Then
             LabelPovinnost.Text = Format(BrigadyZadne, "0.00")
         ElseIf Povinnost = "Invalida" Then
@@ -116,6 +124,8 @@ Partial Public Class KartyClenu
             LabelPovinnost.Text = Format(BrigadyDorost, "0.00")
         ElseIf Povinnost = "Osvobozen" Then
             LabelPovinnost.Text = Format(BrigadyOsvobozen, "0.00")
+        Else
+            LabelPovinnost.Text = Format(0, "0.00")
         End If
 
         ' Format and CSng both use the current culture, so the decimal separator survives the
@@ -136,8 +146,8 @@ Partial Public Class KartyClenu
         ' Cell 2 holds income and cell 3 holds expense. Both are summed over every row shown for
         ' the member.
         For radek = 0 To Platby2014DataGridView.Rows.Count - 1
-            CelkemPrijem = CelkemPrijem + CSng(Platby2014DataGridView.Rows(radek).Cells(2).Value)
-            CelkemVydej = CelkemVydej + CSng(Platby2014DataGridView.Rows(radek).Cells(3).Value)
+            CelkemPrijem = CelkemPrijem + NaCislo(Platby2014DataGridView.Rows(radek).Cells(2).Value)
+            CelkemVydej = CelkemVydej + NaCislo(Platby2014DataGridView.Rows(radek).Cells(3).Value)
         Next
         LabelPrijem.Text = Format(CelkemPrijem, "0.00")
         LabelVydej.Text = Format(CelkemVydej, "0.00")
@@ -148,9 +158,9 @@ Partial Public Class KartyClenu
             ' Cell 5 is weight, cell 4 is piece count and cell 3 is visits. The piece sum is
             ' computed as Single and stored into a Long, so a fractional count is rounded at each
             ' step.
-            CelkemKG = CelkemKG + CSng(Ulovky2014DataGridView.Rows(radek).Cells(5).Value)
-            CelkemKS = CelkemKS + CSng(Ulovky2014DataGridView.Rows(radek).Cells(4).Value)
-            PocetDochazky = PocetDochazky + CSng(Ulovky2014DataGridView.Rows(radek).Cells(3).Value)
+            CelkemKG = CelkemKG + NaCislo(Ulovky2014DataGridView.Rows(radek).Cells(5).Value)
+            CelkemKS = CelkemKS + NaCislo(Ulovky2014DataGridView.Rows(radek).Cells(4).Value)
+            PocetDochazky = PocetDochazky + NaCislo(Ulovky2014DataGridView.Rows(radek).Cells(3).Value)
         Next
         LabelCelkemKS.Text = CelkemKS
         ' Weight is shown to one decimal place, unlike the hour and payment totals.
@@ -166,8 +176,8 @@ Partial Public Class KartyClenu
 
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
         Try
-            HledanyClenID = KartyClenuDataSet.Cleni.Rows(CleniBindingSource.Position).Item("Legitimace")
-            PrenosClena = KartyClenuDataSet.Cleni.Rows(CleniBindingSource.Position).Item("Legitimace") & ", " & KartyClenuDataSet.Cleni.Rows(CleniBindingSource.Position).Item("TitulPred") & " " & KartyClenuDataSet.Cleni.Rows(CleniBindingSource.Position).Item("Jmeno") & " " & KartyClenuDataSet.Cleni.Rows(CleniBindingSource.Position).Item("Prijmeni") & ", " & KartyClenuDataSet.Cleni.Rows(CleniBindingSource.Position).Item("TitulZa")
+            HledanyClenID = CType(CleniBindingSource.Current, DataRowView).Item("Legitimace")
+            PrenosClena = CType(CleniBindingSource.Current, DataRowView).Item("Legitimace") & ", " & CType(CleniBindingSource.Current, DataRowView).Item("TitulPred") & " " & CType(CleniBindingSource.Current, DataRowView).Item("Jmeno") & " " & CType(CleniBindingSource.Current, DataRowView).Item("Prijmeni") & ", " & CType(CleniBindingSource.Current, DataRowView).Item("TitulZa")
         Catch ex As Exception
             MsgBox("Nelze zobrazit detail člena, protože nemá dokončené založení (uložení) karty člena!")
             Exit Sub
@@ -178,18 +188,18 @@ Partial Public Class KartyClenu
         ' Each optional part is read in its own Try, so a missing or unreadable title or name part
         ' is skipped while the rest of the name is still built.
         Try
-            If Len(KartyClenuDataSet.Cleni.Rows(CleniBindingSource.Position).Item("TitulPred")) > 0 Then
-                PrenosPovolenkaDrzitel = KartyClenuDataSet.Cleni.Rows(CleniBindingSource.Position).Item("TitulPred") & " "
+            If Len(CType(CleniBindingSource.Current, DataRowView).Item("TitulPred")) > 0 Then
+                PrenosPovolenkaDrzitel = CType(CleniBindingSource.Current, DataRowView).Item("TitulPred") & " "
             End If
         Catch ex As Exception
         End Try
         Try
-            PrenosPovolenkaDrzitel = PrenosPovolenkaDrzitel & KartyClenuDataSet.Cleni.Rows(CleniBindingSource.Position).Item("Jmeno") & " " & KartyClenuDataSet.Cleni.Rows(CleniBindingSource.Position).Item("Prijmeni")
+            PrenosPovolenkaDrzitel = PrenosPovolenkaDrzitel & CType(CleniBindingSource.Current, DataRowView).Item("Jmeno") & " " & CType(CleniBindingSource.Current, DataRowView).Item("Prijmeni")
         Catch ex As Exception
         End Try
         Try
-            If Len(KartyClenuDataSet.Cleni.Rows(CleniBindingSource.Position).Item("TitulZa")) > 0 Then
-                PrenosPovolenkaDrzitel = PrenosPovolenkaDrzitel & ", " & KartyClenuDataSet.Cleni.Rows(CleniBindingSource.Position).Item("TitulZa")
+            If Len(CType(CleniBindingSource.Current, DataRowView).Item("TitulZa")) > 0 Then
+                PrenosPovolenkaDrzitel = PrenosPovolenkaDrzitel & ", " & CType(CleniBindingSource.Current, DataRowView).Item("TitulZa")
             End If
         Catch ex As Exception
         End Try
@@ -198,47 +208,47 @@ Partial Public Class KartyClenu
         ' way.
         PrenosPovolenkaDrzitel = Mid(Trim(PrenosPovolenkaDrzitel), 1, 40)
 
-        PrenosPovolenkaLegitimace = KartyClenuDataSet.Cleni.Rows(CleniBindingSource.Position).Item("Legitimace")
+        PrenosPovolenkaLegitimace = CType(CleniBindingSource.Current, DataRowView).Item("Legitimace")
 
         'adresa drzitele povolenky
         PrenosPovolenkaAdresa = ""
         ' The address starts empty on every click, so parts of a previously shown member never
         ' carry over. The separators are added only when the following part has text.
         Try
-            If Len(Trim(KartyClenuDataSet.Cleni.Rows(CleniBindingSource.Position).Item("Ulice"))) > 0 Then
-                PrenosPovolenkaAdresa = KartyClenuDataSet.Cleni.Rows(CleniBindingSource.Position).Item("Ulice")
+            If Len(Trim(CType(CleniBindingSource.Current, DataRowView).Item("Ulice"))) > 0 Then
+                PrenosPovolenkaAdresa = CType(CleniBindingSource.Current, DataRowView).Item("Ulice")
             End If
         Catch ex As Exception
         End Try
         Try
-            If Len(Trim(KartyClenuDataSet.Cleni.Rows(CleniBindingSource.Position).Item("CP"))) > 0 Then
-                PrenosPovolenkaAdresa = PrenosPovolenkaAdresa & " " & KartyClenuDataSet.Cleni.Rows(CleniBindingSource.Position).Item("CP")
+            If Len(Trim(CType(CleniBindingSource.Current, DataRowView).Item("CP"))) > 0 Then
+                PrenosPovolenkaAdresa = PrenosPovolenkaAdresa & " " & CType(CleniBindingSource.Current, DataRowView).Item("CP")
             End If
         Catch ex As Exception
         End Try
         Try
-            If Len(Trim(KartyClenuDataSet.Cleni.Rows(CleniBindingSource.Position).Item("Mesto"))) > 0 Then
-                PrenosPovolenkaAdresa = PrenosPovolenkaAdresa & ", " & KartyClenuDataSet.Cleni.Rows(CleniBindingSource.Position).Item("Mesto")
+            If Len(Trim(CType(CleniBindingSource.Current, DataRowView).Item("Mesto"))) > 0 Then
+                PrenosPovolenkaAdresa = PrenosPovolenkaAdresa & ", " & CType(CleniBindingSource.Current, DataRowView).Item("Mesto")
             End If
         Catch ex As Exception
         End Try
         Try
-            If Len(Trim(KartyClenuDataSet.Cleni.Rows(CleniBindingSource.Position).Item("PSC"))) > 0 Then
-                PrenosPovolenkaAdresa = PrenosPovolenkaAdresa & ", " & KartyClenuDataSet.Cleni.Rows(CleniBindingSource.Position).Item("PSC")
+            If Len(Trim(CType(CleniBindingSource.Current, DataRowView).Item("PSC"))) > 0 Then
+                PrenosPovolenkaAdresa = PrenosPovolenkaAdresa & ", " & CType(CleniBindingSource.Current, DataRowView).Item("PSC")
             End If
         Catch ex As Exception
         End Try
         PrenosPovolenkaAdresa = Mid(Trim(PrenosPovolenkaAdresa), 1, 60)
 
-        PrenosPovolenkaDatumNarozeni = KartyClenuDataSet.Cleni.Rows(CleniBindingSource.Position).Item("DatumNarozeni")
+        PrenosPovolenkaDatumNarozeni = CType(CleniBindingSource.Current, DataRowView).Item("DatumNarozeni")
 
         'cislo legitimace
         PrenosPovolenkaListekCislo = ""
         ' Card number, issuer and validity each fall back to an empty string when missing or
         ' blank.
         Try
-            If Len(Trim(KartyClenuDataSet.Cleni.Rows(CleniBindingSource.Position).Item("ListekCislo"))) > 0 Then
-                PrenosPovolenkaListekCislo = KartyClenuDataSet.Cleni.Rows(CleniBindingSource.Position).Item("ListekCislo")
+            If Len(Trim(CType(CleniBindingSource.Current, DataRowView).Item("ListekCislo"))) > 0 Then
+                PrenosPovolenkaListekCislo = CType(CleniBindingSource.Current, DataRowView).Item("ListekCislo")
             End If
         Catch ex As Exception
         End Try
@@ -247,8 +257,8 @@ Partial Public Class KartyClenu
         'legitimaci vydal
         PrenosPovolenkaListekVydal = ""
         Try
-            If Len(Trim(KartyClenuDataSet.Cleni.Rows(CleniBindingSource.Position).Item("ListekVydal"))) > 0 Then
-                PrenosPovolenkaListekVydal = KartyClenuDataSet.Cleni.Rows(CleniBindingSource.Position).Item("ListekVydal")
+            If Len(Trim(CType(CleniBindingSource.Current, DataRowView).Item("ListekVydal"))) > 0 Then
+                PrenosPovolenkaListekVydal = CType(CleniBindingSource.Current, DataRowView).Item("ListekVydal")
             End If
         Catch ex As Exception
         End Try
@@ -256,8 +266,8 @@ Partial Public Class KartyClenu
         'platnost legitimace
         PrenosPovolenkaListekPlatnost = ""
         Try
-            If Len(Trim(KartyClenuDataSet.Cleni.Rows(CleniBindingSource.Position).Item("ListekPlatnost"))) > 0 Then
-                PrenosPovolenkaListekPlatnost = KartyClenuDataSet.Cleni.Rows(CleniBindingSource.Position).Item("ListekPlatnost")
+            If Len(Trim(CType(CleniBindingSource.Current, DataRowView).Item("ListekPlatnost"))) > 0 Then
+                PrenosPovolenkaListekPlatnost = CType(CleniBindingSource.Current, DataRowView).Item("ListekPlatnost")
             End If
         Catch ex As Exception
         End Try
@@ -276,8 +286,8 @@ Partial Public Class KartyClenu
         End If
 
         Try
-            HledanyClenID = KartyClenuDataSet.Cleni.Rows(CleniBindingSource.Position).Item("Legitimace")
-            PrenosClena = KartyClenuDataSet.Cleni.Rows(CleniBindingSource.Position).Item("Legitimace") & ", " & KartyClenuDataSet.Cleni.Rows(CleniBindingSource.Position).Item("TitulPred") & " " & KartyClenuDataSet.Cleni.Rows(CleniBindingSource.Position).Item("Jmeno") & " " & KartyClenuDataSet.Cleni.Rows(CleniBindingSource.Position).Item("Prijmeni") & ", " & KartyClenuDataSet.Cleni.Rows(CleniBindingSource.Position).Item("TitulZa")
+            HledanyClenID = CType(CleniBindingSource.Current, DataRowView).Item("Legitimace")
+            PrenosClena = CType(CleniBindingSource.Current, DataRowView).Item("Legitimace") & ", " & CType(CleniBindingSource.Current, DataRowView).Item("TitulPred") & " " & CType(CleniBindingSource.Current, DataRowView).Item("Jmeno") & " " & CType(CleniBindingSource.Current, DataRowView).Item("Prijmeni") & ", " & CType(CleniBindingSource.Current, DataRowView).Item("TitulZa")
         Catch ex As Exception
             MsgBox("Nelze zobrazit detail člena, protože nemá dokončené založení (uložení) karty člena!")
             Exit Sub
