@@ -8,10 +8,10 @@ Partial Public Class KartyClenu
     ''' </summary>
     Private Sub Button4_Click(sender As System.Object, e As System.EventArgs) Handles Button4.Click
         Try
-            ' The row is taken from Cleni by the binding source position. A missing or null
+            ' The row is the current item of the binding source. A missing or null
             ' Legitimace makes CLng throw, which lands in the Catch below.
-            HledanyClenID = CLng(KartyClenuDataSet.Cleni.Rows(CleniBindingSource.Position).Item("Legitimace"))
-            PrenosClena = CStr(KartyClenuDataSet.Cleni.Rows(CleniBindingSource.Position).Item("Legitimace") & ", " & KartyClenuDataSet.Cleni.Rows(CleniBindingSource.Position).Item("TitulPred") & " " & KartyClenuDataSet.Cleni.Rows(CleniBindingSource.Position).Item("Jmeno") & " " & KartyClenuDataSet.Cleni.Rows(CleniBindingSource.Position).Item("Prijmeni") & ", " & KartyClenuDataSet.Cleni.Rows(CleniBindingSource.Position).Item("TitulZa"))
+            HledanyClenID = CLng(CType(CleniBindingSource.Current, DataRowView).Item("Legitimace"))
+            PrenosClena = CStr(CType(CleniBindingSource.Current, DataRowView).Item("Legitimace") & ", " & CType(CleniBindingSource.Current, DataRowView).Item("TitulPred") & " " & CType(CleniBindingSource.Current, DataRowView).Item("Jmeno") & " " & CType(CleniBindingSource.Current, DataRowView).Item("Prijmeni") & ", " & CType(CleniBindingSource.Current, DataRowView).Item("TitulZa"))
         Catch ex As Exception
             MsgBox("Nelze zobrazit detail člena, protože nemá dokončené založení (uložení) karty člena!")
             Exit Sub
@@ -30,7 +30,12 @@ Partial Public Class KartyClenu
     ''' </summary>
     Private Sub ObsluhaToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles ObsluhaToolStripMenuItem.Click
         UpdateDatabaseObsluha()
-        HledanyClenID = CLng(CisloLegitimaceLabel.Text)
+        Try
+            HledanyClenID = CLng(CisloLegitimaceLabel.Text)
+        Catch ex As Exception
+            MsgBox("Nelze zobrazit detail člena, protože nemá dokončené založení (uložení) karty člena!")
+            Exit Sub
+        End Try
         TestCiselnikuPlateb()
         If TestCiselniku = "N" Then
             Exit Sub
