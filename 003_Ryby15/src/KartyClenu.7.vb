@@ -77,10 +77,9 @@ Partial Public Class KartyClenu
 
         ' Vypis dat
         Try
-            ' The binding position is used as a row index into the table, so this holds only while
-            ' the binding source shows the table's rows in table order. With no rows the position
-            ' is -1, the lookup throws, and the Catch clears the fields.
-            HledanaLegitimace = KartyClenuDataSet.Tables("Cleni").Rows(CleniBindingSource.Position)("Legitimace")
+            ' The row is the current item of the binding source. With no rows there is none, the
+            ' lookup throws, and the Catch clears the fields.
+            HledanaLegitimace = CType(CleniBindingSource.Current, DataRowView)("Legitimace")
             ' When Parametr1 is set, the detail fields are cleared instead of filled. ButtonData
             ' fills them on demand.
             If AktivaceParametr1 = False Then
@@ -101,7 +100,7 @@ Partial Public Class KartyClenu
             ' exactly 10 characters long. For example, "C:\Data\abcdef.mdb" with card 1234 gives
             ' "C:\Data\Foto\1234.jpg". A path shorter than 10 characters throws, and the empty
             ' Catch then leaves the picture blank.
-            PictureBox1.ImageLocation = Mid(AdresaDatabaze, 1, Len(AdresaDatabaze) - 10) & "Foto\" & KartyClenuDataSet.Tables("Cleni").Rows(CleniBindingSource.Position)("Legitimace") & ".jpg"
+            PictureBox1.ImageLocation = Mid(AdresaDatabaze, 1, Len(AdresaDatabaze) - 10) & "Foto\" & CType(CleniBindingSource.Current, DataRowView)("Legitimace") & ".jpg"
         Catch ex As Exception
         End Try
 
@@ -189,8 +188,10 @@ Partial Public Class KartyClenu
     End Sub
 
     Private Sub ButtonData_Click(sender As Object, e As EventArgs) Handles ButtonData.Click
-        HledanaLegitimace = KartyClenuDataSet.Tables("Cleni").Rows(CleniBindingSource.Position)("Legitimace")
-        DoplneniDat()
+        If CleniBindingSource.Current IsNot Nothing Then
+            HledanaLegitimace = CType(CleniBindingSource.Current, System.Data.DataRowView)("Legitimace")
+            DoplneniDat()
+        End If
     End Sub
 
     Private Sub KartaČlenaToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles KartaČlenaToolStripMenuItem.Click
@@ -255,13 +256,13 @@ Partial Public Class KartyClenu
         If MsgBox("Chystáte se odstranit kartu člena! Opravdu odstranit?", MsgBoxStyle.YesNo) = MsgBoxResult.No Then Exit Sub
         If MsgBox("Pozor! Je připraveno odstranění karty člena! Mám odstranění zrušit?" & Chr(13) & "Pokud kliknete na << Ne >>, pak bude karta definitivně odstraněna!", MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then Exit Sub
         ' Kartu odstraní z databáze až uložení dat.
-        CleniBindingSource.RemoveCurrent()
+        If CleniBindingSource.Current IsNot Nothing Then CleniBindingSource.RemoveCurrent()
     End Sub
 
     Private Sub Button7_Click(sender As Object, e As EventArgs) Handles Button7.Click
         Try
-            HledanyClenID = KartyClenuDataSet.Cleni.Rows(CleniBindingSource.Position).Item("Legitimace")
-            PrenosClena = KartyClenuDataSet.Cleni.Rows(CleniBindingSource.Position).Item("Legitimace") & ", " & KartyClenuDataSet.Cleni.Rows(CleniBindingSource.Position).Item("TitulPred") & " " & KartyClenuDataSet.Cleni.Rows(CleniBindingSource.Position).Item("Jmeno") & " " & KartyClenuDataSet.Cleni.Rows(CleniBindingSource.Position).Item("Prijmeni") & ", " & KartyClenuDataSet.Cleni.Rows(CleniBindingSource.Position).Item("TitulZa")
+            HledanyClenID = CType(CleniBindingSource.Current, DataRowView).Item("Legitimace")
+            PrenosClena = CType(CleniBindingSource.Current, DataRowView).Item("Legitimace") & ", " & CType(CleniBindingSource.Current, DataRowView).Item("TitulPred") & " " & CType(CleniBindingSource.Current, DataRowView).Item("Jmeno") & " " & CType(CleniBindingSource.Current, DataRowView).Item("Prijmeni") & ", " & CType(CleniBindingSource.Current, DataRowView).Item("TitulZa")
         Catch ex As Exception
             MsgBox("Nelze zobrazit detail člena, protože nemá dokončené založení (uložení) karty člena!")
             Exit Sub
