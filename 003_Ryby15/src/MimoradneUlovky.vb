@@ -3,6 +3,8 @@ Public Class MimoradneUlovky
     ''' Holds a fresh copy of the stored rows, used only to resolve save conflicts.
     ''' </summary>
     Dim TempMimoradneUlovkyDataTable As New MimoradneUlovkyDataSet.MimoradneUlovkyDataTable
+    Dim KonfliktniRadekDB As MimoradneUlovkyDataSet.MimoradneUlovkyRow ' Aktuální stav kolizního záznamu v DB
+    Dim UlozeniSelhalo As Boolean ' Uložení při zavírání nechalo neuložené změny
     '-----------------------------------------------------------------------------------------------
     Private Sub UpdateDatabase()
         ' Pushes pending textbox edits into the row first, otherwise the last edit would not be
@@ -21,7 +23,7 @@ Public Class MimoradneUlovky
             response = MessageBox.Show(CreateMessage(CType(ex.Row, MimoradneUlovkyDataSet.MimoradneUlovkyRow)), "Varování: Původní data byla před uložení změněna!", MessageBoxButtons.YesNo)
             ProcessDialogResult(response)
         Catch ex As Exception
-            MsgBox("Chyba při pokusu o uložení dat..." & Chr(13) & "UPOZORNĚNÍ: Nelze provádět změny v již uložených datech!")
+            MsgBox("Chyba při pokusu o uložení dat..." & Chr(13) & ex.Message)
         End Try
 
     End Sub
@@ -50,10 +52,11 @@ Public Class MimoradneUlovky
         ' to it.
         MimoradneUlovkyTableAdapter.Fill(TempMimoradneUlovkyDataTable)
 
-        Dim row As MimoradneUlovkyDataSet.MimoradneUlovkyRow
-        row = TempMimoradneUlovkyDataTable.FindByID(RowWithError.ID)
+        ' The ID is read from the Original version, which a deleted row still has; Nothing when
+        ' the row is no longer stored.
+        KonfliktniRadekDB = TempMimoradneUlovkyDataTable.FindByID(RowWithError("ID", DataRowVersion.Original))
 
-        Return row
+        Return KonfliktniRadekDB
     End Function
 
     Private Function GetRowData( _
@@ -62,7 +65,10 @@ Public Class MimoradneUlovky
 
         Dim builder As String = ""
         Dim iNum As Integer
-        For iNum = 0 To custRow.ItemArray.Length - 1
+        If custRow Is Nothing OrElse Not custRow.HasVersion(RowVersion) Then
+            Return builder
+        End If
+        For iNum = 0 To custRow.Table.Columns.Count - 1
             builder = builder & custRow(iNum, RowVersion).ToString() & " "
         Next
 
@@ -73,16 +79,17 @@ Public Class MimoradneUlovky
     response As DialogResult)
 
         Select Case response
-            ' Merging with preserveChanges keeps the user's edits but takes the stored values as
-            ' originals, so the retry can succeed. A new conflict opens this dialog again.
+            ' PreserveChanges keeps the user's edits of the conflicting row but takes the stored
+            ' values as originals, so the retry can succeed. A new conflict opens this dialog again.
             Case DialogResult.Yes
                 'Update Database with dataTemp then original data
-                Me.MimoradneUlovkyDataSet.MimoradneUlovky.Merge(TempMimoradneUlovkyDataTable, True)
+                If KonfliktniRadekDB IsNot Nothing Then Me.MimoradneUlovkyDataSet.MimoradneUlovky.LoadDataRow(KonfliktniRadekDB.ItemArray, LoadOption.PreserveChanges)
                 UpdateDatabase()
-            ' Merging without preserveChanges overwrites the user's edits with the stored values.
+            ' OverwriteChanges overwrites the user's edits of the conflicting row with the stored
+            ' values; other rows keep theirs.
             Case DialogResult.No
                 'Cancel the Update
-                Me.MimoradneUlovkyDataSet.MimoradneUlovky.Merge(TempMimoradneUlovkyDataTable)
+                If KonfliktniRadekDB IsNot Nothing Then Me.MimoradneUlovkyDataSet.MimoradneUlovky.LoadDataRow(KonfliktniRadekDB.ItemArray, LoadOption.OverwriteChanges)
                 MsgBox("Uložení dta bylo zrušeno!")
         End Select
 
@@ -92,16 +99,19 @@ Public Class MimoradneUlovky
         Me.Validate()
         ZapisVazeb(Me)
         Me.MimoradneUlovkyBindingSource.EndEdit()
-        ' Closing is never cancelled, so the form closes even if the save fails.
+        ' No lets the form close unsaved; a failed save cancels closing.
         If Me.MimoradneUlovkyDataSet.HasChanges Then
             If MsgBox("Byly provedeny změny v datatech. Mám změny uložit?", MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
                 UpdateDatabase()
+                UlozeniSelhalo = Me.MimoradneUlovkyDataSet.HasChanges
             End If
         End If
     End Sub
     'Zkouk uzavření fomulare
     Private Sub CiselnikMajetkuSkupiny_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
+        UlozeniSelhalo = False
         ZavriTo()
+        If UlozeniSelhalo Then e.Cancel = True
     End Sub
     'Stiskneme Uložit
     Private Sub MimoradneUlovkyBindingNavigatorSaveItem_Click(sender As Object, e As EventArgs) Handles MimoradneUlovkyBindingNavigatorSaveItem.Click
@@ -148,7 +158,7 @@ Public Class MimoradneUlovky
                 Exit Sub
             Else
                 'Tady odstranim aktualni zaznm
-                Me.MimoradneUlovkyBindingSource.RemoveCurrent()
+                If Me.MimoradneUlovkyBindingSource.Current IsNot Nothing Then Me.MimoradneUlovkyBindingSource.RemoveCurrent()
             End If
 
         End If
