@@ -66,17 +66,18 @@ Public Class NactiHostaPovolenky
     Private Sub Povolenky2014DataGridView_CellContentDoubleClick(sender As Object, e As DataGridViewCellEventArgs) Handles Povolenky2014DataGridView.CellDoubleClick
         ' Grid columns follow the designer order: 0 Drzitel, 1 Adresa, 2 DatumNarozeni, 3 ZMO, 4
         ' Legitimace, 5 ListekCislo, 6 ListekVydal, 7 ListekPlatnost. Reordering the columns in
-        ' the designer changes which text box each value goes to.
-        VydejHostovskePovolenky.TextBox1.Text = Povolenky2014DataGridView.Rows(Povolenky2014DataGridView.CurrentRow.Index).Cells(0).Value
-        VydejHostovskePovolenky.TextBox2.Text = Povolenky2014DataGridView.Rows(Povolenky2014DataGridView.CurrentRow.Index).Cells(4).Value
-        VydejHostovskePovolenky.TextBox3.Text = Povolenky2014DataGridView.Rows(Povolenky2014DataGridView.CurrentRow.Index).Cells(1).Value
-        VydejHostovskePovolenky.TextBox4.Text = Povolenky2014DataGridView.Rows(Povolenky2014DataGridView.CurrentRow.Index).Cells(2).Value
-        VydejHostovskePovolenky.TextBox5.Text = Povolenky2014DataGridView.Rows(Povolenky2014DataGridView.CurrentRow.Index).Cells(3).Value
-        VydejHostovskePovolenky.TextBox6.Text = Povolenky2014DataGridView.Rows(Povolenky2014DataGridView.CurrentRow.Index).Cells(5).Value
+        ' the designer changes which text box each value goes to. Joining with "" turns an empty
+        ' (null) cell into an empty text and a date into the date alone.
+        VydejHostovskePovolenky.TextBox1.Text = Povolenky2014DataGridView.Rows(Povolenky2014DataGridView.CurrentRow.Index).Cells(0).Value & ""
+        VydejHostovskePovolenky.TextBox2.Text = Povolenky2014DataGridView.Rows(Povolenky2014DataGridView.CurrentRow.Index).Cells(4).Value & ""
+        VydejHostovskePovolenky.TextBox3.Text = Povolenky2014DataGridView.Rows(Povolenky2014DataGridView.CurrentRow.Index).Cells(1).Value & ""
+        VydejHostovskePovolenky.TextBox4.Text = Povolenky2014DataGridView.Rows(Povolenky2014DataGridView.CurrentRow.Index).Cells(2).Value & ""
+        VydejHostovskePovolenky.TextBox5.Text = Povolenky2014DataGridView.Rows(Povolenky2014DataGridView.CurrentRow.Index).Cells(3).Value & ""
+        VydejHostovskePovolenky.TextBox6.Text = Povolenky2014DataGridView.Rows(Povolenky2014DataGridView.CurrentRow.Index).Cells(5).Value & ""
         ' TextBox7 takes column 7 (ListekPlatnost) and TextBox8 takes column 6 (ListekVydal), so
         ' these two are crossed on purpose.
-        VydejHostovskePovolenky.TextBox7.Text = Povolenky2014DataGridView.Rows(Povolenky2014DataGridView.CurrentRow.Index).Cells(7).Value
-        VydejHostovskePovolenky.TextBox8.Text = Povolenky2014DataGridView.Rows(Povolenky2014DataGridView.CurrentRow.Index).Cells(6).Value
+        VydejHostovskePovolenky.TextBox7.Text = Povolenky2014DataGridView.Rows(Povolenky2014DataGridView.CurrentRow.Index).Cells(7).Value & ""
+        VydejHostovskePovolenky.TextBox8.Text = Povolenky2014DataGridView.Rows(Povolenky2014DataGridView.CurrentRow.Index).Cells(6).Value & ""
         ' Closing right after the copy means one double-click both fills the issuing form and
         ' dismisses this list.
         Close()
