@@ -124,6 +124,9 @@ Partial Public Class NahraniDat
         Dim sLine2a As String = "Data Source = " & AdresaDatabaze
         ConAkt.ConnectionString = sLine1a & sLine2
         ConDat.ConnectionString = sLine1a & sLine2a
+        Dim adaptakt As OleDbDataAdapter = New OleDbDataAdapter("SELECT * FROM Cleni", ConAkt)
+        Dim tabulkaakt As DataTable = New DataTable
+        adaptakt.Fill(tabulkaakt)
         'Vymazu vsechny zaznamy
         Dim vyraz1 As String
         ' Jet SQL accepts "DELETE *", but most other engines reject the asterisk.
@@ -141,10 +144,7 @@ Partial Public Class NahraniDat
         ' that NewRow needs below.
         adaptdat.Fill(tabulkadat, "Cleni")
         'A nahrávám zde
-        Dim adaptakt As OleDbDataAdapter = New OleDbDataAdapter("SELECT * FROM Cleni", ConAkt)
-        Dim tabulkaakt As DataTable = New DataTable
         Dim dr As DataRow
-        adaptakt.Fill(tabulkaakt)
         ' Never referenced again, but creating it attaches it to adaptdat and supplies the INSERT
         ' command. Without it Update throws, because the adapter has no InsertCommand.
         Dim kontrola As OleDbCommandBuilder = New OleDbCommandBuilder(adaptdat)
@@ -209,12 +209,14 @@ Partial Public Class NahraniDat
             dr("Znamka2019") = tabulkaakt.Rows(i)("Znamka2019")
             dr("Znamka2020") = tabulkaakt.Rows(i)("Znamka2020")
             ' Each row is sent as soon as it is added. pocet counts only rows whose Add and Update
-            ' did not throw, and a failed row is not reported on its own.
+            ' did not throw, and the error of a failed row is added to TextBox1.
             Try
                 tabulkadat.Tables("Cleni").Rows.Add(dr)
                 adaptdat.Update(tabulkadat, "Cleni")
                 pocet = pocet + 1
             Catch ex As Exception
+                dr.RejectChanges()
+                TextBox1.Text = TextBox1.Text & vbCrLf & ex.Message
             End Try
         Next i
         TextBox1.Text = TextBox1.Text & vbCrLf & "Karty členů - načteno " & pocet & " záznamů"
@@ -233,6 +235,9 @@ Partial Public Class NahraniDat
         Dim sLine2a As String = "Data Source = " & AdresaDatabaze
         ConAkt.ConnectionString = sLine1a & sLine2
         ConDat.ConnectionString = sLine1a & sLine2a
+        Dim adaptakt As OleDbDataAdapter = New OleDbDataAdapter("SELECT * FROM " & sAdBrigady, ConAkt)
+        Dim tabulkaakt As DataTable = New DataTable
+        adaptakt.Fill(tabulkaakt)
         'Vymazu vsechny zaznamy
         Dim vyraz1 As String
         vyraz1 = "DELETE * FROM " & sAdBrigady
@@ -247,10 +252,7 @@ Partial Public Class NahraniDat
         adaptdat.Fill(tabulkadat, sAdBrigady)
 
         'A nahrávám zde
-        Dim adaptakt As OleDbDataAdapter = New OleDbDataAdapter("SELECT * FROM " & sAdBrigady, ConAkt)
-        Dim tabulkaakt As DataTable = New DataTable
         Dim dr As DataRow
-        adaptakt.Fill(tabulkaakt)
         Dim kontrola As OleDbCommandBuilder = New OleDbCommandBuilder(adaptdat)
         Dim pocet As Long = 0
         For i As Long = 0 To tabulkaakt.Rows.Count - 1
@@ -267,6 +269,8 @@ Partial Public Class NahraniDat
                 adaptdat.Update(tabulkadat, sAdBrigady)
                 pocet = pocet + 1
             Catch ex As Exception
+                dr.RejectChanges()
+                TextBox1.Text = TextBox1.Text & vbCrLf & ex.Message
             End Try
         Next i
         TextBox1.Text = TextBox1.Text & vbCrLf & "Brigady " & Letopocet & " - načteno " & pocet & " záznamů"
@@ -283,6 +287,9 @@ Partial Public Class NahraniDat
         Dim sLine2a As String = "Data Source = " & AdresaDatabaze
         ConAkt.ConnectionString = sLine1a & sLine2
         ConDat.ConnectionString = sLine1a & sLine2a
+        Dim adaptakt As OleDbDataAdapter = New OleDbDataAdapter("SELECT * FROM " & sAdKarnaOpatreni, ConAkt)
+        Dim tabulkaakt As DataTable = New DataTable
+        adaptakt.Fill(tabulkaakt)
         'Vymazu vsechny zaznamy
         Dim vyraz1 As String
         vyraz1 = "DELETE * FROM " & sAdKarnaOpatreni
@@ -297,10 +304,7 @@ Partial Public Class NahraniDat
         adaptdat.Fill(tabulkadat, sAdKarnaOpatreni)
 
         'A nahrávám zde
-        Dim adaptakt As OleDbDataAdapter = New OleDbDataAdapter("SELECT * FROM " & sAdKarnaOpatreni, ConAkt)
-        Dim tabulkaakt As DataTable = New DataTable
         Dim dr As DataRow
-        adaptakt.Fill(tabulkaakt)
         Dim kontrola As OleDbCommandBuilder = New OleDbCommandBuilder(adaptdat)
         Dim pocet As Long = 0
         For i As Long = 0 To tabulkaakt.Rows.Count - 1
@@ -317,6 +321,8 @@ Partial Public Class NahraniDat
                 adaptdat.Update(tabulkadat, sAdKarnaOpatreni)
                 pocet = pocet + 1
             Catch ex As Exception
+                dr.RejectChanges()
+                TextBox1.Text = TextBox1.Text & vbCrLf & ex.Message
             End Try
         Next i
         TextBox1.Text = TextBox1.Text & vbCrLf & "Kárná opatření - načteno " & pocet & " záznamů"
@@ -334,6 +340,9 @@ Partial Public Class NahraniDat
         Dim sLine2a As String = "Data Source = " & AdresaDatabaze
         ConAkt.ConnectionString = sLine1a & sLine2
         ConDat.ConnectionString = sLine1a & sLine2a
+        Dim adaptakt As OleDbDataAdapter = New OleDbDataAdapter("SELECT * FROM " & sAdKontrolyRS, ConAkt)
+        Dim tabulkaakt As DataTable = New DataTable
+        adaptakt.Fill(tabulkaakt)
         'Vymazu vsechny zaznamy
         Dim vyraz1 As String
         vyraz1 = "DELETE * FROM " & sAdKontrolyRS
@@ -348,10 +357,7 @@ Partial Public Class NahraniDat
         adaptdat.Fill(tabulkadat, sAdKontrolyRS)
 
         'A nahrávám zde
-        Dim adaptakt As OleDbDataAdapter = New OleDbDataAdapter("SELECT * FROM " & sAdKontrolyRS, ConAkt)
-        Dim tabulkaakt As DataTable = New DataTable
         Dim dr As DataRow
-        adaptakt.Fill(tabulkaakt)
         Dim kontrola As OleDbCommandBuilder = New OleDbCommandBuilder(adaptdat)
         Dim pocet As Long = 0
         For i As Long = 0 To tabulkaakt.Rows.Count - 1
@@ -365,6 +371,8 @@ Partial Public Class NahraniDat
                 adaptdat.Update(tabulkadat, sAdKontrolyRS)
                 pocet = pocet + 1
             Catch ex As Exception
+                dr.RejectChanges()
+                TextBox1.Text = TextBox1.Text & vbCrLf & ex.Message
             End Try
         Next i
         TextBox1.Text = TextBox1.Text & vbCrLf & "Kontroly RS " & Letopocet & " - načteno " & pocet & " záznamů"
@@ -412,6 +420,14 @@ Partial Public Class NahraniDat
         ExternaDB.ConnectionString = (UkazatelNastaveni & UkazatelExterniDB)
         NovaDB.ConnectionString = (UkazatelNastaveni & UkazatelNovaDB)
 
+        'Naplni DataTable z externi databaze
+        NovyAdapterPridejSelect = New OleDbDataAdapter("SELECT * FROM " & TabulkaAktualni, ExternaDB)
+        DataTable = New DataTable
+        ' The older database is read before the target table is emptied. A missing file or table
+        ' throws here, nothing in this sub catches it, and Majetek stays as it was in the current
+        ' database.
+        NovyAdapterPridejSelect.Fill(DataTable)
+
         'Adapter uklidi vsechny zaznamy v tabulce
         AdapterVymazSelect = New OleDbDataAdapter("DELETE * FROM " & TabulkaAktualni, NovaDB)
         DataSet = New DataSet
@@ -426,14 +442,6 @@ Partial Public Class NahraniDat
         ' After the DELETE this returns no rows. It is kept for the column schema of the target
         ' table, which NewRow uses to build rows with that table's columns and types.
         AdapterVymazSelect.Fill(DataSet, TabulkaAktualni)
-
-        'Naplni DataTable z externi databaze
-        NovyAdapterPridejSelect = New OleDbDataAdapter("SELECT * FROM " & TabulkaAktualni, ExternaDB)
-        DataTable = New DataTable
-        ' The older database is read only after the target table was emptied. A missing file or
-        ' table throws here, nothing in this sub catches it, and Majetek is left empty in the
-        ' current database.
-        NovyAdapterPridejSelect.Fill(DataTable)
 
         'propojim DataSet s DataTable a zajistim automaticky prikaz Update
         NovyAdapterPridejUpdate = New OleDbCommandBuilder(AdapterVymazSelect)
@@ -462,14 +470,14 @@ Partial Public Class NahraniDat
             Prazdny.Item("Osoba") = DataTable.Rows(Radek).Item("Osoba")
             Prazdny.Item("Misto") = DataTable.Rows(Radek).Item("Misto")
 
-            ' Any exception from Add or Update is caught and discarded. That row is skipped
-            ' without a message and not counted, and the loop goes on with the next row.
+            ' Any exception from Add or Update is caught and its message added to TextBox1. That
+            ' row is skipped and not counted, and the loop goes on with the next row.
             Try
                 DataSet.Tables(TabulkaAktualni).Rows.Add(Prazdny) 'pridam zaznam do DataSetu
                 ' Update sends only rows in the Added state, so here each call inserts the one new
                 ' row, and on success marks it Unchanged so it is not sent again. A row whose
-                ' INSERT fails keeps the Added state and stays in the table for every later Update
-                ' call in this loop. The INSERT command comes from the OleDbCommandBuilder
+                ' INSERT fails is removed in the Catch, so no later Update call sends it again.
+                ' The INSERT command comes from the OleDbCommandBuilder
                 ' attached to AdapterVymazSelect. That builder must be created after
                 ' AdapterVymazSelect is reassigned to the SELECT adapter, because the DELETE
                 ' adapter is a different object.
@@ -477,6 +485,8 @@ Partial Public Class NahraniDat
 
                 Pocitadlo = Pocitadlo + 1 'navysim pocitadlo zaznamu
             Catch ex As Exception
+                Prazdny.RejectChanges()
+                TextBox1.Text = TextBox1.Text & vbNewLine & ex.Message
             End Try
         Next
 
@@ -489,8 +499,8 @@ Partial Public Class NahraniDat
     End Sub
 
     ''' <summary>
-    ''' Same steps as NahrajMajetek for MimoradneUlovky. The target table is emptied first, then
-    ''' filled row by row from the older database, and only successful inserts are counted.
+    ''' Same steps as NahrajMajetek for MimoradneUlovky. The older table is read, then the target
+    ''' table is emptied and filled row by row, and only successful inserts are counted.
     ''' </summary>
     Private Sub NahrajMimoradneUlovky()
 
@@ -523,6 +533,11 @@ Partial Public Class NahraniDat
         ExternaDB.ConnectionString = (UkazatelNastaveni & UkazatelExterniDB)
         NovaDB.ConnectionString = (UkazatelNastaveni & UkazatelNovaDB)
 
+        'Naplni DataTable z externi databaze
+        NovyAdapterPridejSelect = New OleDbDataAdapter("SELECT * FROM " & TabulkaAktualni, ExternaDB)
+        DataTable = New DataTable
+        NovyAdapterPridejSelect.Fill(DataTable)
+
         'Adapter uklidi vsechny zaznamy v tabulce
         AdapterVymazSelect = New OleDbDataAdapter("DELETE * FROM " & TabulkaAktualni, NovaDB)
         DataSet = New DataSet
@@ -532,11 +547,6 @@ Partial Public Class NahraniDat
         AdapterVymazSelect = New OleDbDataAdapter("SELECT * FROM " & TabulkaAktualni, NovaDB)
         DataSet = New DataSet
         AdapterVymazSelect.Fill(DataSet, TabulkaAktualni)
-
-        'Naplni DataTable z externi databaze
-        NovyAdapterPridejSelect = New OleDbDataAdapter("SELECT * FROM " & TabulkaAktualni, ExternaDB)
-        DataTable = New DataTable
-        NovyAdapterPridejSelect.Fill(DataTable)
 
         'propojim DataSet s DataTable a zajistim automaticky prikaz Update
         NovyAdapterPridejUpdate = New OleDbCommandBuilder(AdapterVymazSelect)
@@ -564,6 +574,8 @@ Partial Public Class NahraniDat
 
                 Pocitadlo = Pocitadlo + 1 'navysim pocitadlo zaznamu
             Catch ex As Exception
+                Prazdny.RejectChanges()
+                TextBox1.Text = TextBox1.Text & vbNewLine & ex.Message
             End Try
         Next
 
@@ -606,6 +618,11 @@ Partial Public Class NahraniDat
         ExternaDB.ConnectionString = (UkazatelNastaveni & UkazatelExterniDB)
         NovaDB.ConnectionString = (UkazatelNastaveni & UkazatelNovaDB)
 
+        'Naplni DataTable z externi databaze
+        NovyAdapterPridejSelect = New OleDbDataAdapter("SELECT * FROM " & TabulkaAktualni, ExternaDB)
+        DataTable = New DataTable
+        NovyAdapterPridejSelect.Fill(DataTable)
+
         'Adapter uklidi vsechny zaznamy v tabulce
         AdapterVymazSelect = New OleDbDataAdapter("DELETE * FROM " & TabulkaAktualni, NovaDB)
         DataSet = New DataSet
@@ -615,11 +632,6 @@ Partial Public Class NahraniDat
         AdapterVymazSelect = New OleDbDataAdapter("SELECT * FROM " & TabulkaAktualni, NovaDB)
         DataSet = New DataSet
         AdapterVymazSelect.Fill(DataSet, TabulkaAktualni)
-
-        'Naplni DataTable z externi databaze
-        NovyAdapterPridejSelect = New OleDbDataAdapter("SELECT * FROM " & TabulkaAktualni, ExternaDB)
-        DataTable = New DataTable
-        NovyAdapterPridejSelect.Fill(DataTable)
 
         'propojim DataSet s DataTable a zajistim automaticky prikaz Update
         NovyAdapterPridejUpdate = New OleDbCommandBuilder(AdapterVymazSelect)
@@ -643,6 +655,8 @@ Partial Public Class NahraniDat
 
                 Pocitadlo = Pocitadlo + 1 'navysim pocitadlo zaznamu
             Catch ex As Exception
+                Prazdny.RejectChanges()
+                TextBox1.Text = TextBox1.Text & vbNewLine & ex.Message
             End Try
         Next
 
@@ -687,6 +701,11 @@ Partial Public Class NahraniDat
         ExternaDB.ConnectionString = (UkazatelNastaveni & UkazatelExterniDB)
         NovaDB.ConnectionString = (UkazatelNastaveni & UkazatelNovaDB)
 
+        'Naplni DataTable z externi databaze
+        NovyAdapterPridejSelect = New OleDbDataAdapter("SELECT * FROM " & TabulkaAktualni, ExternaDB)
+        DataTable = New DataTable
+        NovyAdapterPridejSelect.Fill(DataTable)
+
         'Adapter uklidi vsechny zaznamy v tabulce
         AdapterVymazSelect = New OleDbDataAdapter("DELETE * FROM " & TabulkaAktualni, NovaDB)
         DataSet = New DataSet
@@ -696,11 +715,6 @@ Partial Public Class NahraniDat
         AdapterVymazSelect = New OleDbDataAdapter("SELECT * FROM " & TabulkaAktualni, NovaDB)
         DataSet = New DataSet
         AdapterVymazSelect.Fill(DataSet, TabulkaAktualni)
-
-        'Naplni DataTable z externi databaze
-        NovyAdapterPridejSelect = New OleDbDataAdapter("SELECT * FROM " & TabulkaAktualni, ExternaDB)
-        DataTable = New DataTable
-        NovyAdapterPridejSelect.Fill(DataTable)
 
         'propojim DataSet s DataTable a zajistim automaticky prikaz Update
         NovyAdapterPridejUpdate = New OleDbCommandBuilder(AdapterVymazSelect)
@@ -735,6 +749,8 @@ Partial Public Class NahraniDat
 
                 Pocitadlo = Pocitadlo + 1 'navysim pocitadlo zaznamu
             Catch ex As Exception
+                Prazdny.RejectChanges()
+                TextBox1.Text = TextBox1.Text & vbNewLine & ex.Message
             End Try
         Next
 
@@ -778,6 +794,11 @@ Partial Public Class NahraniDat
         ExternaDB.ConnectionString = (UkazatelNastaveni & UkazatelExterniDB)
         NovaDB.ConnectionString = (UkazatelNastaveni & UkazatelNovaDB)
 
+        'Naplni DataTable z externi databaze
+        NovyAdapterPridejSelect = New OleDbDataAdapter("SELECT * FROM " & TabulkaAktualni, ExternaDB)
+        DataTable = New DataTable
+        NovyAdapterPridejSelect.Fill(DataTable)
+
         'Adapter uklidi vsechny zaznamy v tabulce
         AdapterVymazSelect = New OleDbDataAdapter("DELETE * FROM " & TabulkaAktualni, NovaDB)
         DataSet = New DataSet
@@ -787,11 +808,6 @@ Partial Public Class NahraniDat
         AdapterVymazSelect = New OleDbDataAdapter("SELECT * FROM " & TabulkaAktualni, NovaDB)
         DataSet = New DataSet
         AdapterVymazSelect.Fill(DataSet, TabulkaAktualni)
-
-        'Naplni DataTable z externi databaze
-        NovyAdapterPridejSelect = New OleDbDataAdapter("SELECT * FROM " & TabulkaAktualni, ExternaDB)
-        DataTable = New DataTable
-        NovyAdapterPridejSelect.Fill(DataTable)
 
         'propojim DataSet s DataTable a zajistim automaticky prikaz Update
         NovyAdapterPridejUpdate = New OleDbCommandBuilder(AdapterVymazSelect)
@@ -821,6 +837,8 @@ Partial Public Class NahraniDat
 
                 Pocitadlo = Pocitadlo + 1 'navysim pocitadlo zaznamu
             Catch ex As Exception
+                Prazdny.RejectChanges()
+                TextBox1.Text = TextBox1.Text & vbNewLine & ex.Message
             End Try
         Next
 
@@ -865,6 +883,11 @@ Partial Public Class NahraniDat
         ExternaDB.ConnectionString = (UkazatelNastaveni & UkazatelExterniDB)
         NovaDB.ConnectionString = (UkazatelNastaveni & UkazatelNovaDB)
 
+        'Naplni DataTable z externi databaze
+        NovyAdapterPridejSelect = New OleDbDataAdapter("SELECT * FROM " & TabulkaAktualni, ExternaDB)
+        DataTable = New DataTable
+        NovyAdapterPridejSelect.Fill(DataTable)
+
         'Adapter uklidi vsechny zaznamy v tabulce
         AdapterVymazSelect = New OleDbDataAdapter("DELETE * FROM " & TabulkaAktualni, NovaDB)
         DataSet = New DataSet
@@ -874,11 +897,6 @@ Partial Public Class NahraniDat
         AdapterVymazSelect = New OleDbDataAdapter("SELECT * FROM " & TabulkaAktualni, NovaDB)
         DataSet = New DataSet
         AdapterVymazSelect.Fill(DataSet, TabulkaAktualni)
-
-        'Naplni DataTable z externi databaze
-        NovyAdapterPridejSelect = New OleDbDataAdapter("SELECT * FROM " & TabulkaAktualni, ExternaDB)
-        DataTable = New DataTable
-        NovyAdapterPridejSelect.Fill(DataTable)
 
         'propojim DataSet s DataTable a zajistim automaticky prikaz Update
         NovyAdapterPridejUpdate = New OleDbCommandBuilder(AdapterVymazSelect)
@@ -956,6 +974,8 @@ Partial Public Class NahraniDat
 
                 Pocitadlo = Pocitadlo + 1 'navysim pocitadlo zaznamu
             Catch ex As Exception
+                Prazdny.RejectChanges()
+                TextBox1.Text = TextBox1.Text & vbNewLine & ex.Message
             End Try
         Next
 
@@ -969,7 +989,7 @@ Partial Public Class NahraniDat
 
     ''' <summary>
     ''' Replaces the rows of the local Vyznamenani table with those of the external file. The order
-    ''' is: delete the local rows, load the local column layout, read the external rows, insert them
+    ''' is: read the external rows, delete the local rows, load the local column layout, insert them
     ''' one at a time, then log the count. The loaders below repeat these steps with another table
     ''' and column list.
     ''' </summary>
@@ -1006,12 +1026,18 @@ Partial Public Class NahraniDat
         ConnExterniDatabaze.ConnectionString = Provider & Data_Source
         ConnInterniDatabaze.ConnectionString = Provider & Data_Source2
 
+        'zavolani dat k nacteni
+        AdapterPom = New OleDbDataAdapter("SELECT * FROM " & TabulkaDoDatasetu, ConnExterniDatabaze)
+        TabulkaNacist = New DataTable()
+        ' A missing external file or table throws here, before the local table is touched.
+        AdapterPom.Fill(TabulkaNacist)
+
         'vymazani tabulky
         Adapter = New OleDbDataAdapter("DELETE * FROM " & TabulkaDoDatasetu, ConnInterniDatabaze)
         DataSet = New DataSet()
         ' Fill is used here only to run the DELETE. It opens and closes the connection on its own,
-        ' and the delete is committed at once, before the external file is read. If anything later
-        ' in this Sub throws, the local table is left empty.
+        ' and the delete is committed at once. If anything later in this Sub throws, the local
+        ' table is left empty.
         Adapter.Fill(DataSet, TabulkaDoDatasetu)
 
         'zavolani dat
@@ -1020,12 +1046,6 @@ Partial Public Class NahraniDat
         ' The table is now empty, so this loads no rows. It only gives the DataSet the local
         ' column layout, which NewRow below depends on.
         Adapter.Fill(DataSet, TabulkaDoDatasetu)
-
-        'zavolani dat k nacteni
-        AdapterPom = New OleDbDataAdapter("SELECT * FROM " & TabulkaDoDatasetu, ConnExterniDatabaze)
-        TabulkaNacist = New DataTable()
-        ' A missing external file or table throws here, after the local delete has been committed.
-        AdapterPom.Fill(TabulkaNacist)
 
         ' CmdBuilder is never used again, but it has to exist: it supplies the INSERT command that
         ' Adapter.Update needs for added rows. It works from the SELECT statement of the adapter
@@ -1055,11 +1075,12 @@ Partial Public Class NahraniDat
                 ' sends only rows in the Added state and marks them unchanged on success, so rows
                 ' already written are not sent again.
                 Adapter.Update(DataSet, TabulkaDoDatasetu)
-                ' A row is counted only when both Add and Update return without an exception. The
-                ' exception is dropped, so a failure shows up only as a lower count in the log.
+                ' A row is counted only when both Add and Update return without an exception. A
+                ' failed row is removed and its error added to the log.
                 CisloPolozkyNahrano += 1
             Catch ex As Exception
-
+                NovaRadka.RejectChanges()
+                TextBox1.Text = TextBox1.Text & vbNewLine & ex.Message
             End Try
         Next
         TextBox1.Text = TextBox1.Text & vbNewLine & "Vyznamenání - načteno " & CisloPolozkyNahrano & " záznamů"
@@ -1099,6 +1120,11 @@ Partial Public Class NahraniDat
         ConnExterniDatabaze.ConnectionString = Provider & Data_Source
         ConnInterniDatabaze.ConnectionString = Provider & Data_Source2
 
+        'zavolani dat k nacteni
+        AdapterPom = New OleDbDataAdapter("SELECT * FROM " & TabulkaDoDatasetu, ConnExterniDatabaze)
+        TabulkaNacist = New DataTable()
+        AdapterPom.Fill(TabulkaNacist)
+
         'vymazani tabulky
         Adapter = New OleDbDataAdapter("DELETE * FROM " & TabulkaDoDatasetu, ConnInterniDatabaze)
         DataSet = New DataSet()
@@ -1108,11 +1134,6 @@ Partial Public Class NahraniDat
         Adapter = New OleDbDataAdapter("SELECT * FROM " & TabulkaDoDatasetu, ConnInterniDatabaze)
         DataSet = New DataSet()
         Adapter.Fill(DataSet, TabulkaDoDatasetu)
-
-        'zavolani dat k nacteni
-        AdapterPom = New OleDbDataAdapter("SELECT * FROM " & TabulkaDoDatasetu, ConnExterniDatabaze)
-        TabulkaNacist = New DataTable()
-        AdapterPom.Fill(TabulkaNacist)
 
         CmdBuilder = New OleDbCommandBuilder(Adapter)
 
@@ -1137,7 +1158,8 @@ Partial Public Class NahraniDat
                 Adapter.Update(DataSet, TabulkaDoDatasetu)
                 CisloPolozkyNahrano += 1
             Catch ex As Exception
-
+                NovaRadka.RejectChanges()
+                TextBox1.Text = TextBox1.Text & vbNewLine & ex.Message
             End Try
         Next
         TextBox1.Text = TextBox1.Text & vbNewLine & "Zarybnění - načteno " & CisloPolozkyNahrano & " záznamů"
@@ -1174,6 +1196,11 @@ Partial Public Class NahraniDat
         ConnExterniDatabaze.ConnectionString = Provider & Data_Source
         ConnInterniDatabaze.ConnectionString = Provider & Data_Source2
 
+        'zavolani dat k nacteni
+        AdapterPom = New OleDbDataAdapter("SELECT * FROM " & TabulkaDoDatasetu, ConnExterniDatabaze)
+        TabulkaNacist = New DataTable()
+        AdapterPom.Fill(TabulkaNacist)
+
         'vymazani tabulky
         Adapter = New OleDbDataAdapter("DELETE * FROM " & TabulkaDoDatasetu, ConnInterniDatabaze)
         DataSet = New DataSet()
@@ -1183,11 +1210,6 @@ Partial Public Class NahraniDat
         Adapter = New OleDbDataAdapter("SELECT * FROM " & TabulkaDoDatasetu, ConnInterniDatabaze)
         DataSet = New DataSet()
         Adapter.Fill(DataSet, TabulkaDoDatasetu)
-
-        'zavolani dat k nacteni
-        AdapterPom = New OleDbDataAdapter("SELECT * FROM " & TabulkaDoDatasetu, ConnExterniDatabaze)
-        TabulkaNacist = New DataTable()
-        AdapterPom.Fill(TabulkaNacist)
 
         CmdBuilder = New OleDbCommandBuilder(Adapter)
 
@@ -1204,7 +1226,8 @@ Partial Public Class NahraniDat
                 Adapter.Update(DataSet, TabulkaDoDatasetu)
                 CisloPolozkyNahrano += 1
             Catch ex As Exception
-
+                NovaRadka.RejectChanges()
+                TextBox1.Text = TextBox1.Text & vbNewLine & ex.Message
             End Try
         Next
         TextBox1.Text = TextBox1.Text & vbNewLine & "Číselník Brigády kontroloval - načteno " & CisloPolozkyNahrano & " záznamů"
@@ -1241,6 +1264,11 @@ Partial Public Class NahraniDat
         ConnExterniDatabaze.ConnectionString = Provider & Data_Source
         ConnInterniDatabaze.ConnectionString = Provider & Data_Source2
 
+        'zavolani dat k nacteni
+        AdapterPom = New OleDbDataAdapter("SELECT * FROM " & TabulkaDoDatasetu, ConnExterniDatabaze)
+        TabulkaNacist = New DataTable()
+        AdapterPom.Fill(TabulkaNacist)
+
         'vymazani tabulky
         Adapter = New OleDbDataAdapter("DELETE * FROM " & TabulkaDoDatasetu, ConnInterniDatabaze)
         DataSet = New DataSet()
@@ -1250,11 +1278,6 @@ Partial Public Class NahraniDat
         Adapter = New OleDbDataAdapter("SELECT * FROM " & TabulkaDoDatasetu, ConnInterniDatabaze)
         DataSet = New DataSet()
         Adapter.Fill(DataSet, TabulkaDoDatasetu)
-
-        'zavolani dat k nacteni
-        AdapterPom = New OleDbDataAdapter("SELECT * FROM " & TabulkaDoDatasetu, ConnExterniDatabaze)
-        TabulkaNacist = New DataTable()
-        AdapterPom.Fill(TabulkaNacist)
 
         CmdBuilder = New OleDbCommandBuilder(Adapter)
 
@@ -1271,7 +1294,8 @@ Partial Public Class NahraniDat
                 Adapter.Update(DataSet, TabulkaDoDatasetu)
                 CisloPolozkyNahrano += 1
             Catch ex As Exception
-
+                NovaRadka.RejectChanges()
+                TextBox1.Text = TextBox1.Text & vbNewLine & ex.Message
             End Try
         Next
         TextBox1.Text = TextBox1.Text & vbNewLine & "Číselník Brigády místo práce - načteno " & CisloPolozkyNahrano & " záznamů"
@@ -1308,6 +1332,11 @@ Partial Public Class NahraniDat
         ConnExterniDatabaze.ConnectionString = Provider & Data_Source
         ConnInterniDatabaze.ConnectionString = Provider & Data_Source2
 
+        'zavolani dat k nacteni
+        AdapterPom = New OleDbDataAdapter("SELECT * FROM " & TabulkaDoDatasetu, ConnExterniDatabaze)
+        TabulkaNacist = New DataTable()
+        AdapterPom.Fill(TabulkaNacist)
+
         'vymazani tabulky
         Adapter = New OleDbDataAdapter("DELETE * FROM " & TabulkaDoDatasetu, ConnInterniDatabaze)
         DataSet = New DataSet()
@@ -1317,11 +1346,6 @@ Partial Public Class NahraniDat
         Adapter = New OleDbDataAdapter("SELECT * FROM " & TabulkaDoDatasetu, ConnInterniDatabaze)
         DataSet = New DataSet()
         Adapter.Fill(DataSet, TabulkaDoDatasetu)
-
-        'zavolani dat k nacteni
-        AdapterPom = New OleDbDataAdapter("SELECT * FROM " & TabulkaDoDatasetu, ConnExterniDatabaze)
-        TabulkaNacist = New DataTable()
-        AdapterPom.Fill(TabulkaNacist)
 
         CmdBuilder = New OleDbCommandBuilder(Adapter)
 
@@ -1338,7 +1362,8 @@ Partial Public Class NahraniDat
                 Adapter.Update(DataSet, TabulkaDoDatasetu)
                 CisloPolozkyNahrano += 1
             Catch ex As Exception
-
+                NovaRadka.RejectChanges()
+                TextBox1.Text = TextBox1.Text & vbNewLine & ex.Message
             End Try
         Next
         TextBox1.Text = TextBox1.Text & vbNewLine & "Číselník Brigády popis práce - načteno " & CisloPolozkyNahrano & " záznamů"
@@ -1375,6 +1400,11 @@ Partial Public Class NahraniDat
         ConnExterniDatabaze.ConnectionString = Provider & Data_Source
         ConnInterniDatabaze.ConnectionString = Provider & Data_Source2
 
+        'zavolani dat k nacteni
+        AdapterPom = New OleDbDataAdapter("SELECT * FROM " & TabulkaDoDatasetu, ConnExterniDatabaze)
+        TabulkaNacist = New DataTable()
+        AdapterPom.Fill(TabulkaNacist)
+
         'vymazani tabulky
         Adapter = New OleDbDataAdapter("DELETE * FROM " & TabulkaDoDatasetu, ConnInterniDatabaze)
         DataSet = New DataSet()
@@ -1384,11 +1414,6 @@ Partial Public Class NahraniDat
         Adapter = New OleDbDataAdapter("SELECT * FROM " & TabulkaDoDatasetu, ConnInterniDatabaze)
         DataSet = New DataSet()
         Adapter.Fill(DataSet, TabulkaDoDatasetu)
-
-        'zavolani dat k nacteni
-        AdapterPom = New OleDbDataAdapter("SELECT * FROM " & TabulkaDoDatasetu, ConnExterniDatabaze)
-        TabulkaNacist = New DataTable()
-        AdapterPom.Fill(TabulkaNacist)
 
         CmdBuilder = New OleDbCommandBuilder(Adapter)
 
@@ -1405,7 +1430,8 @@ Partial Public Class NahraniDat
                 Adapter.Update(DataSet, TabulkaDoDatasetu)
                 CisloPolozkyNahrano += 1
             Catch ex As Exception
-
+                NovaRadka.RejectChanges()
+                TextBox1.Text = TextBox1.Text & vbNewLine & ex.Message
             End Try
         Next
         TextBox1.Text = TextBox1.Text & vbNewLine & "Číselník Povolenku vydal - načteno " & CisloPolozkyNahrano & " záznamů"
@@ -1442,6 +1468,11 @@ Partial Public Class NahraniDat
         ConnExterniDatabaze.ConnectionString = Provider & Data_Source
         ConnInterniDatabaze.ConnectionString = Provider & Data_Source2
 
+        'zavolani dat k nacteni
+        AdapterPom = New OleDbDataAdapter("SELECT * FROM " & TabulkaDoDatasetu, ConnExterniDatabaze)
+        TabulkaNacist = New DataTable()
+        AdapterPom.Fill(TabulkaNacist)
+
         'vymazani tabulky
         Adapter = New OleDbDataAdapter("DELETE * FROM " & TabulkaDoDatasetu, ConnInterniDatabaze)
         DataSet = New DataSet()
@@ -1451,11 +1482,6 @@ Partial Public Class NahraniDat
         Adapter = New OleDbDataAdapter("SELECT * FROM " & TabulkaDoDatasetu, ConnInterniDatabaze)
         DataSet = New DataSet()
         Adapter.Fill(DataSet, TabulkaDoDatasetu)
-
-        'zavolani dat k nacteni
-        AdapterPom = New OleDbDataAdapter("SELECT * FROM " & TabulkaDoDatasetu, ConnExterniDatabaze)
-        TabulkaNacist = New DataTable()
-        AdapterPom.Fill(TabulkaNacist)
 
         CmdBuilder = New OleDbCommandBuilder(Adapter)
 
@@ -1472,7 +1498,8 @@ Partial Public Class NahraniDat
                 Adapter.Update(DataSet, TabulkaDoDatasetu)
                 CisloPolozkyNahrano += 1
             Catch ex As Exception
-
+                NovaRadka.RejectChanges()
+                TextBox1.Text = TextBox1.Text & vbNewLine & ex.Message
             End Try
         Next
         TextBox1.Text = TextBox1.Text & vbNewLine & "Číselník Skupiny majetku - načteno " & CisloPolozkyNahrano & " záznamů"
@@ -1509,6 +1536,11 @@ Partial Public Class NahraniDat
         ConnExterniDatabaze.ConnectionString = Provider & Data_Source
         ConnInterniDatabaze.ConnectionString = Provider & Data_Source2
 
+        'zavolani dat k nacteni
+        AdapterPom = New OleDbDataAdapter("SELECT * FROM " & TabulkaDoDatasetu, ConnExterniDatabaze)
+        TabulkaNacist = New DataTable()
+        AdapterPom.Fill(TabulkaNacist)
+
         'vymazani tabulky
         Adapter = New OleDbDataAdapter("DELETE * FROM " & TabulkaDoDatasetu, ConnInterniDatabaze)
         DataSet = New DataSet()
@@ -1518,11 +1550,6 @@ Partial Public Class NahraniDat
         Adapter = New OleDbDataAdapter("SELECT * FROM " & TabulkaDoDatasetu, ConnInterniDatabaze)
         DataSet = New DataSet()
         Adapter.Fill(DataSet, TabulkaDoDatasetu)
-
-        'zavolani dat k nacteni
-        AdapterPom = New OleDbDataAdapter("SELECT * FROM " & TabulkaDoDatasetu, ConnExterniDatabaze)
-        TabulkaNacist = New DataTable()
-        AdapterPom.Fill(TabulkaNacist)
 
         CmdBuilder = New OleDbCommandBuilder(Adapter)
 
@@ -1539,7 +1566,8 @@ Partial Public Class NahraniDat
                 Adapter.Update(DataSet, TabulkaDoDatasetu)
                 CisloPolozkyNahrano += 1
             Catch ex As Exception
-
+                NovaRadka.RejectChanges()
+                TextBox1.Text = TextBox1.Text & vbNewLine & ex.Message
             End Try
         Next
         TextBox1.Text = TextBox1.Text & vbNewLine & "Číselník Odpovídá za majetek - načteno " & CisloPolozkyNahrano & " záznamů"
@@ -1576,6 +1604,11 @@ Partial Public Class NahraniDat
         ConnExterniDatabaze.ConnectionString = Provider & Data_Source
         ConnInterniDatabaze.ConnectionString = Provider & Data_Source2
 
+        'zavolani dat k nacteni
+        AdapterPom = New OleDbDataAdapter("SELECT * FROM " & TabulkaDoDatasetu, ConnExterniDatabaze)
+        TabulkaNacist = New DataTable()
+        AdapterPom.Fill(TabulkaNacist)
+
         'vymazani tabulky
         Adapter = New OleDbDataAdapter("DELETE * FROM " & TabulkaDoDatasetu, ConnInterniDatabaze)
         DataSet = New DataSet()
@@ -1585,11 +1618,6 @@ Partial Public Class NahraniDat
         Adapter = New OleDbDataAdapter("SELECT * FROM " & TabulkaDoDatasetu, ConnInterniDatabaze)
         DataSet = New DataSet()
         Adapter.Fill(DataSet, TabulkaDoDatasetu)
-
-        'zavolani dat k nacteni
-        AdapterPom = New OleDbDataAdapter("SELECT * FROM " & TabulkaDoDatasetu, ConnExterniDatabaze)
-        TabulkaNacist = New DataTable()
-        AdapterPom.Fill(TabulkaNacist)
 
         CmdBuilder = New OleDbCommandBuilder(Adapter)
 
@@ -1606,7 +1634,8 @@ Partial Public Class NahraniDat
                 Adapter.Update(DataSet, TabulkaDoDatasetu)
                 CisloPolozkyNahrano += 1
             Catch ex As Exception
-
+                NovaRadka.RejectChanges()
+                TextBox1.Text = TextBox1.Text & vbNewLine & ex.Message
             End Try
         Next
         TextBox1.Text = TextBox1.Text & vbNewLine & "Číselník Umístění majetku - načteno " & CisloPolozkyNahrano & " záznamů"
@@ -1643,6 +1672,11 @@ Partial Public Class NahraniDat
         ConnExterniDatabaze.ConnectionString = Provider & Data_Source
         ConnInterniDatabaze.ConnectionString = Provider & Data_Source2
 
+        'zavolani dat k nacteni
+        AdapterPom = New OleDbDataAdapter("SELECT * FROM " & TabulkaDoDatasetu, ConnExterniDatabaze)
+        TabulkaNacist = New DataTable()
+        AdapterPom.Fill(TabulkaNacist)
+
         'vymazani tabulky
         Adapter = New OleDbDataAdapter("DELETE * FROM " & TabulkaDoDatasetu, ConnInterniDatabaze)
         DataSet = New DataSet()
@@ -1652,11 +1686,6 @@ Partial Public Class NahraniDat
         Adapter = New OleDbDataAdapter("SELECT * FROM " & TabulkaDoDatasetu, ConnInterniDatabaze)
         DataSet = New DataSet()
         Adapter.Fill(DataSet, TabulkaDoDatasetu)
-
-        'zavolani dat k nacteni
-        AdapterPom = New OleDbDataAdapter("SELECT * FROM " & TabulkaDoDatasetu, ConnExterniDatabaze)
-        TabulkaNacist = New DataTable()
-        AdapterPom.Fill(TabulkaNacist)
 
         CmdBuilder = New OleDbCommandBuilder(Adapter)
 
@@ -1678,7 +1707,8 @@ Partial Public Class NahraniDat
                 Adapter.Update(DataSet, TabulkaDoDatasetu)
                 CisloPolozkyNahrano += 1
             Catch ex As Exception
-
+                NovaRadka.RejectChanges()
+                TextBox1.Text = TextBox1.Text & vbNewLine & ex.Message
             End Try
         Next
         TextBox1.Text = TextBox1.Text & vbNewLine & "Číselník Členi RS - načteno " & CisloPolozkyNahrano & " záznamů"
@@ -1715,6 +1745,11 @@ Partial Public Class NahraniDat
         ConnExterniDatabaze.ConnectionString = Provider & Data_Source
         ConnInterniDatabaze.ConnectionString = Provider & Data_Source2
 
+        'zavolani dat k nacteni
+        AdapterPom = New OleDbDataAdapter("SELECT * FROM " & TabulkaDoDatasetu, ConnExterniDatabaze)
+        TabulkaNacist = New DataTable()
+        AdapterPom.Fill(TabulkaNacist)
+
         'vymazani tabulky
         Adapter = New OleDbDataAdapter("DELETE * FROM " & TabulkaDoDatasetu, ConnInterniDatabaze)
         DataSet = New DataSet()
@@ -1724,11 +1759,6 @@ Partial Public Class NahraniDat
         Adapter = New OleDbDataAdapter("SELECT * FROM " & TabulkaDoDatasetu, ConnInterniDatabaze)
         DataSet = New DataSet()
         Adapter.Fill(DataSet, TabulkaDoDatasetu)
-
-        'zavolani dat k nacteni
-        AdapterPom = New OleDbDataAdapter("SELECT * FROM " & TabulkaDoDatasetu, ConnExterniDatabaze)
-        TabulkaNacist = New DataTable()
-        AdapterPom.Fill(TabulkaNacist)
 
         CmdBuilder = New OleDbCommandBuilder(Adapter)
 
@@ -1749,7 +1779,8 @@ Partial Public Class NahraniDat
                 Adapter.Update(DataSet, TabulkaDoDatasetu)
                 CisloPolozkyNahrano += 1
             Catch ex As Exception
-
+                NovaRadka.RejectChanges()
+                TextBox1.Text = TextBox1.Text & vbNewLine & ex.Message
             End Try
         Next
         TextBox1.Text = TextBox1.Text & vbNewLine & "Číselník Plateb - načteno " & CisloPolozkyNahrano & " záznamů"
@@ -1784,6 +1815,12 @@ Partial Public Class NahraniDat
         ' Both connections use the Jet 4.0 provider and differ only in the Data Source path.
         output.ConnectionString = connectionStringExcel + IDInternisystem
 
+        'Create Data Adapter/Table (Excel)
+        STR_Query = "SELECT * FROM " & Tabulka
+        oDA = New OleDbDataAdapter(STR_Query, input)
+        dtzeExcelu = New DataTable
+        oDA.Fill(dtzeExcelu)
+
         'vymazání dat v databázi
         STR_Query = "DELETE * FROM " & Tabulka
         oleDA = New OleDbDataAdapter(STR_Query, output)
@@ -1800,12 +1837,6 @@ Partial Public Class NahraniDat
         oleDA = New OleDbDataAdapter(STR_Query, output)
         dsZeExcelu = New DataSet
         oleDA.Fill(dsZeExcelu, Tabulka)
-
-        'Create Data Adapter/Table (Excel)
-        STR_Query = "SELECT * FROM " & Tabulka
-        oDA = New OleDbDataAdapter(STR_Query, input)
-        dtzeExcelu = New DataTable
-        oDA.Fill(dtzeExcelu)
 
         'INSERT
 
@@ -1828,10 +1859,12 @@ Partial Public Class NahraniDat
                 ' Update runs once per row. After a successful call the row is accepted, so the
                 ' next call sends only the newly added row.
                 oleDA.Update(dsZeExcelu, Tabulka)
-                ' Counts only rows whose insert did not throw. Failed rows are skipped silently
-                ' and are left out of the reported number.
+                ' Counts only rows whose insert did not throw. Failed rows are skipped, their error
+                ' is added to the log, and they are left out of the reported number.
                 P = P + 1
             Catch ex As Exception
+                r.RejectChanges()
+                TextBox1.Text = TextBox1.Text & vbCrLf & ex.Message
             End Try
         Next
 
@@ -1867,6 +1900,12 @@ Partial Public Class NahraniDat
         input.ConnectionString = connectionStringExcel + IDExternisystem
         output.ConnectionString = connectionStringExcel + IDInternisystem
 
+        'Create Data Adapter/Table (Excel)
+        STR_Query = "SELECT * FROM " & Tabulka
+        oDA = New OleDbDataAdapter(STR_Query, input)
+        dtzeExcelu = New DataTable
+        oDA.Fill(dtzeExcelu)
+
         'vymazání dat v databázi
         STR_Query = "DELETE * FROM " & Tabulka
         oleDA = New OleDbDataAdapter(STR_Query, output)
@@ -1878,12 +1917,6 @@ Partial Public Class NahraniDat
         oleDA = New OleDbDataAdapter(STR_Query, output)
         dsZeExcelu = New DataSet
         oleDA.Fill(dsZeExcelu, Tabulka)
-
-        'Create Data Adapter/Table (Excel)
-        STR_Query = "SELECT * FROM " & Tabulka
-        oDA = New OleDbDataAdapter(STR_Query, input)
-        dtzeExcelu = New DataTable
-        oDA.Fill(dtzeExcelu)
 
         'INSERT
 
@@ -1898,6 +1931,8 @@ Partial Public Class NahraniDat
                 oleDA.Update(dsZeExcelu, Tabulka)
                 P = P + 1
             Catch ex As Exception
+                r.RejectChanges()
+                TextBox1.Text = TextBox1.Text & vbCrLf & ex.Message
             End Try
         Next
 
@@ -1931,6 +1966,12 @@ Partial Public Class NahraniDat
         input.ConnectionString = connectionStringExcel + IDExternisystem
         output.ConnectionString = connectionStringExcel + IDInternisystem
 
+        'Create Data Adapter/Table (Excel)
+        STR_Query = "SELECT * FROM " & Tabulka
+        oDA = New OleDbDataAdapter(STR_Query, input)
+        dtzeExcelu = New DataTable
+        oDA.Fill(dtzeExcelu)
+
         'vymazání dat v databázi
         STR_Query = "DELETE * FROM " & Tabulka
         oleDA = New OleDbDataAdapter(STR_Query, output)
@@ -1942,12 +1983,6 @@ Partial Public Class NahraniDat
         oleDA = New OleDbDataAdapter(STR_Query, output)
         dsZeExcelu = New DataSet
         oleDA.Fill(dsZeExcelu, Tabulka)
-
-        'Create Data Adapter/Table (Excel)
-        STR_Query = "SELECT * FROM " & Tabulka
-        oDA = New OleDbDataAdapter(STR_Query, input)
-        dtzeExcelu = New DataTable
-        oDA.Fill(dtzeExcelu)
 
         'INSERT
 
@@ -1962,6 +1997,8 @@ Partial Public Class NahraniDat
                 oleDA.Update(dsZeExcelu, Tabulka)
                 P = P + 1
             Catch ex As Exception
+                r.RejectChanges()
+                TextBox1.Text = TextBox1.Text & vbCrLf & ex.Message
             End Try
         Next
 
@@ -2093,6 +2130,10 @@ Partial Public Class NahraniDat
                     oleDA.Update(dsZeExcelu, "Cleni")
                     stav2 = stav2 + 1
                 Catch ex As Exception
+                    ' Marked as stored, so later Updates do not send it again; it still counts as
+                    ' present for the scan above.
+                    r.AcceptChanges()
+                    TextBox1.Text = TextBox1.Text & vbCrLf & ex.Message
                 End Try
             End If
         Next
@@ -2181,6 +2222,8 @@ Partial Public Class NahraniDat
                     oleDA.Update(dsZeExcelu, Tabulka)
                     stav2 = stav2 + 1
                 Catch ex As Exception
+                    r.AcceptChanges()
+                    TextBox1.Text = TextBox1.Text & vbCrLf & ex.Message
                 End Try
             End If
         Next
@@ -2260,6 +2303,8 @@ Partial Public Class NahraniDat
                     oleDA.Update(dsZeExcelu, Tabulka)
                     stav2 = stav2 + 1
                 Catch ex As Exception
+                    r.AcceptChanges()
+                    TextBox1.Text = TextBox1.Text & vbCrLf & ex.Message
                 End Try
             End If
         Next
@@ -2365,7 +2410,8 @@ Partial Public Class NahraniDat
                     datapd1.Update(dats, TabulkaInfo)
                     PridanychZaznamu = PridanychZaznamu + 1
                 Catch ex As Exception
-
+                    dr.AcceptChanges()
+                    TextBox1.Text = TextBox1.Text & vbNewLine & ex.Message
                 End Try
             End If
 
@@ -2464,7 +2510,8 @@ Partial Public Class NahraniDat
                     datapd1.Update(dats, TabulkaInfo)
                     PridanychZaznamu = PridanychZaznamu + 1
                 Catch ex As Exception
-
+                    dr.AcceptChanges()
+                    TextBox1.Text = TextBox1.Text & vbNewLine & ex.Message
                 End Try
             End If
 
@@ -2560,7 +2607,8 @@ Partial Public Class NahraniDat
                     datapd1.Update(dats, TabulkaInfo)
                     PridanychZaznamu = PridanychZaznamu + 1
                 Catch ex As Exception
-
+                    dr.AcceptChanges()
+                    TextBox1.Text = TextBox1.Text & vbNewLine & ex.Message
                 End Try
             End If
 
@@ -2651,7 +2699,8 @@ Partial Public Class NahraniDat
                     datapd1.Update(dats, TabulkaInfo)
                     PridanychZaznamu = PridanychZaznamu + 1
                 Catch ex As Exception
-
+                    dr.AcceptChanges()
+                    TextBox1.Text = TextBox1.Text & vbNewLine & ex.Message
                 End Try
             End If
 
@@ -2755,7 +2804,8 @@ Partial Public Class NahraniDat
                     datapd1.Update(dats, TabulkaInfo)
                     PridanychZaznamu = PridanychZaznamu + 1
                 Catch ex As Exception
-
+                    dr.AcceptChanges()
+                    TextBox1.Text = TextBox1.Text & vbNewLine & ex.Message
                 End Try
             End If
 
@@ -2852,7 +2902,8 @@ Partial Public Class NahraniDat
                     datapd1.Update(dats, TabulkaInfo)
                     PridanychZaznamu = PridanychZaznamu + 1
                 Catch ex As Exception
-
+                    dr.AcceptChanges()
+                    TextBox1.Text = TextBox1.Text & vbNewLine & ex.Message
                 End Try
             End If
 
@@ -2996,7 +3047,8 @@ Partial Public Class NahraniDat
                     datapd1.Update(dats, TabulkaInfo)
                     PridanychZaznamu = PridanychZaznamu + 1
                 Catch ex As Exception
-
+                    dr.AcceptChanges()
+                    TextBox1.Text = TextBox1.Text & vbNewLine & ex.Message
                 End Try
             End If
 
@@ -3085,7 +3137,8 @@ Partial Public Class NahraniDat
                     datapd1.Update(dats, TabulkaInfo)
                     PridanychZaznamu = PridanychZaznamu + 1
                 Catch ex As Exception
-
+                    dr.AcceptChanges()
+                    TextBox1.Text = TextBox1.Text & vbNewLine & ex.Message
                 End Try
             End If
 
@@ -3183,7 +3236,8 @@ Partial Public Class NahraniDat
                     datapd1.Update(dats, TabulkaInfo)
                     PridanychZaznamu = PridanychZaznamu + 1
                 Catch ex As Exception
-
+                    dr.AcceptChanges()
+                    TextBox1.Text = TextBox1.Text & vbNewLine & ex.Message
                 End Try
             End If
 
@@ -3266,7 +3320,8 @@ Partial Public Class NahraniDat
                     'spocitam pocet zapsanych zaznamu
                     Zaznam = Zaznam + 1
                 Catch xx As Exception
-
+                    dr.AcceptChanges()
+                    TextBox1.Text = TextBox1.Text & vbCrLf & xx.Message
                 End Try
             End If
         Next i
@@ -3347,7 +3402,8 @@ Partial Public Class NahraniDat
                     'spocitam pocet zapsanych zaznamu
                     Zaznam = Zaznam + 1
                 Catch xx As Exception
-
+                    dr.AcceptChanges()
+                    TextBox1.Text = TextBox1.Text & vbCrLf & xx.Message
                 End Try
             End If
         Next i
@@ -3428,7 +3484,8 @@ Partial Public Class NahraniDat
                     'spocitam pocet zapsanych zaznamu
                     Zaznam = Zaznam + 1
                 Catch xx As Exception
-
+                    dr.AcceptChanges()
+                    TextBox1.Text = TextBox1.Text & vbCrLf & xx.Message
                 End Try
             End If
         Next i
@@ -3497,7 +3554,7 @@ Partial Public Class NahraniDat
 
         ' Creating the builder attaches it to da, and it derives the INSERT from da's SELECT. That
         ' is why Cb is never used again. It must exist before the first da.Update; without it
-        ' Update has no insert command and throws, the Catch swallows that, and nothing is
+        ' Update has no insert command and throws, the Catch logs that, and nothing is
         ' written.
         Dim Cb As New OleDbCommandBuilder(da)
 
@@ -3527,8 +3584,8 @@ Partial Public Class NahraniDat
                 'naplneni hodnotami
                 dr.Item("PovolenkuVydal") = dt.Rows(i).Item("PovolenkuVydal")  'z dt - kde v clanu Radky najdu unikatni hodnotu hodnota(identifikace zaznamu)
 
-                ' A row the target database rejects is skipped silently and not counted in Zaznam,
-                ' and the loop goes on with the next source row. The row still stays in ds, so a
+                ' A row the target database rejects is logged and not counted in Zaznam, and the
+                ' loop goes on with the next source row. The row still stays in ds, so a
                 ' later duplicate of it is treated as already present.
                 Try
                     'přidáme nový řádek do tabulky dat
@@ -3540,7 +3597,8 @@ Partial Public Class NahraniDat
                     'spocitam pocet zapsanych zaznamu
                     Zaznam = Zaznam + 1
                 Catch xx As Exception
-
+                    dr.AcceptChanges()
+                    TextBox1.Text = TextBox1.Text & vbCrLf & xx.Message
                 End Try
             End If
         Next i
@@ -3626,7 +3684,8 @@ Partial Public Class NahraniDat
                     'spocitam pocet zapsanych zaznamu
                     Zaznam = Zaznam + 1
                 Catch xx As Exception
-
+                    dr.AcceptChanges()
+                    TextBox1.Text = TextBox1.Text & vbCrLf & xx.Message
                 End Try
             End If
         Next i
@@ -3707,7 +3766,8 @@ Partial Public Class NahraniDat
                     'spocitam pocet zapsanych zaznamu
                     Zaznam = Zaznam + 1
                 Catch xx As Exception
-
+                    dr.AcceptChanges()
+                    TextBox1.Text = TextBox1.Text & vbCrLf & xx.Message
                 End Try
             End If
         Next i
@@ -3788,7 +3848,8 @@ Partial Public Class NahraniDat
                     'spocitam pocet zapsanych zaznamu
                     Zaznam = Zaznam + 1
                 Catch xx As Exception
-
+                    dr.AcceptChanges()
+                    TextBox1.Text = TextBox1.Text & vbCrLf & xx.Message
                 End Try
             End If
         Next i
@@ -3877,7 +3938,8 @@ Partial Public Class NahraniDat
                     'spocitam pocet zapsanych zaznamu
                     Zaznam = Zaznam + 1
                 Catch xx As Exception
-
+                    dr.AcceptChanges()
+                    TextBox1.Text = TextBox1.Text & vbCrLf & xx.Message
                 End Try
             End If
         Next i
@@ -3966,7 +4028,8 @@ Partial Public Class NahraniDat
                     'spocitam pocet zapsanych zaznamu
                     Zaznam = Zaznam + 1
                 Catch xx As Exception
-
+                    dr.AcceptChanges()
+                    TextBox1.Text = TextBox1.Text & vbCrLf & xx.Message
                 End Try
             End If
         Next i
@@ -4055,7 +4118,8 @@ Partial Public Class NahraniDat
                     'spocitam pocet zapsanych zaznamu
                     Zaznam = Zaznam + 1
                 Catch xx As Exception
-
+                    dr.AcceptChanges()
+                    TextBox1.Text = TextBox1.Text & vbCrLf & xx.Message
                 End Try
             End If
         Next i
@@ -4136,7 +4200,8 @@ Partial Public Class NahraniDat
                     'spocitam pocet zapsanych zaznamu
                     Zaznam = Zaznam + 1
                 Catch xx As Exception
-
+                    dr.AcceptChanges()
+                    TextBox1.Text = TextBox1.Text & vbCrLf & xx.Message
                 End Try
             End If
         Next i
@@ -4217,7 +4282,8 @@ Partial Public Class NahraniDat
                     'spocitam pocet zapsanych zaznamu
                     Zaznam = Zaznam + 1
                 Catch xx As Exception
-
+                    dr.AcceptChanges()
+                    TextBox1.Text = TextBox1.Text & vbCrLf & xx.Message
                 End Try
             End If
         Next i
