@@ -31,8 +31,8 @@ Public Class NajdiCisloIDRS
         myAdapterClenyMO.Fill(DtClenyMO)
         ' This list is not cleared first, so the designer item "0000000000 Host" stays first.
         For Iterator = 0 To DtClenyMO.Rows.Count - 1
-            ' The card number is padded to 9 digits, so 4521 gives "000004521".
-            ComboBoxClenMO.Items.Add(Format(DtClenyMO.Rows(Iterator).Item("Legitimace"), "000000000") & " " & DtClenyMO.Rows(Iterator).Item("Jmeno") & " " & DtClenyMO.Rows(Iterator).Item("Prijmeni") & ", " & DtClenyMO.Rows(Iterator).Item("DatumNarozeni"))
+            ' The card number is padded to 10 digits, so 4521 gives "0000004521".
+            ComboBoxClenMO.Items.Add(Format(DtClenyMO.Rows(Iterator).Item("Legitimace"), "0000000000") & " " & DtClenyMO.Rows(Iterator).Item("Jmeno") & " " & DtClenyMO.Rows(Iterator).Item("Prijmeni") & ", " & DtClenyMO.Rows(Iterator).Item("DatumNarozeni"))
         Next
     End Sub
 
