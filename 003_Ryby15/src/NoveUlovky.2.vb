@@ -13,13 +13,13 @@ Partial Public Class NoveUlovky
         ' Stays 1 on every early return and becomes 0 only just before saving.
         CisloChyby = 1
 
-        ' Only text shorter than six characters is rejected here; non-numeric text is caught by
-        ' the conversion below.
-        If Len(RevirTextBox.Text) < 6 Then MsgBox("Číslo revíru musí být šestimístné!") : RevirTextBox.Focus() : Return
+        ' Only text that is not exactly six characters long is rejected here; non-numeric and
+        ' negative text is caught by the conversion below.
+        If Len(RevirTextBox.Text) <> 6 Then MsgBox("Číslo revíru musí být šestimístné!") : RevirTextBox.Focus() : Return
         Dim c As Long = -1
         ' Non-numeric text fails to convert and leaves c at -1.
         c = RevirTextBox.Text
-        If c = -1 Then MsgBox("Chybné číslo revíru!") : RevirTextBox.Focus() : Return
+        If c < 0 Then MsgBox("Chybné číslo revíru!") : RevirTextBox.Focus() : Return
 
         ' A blank sub-ground is written back as "0" so it converts and passes, and the form then
         ' shows 0.
