@@ -116,8 +116,12 @@ Partial Public Class NoveUlovky
     Private Sub UložitAZáznamZDalšíhoVýkazuToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UložitAZáznamZDalšíhoVýkazuToolStripMenuItem1.Click
         KlavesaUlovky = "4"c
         TestDat()
-        ' The fishing ground is read from this form's text box before Close. CLng needs a number
-        ' here and raises an InvalidCastException for empty or non-numeric text.
+        ' On an error the form stays open with the entered values so they can be corrected.
+        If CisloChyby <> 0 Then
+            Exit Sub
+        End If
+        ' The fishing ground is read from this form's text box before Close. TestDat has passed, so
+        ' it holds a six-digit number that CLng converts.
         PrenosRevir = CLng(RevirTextBox.Text)
         Me.Close()
         HromadnyZaznamKontrolRS.Show()
