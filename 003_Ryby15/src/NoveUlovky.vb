@@ -340,6 +340,7 @@ Partial Public Class NoveUlovky
         Catch ex As Exception
             MsgBox("Nepodařilo se uložit záznam úlovků!" & vbCr & ex.ToString)
             CisloChyby = 1
+            Exit Sub
         End Try
         'refresh vraceno
         Dim sSQLUpdatePovolenky As String = "SELECT * FROM Povolenky" & Letopocet & " WHERE Kupon = ?"
