@@ -482,15 +482,15 @@ Partial Public Class Obsluha
         ' long and its fifth character is "1". Any other length or fifth character leaves both
         ' date fields as they are. Mid counts from 1.
         If Len(TextBoxKupon1.Text) = 12 And Mid(TextBoxKupon1.Text, 5, 1) = "1" Then
-            ' The third character picks the period and is compared as a number. Example: a
+            ' The third character picks the period and is compared as text. Example: a
             ' 12-character code with 4 as the third and 1 as the fifth character sets 16.4. to
             ' 30.11. of the year in Letopocet. Values 0, 8 and 9 match no case and change nothing.
             ' A match overwrites any dates typed earlier.
             Select Case Mid(TextBoxKupon1.Text, 3, 1)
-                Case 1, 2, 6 '1.1.-31.12.
+                Case "1", "2", "6" '1.1.-31.12.
                     TextBoxPlatiOd1.Text = "1.1." & Letopocet
                     TextBoxPlatiDo1.Text = "31.12." & Letopocet
-                Case 3, 4, 5, 7 '16.4.-30.11.
+                Case "3", "4", "5", "7" '16.4.-30.11.
                     TextBoxPlatiOd1.Text = "16.4." & Letopocet
                     TextBoxPlatiDo1.Text = "30.11." & Letopocet
             End Select
@@ -500,10 +500,10 @@ Partial Public Class Obsluha
     Private Sub TextBoxKupon2_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBoxKupon2.TextChanged
         If Len(TextBoxKupon2.Text) = 12 And Mid(TextBoxKupon2.Text, 5, 1) = "1" Then
             Select Case Mid(TextBoxKupon2.Text, 3, 1)
-                Case 1, 2, 6 '1.1.-31.12.
+                Case "1", "2", "6" '1.1.-31.12.
                     TextBoxPlatiOd2.Text = "1.1." & Letopocet
                     TextBoxPlatiDo2.Text = "31.12." & Letopocet
-                Case 3, 4, 5, 7 '16.4.-30.11.
+                Case "3", "4", "5", "7" '16.4.-30.11.
                     TextBoxPlatiOd2.Text = "16.4." & Letopocet
                     TextBoxPlatiDo2.Text = "30.11." & Letopocet
             End Select
@@ -513,10 +513,10 @@ Partial Public Class Obsluha
     Private Sub TextBoxKupon3_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBoxKupon3.TextChanged
         If Len(TextBoxKupon3.Text) = 12 And Mid(TextBoxKupon3.Text, 5, 1) = "1" Then
             Select Case Mid(TextBoxKupon3.Text, 3, 1)
-                Case 1, 2, 6 '1.1.-31.12.
+                Case "1", "2", "6" '1.1.-31.12.
                     TextBoxPlatiOd3.Text = "1.1." & Letopocet
                     TextBoxPlatiDo3.Text = "31.12." & Letopocet
-                Case 3, 4, 5, 7 '16.4.-30.11.
+                Case "3", "4", "5", "7" '16.4.-30.11.
                     TextBoxPlatiOd3.Text = "16.4." & Letopocet
                     TextBoxPlatiDo3.Text = "30.11." & Letopocet
             End Select
