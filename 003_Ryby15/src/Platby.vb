@@ -5,6 +5,11 @@ Public Class Platby
     ''' </summary>
     Dim DTCiselnikPlatby As DataTable 'Datová tabulka
 
+    ''' <summary>
+    ''' Set by ZavriTo when the save offered at closing left unsaved changes.
+    ''' </summary>
+    Dim UlozeniSelhalo As Boolean
+
     Private Sub UpdateDatabase()
         'Sub spustí aktualizaci vazby mezi datasetem a adaptérem datové tabulky
 
@@ -52,11 +57,12 @@ Public Class Platby
 
         If Me.PlatbyDataSet.HasChanges Then
             Dim Rozhodnuti As MsgBoxResult
-            ' HasChanges also counts rows deleted with RemoveCurrent. Closing is never cancelled
-            ' here, so answering No, or a failed save, discards the changes.
+            ' HasChanges also counts rows deleted with RemoveCurrent. Answering No discards the
+            ' changes; a failed save cancels closing.
             Rozhodnuti = MsgBox("Byly provedeny změny v datatech. Mám změny uložit?", MsgBoxStyle.YesNo)
             If Rozhodnuti = MsgBoxResult.Yes Then
                 UpdateDatabase()
+                UlozeniSelhalo = Me.PlatbyDataSet.HasChanges
             End If
         End If
 
@@ -134,8 +140,12 @@ Public Class Platby
         Dim DACiselnikPlatby As New OleDb.OleDbDataAdapter("SELECT * FROM CiselnikPlatby WHERE PlatnostRok = " & Letopocet & " ORDER BY TextPopis", Connection)
         DTCiselnikPlatby = New DataTable
         ' Only fee rows valid for the selected year are loaded, sorted by description. This fill
-        ' is outside the Try above.
-        DACiselnikPlatby.Fill(DTCiselnikPlatby)
+        ' has its own Try, so a failure leaves the list empty.
+        Try
+            DACiselnikPlatby.Fill(DTCiselnikPlatby)
+        Catch ex As Exception
+            MsgBox("Nepodařilo se otevřít číselník plateb!" & Chr(13) & ex.ToString)
+        End Try
 
         For i = 0 To DTCiselnikPlatby.Rows.Count - 1
             TextPopisComboBox.Items.Add(DTCiselnikPlatby.Rows(i)("TextPopis"))    'Naplnění spuštovací tabulky
@@ -170,7 +180,9 @@ Public Class Platby
 
     Private Sub Platby_FormClosing(sender As Object, e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
         'před zavřením formuláře se uloží záznam na disk
+        UlozeniSelhalo = False
         ZavriTo()
+        If UlozeniSelhalo Then e.Cancel = True
     End Sub
 
     Private Sub BindingNavigatorDeleteItem_Click(sender As System.Object, e As System.EventArgs) Handles BindingNavigatorDeleteItem.Click
@@ -179,7 +191,7 @@ Public Class Platby
         If MsgBox("Pozor! Je připraveno odstranění záznamu! Mám odstranění zrušit?" & Chr(13) & "Pokud kliknete na << Ne >>, pak bude záznam definitivně odstraněn!", MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then Exit Sub
         ' This only marks the row deleted in the dataset. The database changes on the next save or
         ' on the save offered at closing.
-        Platby2014BindingSource.RemoveCurrent()
+        If Platby2014BindingSource.Current IsNot Nothing Then Platby2014BindingSource.RemoveCurrent()
     End Sub
 
     Private Sub Button3_Click(sender As System.Object, e As System.EventArgs) Handles Button3.Click
