@@ -4,6 +4,7 @@
 ''' at the matching table.
 ''' </summary>
 Public Class PlatbyDetail
+    Private UlozeniSelhalo As Boolean
 #Disable Warning BC42105 ' Function does not return a value on all code paths
     ''' <summary>
     ''' Writes the current year's table back to the database. Any Letopocet outside 2014–2020 falls
@@ -45,8 +46,8 @@ Public Class PlatbyDetail
 #Enable Warning BC42105 ' Function does not return a value on all code paths
 #Disable Warning BC42105 ' Function does not return a value on all code paths
     ''' <summary>
-    ''' Runs when the form closes and offers to save pending changes. Closing goes ahead whether the
-    ''' user answers No or the save fails.
+    ''' Runs when the form closes and offers to save pending changes. Answering No closes without
+    ''' them; a failed save keeps the form open.
     ''' </summary>
     Private Sub ZavriTo()
         Me.Validate()
@@ -56,6 +57,7 @@ Public Class PlatbyDetail
         If Me.KartyClenuDataSet.HasChanges() = True Then
             If MsgBox("Byly provedeny změny v datatech. Mám změny uložit?", MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
                 UpdateDatabase()
+                UlozeniSelhalo = Me.KartyClenuDataSet.HasChanges()
             End If
         End If
     End Sub
@@ -218,7 +220,9 @@ Public Class PlatbyDetail
     End Sub
 
     Private Sub PlatbyDetail_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+        UlozeniSelhalo = False
         ZavriTo()
+        If UlozeniSelhalo Then e.Cancel = True
     End Sub
 
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
@@ -234,7 +238,7 @@ Public Class PlatbyDetail
         If MsgBox("Chystáte se odstranit záznam platby! Opravdu nenávratně odstranit?", MsgBoxStyle.YesNo) = MsgBoxResult.No Then
             Exit Sub
         End If
-        Me.Platby2014BindingSource.RemoveCurrent()
+        If Me.Platby2014BindingSource.Current IsNot Nothing Then Me.Platby2014BindingSource.RemoveCurrent()
     End Sub
 
     ''' <summary>
