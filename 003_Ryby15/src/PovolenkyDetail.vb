@@ -7,6 +7,8 @@ Imports System.Windows.Forms
 ''' </summary>
 Public Class PovolenkyDetail
 
+    Private ZavreniZruseno As Boolean
+
     ''' <summary>
     ''' Writes only the table of the year on screen. It is called from the save button and from the
     ''' closing prompt.
@@ -86,6 +88,7 @@ Public Class PovolenkyDetail
     ''' the DataTable. Without them HasChanges would miss the last edit.
     ''' </summary>
     Private Sub ZavriTo()
+        ZavreniZruseno = False
         ' Ověří všechna pole, zda podporují data nabindovaná ke spojovacímu objektu
         Me.Validate()
         ZapisVazeb(Me)
@@ -94,11 +97,11 @@ Public Class PovolenkyDetail
 
         ' Pokud data ke spojovacímu objektu zaznamemala nějaké změny, ptá se, zda uložit
         If KartyClenuDataSet.HasChanges Then
-            ' With only Yes and No the form always closes. Answering No, or a failed save, drops
-            ' the unsaved edits.
+            ' Answering No drops the unsaved edits. A failed save keeps the form open.
             Dim Odpoved = MsgBox("Byly provedeny změny v datatech. Mám změny uložit?", MsgBoxStyle.YesNo)
             If Odpoved = MsgBoxResult.Yes Then
                 UpdateDatabase()
+                If KartyClenuDataSet.HasChanges Then ZavreniZruseno = True
             End If
         End If
 
@@ -392,6 +395,7 @@ Public Class PovolenkyDetail
     Private Sub PovolenkyDetail_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
 
         ZavriTo()
+        If ZavreniZruseno Then e.Cancel = True
 
     End Sub
 
