@@ -5,6 +5,8 @@ Public Class PoznamkyDetail
     ''' refilled on each conflict.
     ''' </summary>
     Private TempPoznamkyDataTable As New KartyClenuDataSet.PoznamkyDataTable
+    Private KonfliktniRadekDB As KartyClenuDataSet.PoznamkyRow ' Aktuální stav kolizního záznamu v DB
+    Private UlozeniSelhalo As Boolean ' Uložení při zavírání nechalo neuložené změny
 
     Private Sub UpdateDatabase()
 
@@ -56,12 +58,13 @@ Public Class PoznamkyDetail
     Private Function GetCurrentRowInDB(ByVal RowWithError As KartyClenuDataSet.PoznamkyRow) As KartyClenuDataSet.PoznamkyRow
 
         ' This refills the whole Poznamky table, not only this member's notes. ProcessDialogResult
-        ' merges this table, so CreateMessage must run before it.
+        ' loads the conflicting row found here, so CreateMessage must run before it.
         Me.PoznamkyTableAdapter.Fill(TempPoznamkyDataTable)
-        ' FindByID returns Nothing when the row no longer exists in the database.
-        Dim CurrentRowInDB As KartyClenuDataSet.PoznamkyRow = TempPoznamkyDataTable.FindByID(RowWithError.ID)
+        ' FindByID returns Nothing when the row no longer exists in the database. The ID is read
+        ' from the Original version, which a deleted row still has.
+        KonfliktniRadekDB = TempPoznamkyDataTable.FindByID(RowWithError("ID", DataRowVersion.Original))
 
-        Return CurrentRowInDB
+        Return KonfliktniRadekDB
 
     End Function
 
@@ -69,9 +72,11 @@ Public Class PoznamkyDetail
 
         Dim TextToReturn As String = ""
 
+        If custRow Is Nothing OrElse Not custRow.HasVersion(RowVersion) Then Return TextToReturn
+
         Dim strPom As String
         ' Uses the column count; each value is read in the requested row version.
-        For intI = 0 To custRow.ItemArray.Length - 1
+        For intI = 0 To custRow.Table.Columns.Count - 1
             strPom = custRow.Item(intI, RowVersion).ToString()
             TextToReturn = TextToReturn & strPom & " "
         Next intI
@@ -83,22 +88,22 @@ Public Class PoznamkyDetail
     Private Sub ProcessDialogResult(ByVal response As DialogResult)
 
         Select Case response
-            ' If response = yes, we call the Merge method of the DataTable class to merge
-            ' the current values of the row with the pending changes and call the Update method again.
+            ' If response = yes, we load the database values of the conflicting row, keeping
+            ' its pending changes, and call the Update method again.
             Case DialogResult.Yes
-                ' preserveChanges keeps the pending Current values but takes each Original from
-                ' the freshly read table, so the retried Update compares against the database
+                ' PreserveChanges keeps the pending Current values but takes the Original from
+                ' the freshly read row, so the retried Update compares against the database
                 ' state just shown. If the row changes again in the meantime, the same prompt
-                ' comes back.
-                Me.KartyClenuDataSet.Poznamky.Merge(TempPoznamkyDataTable, True)
+                ' comes back. Other rows are left as they are.
+                If KonfliktniRadekDB IsNot Nothing Then Me.KartyClenuDataSet.Poznamky.LoadDataRow(KonfliktniRadekDB.ItemArray, LoadOption.PreserveChanges)
 
                 Call Me.UpdateDatabase()
-                ' If response = no, we call the Merge method without the preserveChanges parameter
-                ' to merge the current values of the row with the pending changes.
+                ' If response = no, the database values of the conflicting row replace its
+                ' pending changes.
             Case DialogResult.No
-                ' Without preserveChanges the database values replace the local row, so the user's
-                ' edits are thrown away.
-                Me.KartyClenuDataSet.Poznamky.Merge(TempPoznamkyDataTable)
+                ' OverwriteChanges lets the database values replace the local row, so the user's
+                ' edits of that row are thrown away.
+                If KonfliktniRadekDB IsNot Nothing Then Me.KartyClenuDataSet.Poznamky.LoadDataRow(KonfliktniRadekDB.ItemArray, LoadOption.OverwriteChanges)
 
                 MsgBox("Uložení dat bylo zrušeno!")
 
@@ -113,8 +118,10 @@ Public Class PoznamkyDetail
 
         If Me.KartyClenuDataSet.HasChanges() = True Then
 
+            ' No lets the form close unsaved; a failed save cancels closing.
             If MsgBox("Byly provedeny změny v datatech. Mám změny uložit?", MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
                 UpdateDatabase()
+                UlozeniSelhalo = Me.KartyClenuDataSet.HasChanges()
             End If
 
         End If
@@ -156,7 +163,9 @@ Public Class PoznamkyDetail
     End Sub
 
     Private Sub PoznamkyDetail_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+        UlozeniSelhalo = False
         ZavriTo()
+        If UlozeniSelhalo Then e.Cancel = True
     End Sub
 
     Private Sub DatumTextBox_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles DatumTextBox.KeyDown
