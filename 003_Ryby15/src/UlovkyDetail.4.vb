@@ -233,7 +233,7 @@ Chyba:
         End If
     End Sub
 
-    Private Sub CandatKSTextBox_Layout(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LayoutEventArgs) Handles CandatKSTextBox.Layout
+    Private Sub CandatKSTextBox_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CandatKSTextBox.Leave
         If Len(CandatKSTextBox.Text) > 0 Then
             SouctyKsKg()
         End If
