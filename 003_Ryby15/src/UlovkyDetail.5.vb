@@ -17,9 +17,10 @@ Partial Public Class UlovkyDetail
         ' Reset on every run so that an error from an earlier run does not remain once the data is
         ' corrected.
         Chyba = 0
-        ' Row index i is also used as the binding position, so the binding source must list the
-        ' rows in the table's order for the right row to be selected.
+        ' The binding position of a bad row is looked up from the row itself, so the right row is
+        ' selected whatever order the binding source lists the rows in.
         For i = 0 To KartyClenuDataSet.Tables(citac).Rows.Count - 1
+            If KartyClenuDataSet.Tables(citac).Rows(i).RowState = System.Data.DataRowState.Deleted Then Continue For
             Try
                 ' CLng throws on an empty or non-numeric value, and the Catch reports that
                 ' separately. The bound is itself a 12-digit number, so any shorter number fails
@@ -28,7 +29,7 @@ Partial Public Class UlovkyDetail
                     Chyba = 1
                     ' The row is selected before the message box opens, so the user sees the
                     ' offending record while reading the message.
-                    Ulovky2014BindingSource.Position = i
+                    Ulovky2014BindingSource.Position = PoziceRadku(KartyClenuDataSet.Tables(citac).Rows(i), i)
                     MsgBox("Chyba v čísle kuponu povolenky (číslo musí být 12i místné)!" & vbCr & "Bez opravy této chyby nebude možné uzavřít formulář")
                     ' Exit For ends the whole check, so only the first error is reported and later
                     ' rows are not examined in this run.
@@ -37,7 +38,7 @@ Partial Public Class UlovkyDetail
             Catch ex As Exception
                 ' Reached when the coupon cannot be converted to a number.
                 Chyba = 1
-                Ulovky2014BindingSource.Position = i
+                Ulovky2014BindingSource.Position = PoziceRadku(KartyClenuDataSet.Tables(citac).Rows(i), i)
                 MsgBox("Chyba v čísle kuponu povolenky (údaj musí být číselný)!" & vbCr & "Bez opravy této chyby nebude možné uzavřít formulář")
                 Exit For
             End Try
@@ -45,7 +46,7 @@ Partial Public Class UlovkyDetail
             ' passes it and is rejected here.
             If Len(KartyClenuDataSet.Tables(citac).Rows(i).Item("Kupon")) <> 12 Then
                 Chyba = 1
-                Ulovky2014BindingSource.Position = i
+                Ulovky2014BindingSource.Position = PoziceRadku(KartyClenuDataSet.Tables(citac).Rows(i), i)
                 MsgBox("Chyba v čísle kuponu povolenky (číslo musí být 12i místné)!" & vbCr & "Bez opravy této chyby nebude možné uzavřít formulář")
                 Exit For
             End If
@@ -54,7 +55,7 @@ Partial Public Class UlovkyDetail
             ' above having already confirmed a 12-digit number.
             If CInt(Mid(KartyClenuDataSet.Tables(citac).Rows(i).Item("Kupon"), 6, 2)) <> Letopocet - 2000 Then
                 Chyba = 1
-                Ulovky2014BindingSource.Position = i
+                Ulovky2014BindingSource.Position = PoziceRadku(KartyClenuDataSet.Tables(citac).Rows(i), i)
                 MsgBox("Chyba v čísle kuponu povolenky (neodpovídá rok platnosti)!" & vbCr & "Bez opravy této chyby nebude možné uzavřít formulář")
                 Exit For
             End If
@@ -66,14 +67,14 @@ Partial Public Class UlovkyDetail
             Try
                 If KartyClenuDataSet.Tables(citac).Rows(i).Item("Revir") < 400000 Or KartyClenuDataSet.Tables(citac).Rows(i).Item("Revir") > 499999 Then
                     Chyba = 1
-                    Ulovky2014BindingSource.Position = i
+                    Ulovky2014BindingSource.Position = PoziceRadku(KartyClenuDataSet.Tables(citac).Rows(i), i)
                     MsgBox("Chyba v čísle revíru (číslo musí být šestimístné a začínat číslicí 4)!" & vbCr & "Bez opravy této chyby nebude možné uzavřít formulář")
                     Exit For
                 End If
 
             Catch exx As Exception
                 Chyba = 1
-                Ulovky2014BindingSource.Position = i
+                Ulovky2014BindingSource.Position = PoziceRadku(KartyClenuDataSet.Tables(citac).Rows(i), i)
                 MsgBox("Chyba v čísle revíru (číslo musí být šestimístné a začínat číslicí 4)!" & vbCr & "Bez opravy této chyby nebude možné uzavřít formulář")
                 Exit For
             End Try
@@ -82,7 +83,7 @@ Partial Public Class UlovkyDetail
             ' third digit must be 1 or 3, e.g. 411xxx and 431xxx pass and 421xxx fails.
             If CInt(Mid(KartyClenuDataSet.Tables(citac).Rows(i).Item("Revir"), 3, 1)) <> 1 And CInt(Mid(KartyClenuDataSet.Tables(citac).Rows(i).Item("Revir"), 3, 1)) <> 3 Then
                 Chyba = 1
-                Ulovky2014BindingSource.Position = i
+                Ulovky2014BindingSource.Position = PoziceRadku(KartyClenuDataSet.Tables(citac).Rows(i), i)
                 MsgBox("Chyba v čísle revíru (třetí pozice musí být 1 (MP) nebo 3 (P) revír)!" & vbCr & "Bez opravy této chyby nebude možné uzavřít formulář")
                 Exit For
             End If
@@ -92,14 +93,14 @@ Partial Public Class UlovkyDetail
                 ' value throws and is reported as containing a non-numeric character.
                 If KartyClenuDataSet.Tables(citac).Rows(i).Item("Podrevir") < 0 Then
                     Chyba = 1
-                    Ulovky2014BindingSource.Position = i
+                    Ulovky2014BindingSource.Position = PoziceRadku(KartyClenuDataSet.Tables(citac).Rows(i), i)
                     MsgBox("Chyba v čísle podrevíru (číslo musí být 0 nebo větší)!" & vbCr & "Bez opravy této chyby nebude možné uzavřít formulář")
                     Exit For
                 End If
 
             Catch exx As Exception
                 Chyba = 1
-                Ulovky2014BindingSource.Position = i
+                Ulovky2014BindingSource.Position = PoziceRadku(KartyClenuDataSet.Tables(citac).Rows(i), i)
                 MsgBox("Chyba v čísle podrevíru (obsahuje nečíselný znak)!" & vbCr & "Bez opravy této chyby nebude možné uzavřít formulář")
                 Exit For
             End Try
@@ -109,14 +110,14 @@ Partial Public Class UlovkyDetail
                 ' and is reported by the Catch.
                 If KartyClenuDataSet.Tables(citac).Rows(i).Item("Dochazky") < 1 Then
                     Chyba = 1
-                    Ulovky2014BindingSource.Position = i
+                    Ulovky2014BindingSource.Position = PoziceRadku(KartyClenuDataSet.Tables(citac).Rows(i), i)
                     MsgBox("Chyba v počtu docházek (číslo musí být větší než 0)!" & vbCr & "Bez opravy této chyby nebude možné uzavřít formulář")
                     Exit For
                 End If
 
             Catch exx As Exception
                 Chyba = 1
-                Ulovky2014BindingSource.Position = i
+                Ulovky2014BindingSource.Position = PoziceRadku(KartyClenuDataSet.Tables(citac).Rows(i), i)
                 MsgBox("Chyba v počtu docházek (obsahuje nečíselný znak)!" & vbCr & "Bez opravy této chyby nebude možné uzavřít formulář")
                 Exit For
             End Try
@@ -134,7 +135,7 @@ Partial Public Class UlovkyDetail
                 KartyClenuDataSet.Tables(citac).Rows(i).Item("KaprKs") < 0 Or _
                 KartyClenuDataSet.Tables(citac).Rows(i).Item("KaprKg") < 0 Then
                 Chyba = 1
-                Ulovky2014BindingSource.Position = i
+                Ulovky2014BindingSource.Position = PoziceRadku(KartyClenuDataSet.Tables(citac).Rows(i), i)
                 MsgBox("Byl nalezen nesoulad v datech úlovků kapra!" & vbCr & "Bez opravy této chyby nebude možné uzavřít formulář")
                 Exit For
             End If
@@ -147,7 +148,7 @@ Partial Public Class UlovkyDetail
                 KartyClenuDataSet.Tables(citac).Rows(i).Item("LinKs") < 0 Or _
                 KartyClenuDataSet.Tables(citac).Rows(i).Item("LinKg") < 0 Then
                 Chyba = 1
-                Ulovky2014BindingSource.Position = i
+                Ulovky2014BindingSource.Position = PoziceRadku(KartyClenuDataSet.Tables(citac).Rows(i), i)
                 MsgBox("Byl nalezen nesoulad v datech úlovků lína!" & vbCr & "Bez opravy této chyby nebude možné uzavřít formulář")
                 Exit For
             End If
@@ -158,7 +159,7 @@ Partial Public Class UlovkyDetail
                 KartyClenuDataSet.Tables(citac).Rows(i).Item("CejnKs") < 0 Or _
                 KartyClenuDataSet.Tables(citac).Rows(i).Item("CejnKg") < 0 Then
                 Chyba = 1
-                Ulovky2014BindingSource.Position = i
+                Ulovky2014BindingSource.Position = PoziceRadku(KartyClenuDataSet.Tables(citac).Rows(i), i)
                 MsgBox("Byl nalezen nesoulad v datech úlovků cejna!" & vbCr & "Bez opravy této chyby nebude možné uzavřít formulář")
                 Exit For
             End If
@@ -169,7 +170,7 @@ Partial Public Class UlovkyDetail
                 KartyClenuDataSet.Tables(citac).Rows(i).Item("TloustKs") < 0 Or _
                 KartyClenuDataSet.Tables(citac).Rows(i).Item("TloustKg") < 0 Then
                 Chyba = 1
-                Ulovky2014BindingSource.Position = i
+                Ulovky2014BindingSource.Position = PoziceRadku(KartyClenuDataSet.Tables(citac).Rows(i), i)
                 MsgBox("Byl nalezen nesoulad v datech úlovků tlouště!" & vbCr & "Bez opravy této chyby nebude možné uzavřít formulář")
                 Exit For
             End If
@@ -180,7 +181,7 @@ Partial Public Class UlovkyDetail
                 KartyClenuDataSet.Tables(citac).Rows(i).Item("OkounKs") < 0 Or _
                 KartyClenuDataSet.Tables(citac).Rows(i).Item("OkounKg") < 0 Then
                 Chyba = 1
-                Ulovky2014BindingSource.Position = i
+                Ulovky2014BindingSource.Position = PoziceRadku(KartyClenuDataSet.Tables(citac).Rows(i), i)
                 MsgBox("Byl nalezen nesoulad v datech úlovků okouna!" & vbCr & "Bez opravy této chyby nebude možné uzavřít formulář")
                 Exit For
             End If
@@ -191,7 +192,7 @@ Partial Public Class UlovkyDetail
                 KartyClenuDataSet.Tables(citac).Rows(i).Item("ParmaKs") < 0 Or _
                 KartyClenuDataSet.Tables(citac).Rows(i).Item("ParmaKg") < 0 Then
                 Chyba = 1
-                Ulovky2014BindingSource.Position = i
+                Ulovky2014BindingSource.Position = PoziceRadku(KartyClenuDataSet.Tables(citac).Rows(i), i)
                 MsgBox("Byl nalezen nesoulad v datech úlovků parmy!" & vbCr & "Bez opravy této chyby nebude možné uzavřít formulář")
                 Exit For
             End If
@@ -202,7 +203,7 @@ Partial Public Class UlovkyDetail
                 KartyClenuDataSet.Tables(citac).Rows(i).Item("OstroretkaKs") < 0 Or _
                 KartyClenuDataSet.Tables(citac).Rows(i).Item("OstroretkaKg") < 0 Then
                 Chyba = 1
-                Ulovky2014BindingSource.Position = i
+                Ulovky2014BindingSource.Position = PoziceRadku(KartyClenuDataSet.Tables(citac).Rows(i), i)
                 MsgBox("Byl nalezen nesoulad v datech úlovků ostroretky!" & vbCr & "Bez opravy této chyby nebude možné uzavřít formulář")
                 Exit For
             End If
@@ -213,7 +214,7 @@ Partial Public Class UlovkyDetail
                 KartyClenuDataSet.Tables(citac).Rows(i).Item("PodoustevKs") < 0 Or _
                 KartyClenuDataSet.Tables(citac).Rows(i).Item("PodoustevKg") < 0 Then
                 Chyba = 1
-                Ulovky2014BindingSource.Position = i
+                Ulovky2014BindingSource.Position = PoziceRadku(KartyClenuDataSet.Tables(citac).Rows(i), i)
                 MsgBox("Byl nalezen nesoulad v datech úlovků podoustve!" & vbCr & "Bez opravy této chyby nebude možné uzavřít formulář")
                 Exit For
             End If
@@ -224,7 +225,7 @@ Partial Public Class UlovkyDetail
                 KartyClenuDataSet.Tables(citac).Rows(i).Item("StikaKs") < 0 Or _
                 KartyClenuDataSet.Tables(citac).Rows(i).Item("StikaKg") < 0 Then
                 Chyba = 1
-                Ulovky2014BindingSource.Position = i
+                Ulovky2014BindingSource.Position = PoziceRadku(KartyClenuDataSet.Tables(citac).Rows(i), i)
                 MsgBox("Byl nalezen nesoulad v datech úlovků stiky!" & vbCr & "Bez opravy této chyby nebude možné uzavřít formulář")
                 Exit For
             End If
@@ -235,7 +236,7 @@ Partial Public Class UlovkyDetail
                 KartyClenuDataSet.Tables(citac).Rows(i).Item("CandatKs") < 0 Or _
                 KartyClenuDataSet.Tables(citac).Rows(i).Item("CandatKg") < 0 Then
                 Chyba = 1
-                Ulovky2014BindingSource.Position = i
+                Ulovky2014BindingSource.Position = PoziceRadku(KartyClenuDataSet.Tables(citac).Rows(i), i)
                 MsgBox("Byl nalezen nesoulad v datech úlovků candata!" & vbCr & "Bez opravy této chyby nebude možné uzavřít formulář")
                 Exit For
             End If
@@ -246,7 +247,7 @@ Partial Public Class UlovkyDetail
                 KartyClenuDataSet.Tables(citac).Rows(i).Item("SumecKs") < 0 Or _
                 KartyClenuDataSet.Tables(citac).Rows(i).Item("SumecKg") < 0 Then
                 Chyba = 1
-                Ulovky2014BindingSource.Position = i
+                Ulovky2014BindingSource.Position = PoziceRadku(KartyClenuDataSet.Tables(citac).Rows(i), i)
                 MsgBox("Byl nalezen nesoulad v datech úlovků sumce!" & vbCr & "Bez opravy této chyby nebude možné uzavřít formulář")
                 Exit For
             End If
@@ -257,7 +258,7 @@ Partial Public Class UlovkyDetail
                 KartyClenuDataSet.Tables(citac).Rows(i).Item("UhorKs") < 0 Or _
                 KartyClenuDataSet.Tables(citac).Rows(i).Item("UhorKg") < 0 Then
                 Chyba = 1
-                Ulovky2014BindingSource.Position = i
+                Ulovky2014BindingSource.Position = PoziceRadku(KartyClenuDataSet.Tables(citac).Rows(i), i)
                 MsgBox("Byl nalezen nesoulad v datech úlovků uhore!" & vbCr & "Bez opravy této chyby nebude možné uzavřít formulář")
                 Exit For
             End If
@@ -268,7 +269,7 @@ Partial Public Class UlovkyDetail
                 KartyClenuDataSet.Tables(citac).Rows(i).Item("PObecnyKs") < 0 Or _
                 KartyClenuDataSet.Tables(citac).Rows(i).Item("PObecnyKg") < 0 Then
                 Chyba = 1
-                Ulovky2014BindingSource.Position = i
+                Ulovky2014BindingSource.Position = PoziceRadku(KartyClenuDataSet.Tables(citac).Rows(i), i)
                 MsgBox("Byl nalezen nesoulad v datech úlovků pstruha obecného!" & vbCr & "Bez opravy této chyby nebude možné uzavřít formulář")
                 Exit For
             End If
@@ -279,7 +280,7 @@ Partial Public Class UlovkyDetail
                 KartyClenuDataSet.Tables(citac).Rows(i).Item("PDuhovyKs") < 0 Or _
                 KartyClenuDataSet.Tables(citac).Rows(i).Item("PDuhovyKg") < 0 Then
                 Chyba = 1
-                Ulovky2014BindingSource.Position = i
+                Ulovky2014BindingSource.Position = PoziceRadku(KartyClenuDataSet.Tables(citac).Rows(i), i)
                 MsgBox("Byl nalezen nesoulad v datech úlovků pstruha duhového!" & vbCr & "Bez opravy této chyby nebude možné uzavřít formulář")
                 Exit For
             End If
@@ -290,7 +291,7 @@ Partial Public Class UlovkyDetail
                 KartyClenuDataSet.Tables(citac).Rows(i).Item("LipanKs") < 0 Or _
                 KartyClenuDataSet.Tables(citac).Rows(i).Item("LipanKg") < 0 Then
                 Chyba = 1
-                Ulovky2014BindingSource.Position = i
+                Ulovky2014BindingSource.Position = PoziceRadku(KartyClenuDataSet.Tables(citac).Rows(i), i)
                 MsgBox("Byl nalezen nesoulad v datech úlovků lipana!" & vbCr & "Bez opravy této chyby nebude možné uzavřít formulář")
                 Exit For
             End If
@@ -301,7 +302,7 @@ Partial Public Class UlovkyDetail
                 KartyClenuDataSet.Tables(citac).Rows(i).Item("SivenKs") < 0 Or _
                 KartyClenuDataSet.Tables(citac).Rows(i).Item("SivenKg") < 0 Then
                 Chyba = 1
-                Ulovky2014BindingSource.Position = i
+                Ulovky2014BindingSource.Position = PoziceRadku(KartyClenuDataSet.Tables(citac).Rows(i), i)
                 MsgBox("Byl nalezen nesoulad v datech úlovků sivena!" & vbCr & "Bez opravy této chyby nebude možné uzavřít formulář")
                 Exit For
             End If
@@ -312,7 +313,7 @@ Partial Public Class UlovkyDetail
                 KartyClenuDataSet.Tables(citac).Rows(i).Item("BolenKs") < 0 Or _
                 KartyClenuDataSet.Tables(citac).Rows(i).Item("BolenKg") < 0 Then
                 Chyba = 1
-                Ulovky2014BindingSource.Position = i
+                Ulovky2014BindingSource.Position = PoziceRadku(KartyClenuDataSet.Tables(citac).Rows(i), i)
                 MsgBox("Byl nalezen nesoulad v datech úlovků bolena!" & vbCr & "Bez opravy této chyby nebude možné uzavřít formulář")
                 Exit For
             End If
@@ -323,7 +324,7 @@ Partial Public Class UlovkyDetail
                 KartyClenuDataSet.Tables(citac).Rows(i).Item("ManenaKs") < 0 Or _
                 KartyClenuDataSet.Tables(citac).Rows(i).Item("ManenaKg") < 0 Then
                 Chyba = 1
-                Ulovky2014BindingSource.Position = i
+                Ulovky2014BindingSource.Position = PoziceRadku(KartyClenuDataSet.Tables(citac).Rows(i), i)
                 MsgBox("Byl nalezen nesoulad v datech úlovků marény!" & vbCr & "Bez opravy této chyby nebude možné uzavřít formulář")
                 Exit For
             End If
@@ -334,7 +335,7 @@ Partial Public Class UlovkyDetail
                 KartyClenuDataSet.Tables(citac).Rows(i).Item("HlavatkaKs") < 0 Or _
                 KartyClenuDataSet.Tables(citac).Rows(i).Item("HlavatkaKg") < 0 Then
                 Chyba = 1
-                Ulovky2014BindingSource.Position = i
+                Ulovky2014BindingSource.Position = PoziceRadku(KartyClenuDataSet.Tables(citac).Rows(i), i)
                 MsgBox("Byl nalezen nesoulad v datech úlovků hlavatky!" & vbCr & "Bez opravy této chyby nebude možné uzavřít formulář")
                 Exit For
             End If
@@ -345,7 +346,7 @@ Partial Public Class UlovkyDetail
                 KartyClenuDataSet.Tables(citac).Rows(i).Item("AmurKs") < 0 Or _
                 KartyClenuDataSet.Tables(citac).Rows(i).Item("AmurKg") < 0 Then
                 Chyba = 1
-                Ulovky2014BindingSource.Position = i
+                Ulovky2014BindingSource.Position = PoziceRadku(KartyClenuDataSet.Tables(citac).Rows(i), i)
                 MsgBox("Byl nalezen nesoulad v datech úlovků amura!" & vbCr & "Bez opravy této chyby nebude možné uzavřít formulář")
                 Exit For
             End If
@@ -356,7 +357,7 @@ Partial Public Class UlovkyDetail
                 KartyClenuDataSet.Tables(citac).Rows(i).Item("TolstolobikKs") < 0 Or _
                 KartyClenuDataSet.Tables(citac).Rows(i).Item("TolstolobikKg") < 0 Then
                 Chyba = 1
-                Ulovky2014BindingSource.Position = i
+                Ulovky2014BindingSource.Position = PoziceRadku(KartyClenuDataSet.Tables(citac).Rows(i), i)
                 MsgBox("Byl nalezen nesoulad v datech úlovků tolstolobika!" & vbCr & "Bez opravy této chyby nebude možné uzavřít formulář")
                 Exit For
             End If
@@ -367,7 +368,7 @@ Partial Public Class UlovkyDetail
                 KartyClenuDataSet.Tables(citac).Rows(i).Item("KarasKs") < 0 Or _
                 KartyClenuDataSet.Tables(citac).Rows(i).Item("KarasKg") < 0 Then
                 Chyba = 1
-                Ulovky2014BindingSource.Position = i
+                Ulovky2014BindingSource.Position = PoziceRadku(KartyClenuDataSet.Tables(citac).Rows(i), i)
                 MsgBox("Byl nalezen nesoulad v datech úlovků karase!" & vbCr & "Bez opravy této chyby nebude možné uzavřít formulář")
                 Exit For
             End If
@@ -378,7 +379,7 @@ Partial Public Class UlovkyDetail
                 KartyClenuDataSet.Tables(citac).Rows(i).Item("MnikKs") < 0 Or _
                 KartyClenuDataSet.Tables(citac).Rows(i).Item("MnikKg") < 0 Then
                 Chyba = 1
-                Ulovky2014BindingSource.Position = i
+                Ulovky2014BindingSource.Position = PoziceRadku(KartyClenuDataSet.Tables(citac).Rows(i), i)
                 MsgBox("Byl nalezen nesoulad v datech úlovků mníka!" & vbCr & "Bez opravy této chyby nebude možné uzavřít formulář")
                 Exit For
             End If
@@ -389,7 +390,7 @@ Partial Public Class UlovkyDetail
                 KartyClenuDataSet.Tables(citac).Rows(i).Item("JesenKs") < 0 Or _
                 KartyClenuDataSet.Tables(citac).Rows(i).Item("JesenKg") < 0 Then
                 Chyba = 1
-                Ulovky2014BindingSource.Position = i
+                Ulovky2014BindingSource.Position = PoziceRadku(KartyClenuDataSet.Tables(citac).Rows(i), i)
                 MsgBox("Byl nalezen nesoulad v datech úlovků jesena!" & vbCr & "Bez opravy této chyby nebude možné uzavřít formulář")
                 Exit For
             End If
@@ -401,10 +402,21 @@ Partial Public Class UlovkyDetail
                 KartyClenuDataSet.Tables(citac).Rows(i).Item("OstatniKs") < 0 Or _
                 KartyClenuDataSet.Tables(citac).Rows(i).Item("OstatniKg") < 0 Then
                 Chyba = 1
-                Ulovky2014BindingSource.Position = i
+                Ulovky2014BindingSource.Position = PoziceRadku(KartyClenuDataSet.Tables(citac).Rows(i), i)
                 MsgBox("Byl nalezen nesoulad v datech úlovků ostatních ryb!" & vbCr & "Bez opravy této chyby nebude možné uzavřít formulář")
                 Exit For
             End If
         Next
     End Sub
+
+    ''' <summary>
+    ''' Returns the binding position of the given table row, or the fallback when it is not listed.
+    ''' </summary>
+    Private Function PoziceRadku(ByVal radek As System.Data.DataRow, ByVal vychozi As Long) As Integer
+        For j As Integer = 0 To Ulovky2014BindingSource.Count - 1
+            Dim pohled As System.Data.DataRowView = TryCast(Ulovky2014BindingSource(j), System.Data.DataRowView)
+            If pohled IsNot Nothing AndAlso pohled.Row Is radek Then Return j
+        Next
+        Return CInt(vychozi)
+    End Function
 End Class
