@@ -178,9 +178,32 @@ Public Class VlozitMRSKodPovolenky
                 Catch ex As Exception
                 End Try
         End Select
+        ' The candidate is then raised past any value still equal to another coupon field.
+        Do While KuponZadan(MaxKuponPovolenky)
+            MaxKuponPovolenky += 1
+        Loop
         ' Button2_Click reads the computed number back from this caption.
         Button2.Text = MaxKuponPovolenky
     End Sub
+
+    ''' <summary>
+    ''' Tells whether a coupon field other than the one chosen by RadekMRS holds the given number.
+    ''' </summary>
+    Private Function KuponZadan(ByVal Kupon As Long) As Boolean
+        Dim Pole() As Control
+        Select Case RadekMRS
+            Case 1 To 4
+                Pole = New Control() {Obsluha.TextBoxKupon1, Obsluha.TextBoxKupon2, Obsluha.TextBoxKupon3, Obsluha.TextBoxKupon4}
+            Case 11, 12
+                Pole = New Control() {VydejHostovskePovolenky.TextBoxKupon1, VydejHostovskePovolenky.TextBoxKupon2}
+            Case Else
+                Return False
+        End Select
+        For i As Integer = 0 To Pole.Length - 1
+            If i + 1 <> RadekMRS Mod 10 AndAlso Val(Pole(i).Text) = Kupon Then Return True
+        Next
+        Return False
+    End Function
 
     ''' <summary>
     ''' Copies the number computed at load into the chosen field. It asks before overwriting a field
