@@ -28,7 +28,9 @@ Public Class VolbaDatabaze
                         'copy from the decompression stream into the decompressed file stream
                         decompressionStream.CopyTo(decompressedFileStream)
                     Catch ex As Exception
-
+                        decompressedFileStream.Close()
+                        File.Delete(newFileName)
+                        Throw
                     End Try
 
                 End Using
@@ -62,8 +64,13 @@ Public Class VolbaDatabaze
             Dim objreader As System.IO.StreamReader
             objreader = New System.IO.StreamReader(SADBA & "verze.txt")
             Dim Radek As String = objreader.ReadToEnd
-            VerzeTemp = Mid(Radek, InStr(1, Radek, ".") + 1)
             objreader.Close()
+            Try
+                VerzeTemp = Mid(Radek, InStr(1, Radek, ".") + 1)
+            Catch ex As Exception
+                MsgBox("Nepodařilo se zjistit, zda neexistuje novější verze programu...")
+                VerzeTemp = 0
+            End Try
         Else
             MsgBox("Nepodařilo se zjistit, zda neexistuje novější verze programu...")
             VerzeTemp = 0
@@ -84,14 +91,20 @@ Public Class VolbaDatabaze
                 My.Computer.Network.DownloadFile("http://www.updates.example/podpora/Aktualizator.exe.gz", SADBA & "Aktualizator.exe.gz")
             Catch ex As Exception
                 MsgBox("Nepodařilo se stáhnout aktuálizátor programu...." & vbCr & ex.ToString)
+                Exit Sub
             End Try
 
             Server = New System.IO.DirectoryInfo(SADBA)
 
             Dim oFile As System.IO.FileInfo
-            For Each oFile In Server.GetFiles("Aktualizator.exe.gz")
-                Decompress(oFile)
-            Next
+            Try
+                For Each oFile In Server.GetFiles("Aktualizator.exe.gz")
+                    Decompress(oFile)
+                Next
+            Catch ex As Exception
+                MsgBox("Nepodařilo se rozbalit aktuálizátor programu...." & vbCr & ex.ToString)
+                Exit Sub
+            End Try
 
             If System.IO.File.Exists(SADBA & "Aktualizator.exe.gz") = True Then
                 Try
