@@ -6,6 +6,7 @@ Public Class VolbaHodnoceni
 
     Private Sub VolbaHodnoceni_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' Preselects the current working year in the list.
+        If ComboBox1.FindStringExact(CStr(Letopocet)) < 0 Then ComboBox1.Items.Add(CStr(Letopocet))
         ComboBox1.Text = Letopocet
     End Sub
 
