@@ -6,8 +6,9 @@ Partial Class VydejHostovskePovolenky
     ''' Runs every check first, in screen order, and stops at the first failure with a message, so
     ''' nothing is written unless all checks pass. It then saves up to two permit rows and up to
     ''' five payment rows, one adapter and one Update each, with no shared transaction. A failed
-    ''' save shows its error and the remaining saves still run, so rows saved before it stay in the
-    ''' database.
+    ''' save of a permit row shows its error and stops with the form open, before any payment is
+    ''' saved. A failed payment save shows its error and the remaining saves still run, so rows
+    ''' saved before it stay in the database.
     ''' </summary>
     Private Sub Button7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button7.Click
         'Kontrola jestli se jedná o demoverzi (proměnná LicencePocetClenuMO v modulu Module1). Pokud ano nemůže založit více než deset záznamů.
@@ -268,6 +269,11 @@ Partial Class VydejHostovskePovolenky
 
             If Kontrola.Rows.Count > 0 Then
                 MsgBox("POZOR! Povolenka (na druhém řádku) s číslem kuponu " & TextBoxKupon2.Text & " již byla vydána držiteli s číslem legitimace " & Kontrola.Rows(0).Item("Legitimace") & "!")
+                Exit Sub
+            End If
+
+            If Trim(TextBoxKupon1.Text) <> "" AndAlso CLng(TextBoxKupon1.Text) = CLng(TextBoxKupon2.Text) Then
+                MsgBox("POZOR! Povolenka na druhém řádku má stejné číslo kuponu " & TextBoxKupon2.Text & " jako povolenka na prvním řádku!")
                 Exit Sub
             End If
 
@@ -576,12 +582,13 @@ Partial Class VydejHostovskePovolenky
             tr("DatumVydani") = CDate(TextBoxDatum.Text)
             tr("Host") = True
             dsp1.Tables("Povolenky" & Letopocet).Rows.Add(tr)
-            ' A failed save is reported and the method carries on. The second permit and the
-            ' payments are still attempted.
+            ' A failed save is reported and the method stops. Nothing else is saved and the form
+            ' stays open with the entries kept.
             Try
                 povolenky1.Update(dsp1, "Povolenky" & Letopocet)
             Catch ex As Exception
                 MsgBox("Nepodařilo se uložit záznam výdeje povolenky z prvního řádku!" & vbCr & ex.ToString)
+                Exit Sub
             End Try
 
         End If
@@ -616,6 +623,7 @@ Partial Class VydejHostovskePovolenky
                 povolenky2.Update(dsp2, "Povolenky" & Letopocet)
             Catch ex As Exception
                 MsgBox("Nepodařilo se uložit záznam výdeje povolenky ze druhého řádku!" & vbCr & ex.ToString)
+                Exit Sub
             End Try
 
         End If
