@@ -3,10 +3,12 @@ Imports System.Data.OleDb
 Public Class VyznamenaniDetail
 
     ''' <summary>
-    ''' Holds the database state read during a conflict. ProcessDialogResult later merges it into
-    ''' the bound table.
+    ''' Holds the database state read during a conflict. ProcessDialogResult later loads the
+    ''' conflicting row from it into the bound table.
     ''' </summary>
     Private TempVyznamenaniDataTable As New KartyClenuDataSet.VyznamenaniDataTable
+    Private KonfliktniRadekDB As KartyClenuDataSet.VyznamenaniRow ' Aktuální stav kolizního záznamu v DB
+    Private UlozeniSelhalo As Boolean ' Uložení při zavírání nechalo neuložené změny
 
     Private Sub UpdateDatabase()
 
@@ -48,14 +50,13 @@ Public Class VyznamenaniDetail
     End Function
 
     Private Function GetCurrentRowInDB(ByVal RowWithError As KartyClenuDataSet.VyznamenaniRow) As KartyClenuDataSet.VyznamenaniRow
-        Dim wkCustRow As KartyClenuDataSet.VyznamenaniRow
-
         ' ClearBeforeFill is set on this adapter, so each conflict reloads the snapshot instead of
-        ' adding to it. FindByID returns Nothing when no row with that ID is found.
+        ' adding to it. FindByID returns Nothing when no row with that ID is found; the ID is read
+        ' from the Original version, which a deleted row still has.
         Me.VyznamenaniTableAdapter.Fill(Me.TempVyznamenaniDataTable)
-        wkCustRow = Me.TempVyznamenaniDataTable.FindByID(RowWithError.ID)
+        KonfliktniRadekDB = Me.TempVyznamenaniDataTable.FindByID(RowWithError("ID", DataRowVersion.Original))
 
-        Return wkCustRow
+        Return KonfliktniRadekDB
     End Function
 
     Private Function GetRowData(ByVal custRow As KartyClenuDataSet.VyznamenaniRow, _
@@ -63,8 +64,10 @@ Public Class VyznamenaniDetail
 
         Dim tempStr As String
         tempStr = ""
-        ' Each column value is followed by a space. DBNull is shown as an empty string.
-        For i = 0 To custRow.ItemArray.Length - 1
+        ' Each column value is followed by a space. DBNull is shown as an empty string, and so is
+        ' a row that is missing or lacks the version.
+        If custRow Is Nothing OrElse Not custRow.HasVersion(RowVersion) Then Return tempStr
+        For i = 0 To custRow.Table.Columns.Count - 1
             tempStr = tempStr & custRow(i, RowVersion).ToString & " "
         Next i
         Return tempStr
@@ -73,15 +76,15 @@ Public Class VyznamenaniDetail
     Private Sub ProcessDialogResult(ByVal response As DialogResult)
         Select Case response
             Case System.Windows.Forms.DialogResult.Yes
-                ' Passing True keeps the local edits while the database values become the row's
+                ' PreserveChanges keeps the local edits while the database values become the row's
                 ' original values, so the retried update passes the concurrency check. If the data
                 ' changed again meanwhile, the warning appears once more.
-                Me.KartyClenuDataSet.Vyznamenani.Merge(Me.TempVyznamenaniDataTable, True)
+                If KonfliktniRadekDB IsNot Nothing Then Me.KartyClenuDataSet.Vyznamenani.LoadDataRow(KonfliktniRadekDB.ItemArray, LoadOption.PreserveChanges)
                 Call UpdateDatabase()
             Case System.Windows.Forms.DialogResult.No
-                ' Without preserving changes, the database values overwrite the local edits, so
-                ' the user's edit to that row is discarded.
-                Me.KartyClenuDataSet.Vyznamenani.Merge(Me.TempVyznamenaniDataTable)
+                ' OverwriteChanges lets the database values overwrite the local edits, so the
+                ' user's edit to that row is discarded.
+                If KonfliktniRadekDB IsNot Nothing Then Me.KartyClenuDataSet.Vyznamenani.LoadDataRow(KonfliktniRadekDB.ItemArray, LoadOption.OverwriteChanges)
                 MsgBox("Uložení dat bylo zrušeno!")
         End Select
     End Sub
@@ -90,10 +93,12 @@ Public Class VyznamenaniDetail
         Me.Validate()
         ZapisVazeb(Me)
         Me.VyznamenaniBindingSource.EndEdit()
-        ' Answering No lets the form close and drops the unsaved changes.
+        ' Answering No lets the form close and drops the unsaved changes; a failed save cancels
+        ' closing.
         If Me.KartyClenuDataSet.HasChanges Then
             If MsgBox("Byly provedeny změny v datatech. Mám změny uložit?", MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
                 Call UpdateDatabase()
+                UlozeniSelhalo = Me.KartyClenuDataSet.HasChanges
             End If
         End If
     End Sub
@@ -136,7 +141,9 @@ Public Class VyznamenaniDetail
     End Sub
 
     Private Sub VyznamenaniDetail_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+        UlozeniSelhalo = False
         Call ZavriTo()
+        If UlozeniSelhalo Then e.Cancel = True
     End Sub
 
     Private Sub VyznamenaniComboBox_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles VyznamenaniComboBox.KeyPress
