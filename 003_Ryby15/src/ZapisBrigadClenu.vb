@@ -188,11 +188,12 @@ Public Class ZapisBrigadClenu
 
         Data.Tables("Brigady" & Letopocet).Rows.Add(NovyZaznam)
 
-        ' A failure is only reported; the lines below still add the entry to the log.
+        ' A failure is reported and the entry is not added to the log.
         Try
             Prepazka.Update(Data, "Brigady" & Letopocet)
         Catch ex As Exception
             MsgBox("Nepodařilo se uložit záznam brigády člena!" & vbCr & ex.ToString)
+            Exit Sub
         End Try
 
         TextBoxKontrola.Text = ObsahHledane & vbCrLf & TextBoxKontrola.Text
@@ -225,7 +226,8 @@ Public Class ZapisBrigadClenu
         Try
             ZNum = TextBox1.Text
         Catch ex As Exception
-            ' Empty or non-numeric input leaves the name label as it was.
+            ' Empty or non-numeric input marks the member as not found.
+            lblJmenoClena.Text = "nenalezeno"
             Exit Sub
         End Try
 
