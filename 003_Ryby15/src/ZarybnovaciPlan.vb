@@ -2,6 +2,8 @@ Public Class ZarybnovaciPlan
     '========================================================
     'Deklarace prostredku a promenych globalnich pro tento formular
     Dim TempZarybnovaciplanDataTable As New ZarybnovaciPlanDataSet.ZarybnovaciPlanDataTable
+    Dim KonfliktniRadekDB As ZarybnovaciPlanDataSet.ZarybnovaciPlanRow ' Aktuální stav kolizního záznamu v DB
+    Dim UlozeniSelhalo As Boolean ' Uložení při zavírání nechalo neuložené změny
     '========================================================
     'Uložení dat do databáze
     Private Sub UpdateDatabase()
@@ -45,18 +47,20 @@ Public Class ZarybnovaciPlan
         ' ClearBeforeFill is set in the designer, so the temporary table is emptied and reloaded
         ' from the database on every conflict.
         Me.ZarybnovaciPlanTableAdapter.Fill(TempZarybnovaciplanDataTable)
-        Dim custRow As ZarybnovaciPlanDataSet.ZarybnovaciPlanRow = _
-            TempZarybnovaciplanDataTable.FindByID(RowWithError.ID)
+        ' The ID is read from the Original version, which a deleted row still has; Nothing when
+        ' the row is no longer in the database.
+        KonfliktniRadekDB = TempZarybnovaciplanDataTable.FindByID(RowWithError("ID", DataRowVersion.Original))
 
-        Return custRow
+        Return KonfliktniRadekDB
     End Function
 
     Private Function GetRowData(ByVal custRow As ZarybnovaciPlanDataSet.ZarybnovaciPlanRow, _
         ByVal RowVersion As DataRowVersion) As String
 
         Dim rowValue As String = ""
+        If custRow Is Nothing OrElse Not custRow.HasVersion(RowVersion) Then Return rowValue
 
-        For i As Integer = 0 To custRow.ItemArray.Length - 1
+        For i As Integer = 0 To custRow.Table.Columns.Count - 1
             rowValue &= custRow(i, RowVersion).ToString() & " "
         Next
         Return rowValue
@@ -67,17 +71,17 @@ Public Class ZarybnovaciPlan
 
         Select Case response
             Case DialogResult.Yes
-                ' Yes keeps the local values as the current version and takes the database values
-                ' as the original version, so the next update's concurrency check compares against
-                ' what is now stored.
-                Me.ZarybnovaciPlanDataSet.ZarybnovaciPlan.Merge(TempZarybnovaciplanDataTable, True)
+                ' Yes keeps the local values of the conflicting row as the current version and takes
+                ' the database values as the original version, so the next update's concurrency
+                ' check compares against what is now stored.
+                If KonfliktniRadekDB IsNot Nothing Then Me.ZarybnovaciPlanDataSet.ZarybnovaciPlan.LoadDataRow(KonfliktniRadekDB.ItemArray, LoadOption.PreserveChanges)
                 ' This calls back into the save, so a fresh conflict found during it opens the
                 ' dialog again.
                 UpdateDatabase()
             Case DialogResult.No
-                ' Without preserveChanges the database values overwrite the local edits, so the
-                ' user's conflicting changes are dropped.
-                Me.ZarybnovaciPlanDataSet.ZarybnovaciPlan.Merge(TempZarybnovaciplanDataTable)
+                ' OverwriteChanges lets the database values overwrite the local edits of the
+                ' conflicting row, so the user's conflicting changes are dropped.
+                If KonfliktniRadekDB IsNot Nothing Then Me.ZarybnovaciPlanDataSet.ZarybnovaciPlan.LoadDataRow(KonfliktniRadekDB.ItemArray, LoadOption.OverwriteChanges)
                 MsgBox("Uložení dta bylo zrušeno!")
         End Select
     End Sub
@@ -93,6 +97,7 @@ Public Class ZarybnovaciPlan
             Dim jeJisty As MsgBoxResult = MsgBox("Byly provedeny změny v datatech. Mám změny uložit?", MsgBoxStyle.YesNo)
             If jeJisty = MsgBoxResult.Yes Then
                 UpdateDatabase()
+                UlozeniSelhalo = Me.ZarybnovaciPlanDataSet.HasChanges
             End If
         End If
     End Sub
@@ -122,6 +127,7 @@ Public Class ZarybnovaciPlan
             adapter.Fill(Me.ZarybnovaciPlanDataSet.ZarybnovaciPlan)
         Catch ac As Exception
             MsgBox("Nemohu načíst data! Zřejmě v databázi nejsou data nebo není dostupný databázový soubor Data15.mdb!" & vbCrLf & ac.Message)
+            Exit Sub
         End Try
 
         Dim DP As New OleDb.OleDbDataAdapter("SELECT Ryba FROM CiselnikRybUlovky WHERE KodRyby > 0", conn)
@@ -141,8 +147,10 @@ Public Class ZarybnovaciPlan
 
     Private Sub FiltrToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FiltrToolStripMenuItem.Click
 
-        ' Closing first runs the save prompt in FormClosing before the filter form is shown.
+        ' Closing first runs the save prompt in FormClosing before the filter form is shown. A
+        ' failed save keeps this form open, and the filter is not shown.
         Me.Close()
+        If Me.Visible Then Exit Sub
         CisloSestavy = 901
         FiltrZarybnovaciPlan.Show()
 
@@ -159,7 +167,7 @@ Public Class ZarybnovaciPlan
         End If
         ' The navigator's DeleteItem is Nothing, so only this handler deletes. RemoveCurrent only
         ' marks the row deleted; the database row goes on the next save.
-        ZarybnovaciPlanBindingSource.RemoveCurrent()
+        If ZarybnovaciPlanBindingSource.Current IsNot Nothing Then ZarybnovaciPlanBindingSource.RemoveCurrent()
     End Sub
     '========================================================
 
@@ -167,8 +175,11 @@ Public Class ZarybnovaciPlan
     'Ošetření změny datového obsahu vkládaného do formuláře při uzavření tohoto formuláře
     '(pokud nebylo uloženo, zda-li nebylo pokračováno v editaci a pod.)
     Private Sub ZarybnovaciPlan_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
-        ' Answering No does not cancel the closing, so unsaved changes are lost.
+        ' Answering No does not cancel the closing, so unsaved changes are lost; a failed save
+        ' cancels it.
+        UlozeniSelhalo = False
         ZavriTo()
+        If UlozeniSelhalo Then e.Cancel = True
     End Sub
     '========================================================
     'Ošetření vstupů na Combo-boxech, aby se nemohly měnit
@@ -261,6 +272,7 @@ Public Class ZarybnovaciPlan
                 ' changes from the copy.
                 ODPT_Dalsi.Update(ds, "ZarybnovaciPlan")
             Catch ex As Exception
+                ds.Tables("ZarybnovaciPlan").RejectChanges()
             End Try
         Next
 
