@@ -14,9 +14,9 @@ Public Class ZaznamyKontrolRS
         Me.Validate()                   'Uzavření vstupu
         ZapisVazeb(Me)
         KontrolyRS2014BindingSource.EndEdit()           'Uzavření editace
-        KontrolyRS2014TableAdapter.Update(Me.KontrolyRSDataSet.KontrolyRS2014)          'uložení dat
-
         Try
+            KontrolyRS2014TableAdapter.Update(Me.KontrolyRSDataSet.KontrolyRS2014)          'uložení dat
+
             ' If Letopocet is outside 2014 to 2020, no case matches and nothing is written here.
             Select Case Letopocet       'Vyberu adaptér k uložení dat
                 Case 2014
@@ -50,10 +50,12 @@ Public Class ZaznamyKontrolRS
         ' HasChanges is checked after EndEdit, so an edit that was only just typed also counts as
         ' a change.
         If Me.KontrolyRSDataSet.HasChanges() Then
-            ' If the answer is No, the changes are not written and the form closes without them.
+            ' If the answer is No, the changes are not written and the form closes without them. A
+            ' failed save keeps the form open.
             If MsgBox("Byly provedeny změny v datatech. Mám změny uložit?",
                         CType(MsgBoxStyle.YesNo, MsgBoxStyle)) = MsgBoxResult.Yes Then
                 UpdateDatabase()
+                UlozeniSelhalo = Me.KontrolyRSDataSet.HasChanges()
             End If
         End If
     End Sub
@@ -138,13 +140,18 @@ Public Class ZaznamyKontrolRS
 
     Private Sub FiltrToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles FiltrToolStripMenuItem.Click
         ' Closing first raises FormClosing, so the user is asked about unsaved changes before the
-        ' filter form opens.
+        ' filter form opens. A failed save keeps this form open and the filter closed.
         Me.Close()
+        If Not Me.IsDisposed Then Exit Sub
         FiltrKontrolRS.Show()
     End Sub
 
+    Private UlozeniSelhalo As Boolean
+
     Private Sub ZaznamyKontrolRS_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
+        UlozeniSelhalo = False
         ZavriTo()
+        If UlozeniSelhalo Then e.Cancel = True
     End Sub
 
     ''' <summary>
@@ -229,6 +236,8 @@ Public Class ZaznamyKontrolRS
             ' shown. The message is cleared only when the year equals Letopocet.
             If CDate(DatumTextBox.Text).Year = Letopocet Then
                 LabelDatum.Text = ""
+            Else
+                LabelDatum.Text = "Datum není z roku " & Letopocet
             End If
         Catch ex As Exception
             LabelDatum.Text = "Chybný formát data"
@@ -240,10 +249,9 @@ Public Class ZaznamyKontrolRS
     End Sub
 
     ''' <summary>
-    ''' Close raises FormClosing, which runs ZavriTo again.
+    ''' Close raises FormClosing, which runs ZavriTo, so the save question is asked once.
     ''' </summary>
     Private Sub ZavřítToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ZavřítToolStripMenuItem.Click
-        ZavriTo()           'Uložení dat před zavřením
         Me.Close()
     End Sub
 
@@ -261,7 +269,7 @@ Public Class ZaznamyKontrolRS
 
         ' This marks the row as deleted in the dataset. The database changes only when the data is
         ' saved.
-        KontrolyRS2014BindingSource.RemoveCurrent()
+        If KontrolyRS2014BindingSource.Current IsNot Nothing Then KontrolyRS2014BindingSource.RemoveCurrent()
     End Sub
 
     Private Sub CisloRSTextBox_KeyDown(sender As Object, e As KeyEventArgs) Handles CisloRSTextBox.KeyDown
