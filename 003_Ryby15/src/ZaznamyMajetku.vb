@@ -4,6 +4,10 @@ Public Class ZaznamyMajetku
 
     ' Kopie dat z databáze použitá pro kontrolu možných problémů při zápisu
     Dim TempMajetekDataTable As New MajetekDataSet.MajetekDataTable
+    ' Aktuální stav kolizního záznamu v DB
+    Dim KonfliktniRadekDB As MajetekDataSet.MajetekRow
+    ' Nastaví se, když uložení při zavírání nechalo neuložené změny
+    Dim UlozeniSelhalo As Boolean
 
     Private Sub UpdateDatabase() ' uloží data do databáze a handluje možnou chyby
         ' Column and row binding can be completed on the BindingSource
@@ -32,14 +36,13 @@ Public Class ZaznamyMajetku
             ProcessDialogResult(response)
         Catch exx As Exception
             ' On any other error the changes stay pending in the dataset.
-            MsgBox("Chyba při pokusu o uložení dat..." & vbCr & _
-                   "UPOZORNĚNÍ: Nelze provádět změny v již uložených datech!")
+            MsgBox("Chyba při pokusu o uložení dat..." & vbCr & exx.Message)
         End Try
     End Sub
 
     ''' <summary>
-    ''' Side effect: GetCurrentRowInDB reloads TempMajetekDataTable, which ProcessDialogResult later
-    ''' merges. Keep this call ahead of the dialog answer.
+    ''' Side effect: GetCurrentRowInDB reloads TempMajetekDataTable and keeps the row that
+    ''' ProcessDialogResult later loads. Keep this call ahead of the dialog answer.
     ''' </summary>
     Private Function CreateMessage(ByVal cr As MajetekDataSet.MajetekRow) As String
         Dim sCurrent, sOriginal, Message As String
@@ -60,20 +63,21 @@ Public Class ZaznamyMajetku
         ' ClearBeforeFill is True, so the whole Majetek table is reloaded on every conflict, not
         ' just the one row.
         MajetekTableAdapter.Fill(TempMajetekDataTable)
-        ' FindByID looks up the primary key ID and returns Nothing when that record is no longer
-        ' in the database.
-        Dim crRow1 As MajetekDataSet.MajetekRow = TempMajetekDataTable.FindByID(RowWithError.ID)
-        Return crRow1
+        ' FindByID looks up the primary key ID (read from the original version, which a deleted
+        ' row still has) and returns Nothing when that record is no longer in the database.
+        KonfliktniRadekDB = TempMajetekDataTable.FindByID(RowWithError("ID", DataRowVersion.Original))
+        Return KonfliktniRadekDB
     End Function
 
     ''' <summary>
     ''' Joins every column of the chosen version, each followed by a space. For example, values 7,
-    ''' Stul and 2 give "7 Stul 2 ". The row must hold the requested version.
+    ''' Stul and 2 give "7 Stul 2 ". A missing row, or one without the requested version, gives "".
     ''' </summary>
     Private Function GetRowData(custRow As MajetekDataSet.MajetekRow, RowVersion As DataRowVersion) As String
 
         Dim sRowValue As String = ""
-        For n As Integer = 0 To custRow.ItemArray.Length - 1
+        If custRow Is Nothing OrElse Not custRow.HasVersion(RowVersion) Then Return sRowValue
+        For n As Integer = 0 To custRow.Table.Columns.Count - 1
             sRowValue += custRow(n, RowVersion).ToString() & " "
         Next
         Return sRowValue
@@ -84,19 +88,19 @@ Public Class ZaznamyMajetku
 
         Select Case response
             Case DialogResult.Yes ' First user clicks Yes.
-                ' Merge with preserveChanges True keeps the user's edited values but takes the
-                ' database values as each row's Original version. The repeated Update then finds
-                ' matching rows, so the user's values overwrite the database. This depends on
-                ' TempMajetekDataTable having been refilled by CreateMessage just before.
-                MajetekDataSet.Majetek.Merge(TempMajetekDataTable, True) ' or could use acceptchanges but needs to loop through table
+                ' PreserveChanges keeps the user's edited values but takes the database values as
+                ' the conflicting row's Original version. The repeated Update then finds the
+                ' matching row, so the user's values overwrite the database. This depends on
+                ' KonfliktniRadekDB having been found by CreateMessage just before.
+                If KonfliktniRadekDB IsNot Nothing Then MajetekDataSet.Majetek.LoadDataRow(KonfliktniRadekDB.ItemArray, LoadOption.PreserveChanges)
                 ' If another conflict occurs, this recursion shows the dialog again.
                 UpdateDatabase()
-            ' Merge without preserveChanges lets the database values replace the user's edits in
-            ' the merged rows, so the declined change is dropped from the dataset.
+            ' OverwriteChanges lets the database values replace the user's edits in the
+            ' conflicting row, so the declined change is dropped from the dataset.
             Case DialogResult.No ' First user clicks No.
                 ' Does not use AcceptChanges, keeps the original 
                 ' value in the row.
-                MajetekDataSet.Majetek.Merge(TempMajetekDataTable)
+                If KonfliktniRadekDB IsNot Nothing Then MajetekDataSet.Majetek.LoadDataRow(KonfliktniRadekDB.ItemArray, LoadOption.OverwriteChanges)
                 MsgBox("Uložení dta bylo zrušeno!")
         End Select
     End Sub
@@ -110,12 +114,15 @@ Public Class ZaznamyMajetku
             Dim result As MsgBoxResult = MsgBox("Byly provedeny změny v datatech. Mám změny uložit?", MsgBoxStyle.YesNo)
             If result = MsgBoxResult.Yes Then
                 UpdateDatabase()
+                UlozeniSelhalo = Me.MajetekDataSet.HasChanges
             End If
         End If
     End Sub
 
     Private Sub Majetek_FormClosing(sender As Object, e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+        UlozeniSelhalo = False
         ZavriTo()             ' vše ošetřeno v proceduře
+        If UlozeniSelhalo Then e.Cancel = True ' neúspěšné uložení zavření zruší
     End Sub
 
     Private Sub MajetekBindingNavigatorSaveItem_Click(sender As Object, e As EventArgs) Handles MajetekBindingNavigatorSaveItem.Click
@@ -138,12 +145,13 @@ Public Class ZaznamyMajetku
         Try ' zkusím, jestli je databáze vůbec k dispozici
             ' pokud neplatí zkus..., tak udělej chybové hlášení
             Dim adapter As New OleDbDataAdapter(SQLMajetek, MajetekTableAdapter.Connection)
-            ' A failure is reported and loading continues with the code tables below, which have
+            ' A failure is reported and loading stops, since the code tables below have
             ' no Try.
             adapter.Fill(MajetekDataSet.Majetek)
         Catch ex As Exception
             MsgBox("Nemohu načíst data! Zřejmě v databázi nejsou data nebo není dostupný databázový soubor Data15.mdb!" _
                    & vbCrLf & ex.Message)
+            Exit Sub
         End Try
         ' a rovnou načtu i ComboBox s jedinečnými osobami
         Dim adapter1 As New OleDbDataAdapter("SELECT Osoba FROM CiselnikMajetekOsoby ORDER BY Osoba", Pripojeni)
@@ -184,15 +192,15 @@ Public Class ZaznamyMajetku
 
 
     Private Sub ZavřiToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ZavřiToolStripMenuItem.Click
-        ' Me.Close raises FormClosing, which calls ZavriTo again. If the user declined or the save
-        ' failed, HasChanges is still set and the question repeats.
-        ZavriTo() 'vše se dé-facto uloží v proceduře ZavriTo
-        Me.Close()
+        ' Me.Close raises FormClosing, which runs ZavriTo, so the question is asked only once.
+        Me.Close() 'vše se dé-facto uloží v proceduře ZavriTo
     End Sub
 
     Private Sub FiltrToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles FiltrToolStripMenuItem.Click
         ' Closing first runs the save prompt in FormClosing, and only then is FiltrMajetku shown.
+        ' A failed save keeps this form open, and the filter is not shown.
         Me.Close()
+        If Me.Visible Then Exit Sub
         FiltrMajetku.Show()
     End Sub
 
@@ -235,7 +243,7 @@ Public Class ZaznamyMajetku
             Exit Sub
         End If
         'nakonec
-        MajetekBindingSource.RemoveCurrent()
+        If MajetekBindingSource.Current IsNot Nothing Then MajetekBindingSource.RemoveCurrent()
     End Sub
 
     Private Sub MistoComboBox_KeyPress(sender As Object, e As KeyPressEventArgs) Handles MistoComboBox.KeyPress
