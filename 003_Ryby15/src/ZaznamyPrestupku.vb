@@ -3,6 +3,8 @@ Public Class ZaznamyPrestupku
 
     ' /////////////////// POMOCNÉ DEKLARACE ////////////////////
     Dim TempPrestupkyDataTable As New PrestupkyRSDataSet.PrestupkyDataTable ' Deklarace pomocného datatable objektu 
+    Dim KonfliktniRadekDB As PrestupkyRSDataSet.PrestupkyRow ' Aktuální stav kolizního záznamu v DB
+    Dim UlozeniSelhalo As Boolean ' Uložení při zavírání nechalo neuložené změny
     ' /////////////////////////////////////////////////////////////
 
     ' /////////////////////////////////////////////////////////////
@@ -52,7 +54,8 @@ Public Class ZaznamyPrestupku
         ' Vytažení aktuálního záznamu z databáze 
         Me.PrestupkyTableAdapter.Fill(Me.TempPrestupkyDataTable)
         Dim CurrentRow As PrestupkyRSDataSet.PrestupkyRow
-        CurrentRow = Me.TempPrestupkyDataTable.FindByID(RowWithError.ID)
+        CurrentRow = Me.TempPrestupkyDataTable.FindByID(RowWithError("ID", DataRowVersion.Original))
+        Me.KonfliktniRadekDB = CurrentRow
         Return CurrentRow
 
     End Function
@@ -62,8 +65,9 @@ Public Class ZaznamyPrestupku
     ''' </summary>
     Private Function GetRowData(ByVal custRow As PrestupkyRSDataSet.PrestupkyRow, ByVal RowVersion As DataRowVersion) As String
         Dim rowValues As String = ""
+        If custRow Is Nothing OrElse Not custRow.HasVersion(RowVersion) Then Return rowValues
         ' Pro získání aktuální verze záznamu v DB bylo nutné použít DataRowVersion  
-        For i As Integer = 0 To custRow.ItemArray.Length - 1
+        For i As Integer = 0 To custRow.Table.Columns.Count - 1
             rowValues = rowValues + custRow(i, RowVersion).ToString + " "
         Next
 
@@ -74,16 +78,16 @@ Public Class ZaznamyPrestupku
         With Me.PrestupkyRSDataSet
             Select Case response
                 Case DialogResult.Yes
-                    ' Merge with preserveChanges True keeps the user's current values but takes
-                    ' the freshly read database values as the Original version, so the repeated
-                    ' Update passes the concurrency check. If another conflict occurs, the whole
-                    ' dialog runs again.
-                    .Prestupky.Merge(Me.TempPrestupkyDataTable, True)
+                    ' PreserveChanges keeps the user's current values of the conflicting row but
+                    ' takes the freshly read database values as the Original version, so the
+                    ' repeated Update passes the concurrency check. If another conflict occurs, the
+                    ' whole dialog runs again.
+                    If Me.KonfliktniRadekDB IsNot Nothing Then .Prestupky.LoadDataRow(Me.KonfliktniRadekDB.ItemArray, LoadOption.PreserveChanges)
                     UpdateDatabase()
                 Case DialogResult.No
-                    ' Merge without preserveChanges overwrites the conflicting rows with the
-                    ' database values, so the user's edits to those rows are discarded.
-                    .Prestupky.Merge(Me.TempPrestupkyDataTable)
+                    ' OverwriteChanges overwrites the conflicting row with the database values,
+                    ' so the user's edits to that row are discarded.
+                    If Me.KonfliktniRadekDB IsNot Nothing Then .Prestupky.LoadDataRow(Me.KonfliktniRadekDB.ItemArray, LoadOption.OverwriteChanges)
                     MsgBox("Uložení dta bylo zrušeno!")
             End Select
         End With
@@ -104,10 +108,11 @@ Public Class ZaznamyPrestupku
             Dim HasChanges As Integer
             HasChanges = MsgBox("Byly provedeny změny v datatech. Mám změny uložit?", MsgBoxStyle.YesNo)
 
-            ' On No, the changes stay unsaved and closing is not cancelled.
+            ' On No, the changes stay unsaved and closing is not cancelled; a failed save cancels it.
             If HasChanges = vbYes Then
                 ' Uložení změn na Access
                 UpdateDatabase()
+                UlozeniSelhalo = Me.PrestupkyRSDataSet.HasChanges
             End If
         End If
 
@@ -115,7 +120,9 @@ Public Class ZaznamyPrestupku
     Private Sub prestupky_FormClosing(sender As System.Object, e As System.Windows.Forms.FormClosingEventArgs) _
             Handles Me.FormClosing
         ' Every close path passes through here, including Me.Close from the menu items.
+        UlozeniSelhalo = False
         ZavriTo()
+        If UlozeniSelhalo Then e.Cancel = True
     End Sub
 
     ' Uložení dat tlačítkem Save Data
@@ -169,16 +176,16 @@ Public Class ZaznamyPrestupku
 
     ' Zavření formuláře
     Private Sub ZavřiToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles ZavřiToolStripMenuItem.Click
-        ' Close raises FormClosing, which calls ZavriTo again. After a successful save, HasChanges
-        ' is False and no second question appears.
-        ZavriTo()
+        ' Close raises FormClosing, which calls ZavriTo, so the question is asked only once.
         Me.Close()
     End Sub
 
     ' Zavření této formy a následné otevření filtru
     Private Sub FiltrToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles FiltrToolStripMenuItem.Click
-        ' FormClosing runs the save prompt before the filter form opens.
+        ' FormClosing runs the save prompt before the filter form opens. A failed save keeps this
+        ' form open, and the filter is not shown.
         Me.Close()
+        If Me.Visible Then Exit Sub
         FiltrPrestupku.Show()
 
     End Sub
@@ -208,7 +215,7 @@ Public Class ZaznamyPrestupku
         End If
 
         ' Odstranění záznamu v aktuální pozici formuláře
-        Me.PrestupkyBindingSource.RemoveCurrent()
+        If Me.PrestupkyBindingSource.Current IsNot Nothing Then Me.PrestupkyBindingSource.RemoveCurrent()
 
     End Sub
 
@@ -312,6 +319,7 @@ Public Class ZaznamyPrestupku
         CisloSestavy = 710
 
         ' Tisk aktuálního záznamu přestupku
+        If PrestupkyBindingSource.Current Is Nothing Then Exit Sub
         SQLPrestupekTisk = "SELECT * FROM Prestupky WHERE ID = " & CType(PrestupkyBindingSource.Current, DataRowView).Item("ID")
 
         TiskoveSestavy.Show()
