@@ -2,6 +2,8 @@ Imports System.Data.OleDb
 Partial Public Class ZaznamyUlovku
     Inherits System.Windows.Forms.Form
 
+    Private UlozeniSelhalo As Boolean
+
     'Uložení dat kliknutím na tlačítko pro uložení.
     Private Sub Ulovky2014BindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Ulovky2014BindingNavigatorSaveItem.Click
         UpdateDatabase()
@@ -14,10 +16,10 @@ Partial Public Class ZaznamyUlovku
         Me.Validate()
         ZapisVazeb(Me)
         Me.Ulovky2014BindingSource.EndEdit()
-        Me.Ulovky2014TableAdapter.Update(Me.UlovkyDataSet.Ulovky2014)
-
         Try
-            ' Only the years 2014 to 2020 have a Case, so for any other Letopocet no table is
+            Me.Ulovky2014TableAdapter.Update(Me.UlovkyDataSet.Ulovky2014)
+
+            ' Only the years 2014 to 2020 have a Case, so for any other Letopocet only Ulovky2014 is
             ' written inside this Try block, though the message below still shows.
             Select Case Letopocet
                 Case 2014
@@ -42,9 +44,11 @@ Partial Public Class ZaznamyUlovku
             ' changed or removed in the database after it was loaded. This Catch must stay above
             ' the general Exception one, or the general one would catch it first.
             MsgBox("S daty pracuje jiný uživatel, proto je nelze uložit!")
+            UlozeniSelhalo = True
         Catch SomError As Exception
             ' Chr(13) puts the exception text on a new line of the message box.
             MsgBox("Chyba při pokusu o uložení dat..." & Chr(13) & SomError.ToString)
+            UlozeniSelhalo = True
         End Try
     End Sub
 
@@ -66,9 +70,13 @@ Partial Public Class ZaznamyUlovku
     End Sub
 
     Private Sub ZaznamyUlovku_FormClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
-        ' e.Cancel is never set, so the form closes after ZavriTo returns, whatever the answer or
-        ' the save result was.
+        ' e.Cancel is set only when the save chosen in ZavriTo failed, so the edits stay in the
+        ' open form.
+        UlozeniSelhalo = False
         ZavriTo()
+        If UlozeniSelhalo Then
+            e.Cancel = True
+        End If
     End Sub
 
     Private Sub ZaznamyUlovku_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
