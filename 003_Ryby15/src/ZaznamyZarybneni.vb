@@ -2,10 +2,12 @@ Public Class ZaznamyZarybneni
 
 #Region " P R O M Ě N Á "
     ''' <summary>
-    ''' Holds a fresh copy of the database rows, filled only when a save hits a concurrency conflict
-    ''' and then merged back in ProcessDialogResult.
+    ''' Holds a fresh copy of the database rows, filled only when a save hits a concurrency conflict;
+    ''' ProcessDialogResult then loads the conflicting row back from it.
     ''' </summary>
     Dim TempZarybneniDataTable As New ZarybneniDataSet.ZarybneniDataTable ' pro záložní datatable při změně dat bez synchronizace s databází
+    Dim KonfliktniRadekDB As ZarybneniDataSet.ZarybneniRow ' Aktuální stav kolizního záznamu v DB
+    Dim UlozeniSelhalo As Boolean ' Uložení při zavírání nechalo neuložené změny
 
 #End Region
 
@@ -60,17 +62,20 @@ Public Class ZaznamyZarybneni
         '   Načti současná data pro porovnání pokud při čtení nenastala chyba
         ZarybneniTableAdapter.Fill(TempZarybneniDataTable)
         '   Najdi shodný řádek - musí vrátit jeden
-        Return TempZarybneniDataTable.FindByID(RowWithError.ID)
+        ' The ID is read from the Original version, which a deleted row still has.
+        KonfliktniRadekDB = TempZarybneniDataTable.FindByID(RowWithError("ID", DataRowVersion.Original))
+        Return KonfliktniRadekDB
     End Function
     ''' <summary>
-    ''' The row must not be Nothing and must hold the requested version.
+    ''' Returns an empty string when the row is Nothing or does not hold the requested version.
     ''' </summary>
     Private Function GetRowData(ByVal custRow As ZarybneniDataSet.ZarybneniRow, ByVal RowVersion As DataRowVersion) As String
         '   Vytvoř vnější text pro přehlédnutí dat
         Dim data As String = ""
+        If custRow Is Nothing OrElse Not custRow.HasVersion(RowVersion) Then Return data
         ' Joins values in column order, each followed by a space; for example, values 5, 2015 and
         ' "Kapr" give "5 2015 Kapr ".
-        For i As Integer = 0 To custRow.ItemArray.Length - 1
+        For i As Integer = 0 To custRow.Table.Columns.Count - 1
             data += custRow(i, RowVersion).ToString() + " "
         Next
         Return data
@@ -79,26 +84,26 @@ Public Class ZaznamyZarybneni
     '   Vysvětlivka pro otázku pokusu o uložení dat a reakce na MsgBox
     Private Sub ProcessDialogResult(ByVal response As DialogResult)
         Select Case response
-            ' Merging with preserveChanges True keeps the local values as Current but takes the
-            ' database values as Original, so the retried Update passes the concurrency check and
-            ' overwrites.
+            ' PreserveChanges keeps the local values of the conflicting row as Current but takes
+            ' the database values as Original, so the retried Update passes the concurrency check
+            ' and overwrites.
             Case DialogResult.Yes
                 '   Pokud odpoveď "Yes" - merge two datatables, forcing current row values into 
                 '   original for update, then push into db
-                Me.ZarybneniDataSet.Zarybneni.Merge(TempZarybneniDataTable, True)
+                If KonfliktniRadekDB IsNot Nothing Then Me.ZarybneniDataSet.Zarybneni.LoadDataRow(KonfliktniRadekDB.ItemArray, LoadOption.PreserveChanges)
                 UpdateDatabase()
-            ' Merging without preserveChanges replaces the local edit with the database values,
-            ' and that edit is lost.
+            ' OverwriteChanges replaces the local edit of the conflicting row with the database
+            ' values, and that edit is lost.
             Case DialogResult.No
                 '   Pokud odpoveď "No" - rychle si nacti data z DB a prenes je do nasi DataView
-                Me.ZarybneniDataSet.Zarybneni.Merge(TempZarybneniDataTable)
+                If KonfliktniRadekDB IsNot Nothing Then Me.ZarybneniDataSet.Zarybneni.LoadDataRow(KonfliktniRadekDB.ItemArray, LoadOption.OverwriteChanges)
                 MsgBox("Uložení dta bylo zrušeno!")
         End Select
     End Sub
 #End Region
 
     ''' <summary>
-    ''' Runs from FormClosing. Closing is never cancelled, whether the save succeeds or not.
+    ''' Runs from FormClosing. Closing is cancelled only when the save chosen here fails.
     ''' </summary>
     Private Sub ZavriTo()
         '   Optimisticky se zeptame na ulozeni dat pred zavreni formu
@@ -110,6 +115,7 @@ Public Class ZaznamyZarybneni
         If Me.ZarybneniDataSet.HasChanges Then
             If MsgBox("Byly provedeny změny v datatech. Mám změny uložit?", MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
                 UpdateDatabase()
+                UlozeniSelhalo = Me.ZarybneniDataSet.HasChanges
             End If
         End If
     End Sub
@@ -138,6 +144,7 @@ Public Class ZaznamyZarybneni
         Catch ex As Exception
             ' The form stays open with an empty table after this message.
             MsgBox("Nemohu načíst data! Zřejmě v databázi nejsou data nebo není dostupný databázový soubor Data15.mdb!" & vbCrLf & ex.Message)
+            Exit Sub
         End Try
         '   naplň combo ryb
         VyberRybDataAdapter = New OleDb.OleDbDataAdapter("SELECT Ryba FROM CiselnikRybUlovky WHERE KodRyby > 0", PrippojeniKdatabazi)
@@ -163,7 +170,7 @@ Public Class ZaznamyZarybneni
         '   Zeptáme se ještě jednou pokud by bylo ano
         If MsgBox("Pozor! Je připraveno odstranění záznamu! Mám odstranění zrušit?" & Chr(13) & "Pokud kliknete na << Ne >>, pak bude záznam definitivně odstraněn!", MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then Exit Sub
         '   Pokud tady jeste je, pak je novy - lze ho schovat (smazat) - bez rozdílu revir
-        ZarybneniBindingSource.RemoveCurrent()
+        If ZarybneniBindingSource.Current IsNot Nothing Then ZarybneniBindingSource.RemoveCurrent()
     End Sub
 
     ''' <summary>
@@ -190,18 +197,22 @@ Public Class ZaznamyZarybneni
     End Sub
 
     Private Sub ZaznamyZarybneni_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
+        UlozeniSelhalo = False
         ZavriTo()
+        If UlozeniSelhalo Then e.Cancel = True
     End Sub
 
 
 
     ''' <summary>
     ''' Closing first runs ZavriTo, so unsaved changes are offered for saving before the filter
-    ''' opens. CisloSestavy is set before Show so the filter form can read it.
+    ''' opens; a failed save keeps this form open and the filter is not shown. CisloSestavy is set
+    ''' before Show so the filter form can read it.
     ''' </summary>
     Private Sub FiltrToolStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles FiltrToolStripMenuItem.Click
         '   Aby nam to nekazilo v datech
         Me.Close()
+        If Me.Visible Then Exit Sub
         '   Vloz cislo sestavy pro filtraci dat
         CisloSestavy = 911
         '   Otevris formular
