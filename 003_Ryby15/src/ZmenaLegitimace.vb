@@ -65,10 +65,10 @@ Public Class ZmenaLegitimace
         Dim PuvodniLeg As Long
 
         Try
-            ' The text is turned into a Long by VB's implicit conversion. Text that is not a
+            ' The text is parsed into a Long as a whole number. Text that is not a whole
             ' number throws an exception and lands in the catch below. MaxLength 9 on the text box
             ' keeps the value well within Long.
-            NovaLeg = TextBox1.Text
+            NovaLeg = Long.Parse(TextBox1.Text)
             ' Zero and negative numbers are rejected before anything is written.
             If NovaLeg <= 0 Then
                 MsgBox("Číslo legitimace musí být celé kladné číslo!")
@@ -94,6 +94,16 @@ Public Class ZmenaLegitimace
         prvnizadavka = "PROVIDER=Microsoft.Jet.OLEDB.4.0;"
         druhazadavka = "Data Source = " & AdresaDatabaze
         connection.ConnectionString = prvnizadavka & druhazadavka
+
+        ' The new number must not already be on another member's card.
+        dataadapter = New OleDbDataAdapter("SELECT ID FROM Cleni WHERE Legitimace = ?", connection)
+        dataadapter.SelectCommand.Parameters.AddWithValue("Legitimace", NovaLeg)
+        dataset = New DataSet
+        dataadapter.Fill(dataset, "Cleni")
+        If NovaLeg <> PuvodniLeg And dataset.Tables("Cleni").Rows.Count > 0 Then
+            MsgBox("Číslo legitimace " & NovaLeg & " již má jiný člen!")
+            Exit Sub
+        End If
 
         ' Every block follows the same pattern: read the rows with the old number, change them in
         ' memory, and write them back through a command builder. The number is a Long, so the
@@ -572,13 +582,14 @@ Public Class ZmenaLegitimace
         Try
             ' The folder is AdresaDatabaze with its last 10 characters dropped, plus "Foto\". For
             ' example, "D:\Ryby\abcdef.mdb" becomes "D:\Ryby\Foto\", and card 1234 gives
-            ' "D:\Ryby\Foto\1234.jpg". The file names use the raw texts of the label and the text
-            ' box, not the parsed numbers.
-            FileCopy(Mid(AdresaDatabaze, 1, Len(AdresaDatabaze) - 10) & "Foto" & "\" & LabelPuvodniCislo.Text & ".jpg", Mid(AdresaDatabaze, 1, Len(AdresaDatabaze) - 10) & "Foto" & "\" & TextBox1.Text & ".jpg")
+            ' "D:\Ryby\Foto\1234.jpg". Both file names use the parsed numbers, as the card reads
+            ' the photo by the stored number. An unchanged number keeps its photo as it is.
+            If NovaLeg = PuvodniLeg Then Exit Try
+            FileCopy(Mid(AdresaDatabaze, 1, Len(AdresaDatabaze) - 10) & "Foto" & "\" & PuvodniLeg & ".jpg", Mid(AdresaDatabaze, 1, Len(AdresaDatabaze) - 10) & "Foto" & "\" & NovaLeg & ".jpg")
             ' The old photo is deleted only after the copy succeeded, because an error in FileCopy
             ' jumps straight to the catch. Any error here, including a member with no photo, is
             ' passed over silently and the change still ends with "Hotovo!".
-            Kill(Mid(AdresaDatabaze, 1, Len(AdresaDatabaze) - 10) & "Foto" & "\" & LabelPuvodniCislo.Text & ".jpg")
+            Kill(Mid(AdresaDatabaze, 1, Len(AdresaDatabaze) - 10) & "Foto" & "\" & PuvodniLeg & ".jpg")
         Catch ex As Exception
 
         End Try
@@ -638,7 +649,7 @@ Public Class ZmenaLegitimace
         For i = 0 To CleniDataGridView.Rows.Count - 1
             ' Column 0 of the grid is Legitimace, because it is the first column added to the
             ' grid.
-            If TextBoxHledej.Text = CleniDataGridView.Rows(i).Cells(0).Value Then
+            If Long.TryParse(TextBoxHledej.Text, Nothing) AndAlso TextBoxHledej.Text = CleniDataGridView.Rows(i).Cells(0).Value Then
                 nalezeno = 1
                 Exit For
             End If
