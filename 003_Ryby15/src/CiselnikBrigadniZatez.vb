@@ -66,6 +66,7 @@ Partial Public Class CiselnikBrigadniZatez
     ''' so rows held here are not written unless they are copied into it.
     ''' </summary>
     Private TempNastaveniDataTable As BrigadniZatezDataSet.NastaveniDataTable = New BrigadniZatezDataSet.NastaveniDataTable
+    Private UlozeniSelhalo As Boolean = False
 
     ''' <summary>
     ''' InitializeComponent must run first. Every WithEvents field stays Nothing until it does, so
@@ -113,7 +114,8 @@ Partial Public Class CiselnikBrigadniZatez
 
             ProcessDialogResult(response)
         Catch ex As System.Exception
-            MsgBox("Chyba při pokusu o uložení dat..." & vbCr & "UPOZORNĚNÍ: Nelze provádět změny v již uložených datech!")
+            UlozeniSelhalo = True
+            MsgBox("Chyba při pokusu o uložení dat..." & vbCr & ex.Message)
         End Try
     End Sub
     'Vrací "Stav databáze", "Původní data" a "Požadovanou změnu"
@@ -181,9 +183,11 @@ Partial Public Class CiselnikBrigadniZatez
     End Sub
     'Uzavření okna formuláře
     Private Sub CiselnikBrigadniZatez_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
-        ' Closing is never cancelled here, so answering No or a failed save still closes the form,
-        ' and unsaved changes are lost.
+        ' Closing is cancelled only when the save fails, so answering No still closes the form and
+        ' unsaved changes are lost.
+        UlozeniSelhalo = False
         ZavriTo()
+        If UlozeniSelhalo Then e.Cancel = True
     End Sub
 
     Private Sub CiselnikBrigadniZatez_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
