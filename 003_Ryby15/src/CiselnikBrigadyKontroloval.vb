@@ -4,6 +4,8 @@ Public Class CiselnikBrigadyKontroloval
     ''' merges from it, so it must be filled before any merge.
     ''' </summary>
     Dim TempKontrolovalDataTable As New KontrolovalDataSet.CiselnikKontrolovalDataTable
+    Private ConflictRow As KontrolovalDataSet.CiselnikKontrolovalRow
+    Private UlozeniSelhalo As Boolean = False
 
     ''' <summary>
     ''' Validate and EndEdit push a pending text box edit into the row; without them Update would
@@ -19,13 +21,14 @@ Public Class CiselnikBrigadyKontroloval
             Me.CiselnikKontrolovalTableAdapter.Update(KontrolovalDataSet.CiselnikKontroloval)
             MsgBox("Data uložena...")
         Catch DbEx As DBConcurrencyException
+            ConflictRow = DbEx.Row
             Dim didSave As DialogResult = _
                 MessageBox.Show(CreateMessage(DbEx.Row), _
                 "Varování: Původní data byla před uložení změněna!", MessageBoxButtons.YesNo)
             ProcessDialogResult(didSave)
         Catch ex As Exception
-            MsgBox("Chyba při pokusu o uložení dat..." + vbCr + _
-                "UPOZORNĚNÍ: Nelze provádět změny v již uložených datech!")
+            UlozeniSelhalo = True
+            MsgBox("Chyba při pokusu o uložení dat..." + vbCr + ex.Message)
         End Try
     End Sub
 
@@ -48,13 +51,14 @@ Public Class CiselnikBrigadyKontroloval
         ' ClearBeforeFill is True, so each conflict reloads the whole table instead of adding to
         ' it.
         Me.CiselnikKontrolovalTableAdapter.Fill(Me.TempKontrolovalDataTable)
-        aktul = Me.TempKontrolovalDataTable.FindByID(RowWithError.ID)
+        aktul = Me.TempKontrolovalDataTable.FindByID(RowWithError("ID", DataRowVersion.Original))
         Return aktul
     End Function
 
     Private Function GetRowData(ByVal custRow As KontrolovalDataSet.CiselnikKontrolovalRow, ByVal RowVersion As DataRowVersion) As String
         Dim kontrola As String = ""
-        For i As Integer = 0 To custRow.ItemArray.Length - 1
+        If custRow Is Nothing OrElse Not custRow.HasVersion(RowVersion) Then Return "(záznam odstraněn)"
+        For i As Integer = 0 To custRow.Table.Columns.Count - 1
             kontrola = kontrola + custRow(i, RowVersion).ToString() + " "
         Next
         Return kontrola
@@ -69,8 +73,12 @@ Public Class CiselnikBrigadyKontroloval
                 Me.KontrolovalDataSet.CiselnikKontroloval.Merge(TempKontrolovalDataTable, True)
                 UpdateDatabase()
             Case System.Windows.Forms.DialogResult.No
-                ' Without preserveChanges the database values overwrite the user's edits.
-                Me.KontrolovalDataSet.CiselnikKontroloval.Merge(TempKontrolovalDataTable)
+                ' Only the conflicting row takes the database values (or goes, if the database no
+                ' longer has it); the other rows keep their pending edits.
+                ConflictRow.RejectChanges()
+                Dim DbRow As DataRow = TempKontrolovalDataTable.FindByID(ConflictRow.ID)
+                If DbRow IsNot Nothing Then ConflictRow.Table.LoadDataRow(DbRow.ItemArray, True) Else ConflictRow.Table.Rows.Remove(ConflictRow)
+                Me.CiselnikKontrolovalBindingSource.ResetBindings(False)
                 MsgBox("Uložení dta bylo zrušeno!")
         End Select
     End Sub
@@ -84,7 +92,7 @@ Public Class CiselnikBrigadyKontroloval
 
         ' Máme se uložit změny
         If Me.KontrolovalDataSet.HasChanges Then
-            ' Choosing No leaves the changes unsaved and closing goes on.
+            ' Choosing No leaves the changes unsaved and closing goes on; a failed save stops it.
             If MsgBox("Byly provedeny změny v datatech. Mám změny uložit?", MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
                 UpdateDatabase()
             End If
@@ -102,7 +110,9 @@ Public Class CiselnikBrigadyKontroloval
     End Sub
 
     Private Sub CiselnikBrigadyKontroloval_FormClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+        UlozeniSelhalo = False
         ZavriTo()
+        If UlozeniSelhalo Then e.Cancel = True
     End Sub
 
     Private Sub CiselnikBrigadyKontroloval_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load

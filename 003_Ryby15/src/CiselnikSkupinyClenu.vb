@@ -9,10 +9,12 @@ Public Class CiselnikSkupinyClenu
             Me.CiselnikSkupinyClenuTableAdapter.Update(Me.SkupinyClenuDataSet.CiselnikSkupinyClenu)
             MsgBox("Data uložena...")
         Catch DBConcEx As DBConcurrencyException
+            ConflictRow = DBConcEx.Row
             Dim response As DialogResult = MessageBox.Show(CreateMessage(DBConcEx.Row), "Varování: Původní data byla před uložení změněna!", MessageBoxButtons.YesNo)
             ProcessDialogResult(response)
         Catch ex As Exception
-            MsgBox("Chyba při pokusu o uložení dat..." & vbCr & "UPOZORNĚNÍ: Nelze provádět změny v již uložených datech!")
+            UlozeniSelhalo = True
+            MsgBox("Chyba při pokusu o uložení dat..." & vbCr & ex.Message)
         End Try
     End Sub
 
@@ -25,19 +27,22 @@ Public Class CiselnikSkupinyClenu
     End Function
 
     Private TempSkupinyClenuDataTable As New SkupinyClenuDataSet.CiselnikSkupinyClenuDataTable
+    Private ConflictRow As SkupinyClenuDataSet.CiselnikSkupinyClenuRow
+    Private UlozeniSelhalo As Boolean = False
 
 
     Private Function GetCurrentRowInDB(ByVal RowWithError As SkupinyClenuDataSet.CiselnikSkupinyClenuRow) As SkupinyClenuDataSet.CiselnikSkupinyClenuRow
         ' This is a field, not a local, because ProcessDialogResult merges the same fresh copy
         ' after the dialog closes.
         CiselnikSkupinyClenuTableAdapter.Fill(TempSkupinyClenuDataTable)
-        Dim newRow As SkupinyClenuDataSet.CiselnikSkupinyClenuRow = TempSkupinyClenuDataTable.FindByID(RowWithError.ID)
+        Dim newRow As SkupinyClenuDataSet.CiselnikSkupinyClenuRow = TempSkupinyClenuDataTable.FindByID(RowWithError("ID", DataRowVersion.Original))
         Return newRow
     End Function
 
     Private Function GetRowData(ByVal custRow As SkupinyClenuDataSet.CiselnikSkupinyClenuRow, ByVal RowVersion As DataRowVersion) As String
         Dim Tstr As String = ""
-        For i As Integer = 0 To custRow.ItemArray.Length - 1
+        If custRow Is Nothing OrElse Not custRow.HasVersion(RowVersion) Then Return "(záznam odstraněn)"
+        For i As Integer = 0 To custRow.Table.Columns.Count - 1
             Tstr = Tstr & custRow(i, RowVersion).ToString & " "
         Next
         Return Tstr
@@ -52,8 +57,12 @@ Public Class CiselnikSkupinyClenu
                 SkupinyClenuDataSet.CiselnikSkupinyClenu.Merge(TempSkupinyClenuDataTable, True)
                 UpdateDatabase()
             Case Windows.Forms.DialogResult.No
-                ' Without preserveChanges, the database values overwrite the local edits.
-                SkupinyClenuDataSet.CiselnikSkupinyClenu.Merge(TempSkupinyClenuDataTable)
+                ' Only the conflicting row takes the database values (or goes, if the database no
+                ' longer has it); the other rows keep their pending edits.
+                ConflictRow.RejectChanges()
+                Dim DbRow As DataRow = TempSkupinyClenuDataTable.FindByID(ConflictRow.ID)
+                If DbRow IsNot Nothing Then ConflictRow.Table.LoadDataRow(DbRow.ItemArray, True) Else ConflictRow.Table.Rows.Remove(ConflictRow)
+                CiselnikSkupinyClenuBindingSource.ResetBindings(False)
                 MsgBox("Uložení dta bylo zrušeno!")
         End Select
     End Sub
@@ -71,8 +80,10 @@ Public Class CiselnikSkupinyClenu
     End Sub
 
     Private Sub CiselnikMistoPrace_FormClosing(sender As System.Object, e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
-        ' Closing is never cancelled. If the user declines to save, the edits are lost.
+        ' Closing is cancelled only when the save fails. If the user declines to save, the edits are lost.
+        UlozeniSelhalo = False
         ZavriTo()
+        If UlozeniSelhalo Then e.Cancel = True
     End Sub
 
     Private Sub CiselnikSkupinyClenuBindingNavigatorSaveItem_Click(sender As System.Object, e As System.EventArgs) Handles CiselnikSkupinyClenuBindingNavigatorSaveItem.Click
@@ -118,7 +129,7 @@ Public Class CiselnikSkupinyClenu
 
         ' This only marks the row as deleted in the dataset. The database row goes on the next
         ' UpdateDatabase.
-        Me.CiselnikSkupinyClenuBindingSource.RemoveCurrent()
+        If Me.CiselnikSkupinyClenuBindingSource.Current IsNot Nothing Then Me.CiselnikSkupinyClenuBindingSource.RemoveCurrent()
     End Sub
 
 End Class
