@@ -85,6 +85,6 @@ Partial Class KartyClenu
     ''' This is a plain Private field, not Friend WithEvents. No Handles clause can bind to its
     ''' events, other forms cannot reach it, and the components container does not dispose it.
     ''' </summary>
-    Private TempCleniDataTable As KartyClenuDataSet.CleniDataTable
+    Private TempCleniDataTable As New KartyClenuDataSet.CleniDataTable
 
 End Class
