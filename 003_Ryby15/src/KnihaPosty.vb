@@ -420,7 +420,7 @@ Public Class KnihaPosty
         ' The ID is concatenated into the SQL text. This query reads the saved row, so unsaved
         ' edits appear in AdresaDoruceni but not here.
         SQLTiskAdresy = "SELECT (Adresa1 & CHR(13) & CHR(10) & Adresa2 & CHR(13) & CHR(10) & Adresa3 & CHR(13) & CHR(10) & Adresa4 & CHR(13) & CHR(10) &" & _
-                " PSC) AS AdresaDoruceni FROM Posta WHERE ID = " & PostaDataSet.Posta.Rows.Item(PostaBindingSource.Position).Item("ID")
+                " PSC) AS AdresaDoruceni FROM Posta WHERE ID = " & CType(PostaBindingSource.Current, DataRowView).Item("ID")
         VolbaObalky.Show()
     End Sub
 
