@@ -165,6 +165,11 @@ Module Module1
             Catch ex As Exception
             End Try
         Next
+        ' Mono zapíše pole do řádku i při zavírání, když se nezměnilo, a řádek pak platí za změněný; řádek, jehož hodnoty jsou
+        ' stále ty uložené, změny nemá, jako v .NET.
+        For Each Radek As DataRow In Vazby(Formular).Select(Function(Vazba) Vazba.BindingManagerBase).Distinct().Where(Function(Spravce) Spravce.Count > 0).Select(Function(Spravce) Spravce.Current).OfType(Of DataRowView)().Select(Function(Pohled) Pohled.Row).Distinct()
+            If Radek.RowState = DataRowState.Modified AndAlso Radek.Table.Columns.Cast(Of DataColumn)().All(Function(Sloupec) Radek(Sloupec, DataRowVersion.Original).Equals(Radek(Sloupec))) Then Radek.RejectChanges()
+        Next
     End Sub
 
     ' Prázdné pole zapíše do číselného nebo datového sloupce Null, jak to dělá .NET, a formulář lze opustit a zavřít.
