@@ -87,6 +87,67 @@ Public Class CiselnikyTests
              End Sub)
     End Sub
 
+    ' Another user deletes the entry being changed here and changes the entry being deleted here (with the form's
+    ' delete button where it has one, else with Delete in the grid). Each save meets one of them and asks; No drops
+    ' that change alone and shows the entry as the database has it, and the third save writes the change left.
+    Private Shared Sub Soubeh(Of T As {Form, New})(nazevTabulky As String, sloupec As String, pole As String, navigator As String, ParamArray odstranit As String())
+        Dim data As String = NovaData15()
+        Dim mrizka As String = navigator.Replace("BindingNavigator", "DataGridView")
+        Sql(data, "INSERT INTO " & nazevTabulky & " (" & sloupec & ") VALUES ('Alfa'), ('Beta'), ('Gama')")
+        Using dialogy As New Dialogy(odstranit.Concat({"No", "OK", "No", "OK", "No"}).ToArray())
+            Dim okno As T = Otevri(Of T)()
+            Napis(okno, pole, "Alfa 2")
+            Klikni(okno, "BindingNavigatorMoveNextItem")
+            If okno.Controls.OfType(Of BindingNavigator).Single().Items.ContainsKey("BindingNavigatorDeleteItem") Then
+                Klikni(okno, "BindingNavigatorDeleteItem")
+            Else
+                Smaz(Prvek(Of DataGridView)(okno, mrizka), 1)
+            End If
+            Napis(okno, pole, "Gama 2")
+            Sql(data, "DELETE FROM " & nazevTabulky & " WHERE " & sloupec & " = 'Alfa'")
+            Sql(data, "UPDATE " & nazevTabulky & " SET " & sloupec & " = 'Beta 2' WHERE " & sloupec & " = 'Beta'")
+            For i As Integer = 1 To 3
+                Klikni(okno, navigator & "SaveItem")
+            Next
+            Assert.Equal(2, dialogy.Zpravy.Where(Function(z) z.Contains("Požadovaná změna: ")).Count())
+            Assert.Equal("Data uložena...", dialogy.Zpravy.Last())
+            Assert.Equal({"Beta 2", "Gama 2"}, Prvek(Of DataGridView)(okno, mrizka).Rows.Cast(Of DataGridViewRow).Select(Function(r As DataGridViewRow) CStr(r.Cells(0).Value)).ToArray())
+            okno.Close()
+        End Using
+        Assert.Equal({"Beta 2", "Gama 2"}, Hodnoty(data, "SELECT " & sloupec & " FROM " & nazevTabulky & " ORDER BY ID"))
+    End Sub
+
+    <Fact>
+    Public Sub CiselnikySoubehZmen()
+        NaUI(Sub()
+                 Soubeh(Of Ryby15.CiselnikUrady)("CiselnikUrady", "Urad", "UradTextBox", "CiselnikUradyBindingNavigator", "Yes")
+                 Soubeh(Of Ryby15.CiselnikMistoPrace)("CiselnikMistoPrace", "MistoPrace", "MistoPraceTextBox", "CiselnikMistoPraceBindingNavigator")
+                 Soubeh(Of Ryby15.CiselnikMajetkuMista)("CiselnikMajetekMista", "Misto", "MistoTextBox", "CiselnikMajetekMistaBindingNavigator")
+             End Sub)
+    End Sub
+
+    ' The data file out of reach when the form saves on closing: the message says why, the form stays open with
+    ' the entry, and closing it once the file is back saves it.
+    <Fact>
+    Public Sub CiselnikNeulozenyZustaneOtevreny()
+        NaUI(Sub()
+                 Dim data As String = NovaData15()
+                 Using dialogy As New Dialogy()
+                     Dim okno = Otevri(Of Ryby15.CiselnikPopisPrace)()
+                     Novy(okno)
+                     Napis(okno, "PraceTextBox", "Sečení")
+                     File.Move(data, data & ".pryc")
+                     okno.Close()
+                     File.Move(data & ".pryc", data)
+                     Assert.True(okno.Visible)
+                     okno.Close()
+                     Assert.Equal({Ulozit, dialogy.Zpravy(1), Ulozit, "Data uložena..."}, dialogy.Zpravy)
+                     Assert.Contains("database file", dialogy.Zpravy(1))
+                 End Using
+                 Assert.Equal({"Sečení"}, Hodnoty(data, "SELECT Prace FROM CiselnikPrace"))
+             End Sub)
+    End Sub
+
     ' A group that a member has in any year stays; the form says why.
     <Fact>
     Public Sub SkupinaClenaSeNeodstrani()
@@ -99,6 +160,20 @@ Public Class CiselnikyTests
                      Klikni(okno, "BindingNavigatorDeleteItem")
                      Assert.Equal("Tato skupina je použita nejméně u jednoho člena. Nelze ji proto odstranit!", dialogy.Zpravy.Last())
                      Assert.Equal(1, okno.CiselnikSkupinyClenuDataGridView.Rows.Count)
+                 End Using
+             End Sub)
+    End Sub
+
+    ' An empty list of offices: its delete button, confirmed, deletes nothing and throws nothing.
+    <Fact>
+    Public Sub PrazdnyCiselnikNicNeodstrani()
+        NaUI(Sub()
+                 NovaData15()
+                 Using dialogy As New Dialogy()
+                     Dim okno = Otevri(Of Ryby15.CiselnikUrady)()
+                     Klikni(okno, "BindingNavigatorDeleteItem")
+                     Assert.Equal({"Je připraveno odstranění tohoto záznamu z číselníku. Opravdu odstranit?"}, dialogy.Zpravy)
+                     Assert.Equal(0, okno.CiselnikUradyBindingSource.Count)
                  End Using
              End Sub)
     End Sub

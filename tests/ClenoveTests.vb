@@ -161,6 +161,35 @@ Public Class ClenoveTests
              End Sub)
     End Sub
 
+    ' Úlovky on the card: a catch record deleted and not saved (No) lets the window close with its button.
+    <Fact>
+    Public Sub UlovkyDetailZavreSeSmazanymZaznamem()
+        NaUI(Sub()
+                 Dim data As String = NovaData15()
+                 Clen(data, 5, "Jan", "Novák")
+                 Sql(data, "INSERT INTO Ulovky2014 (IDClena, Kupon, Revir, Podrevir, Dochazky) VALUES (5, '600001400001', 471001, 0, 3), (5, '600001400002', 471001, 0, 2)")
+                 For Each sloupec As DataRow In Tabulka(data, "PRAGMA table_info(Ulovky2014)").Rows
+                     If CStr(sloupec("name")) Like "*K[SsG]" Then Sql(data, "UPDATE Ulovky2014 SET " & CStr(sloupec("name")) & " = 0")
+                 Next
+                 Dim zavreno As Boolean
+                 Using dialogy As New Dialogy("No")
+                     dialogy.JinyFormular = Ridit(Sub(f)
+                                                      Dim okno = CType(f, UlovkyDetail)
+                                                      okno.BindingNavigatorDeleteItem.PerformClick()
+                                                      okno.Button1.PerformClick()
+                                                      zavreno = Not okno.Visible
+                                                      If Not zavreno Then okno.Close()
+                                                  End Sub)
+                     Dim karta As KartyClenu = Karty()
+                     karta.TabControl1.SelectedTab = CType(karta.Button4.Parent, TabPage)
+                     karta.Button4.PerformClick()
+                     Assert.Equal({"Byly provedeny změny v datatech. Mám změny uložit?"}, dialogy.Zpravy)
+                     Assert.True(zavreno)
+                 End Using
+                 Assert.Equal(2L, Tabulka(data, "SELECT COUNT(*) FROM Ulovky2014").Rows(0)(0))
+             End Sub)
+    End Sub
+
     ' Filtr SQL on cards whose PSČ and Člen od roku are empty: the cards close and open again with the chosen member.
     <Fact>
     Public Sub FiltrSQLPrazdnePSC()
@@ -179,18 +208,22 @@ Public Class ClenoveTests
              End Sub)
     End Sub
 
-    ' Výměna legitimace: member 5 becomes 50 on his card and in his records.
+    ' Výměna legitimace: member 5 becomes 50 on his card and in his records; 70, the number of another member, is refused.
     <Fact>
     Public Sub ZmenaLegitimaceNaKarte()
         NaUI(Sub()
                  Dim data As String = NovaData15()
                  Clen(data, 5, "Jan", "Novák")
+                 Clen(data, 70, "Eva", "Bílá")
                  Sql(data, "INSERT INTO Brigady2014 (IDClena, Hodiny) VALUES (5, 2)")
                  Using dialogy As New Dialogy()
                      Dim zmena As ZmenaLegitimace = Ryby15.My.MyProject.Forms.ZmenaLegitimace
                      zmena.Show() : Zpracuj()
                      zmena.TextBoxHledej.Text = "5"
                      zmena.Button3.PerformClick()
+                     zmena.TextBox1.Text = "70"
+                     zmena.Button1.PerformClick()
+                     Assert.Equal("Číslo legitimace 70 již má jiný člen!", dialogy.Zpravy.Last())
                      zmena.TextBox1.Text = "50"
                      zmena.Button1.PerformClick()
                      Assert.Equal("Hotovo!", dialogy.Zpravy.Last())
@@ -267,6 +300,52 @@ Public Class ClenoveTests
              End Sub)
     End Sub
 
+    ' Duty on the card: Invalida sets its hours; a member with no duty category (Null) has none and a fulfilled balance.
+    <Fact>
+    Public Sub PovinnostBezKategorie()
+        NaUI(Sub()
+                 Dim data As String = NovaData15()
+                 Clen(data, 5, "Jan", "Novák")
+                 Clen(data, 7, "Petr", "Adam")
+                 Sql(data, "UPDATE Nastaveni SET Zadne2014 = 10, Invalida2014 = 4")
+                 Sql(data, "UPDATE Cleni SET BrigadniOmezeni2014 = 'Invalida' WHERE Legitimace = 5")
+                 Sql(data, "UPDATE Cleni SET BrigadniOmezeni2014 = NULL WHERE Legitimace = 7")
+                 Using New Dialogy()
+                     Dim karta As KartyClenu = Karty()
+                     Assert.Equal({"4,00", "-4,00"}, {karta.LabelPovinnost.Text, karta.LabelStav.Text})
+                     karta.CleniBindingSource.Position = 1
+                     Assert.Equal({"0,00", "0,00"}, {karta.LabelPovinnost.Text, karta.LabelStav.Text})
+                 End Using
+             End Sub)
+    End Sub
+
+    ' A new card not yet saved, a note added to it: the cards read again after the note is saved keep the new card.
+    <Fact>
+    Public Sub NeulozenaKartaZustanePoPoznamce()
+        NaUI(Sub()
+                 Dim data As String = NovaData15()
+                 Clen(data, 5, "Jan", "Novák")
+                 Clen(data, 7, "Petr", "Adam")
+                 Using dialogy As New Dialogy()
+                     dialogy.JinyFormular = Ridit(Sub(f)
+                                                      Dim okno = CType(f, PoznamkyDetail)
+                                                      okno.BindingNavigatorAddNewItem.PerformClick()
+                                                      Napis(okno.DatumTextBox, "10.8.2014")
+                                                      Napis(okno.PoznamkaTextBox, "x")
+                                                      f.Close()
+                                                  End Sub)
+                     Dim karta As KartyClenu = Karty()
+                     karta.BindingNavigatorAddNewItem.PerformClick()
+                     CType(karta.CleniBindingSource.Current, DataRowView)("Legitimace") = 9
+                     Napis(karta.PrijmeniTextBox, "Nový")
+                     karta.TabControl1.SelectedTab = CType(karta.Button7.Parent, TabPage)
+                     karta.Button7.PerformClick()
+                     Assert.Equal(3, karta.CleniBindingSource.Count)
+                     Assert.Equal("Nový", karta.PrijmeniTextBox.Text)
+                 End Using
+             End Sub)
+    End Sub
+
     ' Věkové skupiny: each member's group for the year follows his year of birth.
     <Fact>
     Public Sub VekoveSkupinyPodleRokuNarozeni()
@@ -284,6 +363,24 @@ Public Class ClenoveTests
                      Assert.Equal("Důchodci", karta.VekovaSkupina2014ComboBox.Text)
                  End Using
                  Assert.Equal({"Děti", "Dorost", "Dospělí", "Důchodci"}, Tabulka(data, "SELECT VekovaSkupina2014 FROM Cleni ORDER BY Legitimace").Rows.Cast(Of DataRow).Select(Function(r) r(0)))
+             End Sub)
+    End Sub
+
+    ' A card deleted here whose member another user changed meanwhile: saving shows the conflict, No keeps the member.
+    <Fact>
+    Public Sub SmazaniZmenenehoClenaUkazeKonflikt()
+        NaUI(Sub()
+                 Dim data As String = NovaData15()
+                 Clen(data, 5, "Jan", "Novák")
+                 Using dialogy As New Dialogy("Yes", "No", "No")
+                     Dim karta As KartyClenu = Karty()
+                     Sql(data, "UPDATE Cleni SET Mesto = 'Brno' WHERE Legitimace = 5")
+                     karta.BindingNavigatorDeleteItem.PerformClick()
+                     karta.CleniBindingNavigatorSaveItem.PerformClick()
+                     Assert.StartsWith("Aktuální stav databáze: ", dialogy.Zpravy(2))
+                     Assert.Equal("Uložení dta bylo zrušeno!", dialogy.Zpravy.Last())
+                 End Using
+                 Assert.Equal("5|Brno", Radek(data, "SELECT Legitimace, Mesto FROM Cleni"))
              End Sub)
     End Sub
 

@@ -222,16 +222,18 @@ Public Class ClenoveTiskTests
                      zapis.MistoComboBox.Text = "Řeka"
                      zapis.PraceComboBox.Text = "Sekání"
                      zapis.KontrolovalComboBox.Text = "Novák"
-                     For Each legitimace As String In {"13", "13", "99"}
+                     ' After a save the card number is empty again: with hours alone, the entry is refused too.
+                     For Each legitimace As String In {"13", "13", "", "99"}
                          zapis.TextBox1.Text = legitimace
                          zapis.TextBox2.Text = "2,5"
                          zapis.Button1.PerformClick()
                      Next
                      Dim radky As DataTable = Tabulka(data15, "SELECT IDClena || ' ' || Hodiny || ' ' || Datum || ' ' || FormaPlneni || ' ' || Misto FROM Brigady2014 WHERE IDClena = 13")
                      Assert.Equal({"13 2.5 2014-06-15 00:00:00 práce Řeka"}, radky.Rows.Cast(Of DataRow).Select(Function(r) CStr(r(0))))
-                     Assert.Equal(2, dialogy.Zpravy.Count)
+                     Assert.Equal(3, dialogy.Zpravy.Count)
                      Assert.StartsWith("Zcela shodný záznam", dialogy.Zpravy(0))
                      Assert.StartsWith("Číslo legitimace neodpovídá", dialogy.Zpravy(1))
+                     Assert.StartsWith("Číslo legitimace neodpovídá", dialogy.Zpravy(2))
                  End Using
              End Sub)
     End Sub

@@ -65,6 +65,39 @@ Public Class DataTests
              End Sub)
     End Sub
 
+    ' A file without the Cleni table (the ČRS summary template) is read before anything is deleted, so the members stay.
+    <Fact>
+    Public Sub NahraniZeSouboruBezTabulky_PonechaData()
+        NaUI(Sub()
+                 Dim externi As String = Path.Combine(Docasne, Guid.NewGuid().ToString("N") & ".mdb")
+                 File.Copy(Path.Combine(SlozkaTestu, "VzorSumareCRS.mdb"), externi)
+                 Dim data As String = NovaData15()
+                 Sql(data, "INSERT INTO Cleni (Legitimace, Jmeno, Prijmeni) VALUES (11, 'Petr', 'Starý')")
+
+                 Record.Exception(Sub() Prenos("N", externi, Function(v) {v.CheckBoxA1}))
+
+                 Assert.Equal("Starý", Tabulka(data, "SELECT Prijmeni FROM Cleni").Rows.Cast(Of DataRow).Single()(0))
+             End Sub)
+    End Sub
+
+    ' A member the database refuses (here a Legitimace twice where the database keeps it unique) is left out and
+    ' reported; the members after it are still loaded and counted.
+    <Fact>
+    Public Sub NahraniOdmitnutehoClena_NahrajeOstatni()
+        NaUI(Sub()
+                 Dim externi As String = DruhaData15()
+                 Sql(externi, "INSERT INTO Cleni (Legitimace, Jmeno, Prijmeni) VALUES (21, 'Jan', 'Nový'), (22, 'Eva', 'Nová'), (22, 'Eva', 'Dvojí'), (23, 'Petr', 'Třetí')")
+                 Dim data As String = NovaData15()
+                 Sql(data, "CREATE UNIQUE INDEX Legitimace ON Cleni (Legitimace)")
+
+                 Dim nahrani = Prenos("N", externi, Function(v) {v.CheckBoxA1})
+
+                 Assert.Equal({"Nový", "Nová", "Třetí"}, Tabulka(data, "SELECT Prijmeni FROM Cleni ORDER BY Legitimace").Rows.Cast(Of DataRow).Select(Function(r) CStr(r(0))))
+                 Assert.Contains("Karty členů - načteno 3 záznamů", nahrani.TextBox1.Text)
+                 Assert.Contains("UNIQUE", nahrani.TextBox1.Text)
+             End Sub)
+    End Sub
+
     <Fact>
     Public Sub DoplneniPrida_JenChybejiciZaznamyJednou()
         NaUI(Sub()

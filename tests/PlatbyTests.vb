@@ -35,6 +35,21 @@ Public Class PlatbyTests
              End Sub)
     End Sub
 
+    ' A member without payments: the card's payments form, asked to delete and confirmed, deletes nothing and throws nothing.
+    <Fact>
+    Public Sub SmazaniBezPlatebClena()
+        NaUI(Sub()
+                 NovaData15()
+                 Ryby15.Module1.HledanyClenID = 5
+                 Using dialogy As New Dialogy()
+                     Dim okno As PlatbyDetail = Otevri(Of PlatbyDetail)()
+                     okno.BindingNavigatorDeleteItem.PerformClick()
+                     Assert.Equal({"Chystáte se odstranit záznam platby! Opravdu nenávratně odstranit?"}, dialogy.Zpravy)
+                     Assert.Equal(0, okno.Platby2014BindingSource.Count)
+                 End Using
+             End Sub)
+    End Sub
+
     ' Záznamy plateb show the payments the filter selects; the closing report (uzávěrka) lists the year's payments.
     <Fact>
     Public Sub FiltrPlatebATiskUzaverky()

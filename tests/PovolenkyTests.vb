@@ -380,14 +380,21 @@ Public Class PovolenkyTests
         Return vydej
     End Function
 
-    ' A guest whose card number a member has, a coupon already issued, and the demo's ten permits: each refused
-    ' with its message, nothing saved and the form left open.
+    ' One coupon on both permit rows, a guest whose card number a member has, a coupon already issued, and the
+    ' demo's ten permits: each refused with its message, nothing saved and the form left open.
     <Fact>
     Public Sub VydejHostovskePovolenkyOdmitne()
         NaUI(Sub()
                  Dim data As String = DataProVydej()
                  Sql(data, "INSERT INTO Cleni (Legitimace, Jmeno, Prijmeni, DatumNarozeni) VALUES (11, 'Jan', 'Starý', '1970-03-04 00:00:00')")
                  Sql(data, "INSERT INTO Povolenky2014 (Kupon, Legitimace, Vraceno, Host) VALUES ('111111400007', 0, 0, 1)")
+                 Using dialogy As New Dialogy("OK", "No")
+                     Vydat(Sub(v)
+                               v.TextBoxKupon2.Text = "111111400009"
+                               v.TextBoxDoklad.Text = "201400001"
+                           End Sub)
+                     Assert.Equal({"POZOR! Povolenka na druhém řádku má stejné číslo kuponu 111111400009 jako povolenka na prvním řádku!"}, dialogy.Zpravy)
+                 End Using
                  Using dialogy As New Dialogy()
                      Vydat(Sub(v) v.TextBox2.Text = "11")
                      Vydat(Sub(v) v.TextBoxKupon1.Text = "111111400007")
@@ -442,8 +449,31 @@ Public Class PovolenkyTests
              End Sub)
     End Sub
 
+    ' A guest of this year without card, issuer and licence validity: the picked holder leaves those boxes empty.
+    <Fact>
+    Public Sub NacteHostaBezListku()
+        NaUI(Sub()
+                 Dim data As String = DataProVydej()
+                 Sql(data, "INSERT INTO Povolenky2014 (Drzitel, Legitimace, Adresa, DatumNarozeni, Kupon, Vraceno, Host) " &
+                           "VALUES ('Petr Host', 0, 'Dlouhá 5, Brno', '1980-02-01 00:00:00', '600001400005', 0, 1)")
+                 Using dialogy As New Dialogy()
+                     Dim vydej As Ryby15.VydejHostovskePovolenky = Ryby15.My.MyProject.Forms.VydejHostovskePovolenky
+                     vydej.Show()
+                     Zpracuj()
+                     vydej.ZLetošníhoRokuToolStripMenuItem.PerformClick()
+                     Zpracuj()
+                     Dim mrizka As DataGridView = Ryby15.My.MyProject.Forms.NactiHostaPovolenky.Povolenky2014DataGridView
+                     mrizka.CurrentCell = mrizka.Rows(0).Cells(0)
+                     GetType(DataGridView).GetMethod("OnCellDoubleClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(mrizka, {New DataGridViewCellEventArgs(0, 0)})
+                     Assert.Equal({"Petr Host", "01.02.1980", "", "", "", ""}, {vydej.TextBox1.Text, vydej.TextBox4.Text, vydej.TextBox5.Text, vydej.TextBox6.Text, vydej.TextBox7.Text, vydej.TextBox8.Text})
+                     Assert.Empty(dialogy.Zpravy)
+                 End Using
+             End Sub)
+    End Sub
+
     ' An unknown card number; a permit issued after the end of the member's licence, refused with nothing saved;
-    ' a payment alone on row 4, saved alone and as cash when its own box is ticked.
+    ' one coupon on rows 1 and 3, refused likewise; a payment alone on row 4, saved alone and as cash when its own
+    ' box is ticked.
     <Fact>
     Public Sub ObsluhaClenaOdmitneAUloziPlatbu()
         NaUI(Sub()
@@ -461,7 +491,7 @@ Public Class PovolenkyTests
 
                      obsluha = Obsluz("11", dialogy)
                  End Using
-                 Using dialogy As New Dialogy("OK", "OK", "No")
+                 Using dialogy As New Dialogy("OK", "OK", "OK", "No")
                      obsluha.TextBoxKupon1.Text = "111111400008"
                      obsluha.ComboBox1.Text = "Pokladna"
                      obsluha.TextBoxDatum.Text = "2.1.2100"
@@ -470,7 +500,15 @@ Public Class PovolenkyTests
                      Assert.Equal(0, Tabulka(data, "SELECT * FROM Povolenky2014").Rows.Count)
 
                      dialogy.Zpravy.Clear()
+                     obsluha.TextBoxDatum.Text = "15.5.2014"
+                     obsluha.TextBoxKupon3.Text = "111111400008"
+                     obsluha.Button16.PerformClick()
+                     Assert.Equal({"POZOR! Povolenka na třetím řádku má stejné číslo kuponu 111111400008 jako povolenka na prvním řádku!"}, dialogy.Zpravy)
+                     Assert.Equal(0, Tabulka(data, "SELECT * FROM Povolenky2014").Rows.Count)
+
+                     dialogy.Zpravy.Clear()
                      obsluha.TextBoxKupon1.Text = ""
+                     obsluha.TextBoxKupon3.Text = ""
                      obsluha.TextBoxDatum.Text = "15.5.2014"
                      obsluha.ComboBoxText4.Text = "Povolenka roční"
                      obsluha.CheckBox4.Checked = True

@@ -69,14 +69,38 @@ Public Class PrevodTests
              End Sub)
     End Sub
 
-    ' The remaining data of a version-14 database, one record or none in each table the converter reads.
+    ' Titles before the name, a card without a fee mark, a name of one word.
+    <Fact>
+    Public Sub PrevadiKartuSTitulemPredJmenem()
+        NaUI(Sub()
+                 Dim stara As String = Verze14(Karty, Karta(3, "PaedDr. Dvořák Petr", "Lipová 12, Praha, 11000", ""),
+                                               "UPDATE Karty SET ČlenskéPříspěvky2015 = NULL", Karta(4, "Ing. Svoboda", "Nová 1, Tábor", ""))
+                 Dim data15 As String = NovaData15()
+                 PosledniKarta = 0
+                 Dim jmena As New List(Of String)
+                 Using dialogy As New Dialogy(stara, data15)
+                     dialogy.JinyFormular = Sub(f)
+                                                Dim okno = DirectCast(f, FRMPrevodKaret)
+                                                jmena.Add(okno.TextBox1.Text & "|" & okno.TextBox2.Text & "|" & okno.TextBox3.Text)
+                                                Dim tlacitko As Button = If(jmena.Count = 1, okno.Button1, okno.Button3)
+                                                okno.BeginInvoke(New MethodInvoker(AddressOf tlacitko.PerformClick))
+                                            End Sub
+                     Start()
+                 End Using
+                 Assert.Equal({"PaedDr.|Petr|Dvořák", "Ing.||Svoboda"}, jmena)
+                 Assert.Equal("3|PaedDr.|Petr|Dvořák|True|False", Radky(data15, "SELECT Legitimace, TitulPred, Jmeno, Prijmeni, Znamka2014, Znamka2015 FROM Cleni"))
+             End Sub)
+    End Sub
+
+    ' The remaining data of a version-14 database, one record or none in each table the converter reads, and an award the
+    ' new database refuses and cash-book rows without an amount.
     Private Shared Function Zbytek14() As String
         Dim ryby() As String = {"Kapr", "Lín", "Cejn", "Tloušť", "Okoun", "Parma", "Ostroretka", "Podoustev", "Štika", "Candát", "Sumec", "Úhoř", "PObecný",
             "PDuhový", "Lipan", "Siven", "Bolen", "Maréna", "Hlavatka", "Amur", "Tolstolobik", "Karas", "Mník", "Ostatní", "Ryba1", "Ryba2", "Ryba3", "Ryba4", "Celkem"}
         Dim rs As IEnumerable(Of Integer) = Enumerable.Range(1, 30)
         Return Verze14(Karty, Karta(5, "Novák Jan", "Lipová 12, Praha", ""),
             "CREATE TABLE Vyznamenání (ČísloLegitimace INT, Vyznamenání TEXT, Datum DATETIME, Důvod TEXT)",
-            "INSERT INTO Vyznamenání VALUES (5, 'Čestné uznání', '2010-06-01 00:00:00', 'brigády')",
+            "INSERT INTO Vyznamenání VALUES (5, 'Medaile', '2009-06-01 00:00:00', 'odmítnutý')", "INSERT INTO Vyznamenání VALUES (5, 'Čestné uznání', '2010-06-01 00:00:00', 'brigády')",
             "CREATE TABLE PřestupkyRS (Osoba TEXT)", "CREATE TABLE KárnáOpatření (Orgán TEXT)", "CREATE TABLE Brigády2015 (PočetHodin DOUBLE)",
             "CREATE TABLE KontrolyRS2014 (ČísloRS INT)", "CREATE TABLE KontrolyRS2015 (ČísloRS INT)", "CREATE TABLE Pokladna2015 (Částka1 DOUBLE)",
             "CREATE TABLE Povolenky2015 (ČísloPovolenky TEXT, Kupon TEXT)", "CREATE TABLE Sumáře2015 (ČísloPovolenky TEXT)",
@@ -88,13 +112,14 @@ Public Class PrevodTests
             "CREATE TABLE Pokladna2014 (ČísloLegitimace INT, Kapitola1 TEXT, Kapitola2 TEXT, Částka1 DOUBLE, Částka2 DOUBLE, Částka3 DOUBLE DEFAULT 0, Částka4 DOUBLE DEFAULT 0, " &
                 "Částka5 DOUBLE DEFAULT 0, Pohyb TEXT, DatumPlatby DATETIME, Plátce TEXT, ČísloDokladu TEXT)",
             "INSERT INTO Pokladna2014 (ČísloLegitimace, Kapitola1, Kapitola2, Částka1, Částka2, Pohyb, DatumPlatby, Plátce, ČísloDokladu) VALUES (5, 'Příspěvek', 'Povolenka', 300, 500, 'P', '2014-01-10 00:00:00', 'Novák', 'P1')",
+            "INSERT INTO Pokladna2014 (ČísloLegitimace, Kapitola1, Pohyb) VALUES (5, 'Dar', 'P')", "INSERT INTO Pokladna2015 VALUES (NULL)",
             "CREATE TABLE Povolenky2014 (ČísloLegitimace INT, ČísloPovolenky TEXT, Jméno TEXT, Kupon TEXT, Adresa TEXT, DatumNarození DATETIME, Vráceno TEXT, LístekČíslo TEXT, " &
                 "LístekVydal TEXT, LístekDatumPlatnosti TEXT, PovolenkuVydal TEXT, ZMO TEXT, PlatnostOd DATETIME, PlatnostDo DATETIME, DatumVydání DATETIME, DruhPovolenky TEXT)",
             "INSERT INTO Povolenky2014 VALUES (5, 'P14', 'Novák Jan', '123456789012', 'Lipová 12, Praha', '1970-05-01 00:00:00', 'A', 'A123', 'MěÚ Beroun', '2020', 'Dvořák', 'ZMO', " &
                 "'2014-01-01 00:00:00', '2014-12-31 00:00:00', '2014-01-10 00:00:00', 'MP1')",
             "CREATE TABLE Sumáře2014 (ČísloLegitimace INT, ČísloPovolenky TEXT, RevírČíslo TEXT, Docházky INT, " & String.Join(", ", ryby.Select(Function(r) r & "Ks INT DEFAULT 0, " & r & "Kg INT DEFAULT 0")) & ")",
             "INSERT INTO Sumáře2014 (ČísloLegitimace, ČísloPovolenky, RevírČíslo, Docházky, KaprKs, KaprKg, OstatníKs, Ryba1Ks, Ryba2Ks, Ryba2Kg, CelkemKs, CelkemKg) VALUES (5, 'P14', '411001/01', 10, 3, 6, 1, 4, 2, 1, 10, 7)",
-            "CREATE TABLE Nastavení (Ryba1 TEXT, Ryba2 TEXT, Ryba3 TEXT, Ryba4 TEXT)", "INSERT INTO Nastavení VALUES ('Ouklej', 'Jesen', '', '')",
+            "CREATE TABLE Nastavení (Ryba1 TEXT, Ryba2 TEXT, Ryba3 TEXT, Ryba4 TEXT)", "INSERT INTO Nastavení VALUES ('Ouklej', 'Jesen', '', NULL)",
             "CREATE TABLE MimořádnéÚlovky2014 (Druh TEXT, Hmotnost DOUBLE, Délka DOUBLE, Lovec TEXT, Revír TEXT, Datum DATETIME)",
             "INSERT INTO MimořádnéÚlovky2014 VALUES ('Perlín', 0.5, 30, 'Novák Jan', '411001 Rybník', '2014-07-01 00:00:00')",
             "CREATE TABLE ČíselníkRSRevíryRyby (" & String.Join(", ", rs.Select(Function(c) "ČísloRS" & c & " INT, JménoRS" & c & " TEXT")) & ")",
@@ -121,10 +146,12 @@ Public Class PrevodTests
         NaUI(Sub()
                  AdresaCleni = Zbytek14()
                  AdresaData15 = Data15SeClenem()
+                 ' The database refuses the first award, as Jet refuses a value it cannot store.
+                 Sql(AdresaData15, "CREATE TRIGGER Odmitnuti BEFORE INSERT ON Vyznamenani WHEN NEW.Duvod = 'odmítnutý' BEGIN SELECT RAISE(ABORT, 'odmítnuto'); END")
                  Using dialogy As New Dialogy("Yes")
                      Dim okno As FRMPrevodDatAaCiselniku = Prevod()
                      Assert.Equal("Hotovo!", okno.LabelPozice.Text)
-                     Assert.Contains("Začal převod záznamů vyznamenání..." & vbNewLine & "Bylo převedeno 1, nepodarilo se prevést 0", okno.TextBox1.Text)
+                     Assert.Contains("Začal převod záznamů vyznamenání..." & vbNewLine & "Bylo převedeno 1, nepodarilo se prevést 1", okno.TextBox1.Text)
                  End Using
                  Dim d As String = AdresaData15
                  Assert.Equal("5|Čestné uznání|brigády", Radky(d, "SELECT IDClena, Vyznamenani, Duvod FROM Vyznamenani"))

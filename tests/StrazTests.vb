@@ -256,6 +256,19 @@ Public Class StrazTests
              End Sub)
     End Sub
 
+    ' Záznamy přestupků without any record: Tisk has no current record to print, so it prints nothing.
+    <Fact>
+    Public Sub PrestupkyBezZaznamuTiskNic()
+        NaUI(Sub()
+                 DataStraze()
+                 Using dialogy As New Dialogy()
+                     ZaznamyPrestupku().TiskToolStripMenuItem.PerformClick()
+                     Assert.DoesNotContain(Application.OpenForms.Cast(Of Form), Function(f) TypeOf f Is TiskoveSestavy)
+                     Assert.Empty(dialogy.Zpravy)
+                 End Using
+             End Sub)
+    End Sub
+
     ' Filtr přestupků > identifikace: the member double-clicked in IdentifikaceClena as Mono delivers it (the pointer on
     ' his row, the grid's own handling of button down, up, double-click, up) selects his offences only.
     <Fact>
@@ -317,6 +330,23 @@ Public Class StrazTests
                      Assert.StartsWith("Import kontrol RS z ÚS Ostrava byl již proveden", dialogy.Zpravy(1))
                  End Using
                  Assert.Equal(2L, Tabulka(data, "SELECT COUNT(*) FROM KontrolyRS2014").Rows(0)(0))
+             End Sub)
+    End Sub
+
+    ' With no guard members in the code list no inspection is theirs: nothing is imported, and the import ends as usual.
+    <Fact>
+    Public Sub ImportKontrolBezClenuRS()
+        NaUI(Sub()
+                 Dim data As String = NovaData15()
+                 Dim soubor As String = Path.Combine(Docasne, Guid.NewGuid().ToString("N"), "KontrolyRS2014.mdb")
+                 Directory.CreateDirectory(Path.GetDirectoryName(soubor))
+                 File.Copy(Path.Combine(SlozkaTestu, "ExportUSO.mdb"), soubor)
+                 Sql(soubor, "INSERT INTO KontrolyRS (AutorMO, CisloRS, DatumKontroly, RevirKontroly) VALUES (402, 15, '2014-05-01 00:00:00', 461001)")
+                 Using dialogy As New Dialogy(soubor, "No", "OK")
+                     ImportKontrol()
+                     Assert.Equal({"Před touto operací doporučujeme provést zálohu dat. Chcete ji provést?", "Hotovo"}, dialogy.Zpravy)
+                 End Using
+                 Assert.Equal(0L, Tabulka(data, "SELECT COUNT(*) FROM KontrolyRS2014").Rows(0)(0))
              End Sub)
     End Sub
 

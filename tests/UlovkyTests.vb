@@ -59,6 +59,52 @@ Public Class UlovkyTests
              End Sub)
     End Sub
 
+    ' Záznamy úlovků closed with a save that fails (the row deleted meanwhile): the message shows and the form stays
+    ' open with the edit; answering No then closes it.
+    <Fact>
+    Public Sub ZaznamyUlovkuNeulozeneZustanou()
+        NaUI(Sub()
+                 Dim data As String = DataUlovku()
+                 Using dialogy As New Dialogy("Yes", "OK", "No")
+                     Dim filtr As New FiltrUlovku()
+                     filtr.Show()
+                     filtr.Button1.PerformClick()
+                     Dim okno As ZaznamyUlovku = Otevreno(Of ZaznamyUlovku)()
+                     okno.KaprKsTextBox.Text = "3"
+                     Sql(data, "DELETE FROM Ulovky2014 WHERE IDClena = 11")
+                     okno.Close()
+                     Assert.False(okno.IsDisposed)
+                     Assert.Equal("3", okno.KaprKsTextBox.Text)
+                     okno.Close()
+                     Assert.True(okno.IsDisposed)
+                     Assert.Equal("S daty pracuje jiný uživatel, proto je nelze uložit!", dialogy.Zpravy(1))
+                 End Using
+             End Sub)
+    End Sub
+
+    ' Záznamy úlovků filtered by member asks for one when none is picked; filtered by water type (MP: third digit
+    ' of the district 1) it opens the catches on such districts.
+    <Fact>
+    Public Sub FiltrUlovkuBezClenaAPodleVody()
+        NaUI(Sub()
+                 DataUlovku()
+                 Using dialogy As New Dialogy()
+                     Dim filtr As New FiltrUlovku()
+                     filtr.Show()
+                     Zpracuj()
+                     filtr.RadioButtonA2.Checked = True
+                     filtr.Button1.PerformClick()
+                     Assert.Equal({"Vyberte člena ze seznamu."}, dialogy.Zpravy)
+                     filtr.RadioButtonA1.Checked = True
+                     filtr.RadioButtonB3.Checked = True
+                     filtr.ComboBoxVody.Text = "MP"
+                     filtr.Button1.PerformClick()
+                     Dim okno As ZaznamyUlovku = Otevreno(Of ZaznamyUlovku)()
+                     Assert.Equal(3, okno.Ulovky2014BindingSource.Count)
+                 End Using
+             End Sub)
+    End Sub
+
     ' Úlovky > Sumáře úlovků > za povolenky vydané ve vlastní MO, one district: report 501 gets its two reports,
     ' whose catches add up.
     <Fact>
@@ -161,6 +207,27 @@ Public Class UlovkyTests
              End Sub)
     End Sub
 
+    ' Yes to the backup makes the backup only: where it cannot be written (here into a file, not a folder), the
+    ' import does not run either.
+    <Fact>
+    Public Sub ImportPriNezdareneZaloze_NicNenacte()
+        NaUI(Sub()
+                 Dim data As String = NovaData15()
+                 Dim soubor As String = SouborUS()
+                 Sql(soubor, "INSERT INTO Ulovky (MO_Porizeni, Revir, Dochazky, KodRyby, Ryba_KS, Ryba_KG) VALUES (402, 471001, 4, 1, 2, 3.5)")
+                 Using dialogy As New Dialogy(soubor, "Yes", Path.Combine(soubor, "Data15.mdb"))
+                     Dim okno As New ImportUSOUlovky()
+                     okno.Show()
+                     Zpracuj()
+                     okno.TextBox1.Text = "471001"
+                     okno.Button2.PerformClick()
+                     Assert.Equal(2, dialogy.Zpravy.Count)
+                     Assert.StartsWith("Nepodařilo se vytvořit zálohu databáze!", dialogy.Zpravy(1))
+                 End Using
+                 Assert.Equal(0L, Tabulka(data, "SELECT COUNT(*) FROM Ulovky2014").Rows(0)(0))
+             End Sub)
+    End Sub
+
     ' An issued permit of 2014 with its coupon.
     Private Shared Function DataPovolenky() As String
         Dim data As String = NovaData15()
@@ -251,7 +318,8 @@ Public Class UlovkyTests
                      Vyplnit(okno, "471001", "0", "5", "2", "0")
                      Assert.True(okno.UložitADalšíVýkazBezRS.Available)
                      okno.UložitToolStripMenuItem.PerformClick()
-                     Assert.Equal({"Chybné údaje u ryby kapr!"}, dialogy.Zpravy)
+                     okno.UložitAZáznamZDalšíhoVýkazuToolStripMenuItem1.PerformClick()
+                     Assert.Equal({"Chybné údaje u ryby kapr!", "Chybné údaje u ryby kapr!"}, dialogy.Zpravy)
                      Assert.False(okno.IsDisposed)
                      Assert.Equal(0L, Tabulka(data, "SELECT COUNT(*) FROM Ulovky2014").Rows(0)(0))
                      okno.Close()

@@ -91,6 +91,32 @@ Public Class ZarybneniMajetekPostaTests
              End Sub)
     End Sub
 
+    ' An item typed in while the database file is gone: the save on closing fails and the records stay open with the
+    ' item; with the file back, closing saves it.
+    <Fact>
+    Public Sub MajetekNeulozenyPriZavreniZustaneOtevreny()
+        NaUI(Sub()
+                 Dim data As String = NovaData15()
+                 Using dialogy As New Dialogy("Yes", "OK", "Yes")
+                     Dim filtr As New Ryby15.FiltrMajetku()
+                     filtr.Show() : Zpracuj()
+                     filtr.Button1.PerformClick()
+                     Dim zaznamy As Ryby15.ZaznamyMajetku = Ryby15.My.MyProject.Forms.ZaznamyMajetku
+                     Zpracuj()
+                     Novy(zaznamy.MajetekBindingNavigator)
+                     Vypln(zaznamy.NazevTextBox, "Sekačka", zaznamy.InventarniCisloTextBox, "M-001")
+                     File.Move(data, data & ".pryc")
+                     zaznamy.Close()
+                     Assert.True(zaznamy.Visible)
+                     File.Move(data & ".pryc", data)
+                     zaznamy.Close()
+                     Assert.False(zaznamy.Visible)
+                     Assert.Equal("Data uložena...", dialogy.Zpravy.Last())
+                 End Using
+                 Assert.Equal("Sekačka|M-001", Radky(data, "SELECT Nazev, InventarniCislo FROM Majetek"))
+             End Sub)
+    End Sub
+
     ' The report TiskoveSestavy shows: its class, heading texts and rows.
     Private Shared Function Sestava() As CrystalDecisions.CrystalReports.Engine.ReportDocument
         Dim okno As Ryby15.TiskoveSestavy = Ryby15.My.MyProject.Forms.TiskoveSestavy
@@ -148,6 +174,30 @@ Public Class ZarybneniMajetekPostaTests
                  End Using
                  Assert.Equal({2014S, 411020, 1S, New Date(2014, 4, 15), "Kapr", 2S, 450, 180.5, 12000D},
                               Tabulka(data, "SELECT Rok, Revir, Podrevir, Datum, Ryba, Vek, RybaKS, RybaKG, RybaCena FROM Zarybneni").Rows(0).ItemArray)
+             End Sub)
+    End Sub
+
+    ' A stocking record another user deletes while it is edited here: the save shows the conflict and, answered No,
+    ' is cancelled.
+    <Fact>
+    Public Sub ZarybneniSmazaneJinymUzivatelem()
+        NaUI(Sub()
+                 Dim data As String = NovaData15()
+                 Sql(data, "INSERT INTO Zarybneni (Rok, Revir, Podrevir, Datum, Ryba, Vek, RybaKS) VALUES (2014, 411020, 1, @1, 'Kapr', 2, 450)", New Date(2014, 4, 15))
+                 Using dialogy As New Dialogy("No")
+                     Ryby15.Module1.CisloSestavy = 911
+                     Dim filtr As New Ryby15.FiltrZarybnovaciPlan()
+                     filtr.Show() : Zpracuj()
+                     filtr.Button1.PerformClick()
+                     Dim zaznamy As Ryby15.ZaznamyZarybneni = Ryby15.My.MyProject.Forms.ZaznamyZarybneni
+                     Zpracuj()
+                     Sql(data, "DELETE FROM Zarybneni")
+                     Vypln(zaznamy.RybaKSTextBox, "500")
+                     zaznamy.ZarybneniBindingNavigatorSaveItem.PerformClick()
+                     Assert.StartsWith("Aktuální stav databáze: " & vbCrLf, dialogy.Zpravy(0))
+                     Assert.Equal("Uložení dta bylo zrušeno!", dialogy.Zpravy(1))
+                 End Using
+                 Assert.Equal(0L, Tabulka(data, "SELECT COUNT(*) FROM Zarybneni").Rows(0)(0))
              End Sub)
     End Sub
 
@@ -301,6 +351,29 @@ Public Class ZarybneniMajetekPostaTests
                      Assert.Equal("Obec Lhota", kniha.Adresa1TextBox.Text)
                  End Using
                  Assert.Equal("Obec Lhota|False|True", Radky(data, "SELECT Adresa1, Dorucena, Odeslana FROM Posta"))
+             End Sub)
+    End Sub
+
+    ' Filtr on the post book with a save that fails (the data file out of reach): the book stays open with the new
+    ' letter and the filter is not shown; closed once the file is back, it saves the letter.
+    <Fact>
+    Public Sub KnihaPostyNeulozenaZustaneOtevrena()
+        NaUI(Sub()
+                 Dim data As String = NovaData15()
+                 ' Yes to the question on closing, OK to the error, No to the same question of the second closing handler.
+                 Using dialogy As New Dialogy("Yes", "OK", "No")
+                     Dim kniha As Ryby15.KnihaPosty = KnihaPosty()
+                     Novy(kniha.PostaBindingNavigator)
+                     Vypln(kniha.Adresa1TextBox, "Obec Lhota", kniha.DorucenoTextBox, "2.6.2014")
+                     File.Move(data, data & ".pryc")
+                     kniha.FiltrToolStripMenuItem.PerformClick()
+                     File.Move(data & ".pryc", data)
+                     Assert.True(kniha.Visible)
+                     Assert.False(Application.OpenForms.OfType(Of Ryby15.FiltrPosty).Any())
+                     kniha.Close()
+                     Assert.Contains("database file", dialogy.Zpravy(1))
+                 End Using
+                 Assert.Equal("Obec Lhota", Radky(data, "SELECT Adresa1 FROM Posta"))
              End Sub)
     End Sub
 
