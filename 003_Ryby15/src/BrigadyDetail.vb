@@ -2,7 +2,7 @@ Option Strict On
 Option Explicit On
 Imports System.Data.OleDb
 Public Class BrigadyDetail
-
+    Private UlozeniSelhalo As Boolean ' Uložení při zavírání nechalo neuložené změny
 
     ''' <summary>
     ''' Writes the chosen year's table back to the database and reports the outcome in a message
@@ -67,11 +67,11 @@ Public Class BrigadyDetail
         ZapisVazeb(Me)
         Brigady2014BindingSource.EndEdit()
         ' HasChanges covers every table in the dataset, but only the chosen year's table is filled
-        ' here. Answering No drops the changes, and closing always goes on, whatever the save
-        ' does.
+        ' here. Answering No drops the changes and closes; a failed save cancels closing.
         If Me.KartyClenuDataSet.HasChanges = True Then
             If MsgBox("Byly provedeny změny v datatech. Mám změny uložit?", MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
                 UpdateDatabase()
+                UlozeniSelhalo = Me.KartyClenuDataSet.HasChanges
             End If
         End If
 
@@ -327,7 +327,9 @@ Public Class BrigadyDetail
 #End Region
 
     Private Sub BrigadyDetail_FormClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+        UlozeniSelhalo = False
         ZavriTo()
+        If UlozeniSelhalo Then e.Cancel = True
     End Sub
 
 #Region "řízení pohybem klávesy ENTER/ÚHEL"

@@ -10,10 +10,13 @@ Imports CrystalDecisions.Shared
 Public Class KnihaPosty
 
     ''' <summary>
-    ''' Filled only when a save hits a concurrency conflict. ProcessDialogResult merges from it, so
-    ''' it must be filled by GetCurrentRowInDB before the user's answer is processed.
+    ''' Filled only when a save hits a concurrency conflict. ProcessDialogResult loads the
+    ''' conflicting row from it, so it must be filled by GetCurrentRowInDB before the user's answer
+    ''' is processed.
     ''' </summary>
     Private TempPostaDataTable As New PostaDataSet.PostaDataTable
+    Private KonfliktniRadekDB As PostaDataSet.PostaRow ' Aktuální stav kolizního záznamu v DB
+    Private UlozeniSelhalo As Boolean ' Uložení při zavírání nechalo neuložené změny
 
     ' UpdateDatabase() - calls the update methods of the DataAdapter for each DataTable
     '   in the DataSet in the order of deletions, insertions and updates.
@@ -92,7 +95,10 @@ Public Class KnihaPosty
         ' This function uses the Primary Key value of the row to be fetched from
         '   the database.  If you do not have a Primary Key defined for a table,
         '   a different technique must be used to identify the row.
-        Return TempPostaDataTable.FindByID(RowWithError.ID)
+        ' The ID is read from the Original version, which a deleted row still has; Nothing when
+        ' the row is no longer stored.
+        KonfliktniRadekDB = TempPostaDataTable.FindByID(RowWithError("ID", DataRowVersion.Original))
+        Return KonfliktniRadekDB
 
     End Function
 
@@ -104,8 +110,9 @@ Public Class KnihaPosty
         Dim s As String = ""
         Dim i As Integer
 
-        For i = 0 To custRow.ItemArray.Length - 1
-            ' Reading the Original version needs a row that has one. Newly added rows do not.
+        ' Empty for a row no longer stored, or one without the version (a new row has no Original).
+        If custRow Is Nothing OrElse Not custRow.HasVersion(RowVersion) Then Return s
+        For i = 0 To custRow.Table.Columns.Count - 1
             ' DBNull prints as an empty string. Values are separated by single spaces with a
             ' trailing space, e.g. "5 True  Obyčejně ".
             s += custRow(i, RowVersion).ToString() + " "
@@ -118,23 +125,23 @@ Public Class KnihaPosty
     Private Sub ProcessDialogResult(ByVal response As DialogResult)
 
         Select Case response
-            ' Merge with preserveChanges True keeps the user's current values but takes the
+            ' PreserveChanges keeps the user's current values of the conflicting row but takes the
             ' database values as the row's original version. The repeated Update then compares
             ' against what is stored now. If the row changes again meanwhile, this recurses
             ' through another conflict prompt.
             Case DialogResult.Yes
-                ' Merge data from DB - keeps changes made by user
-                PostaDataSet.Posta.Merge(TempPostaDataTable, True)
+                ' Load the row from DB - keeps changes made by user
+                If KonfliktniRadekDB IsNot Nothing Then PostaDataSet.Posta.LoadDataRow(KonfliktniRadekDB.ItemArray, LoadOption.PreserveChanges)
 
                 ' Update again - should work if the reason for the issue was another
                 '   user changing data in target record.
                 UpdateDatabase()
 
-            ' Merge without preserveChanges replaces the user's edits with the database values, so
-            ' nothing from this row is saved.
+            ' OverwriteChanges replaces the user's edits of the conflicting row with the database
+            ' values, so nothing from this row is saved; other rows keep theirs.
             Case DialogResult.No
-                ' Merge data from DB - overwrites changes made by user
-                PostaDataSet.Posta.Merge(TempPostaDataTable)
+                ' Load the row from DB - overwrites changes made by user
+                If KonfliktniRadekDB IsNot Nothing Then PostaDataSet.Posta.LoadDataRow(KonfliktniRadekDB.ItemArray, LoadOption.OverwriteChanges)
 
                 ' Inform user of what happened to the update attempt
                 MsgBox("Uložení dta bylo zrušeno!")
@@ -159,8 +166,9 @@ Public Class KnihaPosty
             '   is controlled by the TableAdapter object, which closes the connection
             '   after a Fill or Update function ends.
             If MsgBox("Byly provedeny změny v datatech. Mám změny uložit?", MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
-                ' The close is not cancelled, whether the save succeeds or not.
+                ' No lets the form close unsaved; a failed save cancels closing.
                 UpdateDatabase()
+                UlozeniSelhalo = PostaDataSet.HasChanges()
             End If
         End If
 
@@ -170,7 +178,9 @@ Public Class KnihaPosty
     Private Sub FRMObory_Closing(ByVal Sender As Object, _
         ByVal e As System.ComponentModel.CancelEventArgs) _
                 Handles Me.FormClosing
+        UlozeniSelhalo = False
         ZavriTo()
+        If UlozeniSelhalo Then e.Cancel = True
     End Sub
 
     Private Sub PostaBindingNavigatorSaveItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles PostaBindingNavigatorSaveItem.Click
@@ -232,13 +242,16 @@ Public Class KnihaPosty
 
     Private Sub FiltrToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles FiltrToolStripMenuItem.Click
         ' Close raises FormClosing first, so the save prompt is answered before the filter form
-        ' appears.
+        ' appears. A failed save keeps this form open, and the filter is not shown.
         Me.Close()
+        If Me.Visible Then Exit Sub
         FiltrPosty.Show()
     End Sub
 
     Private Sub KnihaPosty_FormClosing(sender As Object, e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
+        UlozeniSelhalo = False
         ZavriTo()
+        If UlozeniSelhalo Then e.Cancel = True
     End Sub
 
     Private Sub ZpusobDoruceniComboBox_KeyDown(sender As System.Object, e As System.Windows.Forms.KeyEventArgs) Handles ZpusobDoruceniComboBox.KeyDown

@@ -10,6 +10,7 @@ Public Class PovolenkyVydane
     ''' type, like the conflict helpers below.
     ''' </summary>
     Dim TempMistoPraceDataTable As New PovolenkyDataSet.Povolenky2014DataTable
+    Dim UlozeniSelhalo As Boolean ' Uložení při zavírání nechalo neuložené změny
     'PODROUTINY
 
     Private Sub UpdateDatabase()
@@ -45,7 +46,7 @@ Public Class PovolenkyVydane
             MsgBox(
                 "Od načtení dat, která chcete uložit, provedl jiný uživatel jejich změnu. Vaše data nelze nyní uložit - vaše změny budou ignorovány!")
         Catch ex As Exception
-            MsgBox("Chyba při pokusu o uložení dat..." & vbCr & "UPOZORNĚNÍ: Nelze provádět změny v již uložených datech!")
+            MsgBox("Chyba při pokusu o uložení dat..." & vbCr & ex.Message)
         End Try
     End Sub 'Sub rutina pro aktualizaci tabulky
 
@@ -109,8 +110,8 @@ Public Class PovolenkyVydane
     End Sub
 
     ''' <summary>
-    ''' Runs on every close. The close itself always goes ahead: answering No discards the unsaved
-    ''' changes.
+    ''' Runs on every close. Answering No discards the unsaved changes and closes; a failed save
+    ''' cancels closing.
     ''' </summary>
     Private Sub ZavriTo()  'Poslední uložení
         Me.Validate()
@@ -124,6 +125,7 @@ Public Class PovolenkyVydane
             ' Process input from dialog.
             If response = MsgBoxResult.Yes Then
                 UpdateDatabase()
+                UlozeniSelhalo = Me.PovolenkyDataSet.HasChanges()
             End If
         End If
     End Sub
@@ -278,12 +280,14 @@ Public Class PovolenkyVydane
 
         ' RemoveCurrent only marks the row as deleted in the dataset. The database row goes away
         ' at the next save, or at the Yes prompt on close.
-        Povolenky2014BindingSource.RemoveCurrent()
+        If Povolenky2014BindingSource.Current IsNot Nothing Then Povolenky2014BindingSource.RemoveCurrent()
     End Sub 'Odstranění záznamu
 
     Private Sub PovolenkyVydane_FormClosing(ByVal sender As Object, ByVal e As FormClosingEventArgs) _
         Handles Me.FormClosing
+        UlozeniSelhalo = False
         ZavriTo()
+        If UlozeniSelhalo Then e.Cancel = True
     End Sub 'Poslední uložení a ukončení
 
     ''' <summary>
@@ -472,14 +476,16 @@ Public Class PovolenkyVydane
     Private Sub FiltrHlavníToolStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs) _
         Handles FiltrHlavníToolStripMenuItem.Click
         ' Closing first raises FormClosing, so the save prompt is answered before the filter form
-        ' opens.
+        ' opens. A failed save keeps this form open, and the filter is not shown.
         Me.Close()
+        If Me.Visible Then Exit Sub
         My.Forms.FiltrPovolenek.Show()
     End Sub 'Filtr hlavní
 
     Private Sub FiltrDetailníToolStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs) _
         Handles FiltrDetailníToolStripMenuItem.Click
         Me.Close()
+        If Me.Visible Then Exit Sub
         My.Forms.FiltrPovolenek.Show()
         My.Forms.FiltrPovolenek.RadioButton2.Checked = True
     End Sub 'Filtr detailní

@@ -290,8 +290,10 @@ Partial Public Class ZaznamyUlovku
     End Sub
 
     Private Sub FiltrToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FiltrToolStripMenuItem.Click
-        ' This form is closed before the filter form is shown.
+        ' This form is closed before the filter form is shown. A failed save keeps this form open,
+        ' and the filter is not shown.
         Me.Close()
+        If Me.Visible Then Exit Sub
         FiltrUlovku.Show()
     End Sub
 
@@ -307,9 +309,9 @@ Partial Public Class ZaznamyUlovku
         ' runs, so keep the button meaning and the message text in step if either changes.
         Odpoved = MsgBox("Pozor! Je připraveno odstranění záznamu! Mám odstranění zrušit?" & vbCr & "Pokud kliknete na << Ne >>, pak bude záznam definitivně odstraněn!", MsgBoxStyle.YesNo)
         If Odpoved = MsgBoxResult.Yes Then Exit Sub
-        ' This removes the record from the binding source's list. The prompts above are the only
-        ' guard, and nothing on this form asks again after this point.
-        Ulovky2014BindingSource.RemoveCurrent()
+        ' This removes the record from the binding source's list, if there is one. Nothing on this
+        ' form asks again after this point.
+        If Ulovky2014BindingSource.Current IsNot Nothing Then Ulovky2014BindingSource.RemoveCurrent()
     End Sub
 
     ''' <summary>
