@@ -25,7 +25,7 @@ Public Class NovaLegitimace
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
         Dim Cislo As Long
         Try
-            Cislo = TextBox1.Text
+            Cislo = Long.Parse(TextBox1.Text)
             If Cislo <= 0 Then
                 MsgBox("Číslo legitimace musí být celé kladné číslo!")
                 Exit Sub

@@ -569,7 +569,10 @@ Partial Public Class NoveUlovky
         ' KlavesaUlovky is set before TestDat so the value is already in place when TestDat runs.
         KlavesaUlovky = "5"
         TestDat()
-        ' The form closes and KuponPovolenky is shown after TestDat returns, whatever TestDat did.
+        ' On an error the form stays open with the entered values so they can be corrected.
+        If CisloChyby <> 0 Then
+            Exit Sub
+        End If
         Me.Close()
         KuponPovolenky.Show()
     End Sub

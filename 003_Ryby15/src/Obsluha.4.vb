@@ -221,6 +221,10 @@ Partial Public Class Obsluha
                 MsgBox("POZOR! Povolenka (na druhém řádku) s číslem kuponu " + TextBoxKupon2.Text + " již byla vydána držiteli s číslem legitimace " & TableZpracovaneKupony.Rows(0).Item("Legitimace") & "!")
                 Exit Sub
             End If
+            If Trim(TextBoxKupon1.Text) <> "" AndAlso CLng(TextBoxKupon1.Text) = CLng(TextBoxKupon2.Text) Then
+                MsgBox("POZOR! Povolenka na druhém řádku má stejné číslo kuponu " & TextBoxKupon2.Text & " jako povolenka na prvním řádku!")
+                Exit Sub
+            End If
         End If
 
         If Trim(TextBoxKupon3.Text) <> "" Then
@@ -266,6 +270,14 @@ Partial Public Class Obsluha
                 MsgBox("POZOR! Povolenka (na třetím řádku) s číslem kuponu " + TextBoxKupon3.Text + " již byla vydána držiteli s číslem legitimace " & TableZpracovaneKupony.Rows(0).Item("Legitimace") & "!")
                 Exit Sub
             End If
+            If Trim(TextBoxKupon1.Text) <> "" AndAlso CLng(TextBoxKupon1.Text) = CLng(TextBoxKupon3.Text) Then
+                MsgBox("POZOR! Povolenka na třetím řádku má stejné číslo kuponu " & TextBoxKupon3.Text & " jako povolenka na prvním řádku!")
+                Exit Sub
+            End If
+            If Trim(TextBoxKupon2.Text) <> "" AndAlso CLng(TextBoxKupon2.Text) = CLng(TextBoxKupon3.Text) Then
+                MsgBox("POZOR! Povolenka na třetím řádku má stejné číslo kuponu " & TextBoxKupon3.Text & " jako povolenka na druhém řádku!")
+                Exit Sub
+            End If
         End If
 
         If Trim(TextBoxKupon4.Text) <> "" Then
@@ -309,6 +321,18 @@ Partial Public Class Obsluha
             AdapterZpracovaneKupony.Fill(TableZpracovaneKupony)
             If TableZpracovaneKupony.Rows.Count > 0 Then
                 MsgBox("POZOR! Povolenka (na čtvrtém řádku) s číslem kuponu " + TextBoxKupon4.Text + " již byla vydána držiteli s číslem legitimace " & TableZpracovaneKupony.Rows(0).Item("Legitimace") & "!")
+                Exit Sub
+            End If
+            If Trim(TextBoxKupon1.Text) <> "" AndAlso CLng(TextBoxKupon1.Text) = CLng(TextBoxKupon4.Text) Then
+                MsgBox("POZOR! Povolenka na čtvrtém řádku má stejné číslo kuponu " & TextBoxKupon4.Text & " jako povolenka na prvním řádku!")
+                Exit Sub
+            End If
+            If Trim(TextBoxKupon2.Text) <> "" AndAlso CLng(TextBoxKupon2.Text) = CLng(TextBoxKupon4.Text) Then
+                MsgBox("POZOR! Povolenka na čtvrtém řádku má stejné číslo kuponu " & TextBoxKupon4.Text & " jako povolenka na druhém řádku!")
+                Exit Sub
+            End If
+            If Trim(TextBoxKupon3.Text) <> "" AndAlso CLng(TextBoxKupon3.Text) = CLng(TextBoxKupon4.Text) Then
+                MsgBox("POZOR! Povolenka na čtvrtém řádku má stejné číslo kuponu " & TextBoxKupon4.Text & " jako povolenka na třetím řádku!")
                 Exit Sub
             End If
         End If
@@ -557,12 +581,14 @@ Partial Public Class Obsluha
             Radek.Item("DatumVydani") = CDate(TextBoxDatum.Text)
             Radek.Item("Host") = False
             DatasetPovolenky.Tables("Povolenky" & CStr(Letopocet)).Rows.Add(Radek)
-            ' A failed insert is only reported, and processing continues. Rows saved before it
-            ' stay saved, since nothing runs in a transaction.
+            ' A failed insert is reported and the method stops. Nothing else is saved and the form
+            ' stays open with the entries kept. Rows saved before it stay saved, since nothing runs
+            ' in a transaction.
             Try
                 AdapterPovolenky.Update(DatasetPovolenky, "Povolenky" & CStr(Letopocet))
             Catch ex As Exception
                 MsgBox("Nepodařilo se uložit záznam výdeje povolenky z prvního řádku!" + Chr(13) + ex.ToString)
+                Exit Sub
             End Try
 
         End If
@@ -600,6 +626,7 @@ Partial Public Class Obsluha
                 AdapterPovolenky.Update(DatasetPovolenky, "Povolenky" & CStr(Letopocet))
             Catch ex As Exception
                 MsgBox("Nepodařilo se uložit záznam výdeje povolenky z druhého řádku!" + Chr(13) + ex.ToString)
+                Exit Sub
             End Try
 
         End If
@@ -637,6 +664,7 @@ Partial Public Class Obsluha
                 AdapterPovolenky.Update(DatasetPovolenky, "Povolenky" & CStr(Letopocet))
             Catch ex As Exception
                 MsgBox("Nepodařilo se uložit záznam výdeje povolenky z třetího řádku!" + Chr(13) + ex.ToString)
+                Exit Sub
             End Try
 
         End If
@@ -674,6 +702,7 @@ Partial Public Class Obsluha
                 AdapterPovolenky.Update(DatasetPovolenky, "Povolenky" & CStr(Letopocet))
             Catch ex As Exception
                 MsgBox("Nepodařilo se uložit záznam výdeje povolenky ze čtvrtého řádku!" + Chr(13) + ex.ToString)
+                Exit Sub
             End Try
 
         End If
