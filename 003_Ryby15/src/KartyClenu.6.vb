@@ -18,8 +18,8 @@ Partial Public Class KartyClenu
         End Try
         ' The table name carries the season year, so Letopocet 2016 reads Ulovky2016.
         ' HledanyClenID is a Long, so only a number is placed into the WHERE clause.
-        SQLPovolenkyClena = "SELECT * FROM Ulovky" & Letopocet & " WHERE IDClena = " & HledanyClenID & " ORDER BY Revir"
-        ' ShowDialog blocks until the detail window closes, so SQLPovolenkyClena and PrenosClena
+        SQLUlovkyClena = "SELECT * FROM Ulovky" & Letopocet & " WHERE IDClena = " & HledanyClenID & " ORDER BY Revir"
+        ' ShowDialog blocks until the detail window closes, so SQLUlovkyClena and PrenosClena
         ' are already set when it opens.
         UlovkyDetail.ShowDialog()
     End Sub

@@ -39,7 +39,7 @@ Module Module1
     Public SQLTiskBrigad As String
     Public SQLTiskHodnoceni As String
     Public SQLPovolenky As String
-    Public SQLPovolenkyClena As String
+    Public SQLUlovkyClena As String
     Public SQLNactiHosta As String
     Public SQLUlovky As String
     Public SQLTiskSumare As String

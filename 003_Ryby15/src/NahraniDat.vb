@@ -2326,7 +2326,7 @@ Partial Public Class NahraniDat
         Dim dats As DataSet
         Dim dr As DataRow
         Dim dt As DataTable
-        Dim ChybejiciZaznam As Long
+        Dim NalezenyZaznam As Long
         Dim PridanychZaznamu As Long
         Dim i, j As Long
         Dim TabulkaInfo As String
@@ -2376,7 +2376,7 @@ Partial Public Class NahraniDat
         ' product of the two row counts.
         For i = 0 To dt.Rows.Count - 1
 
-            ChybejiciZaznam = 0
+            NalezenyZaznam = 0
 
             For j = 0 To dats.Tables(TabulkaInfo).Rows.Count - 1
 
@@ -2389,14 +2389,14 @@ Partial Public Class NahraniDat
                     dats.Tables(TabulkaInfo).Rows(j).Item("CisloRS") = dt.Rows(i).Item("CisloRS") Then
                     ' Here 1 means a matching row already exists in the main table, and the
                     ' external row is skipped.
-                    ChybejiciZaznam = 1
+                    NalezenyZaznam = 1
                     Exit For
                 End If
 
             Next
 
             ' Only the listed columns are copied. Any other column in the new row is left unset.
-            If ChybejiciZaznam = 0 Then
+            If NalezenyZaznam = 0 Then
                 dr = dats.Tables(TabulkaInfo).NewRow
                 dr("CisloRS") = dt.Rows(i).Item("CisloRS")
                 dr("Datum") = dt.Rows(i).Item("Datum")
@@ -2438,7 +2438,7 @@ Partial Public Class NahraniDat
         Dim dats As DataSet
         Dim dr As DataRow
         Dim dt As DataTable
-        Dim ChybejiciZaznam As Long
+        Dim NalezenyZaznam As Long
         Dim PridanychZaznamu As Long
         Dim i, j As Long
         Dim TabulkaInfo As String
@@ -2481,19 +2481,19 @@ Partial Public Class NahraniDat
 
         For i = 0 To dt.Rows.Count - 1
 
-            ChybejiciZaznam = 0
+            NalezenyZaznam = 0
 
             For j = 0 To dats.Tables(TabulkaInfo).Rows.Count - 1
 
                 ' InventarniCislo alone identifies a property record here.
                 If dats.Tables(TabulkaInfo).Rows(j).Item("InventarniCislo") = dt.Rows(i).Item("InventarniCislo") Then
-                    ChybejiciZaznam = 1
+                    NalezenyZaznam = 1
                     Exit For
                 End If
 
             Next
 
-            If ChybejiciZaznam = 0 Then
+            If NalezenyZaznam = 0 Then
                 dr = dats.Tables(TabulkaInfo).NewRow
                 dr("Nazev") = dt.Rows(i).Item("Nazev")
                 dr("InventarniCislo") = dt.Rows(i).Item("InventarniCislo")
@@ -2534,7 +2534,7 @@ Partial Public Class NahraniDat
         Dim dats As DataSet
         Dim dr As DataRow
         Dim dt As DataTable
-        Dim ChybejiciZaznam As Long
+        Dim NalezenyZaznam As Long
         Dim PridanychZaznamu As Long
         Dim i, j As Long
         Dim TabulkaInfo As String
@@ -2576,7 +2576,7 @@ Partial Public Class NahraniDat
 
         For i = 0 To dt.Rows.Count - 1
 
-            ChybejiciZaznam = 0
+            NalezenyZaznam = 0
 
             For j = 0 To dats.Tables(TabulkaInfo).Rows.Count - 1
 
@@ -2587,13 +2587,13 @@ Partial Public Class NahraniDat
                     dats.Tables(TabulkaInfo).Rows(j).Item("Hmotnost") = dt.Rows(i).Item("Hmotnost") And _
                     dats.Tables(TabulkaInfo).Rows(j).Item("Revir") = dt.Rows(i).Item("Revir") And _
                     dats.Tables(TabulkaInfo).Rows(j).Item("Datum") = dt.Rows(i).Item("Datum") Then
-                    ChybejiciZaznam = 1
+                    NalezenyZaznam = 1
                     Exit For
                 End If
 
             Next
 
-            If ChybejiciZaznam = 0 Then
+            If NalezenyZaznam = 0 Then
                 dr = dats.Tables(TabulkaInfo).NewRow
                 dr("IDClena") = dt.Rows(i).Item("IDClena")
                 dr("Ryba") = dt.Rows(i).Item("Ryba")
@@ -2631,7 +2631,7 @@ Partial Public Class NahraniDat
         Dim dats As DataSet
         Dim dr As DataRow
         Dim dt As DataTable
-        Dim ChybejiciZaznam As Long
+        Dim NalezenyZaznam As Long
         Dim PridanychZaznamu As Long
         Dim i, j As Long
         Dim TabulkaInfo As String
@@ -2673,7 +2673,7 @@ Partial Public Class NahraniDat
 
         For i = 0 To dt.Rows.Count - 1
 
-            ChybejiciZaznam = 0
+            NalezenyZaznam = 0
 
             For j = 0 To dats.Tables(TabulkaInfo).Rows.Count - 1
 
@@ -2682,13 +2682,13 @@ Partial Public Class NahraniDat
                 If dats.Tables(TabulkaInfo).Rows(j).Item("IDClena") = dt.Rows(i).Item("IDClena") And _
                     dats.Tables(TabulkaInfo).Rows(j).Item("Poznamka") = dt.Rows(i).Item("Poznamka") And _
                     dats.Tables(TabulkaInfo).Rows(j).Item("Datum") = dt.Rows(i).Item("Datum") Then
-                    ChybejiciZaznam = 1
+                    NalezenyZaznam = 1
                     Exit For
                 End If
 
             Next
 
-            If ChybejiciZaznam = 0 Then
+            If NalezenyZaznam = 0 Then
                 dr = dats.Tables(TabulkaInfo).NewRow
                 dr("IDClena") = dt.Rows(i).Item("IDClena")
                 dr("Datum") = dt.Rows(i).Item("Datum")
@@ -2723,7 +2723,7 @@ Partial Public Class NahraniDat
         Dim dats As DataSet
         Dim dr As DataRow
         Dim dt As DataTable
-        Dim ChybejiciZaznam As Long
+        Dim NalezenyZaznam As Long
         Dim PridanychZaznamu As Long
         Dim i, j As Long
         Dim TabulkaInfo As String
@@ -2767,20 +2767,20 @@ Partial Public Class NahraniDat
 
         For i = 0 To dt.Rows.Count - 1
 
-            ChybejiciZaznam = 0
+            NalezenyZaznam = 0
 
             For j = 0 To dats.Tables(TabulkaInfo).Rows.Count - 1
 
                 ' Kupon alone identifies a permit. A holder with several coupons gets one row for
                 ' each coupon.
                 If dats.Tables(TabulkaInfo).Rows(j).Item("Kupon") = dt.Rows(i).Item("Kupon") Then
-                    ChybejiciZaznam = 1
+                    NalezenyZaznam = 1
                     Exit For
                 End If
 
             Next
 
-            If ChybejiciZaznam = 0 Then
+            If NalezenyZaznam = 0 Then
                 dr = dats.Tables(TabulkaInfo).NewRow
                 dr("IDClena") = dt.Rows(i).Item("IDClena")
                 dr("Drzitel") = dt.Rows(i).Item("Drzitel")
@@ -2828,7 +2828,7 @@ Partial Public Class NahraniDat
         Dim dats As DataSet
         Dim dr As DataRow
         Dim dt As DataTable
-        Dim ChybejiciZaznam As Long
+        Dim NalezenyZaznam As Long
         Dim PridanychZaznamu As Long
         Dim i, j As Long
         Dim TabulkaInfo As String
@@ -2870,7 +2870,7 @@ Partial Public Class NahraniDat
 
         For i = 0 To dt.Rows.Count - 1
 
-            ChybejiciZaznam = 0
+            NalezenyZaznam = 0
 
             For j = 0 To dats.Tables(TabulkaInfo).Rows.Count - 1
 
@@ -2879,13 +2879,13 @@ Partial Public Class NahraniDat
                 If dats.Tables(TabulkaInfo).Rows(j).Item("IDClena") = dt.Rows(i).Item("IDClena") And _
                     dats.Tables(TabulkaInfo).Rows(j).Item("Datum") = dt.Rows(i).Item("Datum") And _
                     dats.Tables(TabulkaInfo).Rows(j).Item("Místo") = dt.Rows(i).Item("Místo") Then
-                    ChybejiciZaznam = 1
+                    NalezenyZaznam = 1
                     Exit For
                 End If
 
             Next
 
-            If ChybejiciZaznam = 0 Then
+            If NalezenyZaznam = 0 Then
                 dr = dats.Tables(TabulkaInfo).NewRow
                 dr("IDClena") = dt.Rows(i).Item("IDClena")
                 dr("Osoba") = dt.Rows(i).Item("Osoba")
@@ -2926,7 +2926,7 @@ Partial Public Class NahraniDat
         Dim dats As DataSet
         Dim dr As DataRow
         Dim dt As DataTable
-        Dim ChybejiciZaznam As Long
+        Dim NalezenyZaznam As Long
         Dim PridanychZaznamu As Long
         Dim i, j As Long
         Dim TabulkaInfo As String
@@ -2968,7 +2968,7 @@ Partial Public Class NahraniDat
 
         For i = 0 To dt.Rows.Count - 1
 
-            ChybejiciZaznam = 0
+            NalezenyZaznam = 0
 
             For j = 0 To dats.Tables(TabulkaInfo).Rows.Count - 1
 
@@ -2976,13 +2976,13 @@ Partial Public Class NahraniDat
                     dats.Tables(TabulkaInfo).Rows(j).Item("Kupon") = dt.Rows(i).Item("Kupon") And _
                     dats.Tables(TabulkaInfo).Rows(j).Item("Revir") = dt.Rows(i).Item("Revir") And _
                     dats.Tables(TabulkaInfo).Rows(j).Item("Podrevir") = dt.Rows(i).Item("Podrevir") Then
-                    ChybejiciZaznam = 1
+                    NalezenyZaznam = 1
                     Exit For
                 End If
 
             Next
 
-            If ChybejiciZaznam = 0 Then
+            If NalezenyZaznam = 0 Then
                 dr = dats.Tables(TabulkaInfo).NewRow
                 dr("IDClena") = dt.Rows(i).Item("IDClena")
                 dr("Kupon") = dt.Rows(i).Item("Kupon")
@@ -3070,7 +3070,7 @@ Partial Public Class NahraniDat
         Dim dats As DataSet
         Dim dr As DataRow
         Dim dt As DataTable
-        Dim ChybejiciZaznam As Long
+        Dim NalezenyZaznam As Long
         Dim PridanychZaznamu As Long
         Dim i, j As Long
         Dim TabulkaInfo As String
@@ -3112,20 +3112,20 @@ Partial Public Class NahraniDat
 
         For i = 0 To dt.Rows.Count - 1
 
-            ChybejiciZaznam = 0
+            NalezenyZaznam = 0
 
             For j = 0 To dats.Tables(TabulkaInfo).Rows.Count - 1
 
                 If dats.Tables(TabulkaInfo).Rows(j).Item("IDClena") = dt.Rows(i).Item("IDClena") And _
                     dats.Tables(TabulkaInfo).Rows(j).Item("Vyznamenani") = dt.Rows(i).Item("Vyznamenani") And _
                     dats.Tables(TabulkaInfo).Rows(j).Item("Datum") = dt.Rows(i).Item("Datum") Then
-                    ChybejiciZaznam = 1
+                    NalezenyZaznam = 1
                     Exit For
                 End If
 
             Next
 
-            If ChybejiciZaznam = 0 Then
+            If NalezenyZaznam = 0 Then
                 dr = dats.Tables(TabulkaInfo).NewRow
                 dr("IDClena") = dt.Rows(i).Item("IDClena")
                 dr("Vyznamenani") = dt.Rows(i).Item("Vyznamenani")
@@ -3161,7 +3161,7 @@ Partial Public Class NahraniDat
         Dim dats As DataSet
         Dim dr As DataRow
         Dim dt As DataTable
-        Dim ChybejiciZaznam As Long
+        Dim NalezenyZaznam As Long
         Dim PridanychZaznamu As Long
         Dim i, j As Long
         Dim TabulkaInfo As String
@@ -3203,7 +3203,7 @@ Partial Public Class NahraniDat
 
         For i = 0 To dt.Rows.Count - 1
 
-            ChybejiciZaznam = 0
+            NalezenyZaznam = 0
 
             For j = 0 To dats.Tables(TabulkaInfo).Rows.Count - 1
 
@@ -3213,13 +3213,13 @@ Partial Public Class NahraniDat
                     dats.Tables(TabulkaInfo).Rows(j).Item("Ryba") = dt.Rows(i).Item("Ryba") And _
                     dats.Tables(TabulkaInfo).Rows(j).Item("Vek") = dt.Rows(i).Item("Vek") And _
                     dats.Tables(TabulkaInfo).Rows(j).Item("Datum") = dt.Rows(i).Item("Datum") Then
-                    ChybejiciZaznam = 1
+                    NalezenyZaznam = 1
                     Exit For
                 End If
 
             Next
 
-            If ChybejiciZaznam = 0 Then
+            If NalezenyZaznam = 0 Then
                 dr = dats.Tables(TabulkaInfo).NewRow
                 dr("Rok") = dt.Rows(i).Item("Rok")
                 dr("Revir") = dt.Rows(i).Item("Revir")

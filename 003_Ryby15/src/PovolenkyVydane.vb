@@ -9,7 +9,7 @@ Public Class PovolenkyVydane
     ''' Scratch copy of the database rows, refilled on each conflict check. It has the 2014 table
     ''' type, like the conflict helpers below.
     ''' </summary>
-    Dim TempMistoPraceDataTable As New PovolenkyDataSet.Povolenky2014DataTable
+    Dim TempPovolenkyDataTable As New PovolenkyDataSet.Povolenky2014DataTable
     Dim UlozeniSelhalo As Boolean ' Uložení při zavírání nechalo neuložené změny
     'PODROUTINY
 
@@ -70,11 +70,11 @@ Public Class PovolenkyVydane
     ''' </summary>
     Private Function GetCurrentRowInDB(ByVal RowWithError As PovolenkyDataSet.Povolenky2014Row) As PovolenkyDataSet.Povolenky2014Row 'Načte aktuální data pro neuloženou trasakci
         ' Rutina načte data z databáze do dočasné tabulky
-        Povolenky2014TableAdapter.Fill(TempMistoPraceDataTable)
+        Povolenky2014TableAdapter.Fill(TempPovolenkyDataTable)
 
         ' a vrátí data pro jeden záznam se zadaným indexem
         Dim CustomerRow As PovolenkyDataSet.Povolenky2014Row
-        CustomerRow = TempMistoPraceDataTable.FindByID(RowWithError.ID)
+        CustomerRow = TempPovolenkyDataTable.FindByID(RowWithError.ID)
         Return CustomerRow
     End Function
 
@@ -100,11 +100,11 @@ Public Class PovolenkyVydane
             Case Windows.Forms.DialogResult.Yes
                 'Sloučí data s cílenou tabulkou
                 ' a uloží data
-                PovolenkyDataSet.Povolenky2014.Merge(TempMistoPraceDataTable, True)
+                PovolenkyDataSet.Povolenky2014.Merge(TempPovolenkyDataTable, True)
                 UpdateDatabase()
             Case Windows.Forms.DialogResult.No
                 'Nepoužije data
-                PovolenkyDataSet.Povolenky2014.Merge(TempMistoPraceDataTable)
+                PovolenkyDataSet.Povolenky2014.Merge(TempPovolenkyDataTable)
                 MsgBox("Uložení dta bylo zrušeno!")
         End Select
     End Sub

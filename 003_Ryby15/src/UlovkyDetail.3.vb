@@ -459,10 +459,10 @@ Partial Public Class UlovkyDetail
                     ' only to 32-bit processes, so this opens the database only when the app runs
                     ' as 32-bit.
                     Ulovky2014TableAdapter.Connection.ConnectionString = "PROVIDER=Microsoft.Jet.OLEDB.4.0; Data Source = " + AdresaDatabaze
-                    ' The adapter runs SQLPovolenkyClena, not the table adapter's own query. It
+                    ' The adapter runs SQLUlovkyClena, not the table adapter's own query. It
                     ' uses the table adapter's connection object, so the connection string set on
                     ' the line above applies. The same query text is used for every season.
-                    Ulovkyadapter = New OleDb.OleDbDataAdapter(SQLPovolenkyClena, Ulovky2014TableAdapter.Connection)
+                    Ulovkyadapter = New OleDb.OleDbDataAdapter(SQLUlovkyClena, Ulovky2014TableAdapter.Connection)
                     ' Fill opens the connection itself when it is closed and closes it again
                     ' afterwards. It matches result columns to table columns by name, so values
                     ' only land in the season table's columns when the query's column names match
@@ -475,37 +475,37 @@ Partial Public Class UlovkyDetail
                     ' handler did not load.
                     Ulovky2014BindingSource.DataMember = "Ulovky2015"
                     Ulovky2015TableAdapter.Connection.ConnectionString = "PROVIDER=Microsoft.Jet.OLEDB.4.0; Data Source = " + AdresaDatabaze
-                    Ulovkyadapter = New OleDb.OleDbDataAdapter(SQLPovolenkyClena, Ulovky2015TableAdapter.Connection)
+                    Ulovkyadapter = New OleDb.OleDbDataAdapter(SQLUlovkyClena, Ulovky2015TableAdapter.Connection)
                     Ulovkyadapter.Fill(KartyClenuDataSet.Ulovky2015)
                 Case 2016
                     KartyClenuDataSet.Ulovky2016.Clear()
                     Ulovky2014BindingSource.DataMember = "Ulovky2016"
                     Ulovky2016TableAdapter.Connection.ConnectionString = "PROVIDER=Microsoft.Jet.OLEDB.4.0; Data Source = " + AdresaDatabaze
-                    Ulovkyadapter = New OleDb.OleDbDataAdapter(SQLPovolenkyClena, Ulovky2016TableAdapter.Connection)
+                    Ulovkyadapter = New OleDb.OleDbDataAdapter(SQLUlovkyClena, Ulovky2016TableAdapter.Connection)
                     Ulovkyadapter.Fill(KartyClenuDataSet.Ulovky2016)
                 Case 2017
                     KartyClenuDataSet.Ulovky2017.Clear()
                     Ulovky2014BindingSource.DataMember = "Ulovky2017"
                     Ulovky2017TableAdapter.Connection.ConnectionString = "PROVIDER=Microsoft.Jet.OLEDB.4.0; Data Source = " + AdresaDatabaze
-                    Ulovkyadapter = New OleDb.OleDbDataAdapter(SQLPovolenkyClena, Ulovky2017TableAdapter.Connection)
+                    Ulovkyadapter = New OleDb.OleDbDataAdapter(SQLUlovkyClena, Ulovky2017TableAdapter.Connection)
                     Ulovkyadapter.Fill(KartyClenuDataSet.Ulovky2017)
                 Case 2018
                     KartyClenuDataSet.Ulovky2018.Clear()
                     Ulovky2014BindingSource.DataMember = "Ulovky2018"
                     Ulovky2018TableAdapter.Connection.ConnectionString = "PROVIDER=Microsoft.Jet.OLEDB.4.0; Data Source = " + AdresaDatabaze
-                    Ulovkyadapter = New OleDb.OleDbDataAdapter(SQLPovolenkyClena, Ulovky2018TableAdapter.Connection)
+                    Ulovkyadapter = New OleDb.OleDbDataAdapter(SQLUlovkyClena, Ulovky2018TableAdapter.Connection)
                     Ulovkyadapter.Fill(KartyClenuDataSet.Ulovky2018)
                 Case 2019
                     KartyClenuDataSet.Ulovky2019.Clear()
                     Ulovky2014BindingSource.DataMember = "Ulovky2019"
                     Ulovky2019TableAdapter.Connection.ConnectionString = "PROVIDER=Microsoft.Jet.OLEDB.4.0; Data Source = " + AdresaDatabaze
-                    Ulovkyadapter = New OleDb.OleDbDataAdapter(SQLPovolenkyClena, Ulovky2019TableAdapter.Connection)
+                    Ulovkyadapter = New OleDb.OleDbDataAdapter(SQLUlovkyClena, Ulovky2019TableAdapter.Connection)
                     Ulovkyadapter.Fill(KartyClenuDataSet.Ulovky2019)
                 Case 2020
                     KartyClenuDataSet.Ulovky2020.Clear()
                     Ulovky2014BindingSource.DataMember = "Ulovky2020"
                     Ulovky2020TableAdapter.Connection.ConnectionString = "PROVIDER=Microsoft.Jet.OLEDB.4.0; Data Source = " + AdresaDatabaze
-                    Ulovkyadapter = New OleDb.OleDbDataAdapter(SQLPovolenkyClena, Ulovky2020TableAdapter.Connection)
+                    Ulovkyadapter = New OleDb.OleDbDataAdapter(SQLUlovkyClena, Ulovky2020TableAdapter.Connection)
                     Ulovkyadapter.Fill(KartyClenuDataSet.Ulovky2020)
             End Select
         Catch ex As Exception
