@@ -138,7 +138,7 @@ Public Class ExportUSO
         DS = New DataSet
         DA = Cil("Ulovky", DS)
         For Each R As DataRow In Zdroj("SELECT * FROM Ulovky" & RokExportuUSO & " WHERE ID > 0").Rows
-            For KodRyby As Integer = 0 To 25
+            For KodRyby As Integer = 0 To Ryby.Length
                 If KodRyby > 0 Then
                     If Not (R(Ryby(KodRyby - 1) & "KS") > 0 Or R(Ryby(KodRyby - 1) & "KG") > 0) Then Continue For
                 End If

@@ -75,11 +75,11 @@ Partial Public Class HromadnyZaznamKontrolRS
 
     ''' <summary>
     ''' The form closes first. The coupon screen comes back only when KlavesaUlovky reads "4"; from
-    ''' any other value the form just closes. CStr makes a numeric 4 match as well as the text "4".
+    ''' any other value the form just closes.
     ''' </summary>
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
         Me.Close()
-        If CStr(KlavesaUlovky) = "4" Then
+        If KlavesaUlovky = "4"c Then
             KuponPovolenky.Show()
         End If
     End Sub
@@ -1228,7 +1228,7 @@ Partial Public Class HromadnyZaznamKontrolRS
         Close()
         ' CStr makes the comparison work whether KlavesaUlovky holds a number or a string.
         ' KuponPovolenky is shown after this form has closed.
-        If CStr(KlavesaUlovky) = "4" Then KuponPovolenky.Show()
+        If KlavesaUlovky = "4"c Then KuponPovolenky.Show()
     End Sub
 
     ''' <summary>

@@ -1,7 +1,6 @@
 Imports System.Data.OleDb
 Imports System.Data
 Imports System.Drawing.Printing  'Pro tisk
-Imports Ryby15.Functions
 Imports CrystalDecisions.CrystalReports.Engine
 Imports CrystalDecisions.Shared
 Imports System.Drawing.Drawing2D
