@@ -75,10 +75,7 @@ Public Class CiselnikBrigadyKontroloval
             Case System.Windows.Forms.DialogResult.No
                 ' Only the conflicting row takes the database values (or goes, if the database no
                 ' longer has it); the other rows keep their pending edits.
-                ConflictRow.RejectChanges()
-                Dim DbRow As DataRow = TempKontrolovalDataTable.FindByID(ConflictRow.ID)
-                If DbRow IsNot Nothing Then ConflictRow.Table.LoadDataRow(DbRow.ItemArray, True) Else ConflictRow.Table.Rows.Remove(ConflictRow)
-                Me.CiselnikKontrolovalBindingSource.ResetBindings(False)
+                HodnotyZDatabaze(ConflictRow, TempKontrolovalDataTable, Me.CiselnikKontrolovalBindingSource)
                 MsgBox("Uložení dta bylo zrušeno!")
         End Select
     End Sub

@@ -68,10 +68,7 @@ Public Class CiselnikMajetekSkupiny
             Case System.Windows.Forms.DialogResult.No
                 ' Only the conflicting row takes the database values (or goes, if the database no
                 ' longer has it); the other rows keep their pending edits.
-                ConflictRow.RejectChanges()
-                Dim DbRow As DataRow = TempCiselnikMajetekSkupinyDataTable.FindByID(ConflictRow.ID)
-                If DbRow IsNot Nothing Then ConflictRow.Table.LoadDataRow(DbRow.ItemArray, True) Else ConflictRow.Table.Rows.Remove(ConflictRow)
-                Me.CiselnikMajetekSkupinyBindingSource.ResetBindings(False)
+                HodnotyZDatabaze(ConflictRow, TempCiselnikMajetekSkupinyDataTable, Me.CiselnikMajetekSkupinyBindingSource)
                 MsgBox("Uložení dta bylo zrušeno!")
         End Select
     End Sub

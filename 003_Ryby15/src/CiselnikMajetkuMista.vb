@@ -70,10 +70,7 @@ Public Class CiselnikMajetkuMista
       Case System.Windows.Forms.DialogResult.No
         ' Only the conflicting row takes the database values (or goes, if the database no
         ' longer has it); the other rows keep their pending edits.
-        ConflictRow.RejectChanges()
-        Dim DbRow As DataRow = TempCiselnikMajetekMistaDataTable.FindByID(ConflictRow.ID)
-        If DbRow IsNot Nothing Then ConflictRow.Table.LoadDataRow(DbRow.ItemArray, True) Else ConflictRow.Table.Rows.Remove(ConflictRow)
-        CiselnikMajetekMistaBindingSource.ResetBindings(False)
+        HodnotyZDatabaze(ConflictRow, TempCiselnikMajetekMistaDataTable, CiselnikMajetekMistaBindingSource)
         MsgBox("Uložení dta bylo zrušeno!")
     End Select
   End Sub

@@ -69,10 +69,7 @@ Public Class CiselnikMajetkuOsoby
             Case DialogResult.No
                 ' Only the conflicting row takes the database values (or goes, if the database no
                 ' longer has it); the other rows keep their pending edits.
-                ConflictRow.RejectChanges()
-                Dim DbRow As DataRow = TempCiselnikMajetekOsobyDataTable.FindByID(ConflictRow.ID)
-                If DbRow IsNot Nothing Then ConflictRow.Table.LoadDataRow(DbRow.ItemArray, True) Else ConflictRow.Table.Rows.Remove(ConflictRow)
-                CiselnikMajetekOsobyBindingSource.ResetBindings(False)
+                HodnotyZDatabaze(ConflictRow, TempCiselnikMajetekOsobyDataTable, CiselnikMajetekOsobyBindingSource)
                 MsgBox("Uložení dta bylo zrušeno!")
         End Select
     End Sub

@@ -66,10 +66,7 @@ Public Class CiselnikMistoPrace
             Case Windows.Forms.DialogResult.No
                 ' Only the conflicting row takes the database values (or goes, if the database no
                 ' longer has it); the other rows keep their pending edits.
-                ConflictRow.RejectChanges()
-                Dim DbRow As DataRow = TempMistoPraceDataTable.FindByID(ConflictRow.ID)
-                If DbRow IsNot Nothing Then ConflictRow.Table.LoadDataRow(DbRow.ItemArray, True) Else ConflictRow.Table.Rows.Remove(ConflictRow)
-                CiselnikMistoPraceBindingSource.ResetBindings(False)
+                HodnotyZDatabaze(ConflictRow, TempMistoPraceDataTable, CiselnikMistoPraceBindingSource)
                 MsgBox("Uložení dta bylo zrušeno!")
         End Select
     End Sub

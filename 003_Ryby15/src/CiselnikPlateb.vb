@@ -78,10 +78,7 @@ Public Class CiselnikPlateb
             Case Windows.Forms.DialogResult.No
                 ' Only the conflicting row takes the database values (or goes, if the database no
                 ' longer has it); the other rows keep their pending edits.
-                ConflictRow.RejectChanges()
-                Dim DbRow As DataRow = TempCiselnikPlatebDataTable.FindByID(ConflictRow.ID)
-                If DbRow IsNot Nothing Then ConflictRow.Table.LoadDataRow(DbRow.ItemArray, True) Else ConflictRow.Table.Rows.Remove(ConflictRow)
-                CiselnikPlatbyBindingSource.ResetBindings(False)
+                HodnotyZDatabaze(ConflictRow, TempCiselnikPlatebDataTable, CiselnikPlatbyBindingSource)
                 MsgBox("Uložení dta bylo zrušeno!")
         End Select
     End Sub

@@ -96,10 +96,7 @@ Public Class CiselnikPopisPrace
                 'Load database you didn't update into the Data Set to refresh data        
                 ' Only the conflicting row takes the database values (or goes, if the database no
                 ' longer has it); the other rows keep their pending edits.
-                ConflictRow.RejectChanges()
-                Dim DbRow As DataRow = TempPopisPraceDataTable.FindByID(ConflictRow.ID)
-                If DbRow IsNot Nothing Then ConflictRow.Table.LoadDataRow(DbRow.ItemArray, True) Else ConflictRow.Table.Rows.Remove(ConflictRow)
-                Me.CiselnikPraceBindingSource.ResetBindings(False)
+                HodnotyZDatabaze(ConflictRow, TempPopisPraceDataTable, Me.CiselnikPraceBindingSource)
                 MsgBox("Uložení dta bylo zrušeno!")
 
 

@@ -104,10 +104,7 @@ Public Class CiselnikPovolenkuVydal
             Case DialogResult.No
                 ' Only the conflicting row takes the database values (or goes, if the database no
                 ' longer has it); the other rows keep their pending edits.
-                ConflictRow.RejectChanges()
-                Dim DbRow As DataRow = TempPovolenkuVydalDataTable.FindByID(ConflictRow.ID)
-                If DbRow IsNot Nothing Then ConflictRow.Table.LoadDataRow(DbRow.ItemArray, True) Else ConflictRow.Table.Rows.Remove(ConflictRow)
-                Me.CiselnikPovolenkuVydalBindingSource.ResetBindings(False)
+                HodnotyZDatabaze(ConflictRow, TempPovolenkuVydalDataTable, Me.CiselnikPovolenkuVydalBindingSource)
                 MsgBox("Uložení dta bylo zrušeno!")
         End Select
     End Sub

@@ -78,10 +78,7 @@ Public Class CiselnikRS
             Case DialogResult.No
                 ' Only the conflicting row takes the database values (or goes, if the database no
                 ' longer has it); the other rows keep their pending edits.
-                ConflictRow.RejectChanges()
-                Dim DbRow As DataRow = TempCiselnikRSDataTable.FindByID(ConflictRow.ID)
-                If DbRow IsNot Nothing Then ConflictRow.Table.LoadDataRow(DbRow.ItemArray, True) Else ConflictRow.Table.Rows.Remove(ConflictRow)
-                Me.CiselnikRSBindingSource.ResetBindings(False)
+                HodnotyZDatabaze(ConflictRow, TempCiselnikRSDataTable, Me.CiselnikRSBindingSource)
                 MsgBox("Uložení dta bylo zrušeno!")
         End Select
     End Sub

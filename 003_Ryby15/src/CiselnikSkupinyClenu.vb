@@ -59,10 +59,7 @@ Public Class CiselnikSkupinyClenu
             Case Windows.Forms.DialogResult.No
                 ' Only the conflicting row takes the database values (or goes, if the database no
                 ' longer has it); the other rows keep their pending edits.
-                ConflictRow.RejectChanges()
-                Dim DbRow As DataRow = TempSkupinyClenuDataTable.FindByID(ConflictRow.ID)
-                If DbRow IsNot Nothing Then ConflictRow.Table.LoadDataRow(DbRow.ItemArray, True) Else ConflictRow.Table.Rows.Remove(ConflictRow)
-                CiselnikSkupinyClenuBindingSource.ResetBindings(False)
+                HodnotyZDatabaze(ConflictRow, TempSkupinyClenuDataTable, CiselnikSkupinyClenuBindingSource)
                 MsgBox("Uložení dta bylo zrušeno!")
         End Select
     End Sub

@@ -90,10 +90,7 @@ Public Class CiselnikUrady
             Case System.Windows.Forms.DialogResult.No
                 ' Only the conflicting row takes the database values (or goes, if the database no
                 ' longer has it); the other rows keep their pending edits.
-                ConflictRow.RejectChanges()
-                Dim DbRow As DataRow = TempUradyDataTable.FindByID(ConflictRow.ID)
-                If DbRow IsNot Nothing Then ConflictRow.Table.LoadDataRow(DbRow.ItemArray, True) Else ConflictRow.Table.Rows.Remove(ConflictRow)
-                CiselnikUradyBindingSource.ResetBindings(False)
+                HodnotyZDatabaze(ConflictRow, TempUradyDataTable, CiselnikUradyBindingSource)
 
                 MsgBox("Uložení dat bylo zrušeno!")
                 Exit Select

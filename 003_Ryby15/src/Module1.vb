@@ -172,6 +172,15 @@ Module Module1
         Next
     End Sub
 
+    ' Po odpovědi Ne na kolizi při uložení převezme kolizní řádek hodnoty z databáze, nebo zmizí, když ho databáze už nemá;
+    ' ostatní řádky si své neuložené změny ponechají. Mono po změně jednoho řádku vázané prvky neobnoví, proto se obnoví zde.
+    Public Sub HodnotyZDatabaze(ByVal Radek As DataRow, ByVal TabulkaDB As DataTable, ByVal Zdroj As BindingSource)
+        Radek.RejectChanges()
+        Dim RadekDB As DataRow = TabulkaDB.Rows.Find(Radek("ID"))
+        If RadekDB IsNot Nothing Then Radek.Table.LoadDataRow(RadekDB.ItemArray, True) Else Radek.Table.Rows.Remove(Radek)
+        Zdroj.ResetBindings(False)
+    End Sub
+
     ' Prázdné pole zapíše do číselného nebo datového sloupce Null, jak to dělá .NET, a formulář lze opustit a zavřít.
     ' Seznam na prázdné hodnotě řádku nemá vybranou položku, jak to dělá .NET, takže klepnutí na položku zvolenou předtím ji zapíše;
     ' seznamy, které zapisují každou změnu hned (karty členů), zůstávají, jak jsou.
