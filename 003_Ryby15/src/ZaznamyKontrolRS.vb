@@ -142,7 +142,7 @@ Public Class ZaznamyKontrolRS
         ' Closing first raises FormClosing, so the user is asked about unsaved changes before the
         ' filter form opens. A failed save keeps this form open and the filter closed.
         Me.Close()
-        If Not Me.IsDisposed Then Exit Sub
+        If Me.Visible Then Exit Sub
         FiltrKontrolRS.Show()
     End Sub
 
