@@ -7,7 +7,7 @@ Imports System.Windows.Forms
 ''' </summary>
 Public Class PovolenkyDetail
 
-    Private ZavreniZruseno As Boolean
+    Private UlozeniSelhalo As Boolean
 
     ''' <summary>
     ''' Writes only the table of the year on screen. It is called from the save button and from the
@@ -88,7 +88,7 @@ Public Class PovolenkyDetail
     ''' the DataTable. Without them HasChanges would miss the last edit.
     ''' </summary>
     Private Sub ZavriTo()
-        ZavreniZruseno = False
+        UlozeniSelhalo = False
         ' Ověří všechna pole, zda podporují data nabindovaná ke spojovacímu objektu
         Me.Validate()
         ZapisVazeb(Me)
@@ -101,7 +101,7 @@ Public Class PovolenkyDetail
             Dim Odpoved = MsgBox("Byly provedeny změny v datatech. Mám změny uložit?", MsgBoxStyle.YesNo)
             If Odpoved = MsgBoxResult.Yes Then
                 UpdateDatabase()
-                If KartyClenuDataSet.HasChanges Then ZavreniZruseno = True
+                UlozeniSelhalo = KartyClenuDataSet.HasChanges
             End If
         End If
 
@@ -395,7 +395,7 @@ Public Class PovolenkyDetail
     Private Sub PovolenkyDetail_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
 
         ZavriTo()
-        If ZavreniZruseno Then e.Cancel = True
+        If UlozeniSelhalo Then e.Cancel = True
 
     End Sub
 
