@@ -38,7 +38,8 @@ Public Class CiselnikyTests
     Private Const Ulozit As String = "Byly provedeny změny v datatech. Mám změny uložit?"
 
     ' One lookup form: two entries added and saved on closing; then the first changed and the second deleted (with
-    ' the form's delete button where it has one, else with Delete in the grid) and saved; then reopened.
+    ' the form's delete button where it has one, else with Delete in the grid) and saved; then reopened; then changed
+    ' and closed with No to the question, which is asked once and saves nothing.
     Private Shared Sub Ciselnik(Of T As {Form, New})(nazevTabulky As String, sloupec As String, pole As String, navigator As String, tlacitkoOdstranit As Boolean)
         Dim data As String = NovaData15()
         Dim mrizka As String = navigator.Replace("BindingNavigator", "DataGridView")
@@ -71,6 +72,12 @@ Public Class CiselnikyTests
             Assert.Equal({"Alfa 2"}, Prvek(Of DataGridView)(okno, mrizka).Rows.Cast(Of DataGridViewRow).Select(Function(r As DataGridViewRow) CStr(r.Cells(0).Value)).ToArray())
             okno.Close()
             Assert.DoesNotContain(dialogy.Zpravy, Function(z) z.StartsWith("Chyba") OrElse z.StartsWith("Nemohu"))
+        End Using
+        Using dialogy As New Dialogy("No")
+            Dim okno As T = Otevri(Of T)()
+            Napis(okno, pole, "Alfa 3")
+            okno.Close()
+            Assert.Equal({Ulozit}, dialogy.Zpravy)
         End Using
         Assert.Equal({"Alfa 2"}, Hodnoty(data, "SELECT " & sloupec & " FROM " & nazevTabulky))
     End Sub

@@ -338,8 +338,8 @@ Public Class ZarybneniMajetekPostaTests
     Public Sub KnihaPostyOdeslanyDopis()
         NaUI(Sub()
                  Dim data As String = NovaData15()
-                 ' The question on closing (see the top), asked by both of the form's closing handlers, is answered No.
-                 Using New Dialogy("OK", "No", "No")
+                 ' The question on closing (see the top) is answered No, and asked once.
+                 Using dialogy As New Dialogy("OK", "No", "No")
                      Dim kniha As Ryby15.KnihaPosty = KnihaPosty()
                      Novy(kniha.PostaBindingNavigator)
                      kniha.Adresa1TextBox.Text = "Obec Lhota"
@@ -347,6 +347,7 @@ Public Class ZarybneniMajetekPostaTests
                      kniha.OdeslanaRadioButton.PerformClick()
                      kniha.PostaBindingNavigatorSaveItem.PerformClick()
                      kniha.Close()
+                     Assert.Single(dialogy.Zpravy, "Byly provedeny změny v datatech. Mám změny uložit?")
                      kniha = KnihaPosty(True)
                      Assert.Equal("Obec Lhota", kniha.Adresa1TextBox.Text)
                  End Using
@@ -360,8 +361,8 @@ Public Class ZarybneniMajetekPostaTests
     Public Sub KnihaPostyNeulozenaZustaneOtevrena()
         NaUI(Sub()
                  Dim data As String = NovaData15()
-                 ' Yes to the question on closing, OK to the error, No to the same question of the second closing handler.
-                 Using dialogy As New Dialogy("Yes", "OK", "No")
+                 ' Yes to the question on closing and OK to the error; the question is asked once.
+                 Using dialogy As New Dialogy("Yes", "OK")
                      Dim kniha As Ryby15.KnihaPosty = KnihaPosty()
                      Novy(kniha.PostaBindingNavigator)
                      Vypln(kniha.Adresa1TextBox, "Obec Lhota", kniha.DorucenoTextBox, "2.6.2014")

@@ -97,7 +97,7 @@ Public Class CiselnikBrigadyKontroloval
     End Sub
 
     Private Sub FRMObory_Closing(ByVal Sender As System.Object, _
-                                 ByVal e As System.ComponentModel.CancelEventArgs) Handles Me.FormClosing
+                                 ByVal e As System.ComponentModel.CancelEventArgs)
         ZavriTo()
     End Sub
 

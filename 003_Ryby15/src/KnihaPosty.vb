@@ -248,7 +248,7 @@ Public Class KnihaPosty
         FiltrPosty.Show()
     End Sub
 
-    Private Sub KnihaPosty_FormClosing(sender As Object, e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
+    Private Sub KnihaPosty_FormClosing(sender As Object, e As System.Windows.Forms.FormClosingEventArgs)
         UlozeniSelhalo = False
         ZavriTo()
         If UlozeniSelhalo Then e.Cancel = True
