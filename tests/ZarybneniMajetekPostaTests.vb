@@ -91,20 +91,26 @@ Public Class ZarybneniMajetekPostaTests
              End Sub)
     End Sub
 
-    ' An item typed in while the database file is gone: the save on closing fails and the records stay open with the
+    ' An item whose inventory number is longer than its column: saving and closing say so and the records stay open.
+    ' Typed in again while the database file is gone: the save on closing fails and the records stay open with the
     ' item; with the file back, closing saves it.
     <Fact>
     Public Sub MajetekNeulozenyPriZavreniZustaneOtevreny()
         NaUI(Sub()
                  Dim data As String = NovaData15()
-                 Using dialogy As New Dialogy("Yes", "OK", "Yes")
+                 Using dialogy As New Dialogy("OK", "OK", "Yes", "OK", "Yes")
                      Dim filtr As New Ryby15.FiltrMajetku()
                      filtr.Show() : Zpracuj()
                      filtr.Button1.PerformClick()
                      Dim zaznamy As Ryby15.ZaznamyMajetku = Ryby15.My.MyProject.Forms.ZaznamyMajetku
                      Zpracuj()
                      Novy(zaznamy.MajetekBindingNavigator)
-                     Vypln(zaznamy.NazevTextBox, "Sekačka", zaznamy.InventarniCisloTextBox, "M-001")
+                     Vypln(zaznamy.NazevTextBox, "Sekačka", zaznamy.InventarniCisloTextBox, "M-001-ABCDEFGHIJKLMNOP")
+                     zaznamy.MajetekBindingNavigatorSaveItem.PerformClick()
+                     zaznamy.Close()
+                     Assert.True(zaznamy.Visible)
+                     Assert.Equal(2, dialogy.Zpravy.Where(Function(z) z.StartsWith("Chyba při pokusu o uložení dat...")).Count())
+                     Vypln(zaznamy.InventarniCisloTextBox, "M-001")
                      File.Move(data, data & ".pryc")
                      zaznamy.Close()
                      Assert.True(zaznamy.Visible)

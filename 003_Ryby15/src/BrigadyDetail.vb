@@ -13,13 +13,13 @@ Public Class BrigadyDetail
         ' Validate pushes a value still being typed in the focused control into the binding, and
         ' EndEdit commits the current row into the table. Without both, Update would not see the
         ' last edit.
-        Me.Validate()
-        ZapisVazeb(Me)
-        Brigady2014BindingSource.EndEdit()
-        ' The concurrency catch must stay above the general Exception catch, since VB takes the
-        ' first matching Catch. Update raises DBConcurrencyException when an update or delete
-        ' affects no database row.
         Try
+            Me.Validate()
+            ZapisVazeb(Me)
+            Brigady2014BindingSource.EndEdit()
+            ' The concurrency catch must stay above the general Exception catch, since VB takes the
+            ' first matching Catch. Update raises DBConcurrencyException when an update or delete
+            ' affects no database row.
             Select Case Letopocet
                 Case 2014
                     Brigady2014TableAdapter.Update(KartyClenuDataSet.Brigady2014)
@@ -65,7 +65,14 @@ Public Class BrigadyDetail
 
         Me.Validate()
         ZapisVazeb(Me)
-        Brigady2014BindingSource.EndEdit()
+        Try
+            Brigady2014BindingSource.EndEdit()
+        Catch ex As Exception
+            ' A row the table does not accept (such as a text longer than its column) is reported and the form stays open.
+            MsgBox("Chyba při pokusu o uložení dat..." & vbCr & ex.Message)
+            UlozeniSelhalo = True
+            Exit Sub
+        End Try
         ' HasChanges covers every table in the dataset, but only the chosen year's table is filled
         ' here. Answering No drops the changes and closes; a failed save cancels closing.
         If Me.KartyClenuDataSet.HasChanges = True Then

@@ -12,10 +12,10 @@ Public Class CiselnikRS
     Private Sub UpdateDatabase()
         ' Validate and EndEdit push the value still being typed into the dataset; without them the
         ' last edit would not be saved.
-        Me.Validate()
-        ZapisVazeb(Me)
-        Me.CiselnikRSBindingSource.EndEdit()
         Try
+            Me.Validate()
+            ZapisVazeb(Me)
+            Me.CiselnikRSBindingSource.EndEdit()
             Me.CiselnikRSTableAdapter.Update(Me.CiselnikRSDataSet.CiselnikRS)
 
             MsgBox("Data uložena...")
@@ -85,7 +85,14 @@ Public Class CiselnikRS
     Private Sub ZavriTo()
         Me.Validate()
         ZapisVazeb(Me)
-        Me.CiselnikRSBindingSource.EndEdit()
+        Try
+            Me.CiselnikRSBindingSource.EndEdit()
+        Catch ex As Exception
+            ' A row the table does not accept (such as a text longer than its column) is reported and the form stays open.
+            MsgBox("Chyba při pokusu o uložení dat..." & vbCr & ex.Message)
+            UlozeniSelhalo = True
+            Exit Sub
+        End Try
         ' The user is asked only when the dataset holds unsaved changes.
         If Me.CiselnikRSDataSet.HasChanges Then
             If MsgBox("Byly provedeny změny v datatech. Mám změny uložit?", MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then

@@ -12,11 +12,11 @@ Public Class KarnaOpatreniDetail
     Private Sub UpdateDatabase()
         ' Validate and EndEdit move edits still sitting in the bound text boxes into the row;
         ' without them the last typed value would not be saved.
-        Me.Validate()
-        ZapisVazeb(Me)
-        Me.KarnaOpatreniBindingSource.EndEdit()
-
         Try
+            Me.Validate()
+            ZapisVazeb(Me)
+            Me.KarnaOpatreniBindingSource.EndEdit()
+
             'Provede UPDATE řádek v databázi
 
             Me.KarnaOpatreniTableAdapter.Update(Me.KartyClenuDataSet.KarnaOpatreni)
@@ -130,7 +130,14 @@ Public Class KarnaOpatreniDetail
         ' a text box.
         Me.Validate()
         ZapisVazeb(Me)
-        Me.KarnaOpatreniBindingSource.EndEdit()
+        Try
+            Me.KarnaOpatreniBindingSource.EndEdit()
+        Catch ex As Exception
+            ' A row the table does not accept (such as a text longer than its column) is reported and the form stays open.
+            MsgBox("Chyba při pokusu o uložení dat..." & vbCr & ex.Message)
+            UlozeniSelhalo = True
+            Exit Sub
+        End Try
 
         'Pokud jsou data pozměněna nabídne jejich uložení
 

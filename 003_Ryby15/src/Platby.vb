@@ -13,13 +13,13 @@ Public Class Platby
     Private Sub UpdateDatabase()
         'Sub spustí aktualizaci vazby mezi datasetem a adaptérem datové tabulky
 
-        Me.Validate()
-        ZapisVazeb(Me)
-        ' Validate pushes the focused control's value into the row. EndEdit commits the pending
-        ' row edit. Without these, the last typed change would be missing from Update and from
-        ' HasChanges.
-        Platby2014BindingSource.EndEdit()
         Try
+            Me.Validate()
+            ZapisVazeb(Me)
+            ' Validate pushes the focused control's value into the row. EndEdit commits the pending
+            ' row edit. Without these, the last typed change would be missing from Update and from
+            ' HasChanges.
+            Platby2014BindingSource.EndEdit()
             ' One binding source serves every year: Letopocet picks which year table is written. A
             ' year outside 2014–2020 matches no Case, so nothing is written.
             Select Case Letopocet
@@ -53,7 +53,14 @@ Public Class Platby
     Private Sub ZavriTo()
         Me.Validate()
         ZapisVazeb(Me)
-        Platby2014BindingSource.EndEdit()
+        Try
+            Platby2014BindingSource.EndEdit()
+        Catch ex As Exception
+            ' A row the table does not accept (such as a text longer than its column) is reported and the form stays open.
+            MsgBox("Chyba při pokusu o uložení dat..." & vbCr & ex.Message)
+            UlozeniSelhalo = True
+            Exit Sub
+        End Try
 
         If Me.PlatbyDataSet.HasChanges Then
             Dim Rozhodnuti As MsgBoxResult

@@ -17,11 +17,11 @@ Public Class PovolenkyVydane
 
         ' Validate and EndEdit push the value still being typed in a bound control into the row.
         ' Without them the last edit would be left out of Update.
-        Me.Validate()
-        ZapisVazeb(Me)
-        Povolenky2014BindingSource.EndEdit()
-
         Try
+            Me.Validate()
+            ZapisVazeb(Me)
+            Povolenky2014BindingSource.EndEdit()
+
             ' Only the table for Letopocet is written back. For a year outside 2014–2020 nothing
             ' is sent, yet the message below still reports a save.
             Select Case Letopocet
@@ -116,7 +116,14 @@ Public Class PovolenkyVydane
     Private Sub ZavriTo()  'Poslední uložení
         Me.Validate()
         ZapisVazeb(Me)
-        Povolenky2014BindingSource.EndEdit()
+        Try
+            Povolenky2014BindingSource.EndEdit()
+        Catch ex As Exception
+            ' A row the table does not accept (such as a text longer than its column) is reported and the form stays open.
+            MsgBox("Chyba při pokusu o uložení dat..." & vbCr & ex.Message)
+            UlozeniSelhalo = True
+            Exit Sub
+        End Try
 
         ' HasChanges covers the whole dataset, including rows removed with the delete button.
         If (Me.PovolenkyDataSet.HasChanges()) Then

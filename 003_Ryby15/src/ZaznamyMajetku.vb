@@ -11,10 +11,10 @@ Public Class ZaznamyMajetku
 
     Private Sub UpdateDatabase() ' uloží data do databáze a handluje možnou chyby
         ' Column and row binding can be completed on the BindingSource
-        Me.Validate()
-        ZapisVazeb(Me)
-        Me.MajetekBindingSource.EndEdit()
         Try ' zkusí provést update záznamu
+            Me.Validate()
+            ZapisVazeb(Me)
+            Me.MajetekBindingSource.EndEdit()
             ' Update sends inserts, updates and deletes from Majetek. A command that affects no
             ' row raises DBConcurrencyException, meaning the record changed or vanished since
             ' loading.
@@ -108,7 +108,14 @@ Public Class ZaznamyMajetku
     Private Sub ZavriTo()
         Me.Validate()
         ZapisVazeb(Me)
-        Me.MajetekBindingSource.EndEdit()
+        Try
+            Me.MajetekBindingSource.EndEdit()
+        Catch ex As Exception
+            ' A row the table does not accept (such as a text longer than its column) is reported and the form stays open.
+            MsgBox("Chyba při pokusu o uložení dat..." & vbCr & ex.Message)
+            UlozeniSelhalo = True
+            Exit Sub
+        End Try
         ' Checked after EndEdit so the edit still open in the bound controls counts as a change.
         If Me.MajetekDataSet.HasChanges Then
             Dim result As MsgBoxResult = MsgBox("Byly provedeny změny v datatech. Mám změny uložit?", MsgBoxStyle.YesNo)
