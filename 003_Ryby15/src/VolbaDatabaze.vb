@@ -54,7 +54,7 @@ Public Class VolbaDatabaze
         End If
 
         Try
-            My.Computer.Network.DownloadFile("http://www.updates.example/podpora/verze.txt", SADBA & "verze.txt")
+            My.Computer.Network.DownloadFile("https://www.updates.example/podpora/verze.txt", SADBA & "verze.txt")
         Catch ex As Exception
             MsgBox("Nepodařilo se zjistit, zda na internetu existuje novější verze programu." & vbCr & "Pro ověření dostupnosti nové aktualizace připojte váš počítač  k internetu a program znovu spuťte!")
             Exit Sub
@@ -88,7 +88,7 @@ Public Class VolbaDatabaze
             End If
 
             Try
-                My.Computer.Network.DownloadFile("http://www.updates.example/podpora/Aktualizator.exe.gz", SADBA & "Aktualizator.exe.gz")
+                My.Computer.Network.DownloadFile("https://www.updates.example/podpora/Aktualizator.exe.gz", SADBA & "Aktualizator.exe.gz")
             Catch ex As Exception
                 MsgBox("Nepodařilo se stáhnout aktuálizátor programu...." & vbCr & ex.ToString)
                 Exit Sub
