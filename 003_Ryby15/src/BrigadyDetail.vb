@@ -65,14 +65,10 @@ Public Class BrigadyDetail
 
         Me.Validate()
         ZapisVazeb(Me)
-        Try
-            Brigady2014BindingSource.EndEdit()
-        Catch ex As Exception
-            ' A row the table does not accept (such as a text longer than its column) is reported and the form stays open.
-            MsgBox("Chyba při pokusu o uložení dat..." & vbCr & ex.Message)
+        If Not EditaceUkoncena(Brigady2014BindingSource) Then
             UlozeniSelhalo = True
             Exit Sub
-        End Try
+        End If
         ' HasChanges covers every table in the dataset, but only the chosen year's table is filled
         ' here. Answering No drops the changes and closes; a failed save cancels closing.
         If Me.KartyClenuDataSet.HasChanges = True Then

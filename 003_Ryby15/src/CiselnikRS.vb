@@ -85,14 +85,10 @@ Public Class CiselnikRS
     Private Sub ZavriTo()
         Me.Validate()
         ZapisVazeb(Me)
-        Try
-            Me.CiselnikRSBindingSource.EndEdit()
-        Catch ex As Exception
-            ' A row the table does not accept (such as a text longer than its column) is reported and the form stays open.
-            MsgBox("Chyba při pokusu o uložení dat..." & vbCr & ex.Message)
+        If Not EditaceUkoncena(Me.CiselnikRSBindingSource) Then
             UlozeniSelhalo = True
             Exit Sub
-        End Try
+        End If
         ' The user is asked only when the dataset holds unsaved changes.
         If Me.CiselnikRSDataSet.HasChanges Then
             If MsgBox("Byly provedeny změny v datatech. Mám změny uložit?", MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then

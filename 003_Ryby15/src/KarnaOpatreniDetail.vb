@@ -130,14 +130,10 @@ Public Class KarnaOpatreniDetail
         ' a text box.
         Me.Validate()
         ZapisVazeb(Me)
-        Try
-            Me.KarnaOpatreniBindingSource.EndEdit()
-        Catch ex As Exception
-            ' A row the table does not accept (such as a text longer than its column) is reported and the form stays open.
-            MsgBox("Chyba při pokusu o uložení dat..." & vbCr & ex.Message)
+        If Not EditaceUkoncena(Me.KarnaOpatreniBindingSource) Then
             UlozeniSelhalo = True
             Exit Sub
-        End Try
+        End If
 
         'Pokud jsou data pozměněna nabídne jejich uložení
 

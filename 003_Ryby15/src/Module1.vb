@@ -172,6 +172,18 @@ Module Module1
         Next
     End Sub
 
+    ' Ukončí editaci aktuálního řádku při zavírání formuláře; řádek, který tabulka nepřijme (např. delší text, než sloupec
+    ' pojme), ohlásí a vrátí False, formulář pak zůstane otevřený.
+    Public Function EditaceUkoncena(ByVal Zdroj As BindingSource) As Boolean
+        Try
+            Zdroj.EndEdit()
+            Return True
+        Catch ex As Exception
+            MsgBox("Chyba při pokusu o uložení dat..." & vbCr & ex.Message)
+            Return False
+        End Try
+    End Function
+
     ' Po odpovědi Ne na kolizi při uložení převezme kolizní řádek hodnoty z databáze, nebo zmizí, když ho databáze už nemá;
     ' ostatní řádky si své neuložené změny ponechají. Mono po změně jednoho řádku vázané prvky neobnoví, proto se obnoví zde.
     Public Sub HodnotyZDatabaze(ByVal Radek As DataRow, ByVal TabulkaDB As DataTable, ByVal Zdroj As BindingSource)

@@ -53,14 +53,10 @@ Public Class Platby
     Private Sub ZavriTo()
         Me.Validate()
         ZapisVazeb(Me)
-        Try
-            Platby2014BindingSource.EndEdit()
-        Catch ex As Exception
-            ' A row the table does not accept (such as a text longer than its column) is reported and the form stays open.
-            MsgBox("Chyba při pokusu o uložení dat..." & vbCr & ex.Message)
+        If Not EditaceUkoncena(Platby2014BindingSource) Then
             UlozeniSelhalo = True
             Exit Sub
-        End Try
+        End If
 
         If Me.PlatbyDataSet.HasChanges Then
             Dim Rozhodnuti As MsgBoxResult

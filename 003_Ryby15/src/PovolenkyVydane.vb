@@ -116,14 +116,10 @@ Public Class PovolenkyVydane
     Private Sub ZavriTo()  'Poslední uložení
         Me.Validate()
         ZapisVazeb(Me)
-        Try
-            Povolenky2014BindingSource.EndEdit()
-        Catch ex As Exception
-            ' A row the table does not accept (such as a text longer than its column) is reported and the form stays open.
-            MsgBox("Chyba při pokusu o uložení dat..." & vbCr & ex.Message)
+        If Not EditaceUkoncena(Povolenky2014BindingSource) Then
             UlozeniSelhalo = True
             Exit Sub
-        End Try
+        End If
 
         ' HasChanges covers the whole dataset, including rows removed with the delete button.
         If (Me.PovolenkyDataSet.HasChanges()) Then

@@ -108,14 +108,10 @@ Public Class ZaznamyMajetku
     Private Sub ZavriTo()
         Me.Validate()
         ZapisVazeb(Me)
-        Try
-            Me.MajetekBindingSource.EndEdit()
-        Catch ex As Exception
-            ' A row the table does not accept (such as a text longer than its column) is reported and the form stays open.
-            MsgBox("Chyba při pokusu o uložení dat..." & vbCr & ex.Message)
+        If Not EditaceUkoncena(Me.MajetekBindingSource) Then
             UlozeniSelhalo = True
             Exit Sub
-        End Try
+        End If
         ' Checked after EndEdit so the edit still open in the bound controls counts as a change.
         If Me.MajetekDataSet.HasChanges Then
             Dim result As MsgBoxResult = MsgBox("Byly provedeny změny v datatech. Mám změny uložit?", MsgBoxStyle.YesNo)
